@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents btnCareerJob As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCareerAssignment As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnInfoStatus As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnInfoFinance As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnOptions As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnTypeRating As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFleet As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRoutes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFinance As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPilots As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnCompanyInfo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDev As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonGalleryBarItem1 As DevExpress.XtraBars.RibbonGalleryBarItem
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnCompanyBases As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Commo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCargoJobs As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents XtraTabbedMdiManager1 As DevExpress.XtraTabbedMdi.XtraTabbedMdiManager
+    Friend WithEvents btnMissions As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMyMission As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMnuMyJobs As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AI_Thinker As System.Windows.Forms.Timer
+    Friend WithEvents btnCycleAI As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnOps As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnItems As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnVAMain As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAircraft As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnBuyAircraft As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage3 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents grpImport As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnAvailAssignments As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnStartCompany As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFlightPlan As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFactory As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Factory_Process As System.Windows.Forms.Timer
+    Private WithEvents SplashScreenManager1 As DevExpress.XtraSplashScreen.SplashScreenManager
+End Class

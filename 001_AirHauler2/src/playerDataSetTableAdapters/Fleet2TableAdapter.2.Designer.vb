@@ -1,0 +1,94 @@
+Option Strict Off
+Option Explicit On
+
+Namespace playerDataSetTableAdapters
+    
+    Partial Public Class Fleet2TableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _connection As Devart.Data.SQLite.SQLiteConnection
+        
+        Private _commandCollection() As Devart.Data.SQLite.SQLiteCommand
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Devart.Data.SQLite.SQLiteConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.PlayerDatasetConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Devart.Data.SQLite.SQLiteCommand(0) {}
+            Me._commandCollection(0) = New Devart.Data.SQLite.SQLiteCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT FleetId, FleetDesc, FleetRegistry, FleetFlightSimAircraft, FleetFlightSim"& _ 
+                "Type, FleetFlightSimVariation, FleetStatus, FleetAircraftId, FleetEndurance, Fl"& _ 
+                "eetCruiseSpeed, FleetRange, FleetFuelBurnPerHourUSG, FleetMTOW, FleetEmptyWeigh"& _ 
+                "t, FleetFuelType, FleetFuelCapacityUSG, FleetFuelCapacityLBS, FleetFuelCurrentUS"& _ 
+                "G, FleetFuelCurrentLBS, FleetCondition, FleetLocation, FleetTotalPax, FleetCargo"& _ 
+                "Capacity, FleetCurrentCargoCapacity, FleetPilotsRequired, FleetCurrentRoute, Fle"& _ 
+                "etInactive, FleetConfig, FleetISFLYING, FleetCurrentPilot, FleetLat, FleetLon, F"& _ 
+                "leetElev, FleetHeading, FleetSpeed, FleetImage, FleetLeased, FleetMonthlyRental,"& _ 
+                " FleetMonthlyRentalNextDue, FleetLeaseDeposit, FleetInsured, FleetNumClaims, Fle"& _ 
+                "etPriceNew, FleetUnavailable, FleetUnavailableUntil, FleetUnavailableReason, Fle"& _ 
+                "etClassConfig, FleetClass1, FleetClass2, FleetClass3, FleetClass4, FleetPersonal"& _ 
+                ", FleetIsVA FROM ""main"".Fleet"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overridable Overloads Function Fill(ByVal dataTable As playerDataSet.Fleet2DataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overridable Overloads Function GetData() As playerDataSet.Fleet2DataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As playerDataSet.Fleet2DataTable = New playerDataSet.Fleet2DataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overridable Overloads Function Update(ByVal dataTable As playerDataSet.Fleet2DataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overridable Overloads Function Update(ByVal dataSet As playerDataSet) As Integer
+            Return Me.Adapter.Update(dataSet, "Fleet2")
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overridable Overloads Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overridable Overloads Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+End Namespace

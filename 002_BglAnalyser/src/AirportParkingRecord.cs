@@ -1,0 +1,89 @@
+namespace BglAnalyser
+{
+    using BglAnalyser;
+    using System.Collections.Generic;
+    using System.IO;
+
+    /// <summary>
+    /// Parking list record in one of three variants (0x1b, 0xad, 0x3d); the id chosen here fixes
+    /// the layout of every entry.
+    /// </summary>
+    internal class AirportParkingRecord
+    {
+        private BinaryReader _reader;
+        private ushort _id;
+        private uint _size;
+        private ushort _nrParkings;
+
+        public AirportParkingRecord(BinaryReader reader)
+        {
+            // The reader is kept so extractParkings can go on reading right after the header;
+            // nothing else may move the stream in between.
+            _reader = reader;
+            decompileHeader();
+        }
+
+        protected void decompileHeader()
+        {
+            _id = _reader.ReadUInt16();
+            // Any id outside the three known variants throws FileLoadException.
+            if ((_id != 0x1b) && ((_id != 0xad) && (_id != 0x3d)))
+            {
+                string[] textArray1 = new string[6];
+                textArray1[0] = "0x";
+                ushort num1 = 0x1b;
+                textArray1[1] = num1.ToString("X02");
+                textArray1[2] = " or 0x";
+                num1 = 0xad;
+                textArray1[3] = num1.ToString("X02");
+                textArray1[4] = " or 0x";
+                num1 = 0x3d;
+                textArray1[5] = num1.ToString("X02");
+                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "Id", string.Concat(textArray1), "0x" + _id.ToString("X02"));
+                FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
+                throw exception;
+            }
+            _size = _reader.ReadUInt32();
+            _nrParkings = _reader.ReadUInt16();
+        }
+
+        /// <summary>
+        /// Appends one entry per parking, reading them in order from the current position. A count
+        /// of zero adds nothing and reads nothing.
+        /// </summary>
+        public void extractParkings(List<BglParkingData> parkingList)
+        {
+            for (int i = 0; i < nrParkings; i++)
+            {
+                AirportParkingSubRecord subRec = null;
+                // The switch is exhaustive because the header check accepts only these three ids,
+                // so subRec is never left null.
+                switch (id)
+                {
+                    case 0x1b:
+                        subRec = new AirportParkingSubRecord(_reader);
+                        break;
+
+                    case 0xad:
+                        subRec = new AirportParkingSubRecord_P3D(_reader);
+                        break;
+
+                    case 0x3d:
+                        subRec = new AirportParkingSubRecord_FSX(_reader);
+                        break;
+                }
+                BglParkingData item = new BglParkingData(subRec);
+                parkingList.Add(item);
+            }
+        }
+
+        public ushort id =>
+            _id;
+
+        public uint size =>
+            _size;
+
+        public ushort nrParkings =>
+            _nrParkings;
+    }
+}
