@@ -15,9 +15,9 @@ namespace BglAnalyser
     public class BglFile
     {
         /// <summary>
-        /// Parses one BGL file into the caller's airport, name and ILS dictionaries. Returns false
-        /// only when the first two bytes are not the BGL id; any other read or format error is
-        /// thrown to the caller.
+        /// Parses one BGL file into the caller's airport, name and ILS dictionaries; a null name or
+        /// ILS dictionary skips that pass. Returns false only when the first two bytes are not the
+        /// BGL id; any other read or format error is thrown to the caller.
         /// </summary>
         public static bool extractAirports(string bglFileName,
                                            DirAirportData airports,
@@ -50,7 +50,7 @@ namespace BglAnalyser
 
                 // Names are gathered over all sections in a first pass so that every name is known
                 // before any airport is built.
-                for (int i = 0; i < fileHeader.nrSectionPointers; i++)
+                for (int i = 0; namelist != null && i < fileHeader.nrSectionPointers; i++)
                 {
                     BglSection section = new BglSection(binaryReader);
                     section.extractNamelist(namelist);
@@ -60,7 +60,7 @@ namespace BglAnalyser
                 // Each pass rewinds to the first section pointer, because constructing a
                 // BglSection advances the reader.
                 binaryReader.BaseStream.Seek(offset_first, SeekOrigin.Begin);
-                for (int i = 0; i < fileHeader.nrSectionPointers; i++)
+                for (int i = 0; ilsData != null && i < fileHeader.nrSectionPointers; i++)
                 {
                     BglSection section = new BglSection(binaryReader);
                     section.extractIlsData(ilsData);

@@ -38,6 +38,12 @@ namespace BglAnalyser
             /// work directory and does not look at the scenery file.
             /// </summary>
             ReadCacheUnchecked = 2,    // read complete cache, but no valid check
+            /// <summary>
+            /// Airports, runways and parking only: the namelist and ILS passes are skipped, and no
+            /// names or ILS frequencies are given to the airports. The cache is checked as in
+            /// ReadCacheChecked.
+            /// </summary>
+            AirportNoNamesOrILS = 3,
         }
 
         // read all airport data from the FS Scenery file
@@ -177,7 +183,10 @@ namespace BglAnalyser
             }
             // Runs after every folder is loaded, so that names and ILS data from any folder reach
             // airports in any other.
-            BglFile.combineAirportData(_airports, _namelist, _ilsData);
+            if (mode != LoadMode.AirportNoNamesOrILS)
+            {
+                BglFile.combineAirportData(_airports, _namelist, _ilsData);
+            }
 
             if (_fileStatus != null)
             {
@@ -436,7 +445,7 @@ namespace BglAnalyser
                 BglDirInfo dirInfoDisk = new BglDirInfo(binaryReader);
                 // ReadCacheUnchecked reaches this method too, and in that mode skips the
                 // comparison.
-                if (_mode == LoadMode.ReadCacheChecked &&
+                if ((_mode == LoadMode.ReadCacheChecked || _mode == LoadMode.AirportNoNamesOrILS) &&
                     dirInfoDisk.CompareTo(dirInfoBGL) != 0)
                 {
                     continueReadCache = false;
@@ -533,6 +542,11 @@ namespace BglAnalyser
                                          DirNamelist namelist,
                                          DirIls ilsData)
         {
+            if (_mode == LoadMode.AirportNoNamesOrILS)
+            {
+                namelist = null;
+                ilsData = null;
+            }
             foreach (FileInfo file in files)
             {
                 bool ok;
