@@ -995,7 +995,7 @@ Module Module_Base_functions
             Do While playerReader.Read
                 If playerReader("BaseCompletionDate") < Now Then
                     ' REACHED COMPLETION DATE - BUILD COMPLETED - MARK AS ACTIVE
-                    Dim [myBase] As New clsBase(playerReader("BaseId"))
+                    Dim [myBase] As New clsBase(CInt(playerReader("BaseId")))
                     [myBase].Inactive = False
                     [myBase].Status = "Active"
                     [myBase].Save()
@@ -1033,14 +1033,14 @@ Module Module_Base_functions
                     If myPercentageComplete < 100 Then
                         ' UPDATE - Save Data
 
-                        Dim myBase2 As New clsBase(playerReader("BaseId"))
+                        Dim myBase2 As New clsBase(CInt(playerReader("BaseId")))
                         myBase2.PercentageComplete = myPercentageComplete
                         myBase2.Save()
                     Else
                         ' SWITCH TO ACTIVE
                         myPercentageComplete = 100
 
-                        Dim [myBase] As New clsBase(playerReader("BaseId"))
+                        Dim [myBase] As New clsBase(CInt(playerReader("BaseId")))
                         ' Reaching 100 percent activates the base just as the completion-date
                         ' branch does, and also stores 100.
                         [myBase].Inactive = False

@@ -339,7 +339,7 @@ Module Module_Finance_Functions
 
         If myDataReader.HasRows Then
             While myDataReader.Read
-                [myBase] = New clsBase(myDataReader!BaseId)
+                [myBase] = New clsBase(CInt(myDataReader!BaseId))
                 myRental = [myBase].MonthyRental
 
                 If Company_Can_Afford(myRental) = True Then
