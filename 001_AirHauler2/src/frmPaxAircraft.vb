@@ -412,8 +412,8 @@ Public Class frmPaxAircraft
 
         ' Both times are the minute offset of the clicked slot from the week anchor. The query
         ' uses it to find the last sector arriving at or before that slot.
-        myArrivalTime = DateDiff(DateInterval.Minute, "01-DEC-2014 00:00", myStartTime.Start)
-        myDepartureTime = DateDiff(DateInterval.Minute, "01-DEC-2014 00:00", myStartTime.Start)
+        myArrivalTime = DateDiff(DateInterval.Minute, CDate("01-DEC-2014 00:00"), myStartTime.Start)
+        myDepartureTime = DateDiff(DateInterval.Minute, CDate("01-DEC-2014 00:00"), myStartTime.Start)
 
         Dim myDB As New SQLiteConnection(myPlayerConnectionString)
         myDB.Open()
