@@ -12,7 +12,12 @@ namespace DevExpress.LookAndFeel
     {
         private string skinName = "";
 
+        private static readonly UserLookAndFeel defaultLookAndFeel = new UserLookAndFeel();
+
         public UserLookAndFeel() { UseDefaultLookAndFeel = true; }
+
+        /// <summary>The look of the whole program; the skin gallery and DefaultLookAndFeel share it.</summary>
+        public static UserLookAndFeel Default { get { return defaultLookAndFeel; } }
 
         public string SkinName { get { return skinName; } set { skinName = value ?? ""; } }
         public LookAndFeelStyle Style { get; set; }
@@ -21,13 +26,11 @@ namespace DevExpress.LookAndFeel
 
     public partial class DefaultLookAndFeel : Component
     {
-        private readonly UserLookAndFeel lookAndFeel = new UserLookAndFeel();
-
         public DefaultLookAndFeel() { }
 
         public DefaultLookAndFeel(IContainer container) { if (container != null) container.Add(this); }
 
-        public UserLookAndFeel LookAndFeel { get { return lookAndFeel; } }
+        public UserLookAndFeel LookAndFeel { get { return UserLookAndFeel.Default; } }
     }
 
     public static partial class LookAndFeelHelper

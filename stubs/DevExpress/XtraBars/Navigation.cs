@@ -24,9 +24,7 @@ namespace DevExpress.XtraBars.Navigation
 
     public partial class TileBarItem : TileItem
     {
-        public int Id { get; set; }
         public new TileBarItemSize ItemSize { get; set; }
-        public TileItemAppearances AppearanceItem { get; } = new TileItemAppearances();
         public TileBarDropDownContainer DropDownControl { get; set; }
         public TileBarDropDownOptions DropDownOptions { get; } = new TileBarDropDownOptions();
 
@@ -52,7 +50,6 @@ namespace DevExpress.XtraBars.Navigation
 
         public bool AllowDrag { get; set; } = true;
         public TileBarDropDownOptions DropDownOptions { get; } = new TileBarDropDownOptions();
-        public TileControlScrollMode ScrollMode { get; set; }
         public bool ShowGroupText { get; set; } = true;
         public int WideTileWidth { get; set; } = 160;
 
