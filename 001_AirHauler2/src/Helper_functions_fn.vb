@@ -22,7 +22,7 @@ Module Helper_functions_fn
                                                                            ByVal lParam As Integer) As Integer
     Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String,
                                                                                    ByVal uReturnLength As Integer, ByVal hwndCallback As Integer) As Integer
-    Structure RadarItem
+    Public Structure RadarItem
         Dim Pilot As String
         Dim Company As String
         Dim AircraftName As String

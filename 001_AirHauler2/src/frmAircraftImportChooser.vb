@@ -37,8 +37,8 @@ Public Class frmAircraftImportChooser
                     Exit Sub
                 End If
                 ' convert looking like F:\Games\Microsoft Flight Simulator X\fsx.exe into F:\Games\Microsoft Flight Simulator X\
-                FSPath = Left(FSPath, InStrRev(FSPath, "\"))
-                If Not Right(FSPath, 1) = "\" Then FSPath = FSPath & "\"
+                FSPath = Strings.Left(FSPath, InStrRev(FSPath, "\"))
+                If Not Strings.Right(FSPath, 1) = "\" Then FSPath = FSPath & "\"
 
                 wideFSPath = FSPath
             Else

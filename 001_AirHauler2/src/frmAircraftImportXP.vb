@@ -70,7 +70,7 @@ Public Class frmAircraftImportXP
                 End If
                 ' Keeps the folder and its trailing backslash, e.g. "D:\X-Plane 11\X-Plane.exe"
                 ' becomes "D:\X-Plane 11\".
-                FSPath = Left(FSPath, InStrRev(FSPath, "\"))
+                FSPath = Strings.Left(FSPath, InStrRev(FSPath, "\"))
                 If Right(FSPath, 1) <> "\" Then
                     FSPath = FSPath & "\"
                 End If
@@ -231,11 +231,11 @@ Public Class frmAircraftImportXP
                 ElseIf Trim(myArray(1)) = "acf/_is_helicopter" Then
                     myair.isHelo = CInt(myArray(2))
                     'fuel quantity for each tank - mass supplied
-                ElseIf Left(myArray(1), 14) = "acf/_tank_rat/" Then
+                ElseIf Strings.Left(myArray(1), 14) = "acf/_tank_rat/" Then
                     If myArray(1) = "acf/_tank_rat/count" Then
                         'xplane version - do nothing
                     Else
-                        Dim x As Integer = CInt(Right(myArray(1), 1))
+                        Dim x As Integer = CInt(Strings.Right(myArray(1), 1))
                         Dim tankAmount As Double = CDbl(myArray(2))
                         myair.tanks(fuelCounter) = tankAmount
                         fuelCounter = fuelCounter + 1
@@ -471,12 +471,12 @@ Public Class frmAircraftImportXP
             Application.DoEvents()
             'search directory for .png file and convert to insert as image
             Dim myImgFile As String = ""
-            Dim myAircraftPath As String = Left(mypath, InStrRev(mypath, "\"))
+            Dim myAircraftPath As String = Strings.Left(mypath, InStrRev(mypath, "\"))
             Dim dirFilesC() As String = Directory.GetFiles(myAircraftPath)
             For Each ffile In dirFilesC
                 ' Matches any name ending in "icon11.png", case-sensitive, in the .acf's own
                 ' folder only. The first match in GetFiles order wins.
-                If Right(ffile, 10) = "icon11.png" Then
+                If Strings.Right(ffile, 10) = "icon11.png" Then
                     myImgFile = ffile
                     Exit For
                 End If

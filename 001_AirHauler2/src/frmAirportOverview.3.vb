@@ -160,7 +160,7 @@ Partial Public Class frmAirportOverview
                 ' midnight, and TimeLimit holds the flight length in minutes. The base date is
                 ' only an anchor, since just the time is shown. For example, 390 and 95 give 06:30
                 ' departure and 08:05 arrival, and 1380 and 120 wrap to 23:00 and 01:00.
-                Dim myClock As Date = DateAdd(DateInterval.Minute, myMission.CommodityLimit, "2016/01/01 00:00:00")
+                Dim myClock As Date = DateAdd(DateInterval.Minute, myMission.CommodityLimit, CDate("2016/01/01 00:00:00"))
                 routedetails = routedetails & vbNewLine & vbNewLine &
                 "Departure Time: " & myClock.ToShortTimeString & " Z" & ",  Arrival Time:" & DateAdd(DateInterval.Minute, myMission.TimeLimit, myClock).ToShortTimeString & " Z"
             End If

@@ -563,7 +563,7 @@ Partial Public Class frmFlightTracker_XP
 
 
             ' Messages starting with "///" are menu events, not position data.
-            If Left(mystr, 3) = "///" Then
+            If Strings.Left(mystr, 3) = "///" Then
                 'this is a special case.
 
 
@@ -574,7 +574,7 @@ Partial Public Class frmFlightTracker_XP
 
                 ' A menu message arriving within 250 ms of the last accepted one is ignored, so a
                 ' double click fires only once.
-                If Right(mystr, 1) = "X" Then
+                If Strings.Right(mystr, 1) = "X" Then
                     'this is a firesignal
                     menu_fire_menu()
                     Return True

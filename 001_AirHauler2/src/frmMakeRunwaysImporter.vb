@@ -171,8 +171,8 @@ Public Class frmMakeRunwaysImporter
                     Dim tmpS As String
                     .ICAO = fieldsR(0)
                     'River Hill Fix
-                    If CInt(Left(fieldsR(1), 3)) > 36 Then
-                        Select Case CInt(Left(fieldsR(1), 3))
+                    If CInt(Strings.Left(fieldsR(1), 3)) > 36 Then
+                        Select Case CInt(Strings.Left(fieldsR(1), 3))
 
                             Case 37
                                 .RunwayId = 0
@@ -211,13 +211,13 @@ Public Class frmMakeRunwaysImporter
 
                     Else
 
-                        .RunwayId = Left(fieldsR(1), 3)
+                        .RunwayId = Strings.Left(fieldsR(1), 3)
                     End If
 
 
                     ' The last character gives the designator suffix; "0" and unlisted values
                     ' leave RunwayDesignator unset.
-                    tmpS = Right(fieldsR(1), 1)
+                    tmpS = Strings.Right(fieldsR(1), 1)
 
                     Select Case tmpS
 

@@ -155,7 +155,7 @@ Public Class frmVAFleet
             airportlist.Add(row("Current Loc"))
             Dim myloop As Integer = 0
             Dim y2 As Integer = 0
-            For Each str In airportlist
+            For Each str As String In airportlist
                 ' Counts how many aircraft so far stand at this location, including this one, so
                 ' y2 is at least 1.
                 If str = row("Current Loc") Then y2 += 1
