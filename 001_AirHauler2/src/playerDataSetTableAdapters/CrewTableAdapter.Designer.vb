@@ -1,0 +1,302 @@
+Option Strict Off
+Option Explicit On
+
+Namespace playerDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Partial Public Class CrewTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.Devart.Data.SQLite.SQLiteDataAdapter
+        
+        Private _connection As Global.Devart.Data.SQLite.SQLiteConnection
+        
+        Private _transaction As Global.System.Data.Common.DbTransaction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.Devart.Data.SQLite.SQLiteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Property Connection() As Global.Devart.Data.SQLite.SQLiteConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Property Transaction() As Global.System.Data.Common.DbTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Devart.Data.SQLite.SQLiteDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "Crew"
+            tableMapping.ColumnMappings.Add("CrewId", "CrewId")
+            tableMapping.ColumnMappings.Add("CrewName", "CrewName")
+            tableMapping.ColumnMappings.Add("CrewRank", "CrewRank")
+            tableMapping.ColumnMappings.Add("CrewHours", "CrewHours")
+            tableMapping.ColumnMappings.Add("CrewMonthlySalary", "CrewMonthlySalary")
+            tableMapping.ColumnMappings.Add("CrewDescription", "CrewDescription")
+            tableMapping.ColumnMappings.Add("CrewExpires", "CrewExpires")
+            tableMapping.ColumnMappings.Add("CrewPTime", "CrewPTime")
+            tableMapping.ColumnMappings.Add("CrewPDamage", "CrewPDamage")
+            tableMapping.ColumnMappings.Add("CrewPPay", "CrewPPay")
+            tableMapping.ColumnMappings.Add("CrewPRepair", "CrewPRepair")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.DeleteCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM ""main"".""Crew"" WHERE ((""CrewId"" = :Original_CrewId))"
+            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+            Dim param As Global.Devart.Data.SQLite.SQLiteParameter = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_CrewId"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = "CrewId"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            Me._adapter.InsertCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO ""main"".""Crew"" (""CrewId"", ""CrewName"", ""CrewRank"", ""CrewHours"", ""CrewM"& _ 
+                "onthlySalary"", ""CrewDescription"", ""CrewExpires"", ""CrewPTime"", ""CrewPDamage"", ""Cr"& _ 
+                "ewPPay"", ""CrewPRepair"") VALUES (:CrewId, :CrewName, :CrewRank, :CrewHours, :Crew"& _ 
+                "MonthlySalary, :CrewDescription, :CrewExpires, :CrewPTime, :CrewPDamage, :CrewPP"& _ 
+                "ay, :CrewPRepair)"
+            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewId"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = "CrewId"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewName"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Text]
+            param.IsNullable = true
+            param.SourceColumn = "CrewName"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewRank"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = "CrewRank"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewHours"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = "CrewHours"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewMonthlySalary"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewMonthlySalary"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewDescription"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Text]
+            param.IsNullable = true
+            param.SourceColumn = "CrewDescription"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewExpires"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Text]
+            param.IsNullable = true
+            param.SourceColumn = "CrewExpires"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewPTime"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewPTime"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewPDamage"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewPDamage"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewPPay"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewPPay"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewPRepair"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewPRepair"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            Me._adapter.UpdateCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE ""main"".""Crew"" SET ""CrewId"" = :CrewId, ""CrewName"" = :CrewName, ""CrewRank"" "& _ 
+                "= :CrewRank, ""CrewHours"" = :CrewHours, ""CrewMonthlySalary"" = :CrewMonthlySalary,"& _ 
+                " ""CrewDescription"" = :CrewDescription, ""CrewExpires"" = :CrewExpires, ""CrewPTime"""& _ 
+                " = :CrewPTime, ""CrewPDamage"" = :CrewPDamage, ""CrewPPay"" = :CrewPPay, ""CrewPRepai"& _ 
+                "r"" = :CrewPRepair WHERE ((""CrewId"" = :Original_CrewId))"
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewId"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = "CrewId"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewName"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Text]
+            param.IsNullable = true
+            param.SourceColumn = "CrewName"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewRank"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = "CrewRank"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewHours"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = "CrewHours"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewMonthlySalary"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewMonthlySalary"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewDescription"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Text]
+            param.IsNullable = true
+            param.SourceColumn = "CrewDescription"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewExpires"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Text]
+            param.IsNullable = true
+            param.SourceColumn = "CrewExpires"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewPTime"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewPTime"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewPDamage"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewPDamage"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewPPay"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewPPay"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "CrewPRepair"
+            param.DbType = Global.System.Data.DbType.Double
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Float
+            param.IsNullable = true
+            param.SourceColumn = "CrewPRepair"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_CrewId"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = "CrewId"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.Devart.Data.SQLite.SQLiteConnection()
+            Me._connection.ConnectionString = Global.AirHauler2.My.MySettings.Default.PlayerDatasetConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+    End Class
+    
+End Namespace
