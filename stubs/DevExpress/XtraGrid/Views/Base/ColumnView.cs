@@ -217,15 +217,7 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             if (column.IsUnbound)
             {
-                switch (column.UnboundType)
-                {
-                    case UnboundColumnType.Boolean: return typeof(bool);
-                    case UnboundColumnType.DateTime: return typeof(DateTime);
-                    case UnboundColumnType.Decimal: return typeof(decimal);
-                    case UnboundColumnType.Integer: return typeof(int);
-                    case UnboundColumnType.String: return typeof(string);
-                    default: return typeof(object);
-                }
+                return column.UnboundType == UnboundColumnType.Decimal ? typeof(decimal) : typeof(object);
             }
             var pd = Property(column.FieldName);
             return pd == null ? typeof(object) : Nullable.GetUnderlyingType(pd.PropertyType) ?? pd.PropertyType;
