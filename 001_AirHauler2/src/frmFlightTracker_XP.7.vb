@@ -138,7 +138,7 @@ Partial Public Class frmFlightTracker_XP
 
     Public myFlight(0) As FlightSector
 
-    Public myItems(0) As RadarItem
+    Friend myItems(0) As RadarItem
 
 
     Public CurrentMenu As Integer = 0
