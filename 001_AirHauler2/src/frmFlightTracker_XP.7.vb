@@ -16,85 +16,6 @@ Imports Ionic.Zip
 Partial Public Class frmFlightTracker_XP
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Structure SC_Aircraft
-        Dim AIRCRAFT_TITLE As String
-        Dim AIRCRAFT_TYPE As String
-        Dim ENG_Fuel_Flow_Fuel_Units_Hour As Double
-        Dim ENG_Fuel_Flow_Each_Pounds_Hour As Double
-        Dim ENG_Fuel_Weight_Each As Double
-        Dim USER_Radio_ADF_Freq As Double
-        Dim USER_Radio_NAV_ID As Double
-        Dim USER_Radio_COM_Freq As Double
-        Dim USER_Radio_COM_ID As Double
-        Dim Total_Weight_inFuel As Double
-        Dim USER_Radio_NAV_Freq As Double
-        Dim USER_Autopilot_Master As Integer
-        Dim USER_Engine_GeneratorSwitch_Each As Integer
-        Dim USER_Markers_Outer As Integer
-        Dim USER_Markers_Middle As Integer
-        Dim USER_Markers_Inner As Integer
-        Dim G_Force As Double
-        Dim USER_Elevator_Trim_percent As Double
-        Dim USER_Aircraft_Spoilers_Deployed_Percent As Double
-        Dim USER_Gear_Uses_Position As Boolean
-        Dim USER_Gear_Percent_Retracted As Double
-        Dim USER_Radio_NAV_OBS_Front As Double
-    End Structure
-
-    Structure Struct1
-        Public latitude As Double
-        Public longitude As Double
-        Public AltAboveGround As Double
-        Public altitude As Double
-        Public airSpeedIndicated As Double
-        Public Kollsman As String
-        Public airSpeedTrue As Double
-        Public verticalSpeed As Double
-        Public Overspeed As Integer
-        Public Stall As Integer
-        Public flaps As Short
-        Public heading As Double
-        Public SimOnGround As Boolean
-        Public SimParkingBrakePosition As Single
-        Public SimRate As Integer
-        Public SimOnGroundDbl As Double
-        Public Plane_on_ground As Integer
-        Public airplane_total_weight_m As Double
-        Public airplane_empty_weight_m As Double
-        Public airplane_max_gross_weight As Double
-        Public airplane_cargo_max_capacity As Double
-        Public G_force As Double
-        Public GearControlHandlePos As Single
-
-    End Structure
-
-    Structure MissionData
-        Public Class_ As Integer
-        Public StartICAO As String
-        Public EndICAO As String
-        Public PaxQty As Integer
-        Public units As String
-        Public Dist As Double
-        Public Type As String
-        Public Id As Double
-        Public MissionDescription As String
-        Public Pay As Double
-        Public Taken As Boolean
-    End Structure
-
-    Structure MissionWaypointStruct
-        Public wayPointType As String
-        Public wayPointICAO As String
-        Public wayPointLat As Double
-        Public wayPointLon As Double
-    End Structure
-
-    Structure FlightBreadcrumb
-        Public lat As Double
-        Public lon As Double
-        Public alt As Double
-        Public speed As Double
-    End Structure
 
     Public CargoOnboard As String = ""
     Public lastFired As Date = Date.MinValue
@@ -217,7 +138,7 @@ Partial Public Class frmFlightTracker_XP
 
     Public myFlight(0) As FlightSector
 
-    Public myItems(0) As RadarItem
+    Friend myItems(0) As RadarItem
 
 
     Public CurrentMenu As Integer = 0
