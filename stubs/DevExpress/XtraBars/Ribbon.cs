@@ -20,8 +20,6 @@ namespace DevExpress.XtraBars.Ribbon
         public RibbonStatusBar StatusBar { get; set; }
         public bool AllowMdiBar { get; set; }
 
-        // Skins only hold their names in this stand-in, so nothing asks this.
-        protected virtual bool GetAllowSkin() { return true; }
     }
 
     public partial class RibbonPageGroup : Component
