@@ -149,7 +149,7 @@ Partial Public Class CargoLoading
 
         ElseIf DialogRes = Windows.Forms.DialogResult.Ignore Then
             '100% fuel to aircraft
-            Dim iFleetId As Integer = offloadDlg.FleetId
+            Dim iFleetId As Integer = offloadDlg.get_FleetId()
             ' Transfers into the aircraft stay in lbs with no gallon conversion, and are capped by
             ' the tank space still free.
             Dim fleetAvail As Double = fleet_Get_fuelCapacity_AVAIL_LBS(myFleetId)

@@ -28,7 +28,7 @@ Module VA_CargoFlyNow
         Dim myWeight As Double = 0
         Dim myFleetId As Integer = 0
 
-        Dim ChooseFleet As New frmSD_VAChooseFleet(myVA, config, myJobData.FromICAO)
+        Dim ChooseFleet As New frmSD_VAChooseFleet(myVA, config, myJobData.FromICAO, "")
         ChooseFleet.StartPosition = FormStartPosition.CenterParent
         Dim SelectResult As New DialogResult
         SelectResult = ChooseFleet.ShowDialog

@@ -258,7 +258,7 @@ Public Class frmBuyAircraft
         Dim myFrm2 As New frmSD_VAChooseBase
         myFrm2.StartPosition = FormStartPosition.CenterParent
         If myFrm2.ShowDialog = Windows.Forms.DialogResult.OK Then
-            myICAO = myFrm2.myICAO
+            myICAO = myFrm2.get_myICAO()
             myFrm2.Dispose()
         Else
             myFrm2.Dispose()

@@ -243,7 +243,7 @@ Partial Public Class frmFlightTracker_XP
                     Dim fromCost As Double = fleet_get_landing_fees(myFleetId, myAdHocJob.FromICAO) * 0.3  '0.3 = partial uplift at origin
                     Dim toCost As Double = fleet_get_landing_fees(myFleetId, myAdHocJob.ToICAO)
                     Dim totalCost As Double = fromCost + toCost
-                    Dim myJob_date As Date = myAdHocJob.ActualLandingTime()
+                    Dim myJob_date As Date = myAdHocJob.ActualLandingTime
                     totalCost = CInt(totalCost)
                     Company_Deduct_Cash(totalCost)
                     finance_add_entry(totalCost * -1, 12, "Depart/Landing Fees: " & myAdHocJob.FromICAO & " > " & myAdHocJob.ToICAO & ", " & myNFleet.Desc, myJob_date, 1, False, 1)

@@ -3,7 +3,7 @@ Imports System.ComponentModel
 Public Class frmSDChooseBase
     'data table to hold resultset
     Dim myTable As DataTable = New DataTable
-    Dim myICAO As String
+    Public myICAO As String
 
     Private Sub frmSDChooseBase_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
