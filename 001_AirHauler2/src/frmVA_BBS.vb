@@ -37,7 +37,7 @@ Public Class frmVA_BBS
 
         ' hide this unnecessary row
         Try
-            CardView1.Columns("Airline ID").Visible = False
+            CardView1.Columns("AirlineID").Visible = False
         Catch ex As Exception
         End Try
 
