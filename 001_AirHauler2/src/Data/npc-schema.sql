@@ -1,0 +1,14 @@
+-- NPC.db: portraits (NPC) and backgrounds (BACK) for crew and contacts.
+
+CREATE TABLE BACK (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  BackType INTEGER DEFAULT 0
+);
+
+CREATE TABLE NPC (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Gender INTEGER DEFAULT 0,
+  Eth TEXT,
+  Age TEXT,
+  Mugshot BLOB
+);
