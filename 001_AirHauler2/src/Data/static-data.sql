@@ -1,6 +1,6 @@
 -- Seed rows of static.db / StaticTemp.db: a small real world on the North American west coast.
 
--- Positions, elevations (ft) and runways (length/width in m, true headings) are real; prices and stocks are starting values.
+-- Positions, elevations (ft) and runway lengths/widths (m) of real airports; headings are true headings to the nearest degree or so; prices and stocks are starting values.
 
 INSERT INTO DBVer (ID, DBVer) VALUES (1, 2024);
 
