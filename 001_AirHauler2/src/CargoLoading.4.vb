@@ -152,7 +152,7 @@ Partial Public Class CargoLoading
             Dim iFleetId As Integer = offloadDlg.get_FleetId()
             ' Transfers into the aircraft stay in lbs with no gallon conversion, and are capped by
             ' the tank space still free.
-            Dim fleetAvail As Double = fleet_Get_fuelCapacity_AVAIL_LBS(myFleetId)
+            Dim fleetAvail As Double = fleet_Get_fuelCapacity_AVAIL_LBS(iFleetId)
             Dim aircraftVal As Double = 0
             If myOnBoardItems(myitem).CargoQuantity > fleetAvail Then
                 aircraftVal = fleetAvail
@@ -162,9 +162,9 @@ Partial Public Class CargoLoading
             Dim dbFuel As New SQLite.SQLiteConnection(myPlayerConnectionString)
             dbFuel.Open()
             Dim cmdFuel As New SQLite.SQLiteCommand("", dbFuel)
-            cmdFuel.CommandText = "UPDATE Fleet Set FleetFuelCurrentLBS = (FleetFuelCurrentLBS + @depotQuantity) WHERE BaseICAO = @icao"
+            cmdFuel.CommandText = "UPDATE Fleet Set FleetFuelCurrentLBS = (FleetFuelCurrentLBS + @depotQuantity) WHERE FleetId = @fleetId"
             cmdFuel.Parameters.AddWithValue("@depotQuantity", aircraftVal)
-            cmdFuel.Parameters.AddWithValue("@icao", myICAO)
+            cmdFuel.Parameters.AddWithValue("@fleetId", iFleetId)
             cmdFuel.ExecuteNonQuery()
             cmdFuel.Parameters.Clear()
             ' A full transfer deletes the cargo row. A partial one lowers its quantity by the lbs

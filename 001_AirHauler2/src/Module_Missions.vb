@@ -1406,7 +1406,7 @@ Module Module_Missions
         Dim percentDone As Double = 100 / quantity * qDone
 
         myReader.Close()
-        myComm.CommandText = "UPDATE Mission SET MissionPercentageComplete = @percentDone WHERE MissionId = @missionId"
+        myComm.CommandText = "UPDATE Mission SET MissionPercentComplete = @percentDone WHERE MissionId = @missionId"
         ' AwayFromZero rounds 12.25 to 12.3 rather than the default 12.2.
         myComm.Parameters.AddWithValue("@percentDone", Math.Round(percentDone, 1, MidpointRounding.AwayFromZero))
         myComm.ExecuteNonQuery()

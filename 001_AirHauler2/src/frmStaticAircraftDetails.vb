@@ -447,7 +447,7 @@ Public Class frmStaticAircraftDetails
             Dim myConnStringHelper1 As New SQLite.SQLiteConnection(myPlayerConnectionString)
             myConnStringHelper1.Open()
 
-            Dim comd1 As New SQLite.SQLiteCommand("UPDATE Fleet SET FleetTotalPax = @mypax WHERE FleetAircaftId = @myid AND FleetTotalPax = 0", myConnStringHelper1)
+            Dim comd1 As New SQLite.SQLiteCommand("UPDATE Fleet SET FleetTotalPax = @mypax WHERE FleetAircraftId = @myid AND FleetTotalPax = 0", myConnStringHelper1)
             comd1.Parameters.AddWithValue("@mypax", CInt(txtPax.Text))
             comd1.Parameters.AddWithValue("@myid", myAircraftId)
 
