@@ -456,6 +456,7 @@ CREATE TABLE Fleet (
   FleetMonthlyRental DOUBLE DEFAULT 0,
   FleetMonthlyRentalNextDue DATETIME,
   FleetLeaseDeposit DOUBLE DEFAULT 0,
+  FleetLeasePaidToDate DOUBLE DEFAULT 0,
   FleetInsured BOOLEAN DEFAULT 0,
   FleetNumClaims INTEGER DEFAULT 0,
   FleetPriceNew DOUBLE DEFAULT 0,
