@@ -1,4 +1,4 @@
-Module Module_VA_Functions
+Partial Module Module_VA_Functions
     ''' <summary>
     ''' Reports whether the local player database holds a VA row not flagged as deleted. Only the
     ''' first such row is checked, and a VAid of 0 or less counts as no VA.
