@@ -349,6 +349,8 @@ Module Module_Setup_Environment
         End If
 
         myFSPath = Env_Load_String("FSPath")
+        If Env_Load_String("VAURL") <> "" Then VAURL = Env_Load_String("VAURL")
+        If Env_Load_String("AH2WebURL") <> "" Then AH2WebURL = Env_Load_String("AH2WebURL")
 
         myOverridePath = Env_Load_String("OverridePath")
         useAltExe = Env_Load_bool("UseAltExe", False)

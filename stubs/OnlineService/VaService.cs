@@ -1,0 +1,859 @@
+// Stand-in for the VA server behind VAURL (the game's online service, a host): the .aspx endpoints
+// the program calls, each answering in the plain-text layout the program parses (records split on
+// "<BR>", or ";;;" for the commodity list; fields split on ";"; status words such as OK, TRUE,
+// FALSE, ERROR - PERMISSION). Everything lives in memory, as records kept in the reply layout:
+//
+//   users        id;username;email;password;location;rankText;rank
+//   companies    id;name;cash;founder;founderUserId;homeICAO;PIN;hiringInfo;repCargo;repTransport;
+//                repOverall;minRank;salaryScheme;salaryPct
+//   pilots       (getPilotDetails) userId;name;rank;cargoFlights;paxFlights;cargoDelivered;
+//                paxDelivered;lastLogin;lastFlight;admin;cash;repair;repairCosts;joinDate;uploadJobs;
+//                cancelJobs;acceptUJ;canPax;buyAircraft;sellAircraft;transferAircraft;donateFunds;
+//                commodUp;commodDown;companyId
+//   bases        ICAO;openingCost;rental;storageCapacity;companyId
+//   stock        id;companyId;ICAO;commodId;quantity;condition
+//   fleet        47 fields (GetFleetList): 0 id, 1 companyId, 2 description, 3 registry, 4 sim type,
+//                5 variation, 6 sim title, 7 MTOW, 8 empty weight, 9 fuel capacity, 10 range,
+//                14 condition, 15 fuel, 17 in use, 18 in use by user id, 20 current pilot,
+//                21 purchase cost, 23 config (1 cargo, 2 pax), 24 location, 46 sim (FSX/XP/MFS)
+//   cargo        id;jobId;companyId;ICAO;toICAO;quantity;cargoType;description;condition;fleetId
+//                (fleetId 0: lying at ICAO)
+//   jobs         (getJobList) id;companyId;cargo;cargoType;distance;from;to;fee;expiry;quantity;
+//                universalJobId;delivered;acceptedByHandle;FSVer;addedBy;addedAt;status;
+//                fromCountry;fromCity;toCity
+//   universal    id;cargo;cargoType;distance;from;to;fromCity;toCity;fee;expiry;quantity;fromLat;
+//                fromLon;toLat;toLon;status;acceptedBy;FSVer;toCountry;fromCountry
+//   contract     id;cargo;cargoType;distance;from;to;fromCity;toCity;fee;expiry;quantity
+//   community    id;ICAO;title;description;commodDesc;commodId;unitPrice;quantity;delivered;expiry;
+//                completed;completedDate
+//   deliveries   id;jobRef;handle;quantity;ICAO;processorId;cargoType;company
+//   pan          id;ICAO;population;infected;delivered;size;True|False
+//   radar        id;name;company;simAircraft;type;lat;lon;speed;heading;alt;cargo;route;companyId;
+//                FSVer;(ticks of the last report, not sent)
+//   events       id;companyId;description;utc;pilot;amount;ICAO
+//   applications applyId;companyId;userId;appliedAt;status;rejectionReason;statusDate;text;
+//                statusUser;ignored;;;;companyName
+//   fleetdata    id;title;manufacturer;type;pax;consumption;range;cruise;Vle;Vfe;engines
+//   pax          (getPax) id;companyId;createdBy;createdByName;from;to;type;economy;premium;
+//                business;first;day;time;inFlight;lastFlown;lastFlownBy;service;distance;
+//                durationMins;departMins;flightNo
+//
+// Any table can be seeded from <seed>/<table>.txt, one record a line in the layout above
+// ('#' starts a comment line): the public boards (universal, contract, community, pan) ship with a
+// few rows, because no endpoint the program calls creates them.
+using System;
+using System.Collections.Generic;
+using System.Collections.Specialized;
+using System.Globalization;
+using System.IO;
+using System.Linq;
+
+namespace OnlineService
+{
+    public sealed class VaService
+    {
+        static readonly CultureInfo Inv = CultureInfo.InvariantCulture;
+        const string BR = "<BR>";
+        // Storage a new VA base starts with, in lbs (the base screen divides by it).
+        const double NewBaseCapacity = 5000;
+        // A radar report older than this is no longer shown.
+        static readonly TimeSpan RadarShown = TimeSpan.FromMinutes(5);
+
+        static readonly Dictionary<string, int> Widths = new Dictionary<string, int>
+        {
+            { "users", 7 }, { "companies", 14 }, { "pilots", 25 }, { "bases", 5 }, { "stock", 6 },
+            { "fleet", 47 }, { "cargo", 10 }, { "jobs", 20 }, { "universal", 20 }, { "contract", 11 },
+            { "community", 12 }, { "deliveries", 8 }, { "pan", 7 }, { "radar", 15 }, { "events", 7 },
+            { "applications", 14 }, { "fleetdata", 11 }, { "pax", 21 },
+        };
+
+        readonly Dictionary<string, List<string[]>> tables = new Dictionary<string, List<string[]>>();
+        readonly Dictionary<string, Func<Req, string>> routes;
+
+        public VaService()
+        {
+            foreach (string name in Widths.Keys) tables[name] = new List<string[]>();
+            routes = new Dictionary<string, Func<Req, string>>(StringComparer.OrdinalIgnoreCase)
+            {
+                // account
+                { "VA/POST/CheckEmail.aspx", CheckEmail },
+                { "VA/POST/AddUser.aspx", AddUser },
+                { "VA/POST/CheckLoginId.aspx", CheckLoginId },
+                { "VA/POST/CheckUsername.aspx", CheckUsername },
+                { "VA/POST/CheckPermissions.aspx", CheckPermissions },
+                { "VA/POST/CheckCompaniesForLogin.aspx", CheckCompaniesForLogin },
+                { "VA/POST/CheckPIN.aspx", CheckPIN },
+                { "VA/POST/AddVA.aspx", AddVA },
+                { "VA/POST/ping.aspx", r => "OK" },
+                // status and admin
+                { "VA/getItemNums.aspx", GetItemNums },
+                { "VA/POST/tick.aspx", Tick },
+                { "VA/POST/VASalSet.aspx", VASalSet },
+                { "VA/POST/GetFile.aspx", r => null }, // no endpoint uploads a logo: none is found
+                { "VA/getVAHiring.aspx", GetVAHiring },
+                { "VA/POST/VAApplications.aspx", VAApplications },
+                { "VA/POST/VAAppJoin.aspx", VAAppJoin },
+                { "VA/getPilotDetails.aspx", GetPilotDetails },
+                { "VA/GetEventRelative.aspx", GetEventRelative },
+                { "VA/POST/EventUp.aspx", EventUp },
+                // bases, fleet, storage
+                { "VA/GetBaseList.aspx", GetBaseList },
+                { "VA/GetFleetList.aspx", GetFleetList },
+                { "VA/getFleetCargo.aspx", GetFleetCargo },
+                { "VA/POST/VASellFleet.aspx", VASellFleet },
+                { "VA/POST/AircraftLocation.aspx", AircraftLocation },
+                { "VA/getCommodList.aspx", GetCommodList },
+                { "VA/POST/BaseCommodDown.aspx", BaseCommodDown },
+                { "VA/getFreeStorage.aspx", GetFreeStorage },
+                { "VA/POST/VAAddBaseStorage.aspx", VAAddBaseStorage },
+                { "VA/POST/VACashOutNoPIN.aspx", VACashOutNoPIN },
+                { "VA/POST/VAAddBase.aspx", VAAddBase },
+                { "VA/POST/VACloseBase.aspx", VACloseBase },
+                // jobs and cargo
+                { "VA/getJobList.aspx", GetJobList },
+                { "VA/POST/CargoLoc.aspx", CargoLoc },
+                { "VA/getContractJobList.aspx", r => Lines(T("contract").Where(j => !Expired(j[9]))) },
+                { "VA/getUniversalJobListLoc.aspx", GetUniversalJobListLoc },
+                { "VA/POST/JobAccept2.aspx", JobAccept2 },
+                { "VA/POST/CompanyJobAccept.aspx", CompanyJobAccept },
+                { "VA/POST/UniJobUpdate.aspx", UniJobUpdate },
+                { "VA/getCargoList.aspx", GetCargoList },
+                { "VA/POST/CargoUnload.aspx", CargoUnload },
+                { "VA/POST/CargoUnloadDump.aspx", CargoUnloadDump },
+                { "VA/POST/JobCheck.aspx", JobCheck },
+                { "VA/POST/PilotStats.aspx", PilotStats },
+                { "VA/getCommunityJobList.aspx", r => Lines(T("community")) },
+                { "VA/getCommunityDeliveries.aspx", r => Lines(T("deliveries").Where(d => d[1] == r.Query("job"))) },
+                { "VA/POST/HumanUp.aspx", HumanUp },
+                // aircraft catalogue
+                { "VA/getFleetData.aspx", GetFleetData },
+                { "VA/putFleetSub.aspx", PutFleetSub },
+                // in flight
+                { "VA/POST/Radar2.aspx", Radar },
+                { "VA/POST/Radar.aspx", Radar },
+                { "VA/getRadar.aspx", GetRadar },
+                { "VA/getPax.aspx", GetPax },
+                { "VA/POST/VAPAxStat.aspx", VAPaxStat },
+                { "VA/POST/VAPX.aspx", VAPX },
+                // pandemic map
+                { "Pan/getPanAir.aspx", r => Lines(T("pan")) },
+                { "Pan/getPanInf.aspx", r => Lines(T("pan").Where(p => p[6] == "True")) },
+            };
+        }
+
+        // The reply text, or null when the route is unknown or has nothing to send (404).
+        public string Answer(string route, Dictionary<string, string> form, NameValueCollection query)
+        {
+            Func<Req, string> handler;
+            if (!routes.TryGetValue(route, out handler)) return null;
+            string data;
+            form.TryGetValue("data1", out data);
+            return handler(new Req(data ?? "", query));
+        }
+
+        public void LoadSeed(string folder)
+        {
+            if (!Directory.Exists(folder)) return;
+            foreach (string file in Directory.GetFiles(folder, "*.txt"))
+            {
+                string name = Path.GetFileNameWithoutExtension(file).ToLowerInvariant();
+                if (!tables.ContainsKey(name)) continue;
+                foreach (string line in File.ReadAllLines(file))
+                {
+                    if (line.Trim() == "" || line.StartsWith("#")) continue;
+                    T(name).Add(Pad(line.Split(';'), Widths[name]));
+                }
+            }
+        }
+
+        // ---- account ----
+
+        string CheckEmail(Req r)
+        {
+            return r[0] != "" && T("users").Any(u => Eq(u[2], r[0])) ? "TRUE" : "FALSE";
+        }
+
+        // U;E;P;location;rankText;rank;
+        string AddUser(Req r)
+        {
+            if (r[0] == "" || r[2] == "") return "ERROR: MISSING DETAILS";
+            if (T("users").Any(u => Eq(u[1], r[0]) || (r[1] != "" && Eq(u[2], r[1])))) return "ERROR: ALREADY EXISTS";
+            string id = NewId("users");
+            T("users").Add(new[] { id, r[0], r[1], r[2], r[3], r[4], r[5] });
+            return id;
+        }
+
+        // U;P;E;
+        string CheckLoginId(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            return user == null ? "FALSE" : user[0];
+        }
+
+        string CheckUsername(Req r)
+        {
+            return T("users").Any(u => Eq(u[1], r[0])) ? "TRUE" : "FALSE";
+        }
+
+        // U;P;E;C;
+        string CheckPermissions(Req r)
+        {
+            return Member(r[3], r[0], r[1], r[2]) == null ? "FALSE" : "TRUE";
+        }
+
+        // E;P;C;  ->  id;name<BR> for each VA the login belongs to
+        string CheckCompaniesForLogin(Req r)
+        {
+            string[] user = Login("", r[1], r[0]);
+            if (user == null) return "FALSE";
+            var mine = T("pilots").Where(p => p[0] == user[0]).Select(p => Company(p[24])).Where(c => c != null).ToList();
+            return mine.Count == 0 ? "FALSE" : string.Concat(mine.Select(c => c[0] + ";" + c[1] + BR));
+        }
+
+        // U;P;E;C;pin;
+        string CheckPIN(Req r)
+        {
+            return Member(r[3], r[0], r[1], r[2]) != null && Company(r[3])[6] == r[4] ? "OK" : "FALSE";
+        }
+
+        // name;cash;player;userId;ICAO;PIN;rental;  ->  the new VA's id
+        string AddVA(Req r)
+        {
+            string[] user = T("users").FirstOrDefault(u => u[0] == r[3]);
+            if (user == null || r[0] == "" || r[4] == "") return "ERROR";
+            if (T("companies").Any(c => Eq(c[1], r[0]))) return "ERROR: ALREADY EXISTS";
+            string id = NewId("companies");
+            T("companies").Add(new[] { id, r[0], N(Num(r[1])), r[2], user[0], r[4], r[5], "", "0", "0", "0", "0", "None", "0" });
+            T("pilots").Add(NewPilot(user, id, true));
+            T("bases").Add(new[] { r[4], "0", N(Num(r[6])), N(NewBaseCapacity), id });
+            AddEvent(id, r[0] + " founded by " + r[2], user[1], Num(r[1]), r[4]);
+            return id;
+        }
+
+        // ---- status and admin ----
+
+        // C;E;P;  ->  bases,pilots,fleet,cargo jobs,pax routes
+        string GetItemNums(Req r)
+        {
+            string c = r[0];
+            if (Member(c, "", r[2], r[1]) == null) return "ERROR";
+            return string.Join(",", new[]
+            {
+                T("bases").Count(b => b[4] == c), T("pilots").Count(p => p[24] == c), T("fleet").Count(f => f[1] == c),
+                T("jobs").Count(j => j[1] == c && j[16] == "Open"), T("pax").Count(p => p[1] == c),
+            });
+        }
+
+        // U;P;E;C;
+        string Tick(Req r)
+        {
+            string[] pilot = Member(r[3], r[0], r[1], r[2]);
+            if (pilot == null) return "ERROR";
+            pilot[7] = Now();
+            return "OK";
+        }
+
+        // C;E;P;scheme;pct;
+        string VASalSet(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null || !Can(pilot, 9)) return "ERROR";
+            string[] c = Company(r[0]);
+            c[12] = r[3];
+            c[13] = N(Num(r[4]));
+            return "OK";
+        }
+
+        // id;name;founder;hiring info;cargo rep;transport rep;overall rep;min rank<BR>
+        string GetVAHiring(Req r)
+        {
+            return Lines(T("companies").Select(c => new[] { c[0], c[1], c[3], c[7], c[8], c[9], c[10], c[11] }));
+        }
+
+        // U;P;E;
+        string VAApplications(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            if (user == null) return "ERROR";
+            return Lines(T("applications").Where(a => a[2] == user[0]));
+        }
+
+        // U;P;E;applyId;  ->  the VA's id once the application is approved
+        string VAAppJoin(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            if (user == null) return "ERROR";
+            string[] app = T("applications").FirstOrDefault(a => a[0] == r[3] && a[2] == user[0]);
+            if (app == null || Company(app[1]) == null) return "ERROR";
+            if (T("pilots").Any(p => p[0] == user[0] && p[24] == app[1])) return "ALREADY JOINED";
+            if (app[4] != "Approved") return "ERROR";
+            T("pilots").Add(NewPilot(user, app[1], false));
+            AddEvent(app[1], user[1] + " joined the airline", user[1], 0, "");
+            return app[1];
+        }
+
+        // C;pilotId  ->  the 24 fields of that pilot
+        string GetPilotDetails(Req r)
+        {
+            string[] pilot = T("pilots").FirstOrDefault(p => p[24] == r[0] && p[0] == r[1]);
+            return pilot == null ? "ERROR" : string.Join(";", pilot.Take(24));
+        }
+
+        // C;U;P;E;maxId  ->  the VA's events after maxId
+        string GetEventRelative(Req r)
+        {
+            if (Member(r[0], r[1], r[2], r[3]) == null) return "ERROR";
+            double after = Num(r[4]);
+            return Lines(T("events").Where(e => e[1] == r[0] && Num(e[0]) > after));
+        }
+
+        // airlineId;description;user;ICAO;amount
+        string EventUp(Req r)
+        {
+            if (Company(r[0]) == null) return "ERROR";
+            AddEvent(r[0], r[1], r[2], Num(r[4]), r[3]);
+            return "OK";
+        }
+
+        // ---- bases, fleet, storage ----
+
+        // POST C;E;P;E;  ->  ICAO;opening cost;rental;capacity<BR>
+        // GET ?co=C      ->  ICAO;ICAO;...  (two of the three GET callers split this reply on ";")
+        string GetBaseList(Req r)
+        {
+            string co = r.Query("co");
+            if (co != null) return string.Concat(T("bases").Where(b => b[4] == co).Select(b => b[0] + ";"));
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            return Lines(T("bases").Where(b => b[4] == r[0]).Select(b => b.Take(4)));
+        }
+
+        // GET ?co=C
+        string GetFleetList(Req r)
+        {
+            return Lines(T("fleet").Where(f => f[1] == r.Query("co")));
+        }
+
+        // fleetId;C;
+        string GetFleetCargo(Req r)
+        {
+            return Lines(T("cargo").Where(c => c[9] == r[0] && c[2] == r[1]));
+        }
+
+        // C;E;P;fleetId;
+        string VASellFleet(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 19)) return "ERROR - PERMISSION";
+            string[] ac = T("fleet").FirstOrDefault(f => f[0] == r[3] && f[1] == r[0]);
+            if (ac == null) return "ERROR";
+            if (IsTrue(ac[17])) return "ERROR - BOOKEDOUT";
+            if (T("cargo").Any(c => c[9] == ac[0])) return "ERROR - CARGO";
+            T("fleet").Remove(ac);
+            double price = Num(ac[21]) / 2 / 100 * Num(ac[14]);
+            AddCash(r[0], price);
+            AddEvent(r[0], ac[2] + " sold at " + ac[24], pilot[1], price, ac[24]);
+            return "OK";
+        }
+
+        // vaAircraftId;vaAirlineId;condition;ICAO
+        string AircraftLocation(Req r)
+        {
+            string[] ac = T("fleet").FirstOrDefault(f => f[0] == r[0] && f[1] == r[1]);
+            if (ac == null) return "ERROR";
+            ac[14] = N(Math.Round(Num(r[2])));
+            if (r[3] != "") ac[24] = r[3];
+            return "OK";
+        }
+
+        // C;U;P;ICAO;  ->  id;C;ICAO;commodId;quantity;condition, joined by ";;;"
+        string GetCommodList(Req r)
+        {
+            if (Member(r[0], r[1], r[2], "") == null) return "ERROR";
+            return string.Join(";;;", T("stock").Where(s => s[1] == r[0] && Eq(s[2], r[3])).Select(s => string.Join(";", s)));
+        }
+
+        // C;U;P;commodId;quantity;ICAO;name
+        string BaseCommodDown(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], "");
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 23)) return "ERROR - PERMISSION";
+            double qty = Num(r[4]);
+            string[] s = T("stock").FirstOrDefault(x => x[1] == r[0] && Eq(x[2], r[5]) && x[3] == r[3]);
+            if (s == null || Num(s[4]) < qty) return "ERROR - NOT FOUND";
+            s[4] = N(Num(s[4]) - qty);
+            if (Num(s[4]) <= 0) T("stock").Remove(s);
+            return "OK";
+        }
+
+        // C;U;P;ICAO;  ->  ICAO;capacity;free;
+        string GetFreeStorage(Req r)
+        {
+            if (Member(r[0], r[1], r[2], "") == null) return "ERROR";
+            string[] b = Base(r[0], r[3]);
+            if (b == null) return "ERROR";
+            double used = T("stock").Where(s => s[1] == r[0] && Eq(s[2], r[3])).Sum(s => Num(s[4]));
+            return b[0] + ";" + b[3] + ";" + N(Math.Max(0, Num(b[3]) - used)) + ";";
+        }
+
+        // C;U;P;ICAO;cost;new capacity;
+        string VAAddBaseStorage(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], "");
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 9)) return "PERMISSIONS";
+            string[] b = Base(r[0], r[3]);
+            if (b == null) return "ERROR";
+            double cost = Num(r[4]);
+            if (Num(Company(r[0])[2]) < cost) return "NOCASH";
+            AddCash(r[0], -cost);
+            b[3] = N(Num(r[5]));
+            AddEvent(r[0], "Storage at " + b[0] + " raised to " + b[3] + " lbs", pilot[1], -cost, b[0]);
+            return "OK";
+        }
+
+        // C;U;P; cost;
+        string VACashOutNoPIN(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], "");
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 10)) return "PERMISSIONS";
+            double cost = Num(r[3]);
+            if (Num(Company(r[0])[2]) < cost) return "NOCASH";
+            AddCash(r[0], -cost);
+            return "OK";
+        }
+
+        // C;U;P;ICAO;opening cost;rental;  (the cost was taken by VACashOutNoPIN)
+        string VAAddBase(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], "");
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 9)) return "PERMISSIONS";
+            if (r[3] == "") return "ERROR";
+            if (Base(r[0], r[3]) != null) return "ERROR: Already exists! ";
+            T("bases").Add(new[] { r[3].ToUpperInvariant(), N(Num(r[4])), N(Num(r[5])), N(NewBaseCapacity), r[0] });
+            AddEvent(r[0], "Base opened at " + r[3], pilot[1], -Num(r[4]), r[3]);
+            return "OK";
+        }
+
+        // C;E;P;ICAO;
+        string VACloseBase(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 9)) return "PERMISSIONS";
+            string[] b = Base(r[0], r[3]);
+            if (b == null) return "ERROR";
+            T("bases").Remove(b);
+            AddEvent(r[0], "Base closed at " + b[0], pilot[1], 0, b[0]);
+            return "OK";
+        }
+
+        // ---- jobs and cargo ----
+
+        // C;E;P;E;
+        string GetJobList(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            return Lines(T("jobs").Where(j => j[1] == r[0] && j[16] == "Open"));
+        }
+
+        // jobId;C;  ->  the job's cargo lying at airports, one record a line, then OK
+        string CargoLoc(Req r)
+        {
+            return string.Concat(T("cargo").Where(c => c[1] == r[0] && c[2] == r[1] && c[9] == "0").Select(c => string.Join(";", c) + BR)) + "OK";
+        }
+
+        // minLon;maxLon;  ->  open universal jobs departing between the two longitudes
+        string GetUniversalJobListLoc(Req r)
+        {
+            double min = Num(r[0]), max = Num(r[1]);
+            return Lines(T("universal").Where(u => u[15] == "Open" && !Expired(u[9]) && Num(u[12]) >= min && Num(u[12]) <= max));
+        }
+
+        // C;E;P;jobId;FSVer;handle;  ->  OK / ERROR / MISSING
+        string JobAccept2(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null || !Can(pilot, 16)) return "ERROR";
+            string[] u = OpenUniversal(r[3]);
+            if (u == null) return "MISSING";
+            u[15] = "Accepted";
+            u[16] = r[5];
+            u[17] = r[4];
+            string id = NewId("jobs");
+            T("jobs").Add(new[] { id, r[0], u[1], u[2], u[3], u[4], u[5], u[8], u[9], u[10], u[0], "0", r[5], r[4], pilot[1], Now(), "Open", u[19], u[6], u[7] });
+            T("cargo").Add(new[] { NewId("cargo"), id, r[0], u[4], u[5], u[10], u[2], u[1], "100", "0" });
+            AddEvent(r[0], "Job accepted: " + u[10] + " lbs of " + u[1] + " from " + u[4] + " to " + u[5], pilot[1], Num(u[8]), u[4]);
+            return "OK";
+        }
+
+        // handle;company;service key;jobId;FSVer;0;  ->  OK / MISSING
+        string CompanyJobAccept(Req r)
+        {
+            string[] u = OpenUniversal(r[3]);
+            if (u == null) return "MISSING";
+            u[15] = "Accepted";
+            u[16] = r[0] + " (" + r[1] + ")";
+            u[17] = r[4];
+            return "OK";
+        }
+
+        // jobId;1;0; (passed) or jobId;0;1; (failed)
+        string UniJobUpdate(Req r)
+        {
+            string[] u = T("universal").FirstOrDefault(x => x[0] == r[0]);
+            if (u == null) return "ERROR";
+            u[15] = r[1] == "1" ? "Completed" : "Failed";
+            return "OK";
+        }
+
+        // GET ?co=C&icao=X  ->  the VA's cargo lying at X
+        string GetCargoList(Req r)
+        {
+            return Lines(T("cargo").Where(c => c[2] == r.Query("co") && Eq(c[3], r.Query("icao") ?? "") && c[9] == "0"));
+        }
+
+        // vaJob;C;quantity;ICAO;U;Cargo;E;not used;vaAircraft;0;  ->  OK / Invalid Job
+        string CargoUnload(Req r)
+        {
+            string[] job = Job(r[1], r[0]);
+            if (job == null || job[16] != "Open" || Expired(job[8])) return "Invalid Job";
+            string icao = r[3].ToUpperInvariant();
+            bool atDestination = Eq(icao, job[6]);
+            if (!atDestination && Base(r[1], icao) == null) return "ERROR";
+            double moved = Take(job, Num(r[2]), r[8], icao);
+            if (moved <= 0) return "Invalid Job";
+            if (atDestination) job[11] = N(Num(job[11]) + moved);
+            else Put(job, icao, moved);
+            AddEvent(r[1], N(moved) + " lbs of " + job[2] + " unloaded at " + icao + " by " + r[4], r[4], 0, icao);
+            return "OK";
+        }
+
+        // vaJob;C;quantity;ICAO;U;description;E;P;vaAircraft;1;
+        string CargoUnloadDump(Req r)
+        {
+            string[] job = Job(r[1], r[0]);
+            if (job == null) return "Invalid Job";
+            string icao = r[3].ToUpperInvariant();
+            double moved = Take(job, Num(r[2]), r[8], icao);
+            if (moved > 0) Put(job, icao, moved);
+            AddEvent(r[1], N(moved) + " lbs of " + job[2] + " dumped at " + icao + " by " + r[4], r[4], 0, icao);
+            return "OK";
+        }
+
+        // C;vaJob  ->  COMPLETE / FAILED / OK (still under way) / Error
+        string JobCheck(Req r)
+        {
+            string[] job = Job(r[0], r[1]);
+            if (job == null) return "Error";
+            if (job[16] == "Complete") return "COMPLETE";
+            if (job[16] == "Failed") return "FAILED";
+            if (Num(job[11]) >= Num(job[9]))
+            {
+                job[16] = "Complete";
+                AddCash(r[0], Num(job[7]));
+                AddEvent(r[0], "Job completed: " + job[9] + " lbs of " + job[2] + " to " + job[6], "", Num(job[7]), job[6]);
+                return "COMPLETE";
+            }
+            if (Expired(job[8]))
+            {
+                job[16] = "Failed";
+                AddEvent(r[0], "Job failed: " + job[2] + " to " + job[6], "", 0, job[6]);
+                return "FAILED";
+            }
+            return "OK";
+        }
+
+        // C;userId;quantity;cargo flights;pax flights;E;P;
+        string PilotStats(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[6], r[5]);
+            if (pilot == null || pilot[0] != r[1]) return "ERROR";
+            pilot[3] = N(Num(pilot[3]) + Num(r[3]));
+            pilot[4] = N(Num(pilot[4]) + Num(r[4]));
+            pilot[5] = N(Num(pilot[5]) + Num(r[2]));
+            pilot[8] = Now();
+            return "OK";
+        }
+
+        // aidRef;handle;quantity;ICAO;company;processorId;cargoType;
+        string HumanUp(Req r)
+        {
+            double qty = Num(r[2]);
+            if (r[0] == "" || qty <= 0) return "ERROR";
+            T("deliveries").Add(new[] { NewId("deliveries"), r[0], r[1], N(qty), r[3], r[5], r[6], r[4] });
+            string[] job = T("community").FirstOrDefault(j => j[0] == r[0]);
+            if (job != null)
+            {
+                job[8] = N(Num(job[8]) + qty);
+                if (Num(job[8]) >= Num(job[7]) && job[10] != "True")
+                {
+                    job[10] = "True";
+                    job[11] = Now();
+                }
+            }
+            foreach (string[] pan in T("pan").Where(p => Eq(p[1], r[3]))) pan[4] = N(Num(pan[4]) + qty);
+            return "OK";
+        }
+
+        // ---- aircraft catalogue ----
+
+        // title;manufacturer;type;  ->  id;title;manufacturer;type;pax;consumption;range;... or ""
+        string GetFleetData(Req r)
+        {
+            string[] a = T("fleetdata").FirstOrDefault(x => Eq(x[1], r[0]) && Eq(x[2], r[1]) && Eq(x[3], r[2]));
+            return a == null ? "" : string.Join(";", a);
+        }
+
+        // title;manufacturer;type;pax;consumption;cruise;range;Vle;Vfe;engines
+        string PutFleetSub(Req r)
+        {
+            if (r[0] == "") return "ERROR";
+            string[] a = T("fleetdata").FirstOrDefault(x => Eq(x[1], r[0]) && Eq(x[2], r[1]) && Eq(x[3], r[2]));
+            if (a == null) T("fleetdata").Add(a = new[] { NewId("fleetdata"), r[0], r[1], r[2], "", "", "", "", "", "", "" });
+            a[4] = r[3];
+            a[5] = r[4];
+            a[6] = N(Math.Round(Num(r[6])));
+            a[7] = r[5];
+            a[8] = r[7];
+            a[9] = r[8];
+            a[10] = r[9];
+            return "OK";
+        }
+
+        // ---- in flight ----
+
+        // name;user;simAircraft;manufacturer;type;lat;lon;speed;heading;alt;cargo;from - to;C;[FSVer;]
+        string Radar(Req r)
+        {
+            if (r[0] == "" && r[1] == "") return "ERROR";
+            string[] p = T("radar").FirstOrDefault(x => x[1] == r[0] && x[2] == r[1]);
+            if (p == null) T("radar").Add(p = new[] { NewId("radar"), r[0], r[1], "", "", "", "", "", "", "", "", "", "", "", "" });
+            // the manufacturer (field 3) is dropped, so lat, lon, heading and alt keep their places
+            p[3] = r[2];
+            p[4] = r[4];
+            for (int i = 5; i <= 13; i++) p[i] = r[i];
+            p[14] = DateTime.UtcNow.Ticks.ToString(Inv);
+            return "OK";
+        }
+
+        // GET  ->  id;pilot;company;aircraft;type;lat;lon;speed;heading;alt;cargo;route;C;FSVer<BR>
+        string GetRadar(Req r)
+        {
+            long since = (DateTime.UtcNow - RadarShown).Ticks;
+            long at = 0;
+            return Lines(T("radar").Where(p => long.TryParse(p[14], NumberStyles.Integer, Inv, out at) && at >= since).Select(p => p.Take(14)));
+        }
+
+        // C;E;P;routeId;
+        string GetPax(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            string[] route = T("pax").FirstOrDefault(p => p[0] == r[3] && p[1] == r[0]);
+            return route == null ? "" : string.Join(";", route);
+        }
+
+        // C;E;P;routeId;Flying;
+        string VAPaxStat(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            string[] route = T("pax").FirstOrDefault(p => p[0] == r[3] && p[1] == r[0]);
+            if (route == null) return "ERROR";
+            route[13] = r[4] == "Flying" ? "True" : "False";
+            return "OK";
+        }
+
+        // C;E;P;sectorId;simType;desc;seats;aircraftPax;sectorPax;income;economy;premium;business;
+        // first;paxEconomy;paxPremium;paxBusiness;paxFirst;satisfaction;fees;duration;day;status;
+        // depart;arrive;from;to;   ->  OK (passed) / OK - FAIL
+        string VAPX(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            string[] route = T("pax").Where(p => p[1] == r[0] && Eq(p[4], r[25]) && Eq(p[5], r[26]))
+                                     .OrderByDescending(p => p[13] == "True").FirstOrDefault();
+            if (route != null)
+            {
+                route[13] = "False";
+                route[14] = r[24];
+                route[15] = pilot[1];
+            }
+            pilot[4] = N(Num(pilot[4]) + 1);
+            pilot[6] = N(Num(pilot[6]) + Num(r[8]));
+            pilot[8] = Now();
+            double net = Num(r[9]) - Num(r[19]);
+            AddCash(r[0], net);
+            AddEvent(r[0], r[8] + " passengers flown " + r[25] + " - " + r[26] + " (" + r[22] + ")", pilot[1], net, r[26]);
+            return r[22] == "Passed" ? "OK" : "OK - FAIL";
+        }
+
+        // ---- helpers ----
+
+        List<string[]> T(string name)
+        {
+            return tables[name];
+        }
+
+        string[] Login(string user, string password, string email)
+        {
+            if (password == "" || (user == "" && email == "")) return null;
+            return T("users").FirstOrDefault(u => u[3] == password && (user == "" || Eq(u[1], user)) && (email == "" || Eq(u[2], email)));
+        }
+
+        // The pilot record of a signed-in member of the VA, or null.
+        string[] Member(string company, string user, string password, string email)
+        {
+            string[] u = Login(user, password, email);
+            return u == null ? null : T("pilots").FirstOrDefault(p => p[0] == u[0] && p[24] == company);
+        }
+
+        static bool Can(string[] pilot, int permission)
+        {
+            return IsTrue(pilot[9]) || IsTrue(pilot[permission]);
+        }
+
+        string[] NewPilot(string[] user, string company, bool founder)
+        {
+            string now = Now(), flag = founder ? "True" : "False";
+            var p = new string[25];
+            for (int i = 9; i <= 23; i++) p[i] = flag;
+            p[0] = user[0]; p[1] = user[1]; p[2] = user[5];
+            p[3] = p[4] = p[5] = p[6] = p[12] = "0";
+            p[7] = p[13] = now;
+            p[8] = "";
+            p[24] = company;
+            return p;
+        }
+
+        string[] Company(string id)
+        {
+            return T("companies").FirstOrDefault(c => c[0] == id);
+        }
+
+        string[] Base(string company, string icao)
+        {
+            return T("bases").FirstOrDefault(b => b[4] == company && Eq(b[0], icao));
+        }
+
+        string[] Job(string company, string id)
+        {
+            return T("jobs").FirstOrDefault(j => j[1] == company && j[0] == id);
+        }
+
+        string[] OpenUniversal(string id)
+        {
+            return T("universal").FirstOrDefault(u => u[0] == id && u[15] == "Open" && !Expired(u[9]));
+        }
+
+        void AddCash(string company, double amount)
+        {
+            string[] c = Company(company);
+            if (c != null) c[2] = N(Num(c[2]) + amount);
+        }
+
+        void AddEvent(string company, string desc, string pilot, double amount, string icao)
+        {
+            T("events").Add(new[] { NewId("events"), company, desc.Replace(";", ","), Now(), pilot, N(amount), icao });
+        }
+
+        // Takes up to qty of the job's cargo: first what the VA aircraft carries, then what lies at
+        // other airports. Returns how much was taken.
+        double Take(string[] job, double qty, string aircraft, string icao)
+        {
+            var piles = T("cargo").Where(c => c[1] == job[0] && ((aircraft != "" && aircraft != "0" && c[9] == aircraft) || (c[9] == "0" && !Eq(c[3], icao))))
+                                  .OrderBy(c => c[9] == "0").ToList();
+            double moved = 0;
+            foreach (string[] c in piles)
+            {
+                double take = Math.Min(qty - moved, Num(c[5]));
+                if (take <= 0) break;
+                c[5] = N(Num(c[5]) - take);
+                if (Num(c[5]) <= 0) T("cargo").Remove(c);
+                moved += take;
+            }
+            return moved;
+        }
+
+        void Put(string[] job, string icao, double qty)
+        {
+            string[] pile = T("cargo").FirstOrDefault(c => c[1] == job[0] && c[9] == "0" && Eq(c[3], icao));
+            if (pile != null) pile[5] = N(Num(pile[5]) + qty);
+            else T("cargo").Add(new[] { NewId("cargo"), job[0], job[1], icao, job[6], N(qty), job[3], job[2], "100", "0" });
+        }
+
+        string NewId(string table)
+        {
+            return (T(table).Select(r => (int)Num(r[0])).DefaultIfEmpty(0).Max() + 1).ToString(Inv);
+        }
+
+        static string Lines(IEnumerable<IEnumerable<string>> records)
+        {
+            return string.Concat(records.Select(r => string.Join(";", r) + BR));
+        }
+
+        static string[] Pad(string[] fields, int width)
+        {
+            var r = new string[Math.Max(width, fields.Length)];
+            for (int i = 0; i < r.Length; i++) r[i] = i < fields.Length ? fields[i].Trim() : "";
+            return r;
+        }
+
+        static bool Expired(string utc)
+        {
+            DateTime when;
+            return DateTime.TryParse(utc, Inv, DateTimeStyles.AssumeUniversal | DateTimeStyles.AdjustToUniversal, out when) && when < DateTime.UtcNow;
+        }
+
+        static bool IsTrue(string s)
+        {
+            return s == "1" || string.Equals(s, "True", StringComparison.OrdinalIgnoreCase);
+        }
+
+        static bool Eq(string a, string b)
+        {
+            return string.Equals(a, b, StringComparison.OrdinalIgnoreCase);
+        }
+
+        // Numbers arrive in the client's formats, e.g. " 12,345" from FormatNumber.
+        static double Num(string s)
+        {
+            double d;
+            return double.TryParse((s ?? "").Trim(), NumberStyles.Any, Inv, out d) ? d : 0;
+        }
+
+        static string N(double d)
+        {
+            return d.ToString("0.##", Inv);
+        }
+
+        static string Now()
+        {
+            return DateTime.UtcNow.ToString("yyyy-MM-dd HH:mm:ss", Inv);
+        }
+
+        sealed class Req
+        {
+            readonly string[] fields;
+            readonly NameValueCollection query;
+
+            public Req(string data, NameValueCollection query)
+            {
+                fields = data.Split(';');
+                this.query = query;
+            }
+
+            public string this[int i]
+            {
+                get { return i < fields.Length ? fields[i].Trim() : ""; }
+            }
+
+            public string Query(string key)
+            {
+                return query[key];
+            }
+        }
+    }
+}
