@@ -590,7 +590,7 @@ Partial Public Class frmMain
     Private Sub BarButtonItem43_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem43.ItemClick
         ' The body is one form field, data1, holding the url-encoded semicolon list. The reply
         ' text is shown to the user as it arrives.
-        Dim myRequest As HttpWebRequest = DirectCast(WebRequest.Create("http://203.0.113.10/AH2/VA/POST/BaseUp.aspx"), HttpWebRequest)
+        Dim myRequest As HttpWebRequest = DirectCast(WebRequest.Create(VAURL & "VA/POST/BaseUp.aspx"), HttpWebRequest)
 
         myRequest.ContentType = "application/x-www-form-urlencoded"
         myRequest.Headers("Username") = "testpilot"
