@@ -684,7 +684,7 @@ Module Module_Setup_Environment
         If is_MFS Then Env_Save_Value("FSVer", "MFS")
         Env_Save_Value("FSPath", myFSPath)
         Env_Save_Value("OverridePath", myOverridePath)
-        Env_Save_Value("UseAltEXE", "", useAltExe)
+        Env_Save_Value("UseAltExe", "", useAltExe)
         Env_Save_Value("PreventFlightLoadViaSimConnect", "", preventFlightLoadViaSimConnect)
         Env_Save_Value("LoadFLTFromPath", "", LoadFLTFromPath)
         Env_Save_Value("ShowFSTraffic", "", showFSTraffic)
