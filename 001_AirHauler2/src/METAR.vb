@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The current weather report (METAR) for an airport, fetched as text from the program's web
-''' files (AH2WebURL & "Metar/" & ICAO & ".txt") and split into the groups the trackers pass on to
+''' files (AH2WebURL & "metar/" & ICAO & ".txt") and split into the groups the trackers pass on to
 ''' the simulator. Every group is a string in METAR notation ("" when the report has none);
 ''' RawMetar is "" when no report could be had.
 ''' </summary>
@@ -30,7 +30,7 @@ Public Class METAR
         Dim myReply As String = ""
         Try
             Dim myReq As System.Net.HttpWebRequest
-            myReq = System.Net.WebRequest.Create(AH2WebURL & "Metar/" & _ICAO & ".txt")
+            myReq = System.Net.WebRequest.Create(AH2WebURL & "metar/" & _ICAO & ".txt")
             myReq.Timeout = 5000
             Dim myResp As System.Net.HttpWebResponse = myReq.GetResponse()
             Dim myStreamReader As New IO.StreamReader(myResp.GetResponseStream())

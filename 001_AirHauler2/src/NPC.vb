@@ -72,7 +72,7 @@ Public Class NPC
 
         Dim myConnection As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
         myConnection.Open()
-        ' NPCId is not an autoincrement column, so the next id is taken from the highest one.
+        ' The new contact takes the id after the highest one in use.
         Dim myCommand As New Devart.Data.SQLite.SQLiteCommand("SELECT IFNULL(MAX(NPCId), 0) + 1 FROM NPC", myConnection)
         _ID = CInt(myCommand.ExecuteScalar())
         myCommand.CommandText = "INSERT INTO NPC (NPCId, NPCName, NPCGender, NPCDefaultICAO, NPCRep, NPCDeleted, CrewPic, CrewBack) VALUES (@id, @name, @gender, @icao, @rep, 0, 0, 0)"

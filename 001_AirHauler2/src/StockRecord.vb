@@ -193,7 +193,7 @@ Public Class StockRecord
     End Function
 
     ''' <summary>
-    ''' Removes the holding, once no shares are left.
+    ''' Removes the holding of this symbol (the trade form does so once no shares are left).
     ''' </summary>
     Public Function Delete() As Boolean
         Dim myConnection As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
