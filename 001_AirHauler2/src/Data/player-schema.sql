@@ -1044,7 +1044,12 @@ CREATE TABLE Sector (
   SectorCrewName_2 TEXT,
   SectorCrewName_3 TEXT,
   SectorCrewName_4 TEXT,
-  SectorFlightTime INTEGER DEFAULT 0
+  SectorFlightTime INTEGER DEFAULT 0,
+  SectorPriceEcon DOUBLE DEFAULT 0,
+  SectorPricePrem DOUBLE DEFAULT 0,
+  SectorPriceBus DOUBLE DEFAULT 0,
+  SectorPriceFirst DOUBLE DEFAULT 0,
+  SectorFlyNowIncome DOUBLE DEFAULT 0
 );
 
 CREATE TABLE SectorResult (
