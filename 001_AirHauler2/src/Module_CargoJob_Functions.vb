@@ -44,7 +44,7 @@ Module Module_CargoJob_Functions
 
 
         'choose aircraft
-        Dim myfrmFleetChooser As New frmSDFleetChooser(0, 0, True, "", False, False, True, 0)
+        Dim myfrmFleetChooser As New frmSDFleetChooser2(0, 0, True, "", False, False, True, 0)
         myfrmFleetChooser.StartPosition = FormStartPosition.CenterParent
         tempbool = myfrmFleetChooser.ShowDialog()
         If tempbool <> DialogResult.OK Then

@@ -62,7 +62,7 @@ Module Module_Mission_FlyNow
         ' path returns.
         Do While True
 
-            Dim myFrm As New frmSDFleetChooser(acType, 1, True, "", True, True, False, SeatCheck)
+            Dim myFrm As New frmSDFleetChooser2(acType, 1, True, "", True, True, False, SeatCheck)
             myFrm.StartPosition = FormStartPosition.CenterParent
             Dim myResult As DialogResult = myFrm.ShowDialog
 

@@ -404,7 +404,7 @@ Public Class frmAcceptedCargoJobs
 
         Dim result As DialogResult
 
-        Dim frmFleet As New frmSDFleetChooser(0, 0, False, "", True, False, True, 0)
+        Dim frmFleet As New frmSDFleetChooser2(0, 0, False, "", True, False, True, 0)
         frmFleet.StartPosition = FormStartPosition.CenterParent
         result = frmFleet.ShowDialog()
 

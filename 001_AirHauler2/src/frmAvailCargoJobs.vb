@@ -391,7 +391,7 @@ Public Class frmAvailCargoJobs
     Private Sub do_assign_job_to_Ai(ByVal myJobId As Integer)
         Dim intAISelFleetId As Integer = 0 'the fleet id selected
         Dim intAISelPilotId As Integer = 0 'the ai pilot selected
-        Dim frmChooseFleet As frmSDFleetChooser
+        Dim frmChooseFleet As frmSDFleetChooser2
         Dim frmChoosePilot As frmSDAIPilotChooser
         Dim dlgResult As DialogResult
 
@@ -400,7 +400,7 @@ Public Class frmAvailCargoJobs
             Exit Sub
         End If
 
-        frmChooseFleet = New frmSDFleetChooser(1, 0, False, "", False, False, True, 0)
+        frmChooseFleet = New frmSDFleetChooser2(1, 0, False, "", False, False, True, 0)
         frmChooseFleet.StartPosition = FormStartPosition.CenterParent
         dlgResult = frmChooseFleet.ShowDialog()
         'we have a result
@@ -495,14 +495,14 @@ Public Class frmAvailCargoJobs
         Dim intJobid As Integer = 0 'the id of the job selected
         Dim intAcId As Integer = 0 'the fleet id selected
         Dim frmCB As CargoLoading 'the form used to load the cargo on to the aircraft
-        Dim frmCh As frmSDFleetChooser
+        Dim frmCh As frmSDFleetChooser2
         Dim result As DialogResult
 
         intJobid = GridView1.GetFocusedRowCellValue("JobId")
         If intJobid = 0 Then
         End If
         'Let the user choose the aircraft for this job
-        frmCh = New frmSDFleetChooser(1, 0, False, "", False, False, True, 0)
+        frmCh = New frmSDFleetChooser2(1, 0, False, "", False, False, True, 0)
         frmCh.StartPosition = FormStartPosition.CenterParent
         result = frmCh.ShowDialog()
         'we have a result

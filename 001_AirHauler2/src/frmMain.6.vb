@@ -366,7 +366,7 @@ Partial Public Class frmMain
         '1. Choose AIRCRAFT
         Dim myFleet As Integer = 0
 
-        Dim myFleetForm As New frmSDFleetChooser(2, 1, True, "", True, False, False, 0)
+        Dim myFleetForm As New frmSDFleetChooser2(2, 1, True, "", True, False, False, 0)
         myFleetForm.StartPosition = FormStartPosition.CenterScreen
         Dim dlgres As System.Windows.Forms.DialogResult
         dlgres = myFleetForm.ShowDialog

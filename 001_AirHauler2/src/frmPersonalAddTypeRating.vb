@@ -151,7 +151,7 @@ Public Class frmPersonalAddTypeRating
         ' With more than one fleet aircraft of this type the user picks one; otherwise the single
         ' aircraft is used.
         If rowCount > 1 Then
-            Dim frmchooser As New frmSDFleetChooser(0, 0, False, cboTypes.Text, False, False, False, 0)
+            Dim frmchooser As New frmSDFleetChooser2(0, 0, False, cboTypes.Text, False, False, False, 0)
             frmchooser.StartPosition = FormStartPosition.CenterParent
             Dim choice As DialogResult = frmchooser.ShowDialog()
             If choice = Windows.Forms.DialogResult.OK Then

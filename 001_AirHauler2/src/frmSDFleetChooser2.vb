@@ -14,6 +14,8 @@ Public Class frmSDFleetChooser2
     Private myIncludeVA As Boolean = True
     Private myStartICAO As String = ""
     Private ignorePaxSectors As Boolean = False
+    Private myTypeFilter As String = ""
+    Private myMinSeats As Integer = 0
 
     Private Sub frmSDFleetChooser2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         setup_table()
@@ -88,6 +90,12 @@ Public Class frmSDFleetChooser2
         If myIncludeVA = False Then
             pQuery &= " AND FleetIsVA = 0"
         End If
+        If myTypeFilter <> "" Then
+            pQuery &= " AND FleetFlightSimType = :typefilter"
+        End If
+        If myMinSeats > 0 Then
+            pQuery &= " AND FleetTotalPax >= :minseats"
+        End If
 
         'Setup Types String if TR
         Dim tQuery As String = ""
@@ -114,6 +122,8 @@ Public Class frmSDFleetChooser2
         For p As Integer = 0 To tIndex - 1
             pCmd.Parameters.Add(New SQLiteParameter("type" & p, myTypes(p)))
         Next
+        If myTypeFilter <> "" Then pCmd.Parameters.Add(New SQLiteParameter("typefilter", myTypeFilter))
+        If myMinSeats > 0 Then pCmd.Parameters.Add(New SQLiteParameter("minseats", myMinSeats))
         Dim pRead As SQLiteDataReader = pCmd.ExecuteReader()
 
         If pRead.HasRows Then
@@ -199,6 +209,17 @@ Public Class frmSDFleetChooser2
         myIncludeVA = IncludeVA
         myStartICAO = startICAO
         ignorePaxSectors = ignoreRoutes
+    End Sub
+
+    ''' <summary>
+    ''' As above, without a start airport, plus FlightSimType, which lists only aircraft of that
+    ''' simulator type when not "", and MinSeats, which lists only aircraft with at least that many
+    ''' seats when above 0.
+    ''' </summary>
+    Public Sub New(configFilter As Integer, PilotId As Integer, NoCurrentRouteOnly As Boolean, FlightSimType As String, IncludePersonal As Boolean, IncludeVA As Boolean, ignoreRoutes As Boolean, MinSeats As Integer)
+        Me.New(configFilter, PilotId, NoCurrentRouteOnly, IncludePersonal, IncludeVA, "", ignoreRoutes)
+        myTypeFilter = FlightSimType
+        myMinSeats = MinSeats
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged

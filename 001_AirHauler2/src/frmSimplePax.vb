@@ -6,7 +6,7 @@ Public Class frmSimplePax
         Dim myaircraft As Integer = 0
         'get aircraft
         If myaircraft = 0 Then
-            Dim frm3 = New frmSDFleetChooser(2, -1, False, "", False, False, True, 0)
+            Dim frm3 = New frmSDFleetChooser2(2, -1, False, "", False, False, True, 0)
             frm3.StartPosition = FormStartPosition.CenterParent
             If frm3.ShowDialog <> DialogResult.OK Then
                 frm3.Dispose()
