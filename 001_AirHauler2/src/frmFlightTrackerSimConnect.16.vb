@@ -417,9 +417,8 @@ Partial Public Class frmFlightTrackerSimConnect
                         myFleet.FuelBurnPerHourUSG = iFuelUsage
                         myFleet.Save()
 
-                        ' The same figure is also saved through a FleetAircraft built from
-                        ' myFleet.AircraftId.
-                        Dim myUpdateFleet As New FleetAircraft(myFleet.AircraftId)
+                        ' The same figure is also saved on the aircraft type, myFleet.AircraftId.
+                        Dim myUpdateFleet As New Aircraft(myFleet.AircraftId)
                         myUpdateFleet.FuelBurnPerHourUSG = iFuelUsage
                         myUpdateFleet.Save()
                     End If

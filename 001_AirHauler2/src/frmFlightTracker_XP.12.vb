@@ -271,12 +271,12 @@ Partial Public Class frmFlightTracker_XP
             If fuel_adjust > 0 Then
                 'if the env var is set to true, then update the aircraft fuel
                 If Env_Load_bool("FuelBurn", False) Then
-                    ' The rate is stored on this fleet aircraft and also on a FleetAircraft loaded
-                    ' with myfleet.AircraftId.
+                    ' The rate is stored on this fleet aircraft and also on its aircraft type,
+                    ' myfleet.AircraftId.
                     If MessageBox("Fuel Consumption was " & fuel_adjust.ToString & " USG/Hr - update Aircraft Stats to this value? (Current: " & FormatNumber(myfleet.FuelBurnPerHourUSG, 1) & ")", "Update Fuel Consumption Figure?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                         myfleet.FuelBurnPerHourUSG = fuel_adjust
                         myfleet.Save()
-                        Dim gen As New FleetAircraft(myfleet.AircraftId)
+                        Dim gen As New Aircraft(myfleet.AircraftId)
                         gen.FuelBurnPerHourUSG = fuel_adjust
                         gen.Save()
                     End If
