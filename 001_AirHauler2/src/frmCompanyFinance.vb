@@ -93,6 +93,18 @@ Public Class frmCompanyFinance
         populate_pie_chart()
 
     End Sub
+    ''' <summary>
+    ''' The monthly overheads populate_overheads gathered in ExpValues, as slices of the pie.
+    ''' </summary>
+    Public Sub populate_pie_chart()
+        Dim mySeries As DevExpress.XtraCharts.Series = ChartControl3.Series(0)
+        mySeries.Points.Clear()
+        mySeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("Bases", ExpValues(0)))
+        mySeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("Aircraft", ExpValues(1)))
+        mySeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("Pilots", ExpValues(2)))
+        mySeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("Loans", ExpValues(3)))
+        ChartControl3.Refresh()
+    End Sub
     Private LedgerTable As New DataTable
     Public Sub setup_table()
         With LedgerTable

@@ -193,6 +193,18 @@ Public Class frmStaticAircraftDetails
 
     End Sub
 
+    ''' <summary>
+    ''' Empties what Load fills only where the stored row has a value (title, type, manufacturer,
+    ''' SimBrief type), so no designer sample text or earlier value is left showing.
+    ''' </summary>
+    Private Sub ForceRefresh()
+        lblAircraft.Text = ""
+        txtDesc.Text = ""
+        txtType.Text = ""
+        txtManu.Text = ""
+        SbTypeCombo.EditValue = Nothing
+    End Sub
+
     Public Sub pop_sb_type_combo()
 
         Dim mySbTypes As New List(Of String)

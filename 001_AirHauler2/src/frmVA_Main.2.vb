@@ -6,7 +6,7 @@ Partial Public Class frmVA_Main
     ''' e.Cancel, so it does not stop the close itself. Any other FormClosing handler that cancels
     ''' will leave the window open while isMyVAMainOpen already reads False.
     ''' </summary>
-    Private Sub frmVA_Main_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frmVA_Main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         ' To ensure that the window is flagged as being closed.
         isMyVAMainOpen = False

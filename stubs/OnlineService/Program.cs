@@ -63,6 +63,13 @@ namespace OnlineService
             if (at < 0) at = IndexOfSegment(path, "/Pan/");
             if (at >= 0 && path.EndsWith(".aspx", StringComparison.OrdinalIgnoreCase))
             {
+                byte[] bytes = service.FileReply(path.Substring(at + 1), req.QueryString);
+                if (bytes != null)
+                {
+                    Console.WriteLine(req.HttpMethod + " " + path.Substring(at + 1) + " -> " + bytes.Length + " bytes");
+                    Reply(ctx.Response, 200, bytes);
+                    return;
+                }
                 string body = "";
                 if (req.HasEntityBody)
                 {

@@ -5,11 +5,12 @@
 //
 //   users        id;username;email;password;location;rankText;rank
 //   companies    id;name;cash;founder;founderUserId;homeICAO;PIN;hiringInfo;repCargo;repTransport;
-//                repOverall;minRank;salaryScheme;salaryPct
+//                repOverall;minRank;salaryScheme;salaryPct;payoutPct;hiring (shown on the hiring
+//                board unless False);joinCode
 //   pilots       (getPilotDetails) userId;name;rank;cargoFlights;paxFlights;cargoDelivered;
 //                paxDelivered;lastLogin;lastFlight;admin;cash;repair;repairCosts;joinDate;uploadJobs;
 //                cancelJobs;acceptUJ;canPax;buyAircraft;sellAircraft;transferAircraft;donateFunds;
-//                commodUp;commodDown;companyId
+//                commodUp;commodDown;companyId;pay held for the pilot (CheckPay, not sent)
 //   bases        ICAO;openingCost;rental;storageCapacity;companyId
 //   stock        id;companyId;ICAO;commodId;quantity;condition
 //   fleet        47 fields (GetFleetList): 0 id, 1 companyId, 2 description, 3 registry, 4 sim type,
@@ -38,6 +39,8 @@
 //                business;first;day;time;inFlight;lastFlown;lastFlownBy;service;distance;
 //                durationMins;departMins;flightNo
 //
+// A VA's logo is kept as the bytes uploaded (UploadFile) and sent back as they are (GetFile, by FileReply).
+//
 // Any table can be seeded from <seed>/<table>.txt, one record a line in the layout above
 // ('#' starts a comment line): the public boards (universal, contract, community, pan) ship with a
 // few rows, because no endpoint the program calls creates them.
@@ -61,7 +64,7 @@ namespace OnlineService
 
         static readonly Dictionary<string, int> Widths = new Dictionary<string, int>
         {
-            { "users", 7 }, { "companies", 14 }, { "pilots", 25 }, { "bases", 5 }, { "stock", 6 },
+            { "users", 7 }, { "companies", 17 }, { "pilots", 26 }, { "bases", 5 }, { "stock", 6 },
             { "fleet", 47 }, { "cargo", 10 }, { "jobs", 20 }, { "universal", 20 }, { "contract", 11 },
             { "community", 12 }, { "deliveries", 8 }, { "pan", 7 }, { "radar", 15 }, { "events", 7 },
             { "applications", 14 }, { "fleetdata", 11 }, { "pax", 21 },
@@ -69,6 +72,8 @@ namespace OnlineService
 
         readonly Dictionary<string, List<string[]>> tables = new Dictionary<string, List<string[]>>();
         readonly Dictionary<string, Func<Req, string>> routes;
+        readonly Dictionary<string, byte[]> logos = new Dictionary<string, byte[]>();
+        readonly Random random = new Random();
 
         public VaService()
         {
@@ -89,7 +94,7 @@ namespace OnlineService
                 { "VA/getItemNums.aspx", GetItemNums },
                 { "VA/POST/tick.aspx", Tick },
                 { "VA/POST/VASalSet.aspx", VASalSet },
-                { "VA/POST/GetFile.aspx", r => null }, // no endpoint uploads a logo: none is found
+                { "VA/POST/GetFile.aspx", r => null }, // a logo that was uploaded is sent by FileReply
                 { "VA/getVAHiring.aspx", GetVAHiring },
                 { "VA/POST/VAApplications.aspx", VAApplications },
                 { "VA/POST/VAAppJoin.aspx", VAAppJoin },
@@ -138,7 +143,32 @@ namespace OnlineService
                 // pandemic map
                 { "Pan/getPanAir.aspx", r => Lines(T("pan")) },
                 { "Pan/getPanInf.aspx", r => Lines(T("pan").Where(p => p[6] == "True")) },
+                // the VA dashboard (frmVA_Main) and the company, admin and pay requests it makes
+                { "VA/getVADetails.aspx", GetVADetails },
+                { "VA/POST/CheckAdmin.aspx", CheckAdmin },
+                { "VA/POST/VACashIn.aspx", VACashIn },
+                { "VA/POST/VACashOut.aspx", VACashOut },
+                { "VA/POST/CheckPay.aspx", r => CheckPay(r, false) },
+                { "VA/POST/RetrievePay.aspx", r => CheckPay(r, true) },
+                { "VA/POST/VAPaySet.aspx", VAPaySet },
+                { "VA/POST/VAAdvert.aspx", VAAdvert },
+                { "VA/POST/UploadFile.aspx", UploadFile },
+                { "VA/POST/VACompanyApplications.aspx", VACompanyApplications },
+                { "VA/POST/VAAppStatus.aspx", VAAppStatus },
+                { "VA/POST/VAGetJoinCode.aspx", r => JoinCode(r, false) },
+                { "VA/POST/VAResetJoinCode.aspx", r => JoinCode(r, true) },
+                { "VA/POST/VAJoinCode.aspx", VAJoinCode },
+                { "VA/POST/VALeave.aspx", VALeave },
+                { "VA/POST/VADelete.aspx", VADelete },
             };
+        }
+
+        // The bytes of a file route (a VA's logo), or null when it is not one or holds nothing.
+        public byte[] FileReply(string route, NameValueCollection query)
+        {
+            byte[] logo;
+            if (!string.Equals(route, "VA/POST/GetFile.aspx", StringComparison.OrdinalIgnoreCase)) return null;
+            return logos.TryGetValue(query["Id"] ?? "", out logo) ? logo : null;
         }
 
         // The reply text, or null when the route is unknown or has nothing to send (404).
@@ -223,7 +253,7 @@ namespace OnlineService
             if (user == null || r[0] == "" || r[4] == "") return "ERROR";
             if (T("companies").Any(c => Eq(c[1], r[0]))) return "ERROR: ALREADY EXISTS";
             string id = NewId("companies");
-            T("companies").Add(new[] { id, r[0], N(Num(r[1])), r[2], user[0], r[4], r[5], "", "0", "0", "0", "0", "None", "0" });
+            T("companies").Add(new[] { id, r[0], N(Num(r[1])), r[2], user[0], r[4], r[5], "", "0", "0", "0", "0", "None", "0", "0", "True", "" });
             T("pilots").Add(NewPilot(user, id, true));
             T("bases").Add(new[] { r[4], "0", N(Num(r[6])), N(NewBaseCapacity), id });
             AddEvent(id, r[0] + " founded by " + r[2], user[1], Num(r[1]), r[4]);
@@ -267,7 +297,7 @@ namespace OnlineService
         // id;name;founder;hiring info;cargo rep;transport rep;overall rep;min rank<BR>
         string GetVAHiring(Req r)
         {
-            return Lines(T("companies").Select(c => new[] { c[0], c[1], c[3], c[7], c[8], c[9], c[10], c[11] }));
+            return Lines(T("companies").Where(c => c[15] != "False").Select(c => new[] { c[0], c[1], c[3], c[7], c[8], c[9], c[10], c[11] }));
         }
 
         // U;P;E;
@@ -690,6 +720,209 @@ namespace OnlineService
             return r[22] == "Passed" ? "OK" : "OK - FAIL";
         }
 
+        // ---- the VA dashboard ----
+
+        // C;E;P;  ->  id;name;cash;founder;hiring info;cargo rep;transport rep;overall rep;min rank;
+        // salary scheme;salary;payout %;hiring;cargo jobs completed;pax flights flown
+        string GetVADetails(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            string[] c = Company(r[0]);
+            int cargoDone = T("jobs").Count(j => j[1] == c[0] && j[16] == "Complete");
+            double paxDone = T("pilots").Where(p => p[24] == c[0]).Sum(p => Num(p[4]));
+            return string.Join(";", new[] { c[0], c[1], c[2], c[3], c[7], c[8], c[9], c[10], c[11], c[12], N(Num(c[13])), N(Num(c[14])),
+                                            c[15] == "False" ? "False" : "True", cargoDone.ToString(Inv), N(paxDone) });
+        }
+
+        // U;P;E;C;  ->  TRUE for an administrator of the VA
+        string CheckAdmin(Req r)
+        {
+            string[] pilot = Member(r[3], r[0], r[1], r[2]);
+            return pilot != null && IsTrue(pilot[9]) ? "TRUE" : "FALSE";
+        }
+
+        // C;U;P;amount;  (a member's deposit from the personal account)
+        string VACashIn(Req r)
+        {
+            if (Member(r[0], r[1], r[2], "") == null) return "ERROR";
+            double amount = Num(r[3]);
+            if (amount <= 0) return "ERROR";
+            AddCash(r[0], amount);
+            return "OK";
+        }
+
+        // C;U;P;amount;PIN;
+        string VACashOut(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], "");
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 10)) return "ERROR - PERMISSION";
+            string[] c = Company(r[0]);
+            if (c[6] != r[4]) return "ERROR - PIN";
+            double amount = Num(r[3]);
+            if (amount <= 0) return "ERROR";
+            if (Num(c[2]) < amount) return "NOCASH";
+            AddCash(r[0], -amount);
+            return "OK";
+        }
+
+        // C;U;P;E;  ->  the pay held for the pilot; RetrievePay releases it and holds nothing more
+        string CheckPay(Req r, bool release)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], r[3]);
+            if (pilot == null) return "ERROR";
+            string held = N(Num(pilot[25]));
+            if (release) pilot[25] = "0";
+            return held;
+        }
+
+        // C;E;P;percentage;
+        string VAPaySet(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 9)) return "ERROR - PERMISSION";
+            double pct = Num(r[3]);
+            if (pct < 0 || pct > 100) return "ERROR";
+            Company(r[0])[14] = N(pct);
+            return "OK";
+        }
+
+        // C;E;P;hiring;minRank;advert  (the advert goes last and may hold ";")
+        string VAAdvert(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 9)) return "ERROR - PERMISSION";
+            string[] c = Company(r[0]);
+            c[15] = IsTrue(r[3]) ? "True" : "False";
+            c[11] = N(Math.Round(Num(r[4])));
+            c[7] = r.From(5).Replace(";", ",").Replace("<BR>", " ");
+            return "OK";
+        }
+
+        // C;E;P;base64 image;
+        string UploadFile(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 9)) return "ERROR - PERMISSION";
+            try
+            {
+                logos[r[0]] = Convert.FromBase64String(r[3]);
+            }
+            catch (FormatException)
+            {
+                return "ERROR";
+            }
+            return "OK";
+        }
+
+        // C;E;P;  ->  the applications to the VA, in the layout VAApplications sends, with the
+        // applicant's name, rank and rank text in fields 10 to 12
+        string VACompanyApplications(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            return Lines(T("applications").Where(a => a[1] == r[0]).Select(a =>
+            {
+                string[] app = (string[])a.Clone();
+                string[] user = T("users").FirstOrDefault(u => u[0] == a[2]);
+                if (user != null)
+                {
+                    app[10] = user[1];
+                    app[11] = user[6];
+                    app[12] = user[5];
+                }
+                return app;
+            }));
+        }
+
+        // C;E;P;applyId;status;hide;notes  (an empty status keeps the status and notes; the notes go
+        // last and may hold ";")
+        string VAAppStatus(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 9)) return "ERROR - PERMISSION";
+            string[] app = T("applications").FirstOrDefault(a => a[0] == r[3] && a[1] == r[0]);
+            if (app == null) return "ERROR";
+            if (r[4] != "")
+            {
+                app[4] = r[4];
+                app[5] = r.From(6).Replace(";", ",").Replace("<BR>", " ");
+                app[6] = Now();
+                app[8] = pilot[1];
+            }
+            if (IsTrue(r[5])) app[9] = "True";
+            return "OK";
+        }
+
+        // C;E;P;  ->  the VA's join code (made on first request; reset makes a new one)
+        string JoinCode(Req r, bool reset)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 9)) return "ERROR - PERMISSION";
+            string[] c = Company(r[0]);
+            if (reset || c[16] == "")
+            {
+                const string chars = "ABCDEFGHJKLMNPQRSTUVWXYZ23456789";
+                do c[16] = new string(Enumerable.Range(0, 8).Select(i => chars[random.Next(chars.Length)]).ToArray());
+                while (T("companies").Any(o => o != c && o[16] == c[16]));
+            }
+            return c[16];
+        }
+
+        // U;P;E;code;  ->  the id of the VA the code belongs to
+        string VAJoinCode(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            if (user == null || r[3] == "") return "ERROR";
+            string[] c = T("companies").FirstOrDefault(o => o[16] != "" && Eq(o[16], r[3]));
+            if (c == null) return "FALSE";
+            if (T("pilots").Any(p => p[0] == user[0] && p[24] == c[0])) return "ALREADY JOINED";
+            T("pilots").Add(NewPilot(user, c[0], false));
+            AddEvent(c[0], user[1] + " joined the airline", user[1], 0, "");
+            return c[0];
+        }
+
+        // C;E;P;  (the aircraft the pilot has booked out are booked in)
+        string VALeave(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            foreach (string[] ac in T("fleet").Where(f => f[1] == r[0] && f[18] == pilot[0]))
+            {
+                ac[17] = "False";
+                ac[18] = "0";
+                ac[20] = "";
+            }
+            T("pilots").Remove(pilot);
+            AddEvent(r[0], pilot[1] + " left the airline", pilot[1], 0, "");
+            return "OK";
+        }
+
+        // C;E;P;  (the VA goes, with everything it holds)
+        string VADelete(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 9)) return "ERROR - PERMISSION";
+            string c = r[0];
+            T("companies").RemoveAll(x => x[0] == c);
+            T("pilots").RemoveAll(x => x[24] == c);
+            T("bases").RemoveAll(x => x[4] == c);
+            T("stock").RemoveAll(x => x[1] == c);
+            T("fleet").RemoveAll(x => x[1] == c);
+            T("cargo").RemoveAll(x => x[2] == c);
+            T("jobs").RemoveAll(x => x[1] == c);
+            T("events").RemoveAll(x => x[1] == c);
+            T("applications").RemoveAll(x => x[1] == c);
+            T("pax").RemoveAll(x => x[1] == c);
+            logos.Remove(c);
+            return "OK";
+        }
+
         // ---- helpers ----
 
         List<string[]> T(string name)
@@ -718,10 +951,10 @@ namespace OnlineService
         string[] NewPilot(string[] user, string company, bool founder)
         {
             string now = Now(), flag = founder ? "True" : "False";
-            var p = new string[25];
+            var p = new string[26];
             for (int i = 9; i <= 23; i++) p[i] = flag;
             p[0] = user[0]; p[1] = user[1]; p[2] = user[5];
-            p[3] = p[4] = p[5] = p[6] = p[12] = "0";
+            p[3] = p[4] = p[5] = p[6] = p[12] = p[25] = "0";
             p[7] = p[13] = now;
             p[8] = "";
             p[24] = company;
@@ -848,6 +1081,12 @@ namespace OnlineService
             public string this[int i]
             {
                 get { return i < fields.Length ? fields[i].Trim() : ""; }
+            }
+
+            // Field i and every field after it, joined again (a last field that may hold ";").
+            public string From(int i)
+            {
+                return i < fields.Length ? string.Join(";", fields.Skip(i)).Trim() : "";
             }
 
             public string Query(string key)
