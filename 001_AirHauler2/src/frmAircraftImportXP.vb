@@ -71,7 +71,7 @@ Public Class frmAircraftImportXP
                 ' Keeps the folder and its trailing backslash, e.g. "D:\X-Plane 11\X-Plane.exe"
                 ' becomes "D:\X-Plane 11\".
                 FSPath = Strings.Left(FSPath, InStrRev(FSPath, "\"))
-                If Right(FSPath, 1) <> "\" Then
+                If Strings.Right(FSPath, 1) <> "\" Then
                     FSPath = FSPath & "\"
                 End If
                 wideFSPath = FSPath
