@@ -28,7 +28,7 @@ Partial Class frmSDAircraftConfig
         '
         Me.lblDesc.Location = New System.Drawing.Point(19, 21)
         Me.lblDesc.Name = "lblDesc"
-        Me.lblDesc.Size = New System.Drawing.Size(330, 13)
+        Me.lblDesc.Size = New System.Drawing.Size(400, 13)
         Me.lblDesc.TabIndex = 0
         Me.lblDesc.Text = "How should this aircraft be configured? (Passenger seating is chosen next)"
         '
@@ -44,7 +44,7 @@ Partial Class frmSDAircraftConfig
         'btnPassenger
         '
         Me.btnPassenger.DialogResult = System.Windows.Forms.DialogResult.No
-        Me.btnPassenger.Location = New System.Drawing.Point(217, 60)
+        Me.btnPassenger.Location = New System.Drawing.Point(271, 60)
         Me.btnPassenger.Name = "btnPassenger"
         Me.btnPassenger.Size = New System.Drawing.Size(150, 44)
         Me.btnPassenger.TabIndex = 2
@@ -54,7 +54,7 @@ Partial Class frmSDAircraftConfig
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(386, 122)
+        Me.ClientSize = New System.Drawing.Size(440, 122)
         Me.Controls.Add(Me.btnPassenger)
         Me.Controls.Add(Me.btnCargo)
         Me.Controls.Add(Me.lblDesc)

@@ -28,7 +28,7 @@ Partial Class frmSDCompanyPrivatePurchase
         '
         Me.lblDesc.Location = New System.Drawing.Point(19, 21)
         Me.lblDesc.Name = "lblDesc"
-        Me.lblDesc.Size = New System.Drawing.Size(330, 13)
+        Me.lblDesc.Size = New System.Drawing.Size(400, 13)
         Me.lblDesc.TabIndex = 0
         Me.lblDesc.Text = "Pay for this aircraft from your personal account or the company account?"
         '
@@ -44,7 +44,7 @@ Partial Class frmSDCompanyPrivatePurchase
         'btnCompany
         '
         Me.btnCompany.DialogResult = System.Windows.Forms.DialogResult.No
-        Me.btnCompany.Location = New System.Drawing.Point(217, 60)
+        Me.btnCompany.Location = New System.Drawing.Point(271, 60)
         Me.btnCompany.Name = "btnCompany"
         Me.btnCompany.Size = New System.Drawing.Size(150, 44)
         Me.btnCompany.TabIndex = 2
@@ -54,7 +54,7 @@ Partial Class frmSDCompanyPrivatePurchase
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(386, 122)
+        Me.ClientSize = New System.Drawing.Size(440, 122)
         Me.Controls.Add(Me.btnCompany)
         Me.Controls.Add(Me.btnPersonal)
         Me.Controls.Add(Me.lblDesc)
