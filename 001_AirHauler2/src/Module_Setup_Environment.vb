@@ -349,6 +349,8 @@ Module Module_Setup_Environment
         End If
 
         myFSPath = Env_Load_String("FSPath")
+        If Env_Load_String("VAURL") <> "" Then VAURL = Env_Load_String("VAURL")
+        If Env_Load_String("AH2WebURL") <> "" Then AH2WebURL = Env_Load_String("AH2WebURL")
 
         myOverridePath = Env_Load_String("OverridePath")
         useAltExe = Env_Load_bool("UseAltExe", False)
@@ -682,7 +684,7 @@ Module Module_Setup_Environment
         If is_MFS Then Env_Save_Value("FSVer", "MFS")
         Env_Save_Value("FSPath", myFSPath)
         Env_Save_Value("OverridePath", myOverridePath)
-        Env_Save_Value("UseAltEXE", "", useAltExe)
+        Env_Save_Value("UseAltExe", "", useAltExe)
         Env_Save_Value("PreventFlightLoadViaSimConnect", "", preventFlightLoadViaSimConnect)
         Env_Save_Value("LoadFLTFromPath", "", LoadFLTFromPath)
         Env_Save_Value("ShowFSTraffic", "", showFSTraffic)
