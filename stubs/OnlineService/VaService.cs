@@ -37,6 +37,7 @@
 //   pax          (getPax) id;companyId;createdBy;createdByName;from;to;type;economy;premium;
 //                business;first;day;time;inFlight;lastFlown;lastFlownBy;service;distance;
 //                durationMins;departMins;flightNo
+//   chat         id;companyId;utc;user;message
 //
 // Any table can be seeded from <seed>/<table>.txt, one record a line in the layout above
 // ('#' starts a comment line): the public boards (universal, contract, community, pan) ship with a
@@ -58,13 +59,15 @@ namespace OnlineService
         const double NewBaseCapacity = 5000;
         // A radar report older than this is no longer shown.
         static readonly TimeSpan RadarShown = TimeSpan.FromMinutes(5);
+        // How many of the latest chat messages a VA's chat sends at most.
+        const int ChatShown = 100;
 
         static readonly Dictionary<string, int> Widths = new Dictionary<string, int>
         {
             { "users", 7 }, { "companies", 14 }, { "pilots", 25 }, { "bases", 5 }, { "stock", 6 },
             { "fleet", 47 }, { "cargo", 10 }, { "jobs", 20 }, { "universal", 20 }, { "contract", 11 },
             { "community", 12 }, { "deliveries", 8 }, { "pan", 7 }, { "radar", 15 }, { "events", 7 },
-            { "applications", 14 }, { "fleetdata", 11 }, { "pax", 21 },
+            { "applications", 14 }, { "fleetdata", 11 }, { "pax", 21 }, { "chat", 5 },
         };
 
         readonly Dictionary<string, List<string[]>> tables = new Dictionary<string, List<string[]>>();
@@ -94,6 +97,9 @@ namespace OnlineService
                 { "VA/POST/VAApplications.aspx", VAApplications },
                 { "VA/POST/VAAppJoin.aspx", VAAppJoin },
                 { "VA/getPilotDetails.aspx", GetPilotDetails },
+                { "VA/getPilotList.aspx", GetPilotList },
+                { "VA/POST/VAPilotSet.aspx", VAPilotSet },
+                { "VA/POST/VARemovePilot.aspx", VARemovePilot },
                 { "VA/GetEventRelative.aspx", GetEventRelative },
                 { "VA/POST/EventUp.aspx", EventUp },
                 // bases, fleet, storage
@@ -133,8 +139,12 @@ namespace OnlineService
                 { "VA/POST/Radar.aspx", Radar },
                 { "VA/getRadar.aspx", GetRadar },
                 { "VA/getPax.aspx", GetPax },
+                { "VA/getPaxList.aspx", GetPaxList },
                 { "VA/POST/VAPAxStat.aspx", VAPaxStat },
                 { "VA/POST/VAPX.aspx", VAPX },
+                // chat
+                { "VA/GetChatRelative.aspx", GetChatRelative },
+                { "VA/POST/ChatUp.aspx", ChatUp },
                 // pandemic map
                 { "Pan/getPanAir.aspx", r => Lines(T("pan")) },
                 { "Pan/getPanInf.aspx", r => Lines(T("pan").Where(p => p[6] == "True")) },
@@ -297,6 +307,41 @@ namespace OnlineService
         {
             string[] pilot = T("pilots").FirstOrDefault(p => p[24] == r[0] && p[0] == r[1]);
             return pilot == null ? "ERROR" : string.Join(";", pilot.Take(24));
+        }
+
+        // C;E;P;E;  ->  the VA's pilots, each in the getPilotDetails layout<BR>
+        string GetPilotList(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            return Lines(T("pilots").Where(p => p[24] == r[0]).Select(p => p.Take(24)));
+        }
+
+        // C;E;P;pilotId;rank;admin;cash;repair;uploadJobs;cancelJobs;acceptUJ;canPax;buyAircraft;
+        // sellAircraft;transferAircraft;donateFunds;commodUp;commodDown;  (admin only)
+        string VAPilotSet(Req r)
+        {
+            string[] admin = Member(r[0], "", r[2], r[1]);
+            if (admin == null) return "ERROR";
+            if (!Can(admin, 9)) return "ERROR - PERMISSION";
+            string[] pilot = T("pilots").FirstOrDefault(p => p[24] == r[0] && p[0] == r[3]);
+            if (pilot == null) return "ERROR";
+            pilot[2] = r[4];
+            for (int i = 9; i <= 11; i++) pilot[i] = IsTrue(r[i - 4]) ? "True" : "False";
+            for (int i = 14; i <= 23; i++) pilot[i] = IsTrue(r[i - 6]) ? "True" : "False";
+            return "OK";
+        }
+
+        // C;E;P;pilotId;  (admin only)
+        string VARemovePilot(Req r)
+        {
+            string[] admin = Member(r[0], "", r[2], r[1]);
+            if (admin == null) return "ERROR";
+            if (!Can(admin, 9)) return "ERROR - PERMISSION";
+            string[] pilot = T("pilots").FirstOrDefault(p => p[24] == r[0] && p[0] == r[3]);
+            if (pilot == null) return "ERROR";
+            T("pilots").Remove(pilot);
+            AddEvent(r[0], pilot[1] + " was removed from the airline", admin[1], 0, "");
+            return "OK";
         }
 
         // C;U;P;E;maxId  ->  the VA's events after maxId
@@ -656,6 +701,13 @@ namespace OnlineService
             return route == null ? "" : string.Join(";", route);
         }
 
+        // C;E;P;  ->  the VA's passenger routes, each in the getPax layout<BR>
+        string GetPaxList(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            return Lines(T("pax").Where(p => p[1] == r[0]));
+        }
+
         // C;E;P;routeId;Flying;
         string VAPaxStat(Req r)
         {
@@ -688,6 +740,26 @@ namespace OnlineService
             AddCash(r[0], net);
             AddEvent(r[0], r[8] + " passengers flown " + r[25] + " - " + r[26] + " (" + r[22] + ")", pilot[1], net, r[26]);
             return r[22] == "Passed" ? "OK" : "OK - FAIL";
+        }
+
+        // ---- chat ----
+
+        // C;U;P;E;maxId  ->  the VA's latest chat messages after maxId: id;companyId;utc;user;message<BR>
+        string GetChatRelative(Req r)
+        {
+            if (Member(r[0], r[1], r[2], r[3]) == null) return "ERROR";
+            double after = Num(r[4]);
+            var messages = T("chat").Where(m => m[1] == r[0] && Num(m[0]) > after).ToList();
+            return Lines(messages.Skip(Math.Max(0, messages.Count - ChatShown)));
+        }
+
+        // C;U;P;E;message;
+        string ChatUp(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], r[3]);
+            if (pilot == null || r[4] == "") return "ERROR";
+            T("chat").Add(new[] { NewId("chat"), r[0], Now(), pilot[1], r[4].Replace("<BR>", " ") });
+            return "OK";
         }
 
         // ---- helpers ----
