@@ -69,7 +69,7 @@ Public Class frmAvailCargoJobs
         'draw all the jobs
         For i = 0 To GridView1.RowCount - 1
             ' myMap_OnRouteClick expects each route's Tag to hold the JobId passed here.
-            GMap_draw_path(GridView1.GetRowCellValue(i, "JobToICAO"), GridView1.GetRowCellValue(i, "JobFromICAO"), GridView1.GetRowCellValue(i, "JobId"), myMap, False, False, False, "")
+            GMap_draw_path(GridView1.GetRowCellValue(i, "To ICAO"), GridView1.GetRowCellValue(i, "From ICAO"), GridView1.GetRowCellValue(i, "JobId"), myMap, False, False, False, "")
         Next
 
         mydata = GridView1.GetDataRow(0)
@@ -124,6 +124,9 @@ Public Class frmAvailCargoJobs
             .Columns.Add("Expires", GetType(DateTime))
             .Columns.Add("Delivered", GetType(Integer))
         End With
+        ' The designer's columns name the CargoJobs fields; they go, so the grid makes its columns from
+        ' this table.
+        GridView1.Columns.Clear()
         GridControl1.DataSource = myJobTable
 
         GridView1.Columns("JobId").Visible = False
@@ -304,8 +307,8 @@ Public Class frmAvailCargoJobs
 
         blnInProgress = GridView1.GetFocusedRowCellValue("JobInProgress")
         intjobId = GridView1.GetFocusedRowCellValue("JobId")
-        strToICAO = GridView1.GetFocusedRowCellValue("JobToICAO")
-        strCargoDesc = GridView1.GetFocusedRowCellValue("JobCargoDesc")
+        strToICAO = GridView1.GetFocusedRowCellValue("To ICAO")
+        strCargoDesc = GridView1.GetFocusedRowCellValue("Cargo")
         'Job must not be in progress
         If blnInProgress = True Then
             Return False
@@ -367,8 +370,8 @@ Public Class frmAvailCargoJobs
         Dim strCargoDesc As String = ""
         intjobId = GridView1.GetFocusedRowCellValue("JobId")
         blnInProgress = GridView1.GetFocusedRowCellValue("JobInProgress")
-        strToICAO = GridView1.GetFocusedRowCellValue("JobToICAO")
-        strCargoDesc = GridView1.GetFocusedRowCellValue("JobCargoDesc")
+        strToICAO = GridView1.GetFocusedRowCellValue("To ICAO")
+        strCargoDesc = GridView1.GetFocusedRowCellValue("Cargo")
 
         'Job must not be in progress
         If blnInProgress = True Then
