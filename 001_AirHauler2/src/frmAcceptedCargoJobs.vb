@@ -190,7 +190,7 @@ Public Class frmAcceptedCargoJobs
 
         Dim x As Integer = 0
         For x = 0 To GridView1.RowCount - 1
-            GMap_draw_path(GridView1.GetRowCellValue(x, "JobToICAO"), GridView1.GetRowCellValue(x, "JobFromICAO"), GridView1.GetRowCellValue(x, "JobId"), MyMap, False, False, False, "")
+            GMap_draw_path(GridView1.GetRowCellValue(x, "To"), GridView1.GetRowCellValue(x, "From"), GridView1.GetRowCellValue(x, "JobId"), MyMap, False, False, False, "")
         Next
 
     End Sub

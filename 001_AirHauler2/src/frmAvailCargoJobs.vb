@@ -167,7 +167,7 @@ Public Class frmAvailCargoJobs
 
         ' Only jobs that are neither completed nor accepted are listed. The soonest expiry comes
         ' first, so row 0 is the next job to lapse.
-        strSQL = "SELECT * FROM CargoJobs WHERE JobCompleted = 0 AND  JobAccepted = 0 ORDER BY JobExpiry ASC"
+        strSQL = "SELECT * FROM CargoJobs WHERE JobCompleted = 0 AND  JobInProgress = 0 ORDER BY JobExpiry ASC"
         command = New SQLiteCommand(strSQL, con)
         command.Parameters.AddWithValue("@mydate", Now())
         reader = command.ExecuteReader

@@ -191,8 +191,7 @@ CREATE TABLE CargoJobs (
   JobUD3 INTEGER DEFAULT 0,
   JobUD4 INTEGER DEFAULT 0,
   JobUD5 TEXT,
-  JobCargoTransferred INTEGER DEFAULT 0,
-  JobAccepted INTEGER DEFAULT 0
+  JobCargoTransferred INTEGER DEFAULT 0
 );
 
 CREATE TABLE CargoType (
