@@ -211,7 +211,7 @@ Partial Public Class frmMain
         set_up_data()
 
         If player_has_company() Then
-            Me.Ribbon.SelectedPage = Me.Ribbon.Pages("Company")
+            Me.Ribbon.SelectedPage = Me.Ribbon.Pages("Company Information")
         End If
 
         If Env_Load_String("Skin") <> "" Then

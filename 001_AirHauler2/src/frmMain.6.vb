@@ -292,9 +292,8 @@ Partial Public Class frmMain
     Private Sub RibbonControl1_SelectedPageChanged(sender As Object, e As EventArgs) Handles RibbonControl1.SelectedPageChanged
 
         SuspendDrawing(Me)
-        ' Pages are matched by their caption text, so renaming the Company or Personal page stops
-        ' its office form from opening.
-        If RibbonControl1.SelectedPage.Text = "Company" Then
+        ' Pages are matched by their caption text ("Company Information", "Personal").
+        If RibbonControl1.SelectedPage.Text = "Company Information" Then
 
             ' Only one office form is kept open. Switching pages closes the other one before
             ' showing this one.
