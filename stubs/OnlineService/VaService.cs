@@ -5,22 +5,27 @@
 //
 //   users        id;username;email;password;location;rankText;rank
 //   companies    id;name;cash;founder;founderUserId;homeICAO;PIN;hiringInfo;repCargo;repTransport;
-//                repOverall;minRank;salaryScheme;salaryPct
+//                repOverall;minRank;salaryScheme;salaryPct;joinCode (empty: none; set by seed, as no
+//                endpoint the program calls makes one)
 //   pilots       (getPilotDetails) userId;name;rank;cargoFlights;paxFlights;cargoDelivered;
 //                paxDelivered;lastLogin;lastFlight;admin;cash;repair;repairCosts;joinDate;uploadJobs;
 //                cancelJobs;acceptUJ;canPax;buyAircraft;sellAircraft;transferAircraft;donateFunds;
-//                commodUp;commodDown;companyId
+//                commodUp;commodDown;companyId;payHeld (the pilot's VA holding account, not sent by
+//                getPilotDetails; the pay schedule that fills it is the server's own clock, which
+//                this stand-in does not run, so it holds what a seed puts there)
 //   bases        ICAO;openingCost;rental;storageCapacity;companyId
 //   stock        id;companyId;ICAO;commodId;quantity;condition
 //   fleet        47 fields (GetFleetList): 0 id, 1 companyId, 2 description, 3 registry, 4 sim type,
 //                5 variation, 6 sim title, 7 MTOW, 8 empty weight, 9 fuel capacity, 10 range,
-//                14 condition, 15 fuel, 17 in use, 18 in use by user id, 20 current pilot,
-//                21 purchase cost, 23 config (1 cargo, 2 pax), 24 location, 46 sim (FSX/XP/MFS)
+//                11 pax, 12 capacity, 13 current capacity, 14 condition, 15 fuel, 16 fuel type,
+//                17 in use, 18 booked out to user id, 20 current pilot, 21 purchase cost,
+//                22 purchase date, 23 config (1 cargo, 2 pax), 24 location, 25-40 lat, lon, elev,
+//                seats, speed, fuel and checks as VAAircraft sends them, 46 sim (FSX/XP/MFS)
 //   cargo        id;jobId;companyId;ICAO;toICAO;quantity;cargoType;description;condition;fleetId
 //                (fleetId 0: lying at ICAO)
 //   jobs         (getJobList) id;companyId;cargo;cargoType;distance;from;to;fee;expiry;quantity;
-//                universalJobId;delivered;acceptedByHandle;FSVer;addedBy;addedAt;status;
-//                fromCountry;fromCity;toCity
+//                remaining;delivered;completed;FSVer;addedBy;addedAt;status;fromCountry;fromCity;
+//                toCity
 //   universal    id;cargo;cargoType;distance;from;to;fromCity;toCity;fee;expiry;quantity;fromLat;
 //                fromLon;toLat;toLon;status;acceptedBy;FSVer;toCountry;fromCountry
 //   contract     id;cargo;cargoType;distance;from;to;fromCity;toCity;fee;expiry;quantity
@@ -61,7 +66,7 @@ namespace OnlineService
 
         static readonly Dictionary<string, int> Widths = new Dictionary<string, int>
         {
-            { "users", 7 }, { "companies", 14 }, { "pilots", 25 }, { "bases", 5 }, { "stock", 6 },
+            { "users", 7 }, { "companies", 15 }, { "pilots", 26 }, { "bases", 5 }, { "stock", 6 },
             { "fleet", 47 }, { "cargo", 10 }, { "jobs", 20 }, { "universal", 20 }, { "contract", 11 },
             { "community", 12 }, { "deliveries", 8 }, { "pan", 7 }, { "radar", 15 }, { "events", 7 },
             { "applications", 14 }, { "fleetdata", 11 }, { "pax", 21 },
@@ -84,6 +89,8 @@ namespace OnlineService
                 { "VA/POST/CheckCompaniesForLogin.aspx", CheckCompaniesForLogin },
                 { "VA/POST/CheckPIN.aspx", CheckPIN },
                 { "VA/POST/AddVA.aspx", AddVA },
+                { "VA/POST/CheckAdmin.aspx", CheckAdmin },
+                { "VA/POST/VAJoinCode.aspx", VAJoinCode },
                 { "VA/POST/ping.aspx", r => "OK" },
                 // status and admin
                 { "VA/getItemNums.aspx", GetItemNums },
@@ -93,6 +100,16 @@ namespace OnlineService
                 { "VA/getVAHiring.aspx", GetVAHiring },
                 { "VA/POST/VAApplications.aspx", VAApplications },
                 { "VA/POST/VAAppJoin.aspx", VAAppJoin },
+                { "VA/POST/VAApply.aspx", VAApply },
+                { "VA/POST/VAAppDelete.aspx", VAAppDelete },
+                { "VA/getVAInfo.aspx", GetVAInfo },
+                { "VA/getVADetails.aspx", GetVADetails },
+                { "VA/POST/VACashIn.aspx", VACashIn },
+                { "VA/POST/VACashOut.aspx", VACashOut },
+                { "VA/POST/VARemovePilot.aspx", VARemovePilot },
+                { "VA/POST/CheckPay.aspx", r => Pay(r, false) },
+                { "VA/POST/RetrievePay.aspx", r => Pay(r, true) },
+                { "VA/POST/BaseUp.aspx", r => r.Rest(0) }, // the developer's encoding check: the data1 it sent
                 { "VA/getPilotDetails.aspx", GetPilotDetails },
                 { "VA/GetEventRelative.aspx", GetEventRelative },
                 { "VA/POST/EventUp.aspx", EventUp },
@@ -102,6 +119,10 @@ namespace OnlineService
                 { "VA/getFleetCargo.aspx", GetFleetCargo },
                 { "VA/POST/VASellFleet.aspx", VASellFleet },
                 { "VA/POST/AircraftLocation.aspx", AircraftLocation },
+                { "VA/POST/VAAddFleet.aspx", VAAddFleet },
+                { "VA/POST/VABookOut.aspx", VABookOut },
+                { "VA/POST/BookIn.aspx", BookIn },
+                { "VA/POST/VABookInOverride.aspx", VABookInOverride },
                 { "VA/getCommodList.aspx", GetCommodList },
                 { "VA/POST/BaseCommodDown.aspx", BaseCommodDown },
                 { "VA/getFreeStorage.aspx", GetFreeStorage },
@@ -111,6 +132,8 @@ namespace OnlineService
                 { "VA/POST/VACloseBase.aspx", VACloseBase },
                 // jobs and cargo
                 { "VA/getJobList.aspx", GetJobList },
+                { "VA/POST/VAAddJob.aspx", VAAddJob },
+                { "VA/POST/JobCancel.aspx", JobCancel },
                 { "VA/POST/CargoLoc.aspx", CargoLoc },
                 { "VA/getContractJobList.aspx", r => Lines(T("contract").Where(j => !Expired(j[9]))) },
                 { "VA/getUniversalJobListLoc.aspx", GetUniversalJobListLoc },
@@ -223,11 +246,31 @@ namespace OnlineService
             if (user == null || r[0] == "" || r[4] == "") return "ERROR";
             if (T("companies").Any(c => Eq(c[1], r[0]))) return "ERROR: ALREADY EXISTS";
             string id = NewId("companies");
-            T("companies").Add(new[] { id, r[0], N(Num(r[1])), r[2], user[0], r[4], r[5], "", "0", "0", "0", "0", "None", "0" });
+            T("companies").Add(new[] { id, r[0], N(Num(r[1])), r[2], user[0], r[4], r[5], "", "0", "0", "0", "0", "None", "0", "" });
             T("pilots").Add(NewPilot(user, id, true));
             T("bases").Add(new[] { r[4], "0", N(Num(r[6])), N(NewBaseCapacity), id });
             AddEvent(id, r[0] + " founded by " + r[2], user[1], Num(r[1]), r[4]);
             return id;
+        }
+
+        // U;P;E;C;  ->  TRUE for an administrator of the VA
+        string CheckAdmin(Req r)
+        {
+            string[] pilot = Member(r[3], r[0], r[1], r[2]);
+            return pilot != null && IsTrue(pilot[9]) ? "TRUE" : "FALSE";
+        }
+
+        // U;P;E;code;  ->  the id of the VA the code belongs to / ALREADY JOINED / INVALID CODE
+        string VAJoinCode(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            if (user == null) return "ERROR";
+            string[] c = T("companies").FirstOrDefault(x => x[14] != "" && x[14] == r[3]);
+            if (c == null) return "INVALID CODE";
+            if (T("pilots").Any(p => p[0] == user[0] && p[24] == c[0])) return "ALREADY JOINED";
+            T("pilots").Add(NewPilot(user, c[0], false));
+            AddEvent(c[0], user[1] + " joined the airline", user[1], 0, "");
+            return c[0];
         }
 
         // ---- status and admin ----
@@ -292,6 +335,104 @@ namespace OnlineService
             return app[1];
         }
 
+        // U;P;E;airlineId;ignored;status;text (the text runs to the end and may hold ";")  ->  OK.
+        // A new application takes the status sent; on one already made, an empty status keeps its
+        // status and only the text is replaced.
+        string VAApply(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            string[] c = Company(r[3]);
+            if (user == null || c == null) return "ERROR";
+            string text = r.Rest(6).Replace(";", ","), now = Now();
+            string[] app = T("applications").FirstOrDefault(a => a[1] == c[0] && a[2] == user[0]);
+            if (app == null)
+            {
+                if (r[5] == "") return "ERROR";
+                T("applications").Add(app = new[] { NewId("applications"), c[0], user[0], now, "", "", "", "", "", "", "", "", "", c[1] });
+            }
+            if (r[5] != "") app[4] = r[5];
+            app[6] = now;
+            app[7] = text;
+            app[8] = user[1];
+            app[9] = IsTrue(r[4]) ? "True" : "False";
+            return "OK";
+        }
+
+        // U;P;E;applyId;
+        string VAAppDelete(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            if (user == null) return "ERROR";
+            return T("applications").RemoveAll(a => a[0] == r[3] && a[2] == user[0]) > 0 ? "OK" : "ERROR";
+        }
+
+        // GET ?co=C  ->  id;name;min rank;bases;pilots;hiring description;type,type,...
+        string GetVAInfo(Req r)
+        {
+            string[] c = Company(r.Query("co"));
+            if (c == null) return "ERROR";
+            string types = string.Join(",", T("fleet").Where(f => f[1] == c[0] && f[4] != "").Select(f => f[4]).Distinct(StringComparer.OrdinalIgnoreCase));
+            return string.Join(";", c[0], c[1], c[11], T("bases").Count(b => b[4] == c[0]).ToString(Inv),
+                               T("pilots").Count(p => p[24] == c[0]).ToString(Inv), c[7], types);
+        }
+
+        // C;E;P;  ->  id;name;cash
+        string GetVADetails(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            string[] c = Company(r[0]);
+            return c[0] + ";" + c[1] + ";" + c[2];
+        }
+
+        // C;U;P;amount;  (the program logs the event itself, through EventUp)
+        string VACashIn(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], "");
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 21)) return "PERMISSIONS";
+            double amount = Num(r[3]);
+            if (amount <= 0) return "ERROR";
+            AddCash(r[0], amount);
+            return "OK";
+        }
+
+        // C;U;P;amount;PIN;
+        string VACashOut(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], "");
+            if (pilot == null) return "ERROR";
+            if (Company(r[0])[6] != r[4]) return "FALSE";
+            if (!Can(pilot, 10)) return "PERMISSIONS";
+            double amount = Num(r[3]);
+            if (amount <= 0) return "ERROR";
+            if (Num(Company(r[0])[2]) < amount) return "NOCASH";
+            AddCash(r[0], -amount);
+            return "OK";
+        }
+
+        // C;E;P;pilotId;  (the founder stays)
+        string VARemovePilot(Req r)
+        {
+            string[] admin = Member(r[0], "", r[2], r[1]);
+            if (admin == null) return "ERROR";
+            if (!IsTrue(admin[9])) return "ERROR - PERMISSION";
+            string[] pilot = T("pilots").FirstOrDefault(p => p[0] == r[3] && p[24] == r[0]);
+            if (pilot == null || pilot[0] == Company(r[0])[4]) return "ERROR";
+            T("pilots").Remove(pilot);
+            AddEvent(r[0], pilot[1] + " removed from the airline", admin[1], 0, "");
+            return "OK";
+        }
+
+        // C;U;P;E;  ->  the pay in the pilot's holding account (RetrievePay releases it)
+        string Pay(Req r, bool release)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], r[3]);
+            if (pilot == null) return "ERROR";
+            string held = N(Num(pilot[25]));
+            if (release) pilot[25] = "0";
+            return held;
+        }
+
         // C;pilotId  ->  the 24 fields of that pilot
         string GetPilotDetails(Req r)
         {
@@ -318,7 +459,10 @@ namespace OnlineService
         // ---- bases, fleet, storage ----
 
         // POST C;E;P;E;  ->  ICAO;opening cost;rental;capacity<BR>
-        // GET ?co=C      ->  ICAO;ICAO;...  (two of the three GET callers split this reply on ";")
+        // GET ?co=C      ->  ICAO;ICAO;...  Four callers send the same GET: frmVAContractJobs and
+        // frmVAUniversalJobs split the reply on ";", frmSD_VAChooseBase and frmVA_BBSMap on "<BR>",
+        // and nothing in the request tells them apart. No one reply suits both once a VA has two
+        // bases; this one lists every base to the first two and the first base to the others.
         string GetBaseList(Req r)
         {
             string co = r.Query("co");
@@ -364,6 +508,70 @@ namespace OnlineService
             ac[14] = N(Math.Round(Num(r[2])));
             if (r[3] != "") ac[24] = r[3];
             return "OK";
+        }
+
+        // C;E;P; then fields 1 to 46 of the fleet record  ->  the new aircraft's id
+        string VAAddFleet(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 18)) return "ERROR - PERMISSION";
+            var ac = new string[47];
+            ac[0] = NewId("fleet");
+            for (int i = 1; i <= 46; i++) ac[i] = r[i + 2];
+            ac[1] = r[0];
+            ac[17] = "False";
+            ac[18] = "0";
+            ac[19] = ac[20] = "";
+            T("fleet").Add(ac);
+            return ac[0];
+        }
+
+        // C;E;P;fleetId;  ->  OK (also when already booked out to this pilot) / ERROR - BOOKEDOUT
+        string VABookOut(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            string[] ac = T("fleet").FirstOrDefault(f => f[0] == r[3] && f[1] == r[0]);
+            if (ac == null) return "ERROR";
+            if (IsTrue(ac[17]) && ac[18] != pilot[0]) return "ERROR - BOOKEDOUT";
+            ac[17] = "True";
+            ac[18] = pilot[0];
+            ac[20] = pilot[1];
+            return "OK";
+        }
+
+        // C;E;P;fleetId;condition;ICAO;  the pilot hands back an aircraft booked out to him
+        string BookIn(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            string[] ac = T("fleet").FirstOrDefault(f => f[0] == r[3] && f[1] == r[0]);
+            if (ac == null || !IsTrue(ac[17]) || ac[18] != pilot[0]) return "ERROR";
+            ac[14] = N(Math.Round(Num(r[4])));
+            if (r[5] != "") ac[24] = r[5];
+            Release(ac);
+            return "OK";
+        }
+
+        // C;E;P;fleetId;  an administrator cancels whoever's booking
+        string VABookInOverride(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!IsTrue(pilot[9])) return "ERROR - PERMISSION";
+            string[] ac = T("fleet").FirstOrDefault(f => f[0] == r[3] && f[1] == r[0]);
+            if (ac == null) return "ERROR";
+            if (IsTrue(ac[17])) AddEvent(r[0], ac[2] + " booked back in from " + ac[20], pilot[1], 0, ac[24]);
+            Release(ac);
+            return "OK";
+        }
+
+        static void Release(string[] ac)
+        {
+            ac[17] = "False";
+            ac[18] = "0";
+            ac[20] = "";
         }
 
         // C;U;P;ICAO;  ->  id;C;ICAO;commodId;quantity;condition, joined by ";;;"
@@ -460,6 +668,38 @@ namespace OnlineService
             return Lines(T("jobs").Where(j => j[1] == r[0] && j[16] == "Open"));
         }
 
+        // C;E;P;cargo;cargoType;distance;from;to;fee;expiry;quantity;remaining;delivered;completed;
+        // fromCity;toCity;  ->  the new job's id. Its cargo (what remains) lies at the departure.
+        string VAAddJob(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 14)) return "ERROR - PERMISSION";
+            if (r[6] == "" || r[7] == "" || Num(r[10]) <= 0) return "ERROR";
+            string id = NewId("jobs");
+            string[] job = { id, r[0], r[3], r[4], r[5], r[6].ToUpperInvariant(), r[7].ToUpperInvariant(), r[8], r[9], r[10], r[11],
+                             r[12], IsTrue(r[13]) ? "True" : "False", "", pilot[1], Now(), "Open", "", r[14], r[15] };
+            T("jobs").Add(job);
+            if (Num(job[10]) > 0) T("cargo").Add(new[] { NewId("cargo"), id, r[0], job[5], job[6], job[10], job[3], job[2], "100", "0" });
+            AddEvent(r[0], "Job added: " + job[9] + " lbs of " + job[2] + " from " + job[5] + " to " + job[6], pilot[1], 0, job[5]);
+            return id;
+        }
+
+        // C;E;P;jobId;  the job leaves the list with the cargo lying at airports; cargo on board
+        // is refused at unloading
+        string JobCancel(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 15)) return "ERROR - PERMISSION";
+            string[] job = Job(r[0], r[3]);
+            if (job == null || job[16] != "Open") return "ERROR";
+            job[16] = "Cancelled";
+            T("cargo").RemoveAll(c => c[1] == job[0] && c[9] == "0");
+            AddEvent(r[0], "Job cancelled: " + job[2] + " from " + job[5] + " to " + job[6], pilot[1], 0, job[5]);
+            return "OK";
+        }
+
         // jobId;C;  ->  the job's cargo lying at airports, one record a line, then OK
         string CargoLoc(Req r)
         {
@@ -484,7 +724,7 @@ namespace OnlineService
             u[16] = r[5];
             u[17] = r[4];
             string id = NewId("jobs");
-            T("jobs").Add(new[] { id, r[0], u[1], u[2], u[3], u[4], u[5], u[8], u[9], u[10], u[0], "0", r[5], r[4], pilot[1], Now(), "Open", u[19], u[6], u[7] });
+            T("jobs").Add(new[] { id, r[0], u[1], u[2], u[3], u[4], u[5], u[8], u[9], u[10], u[10], "0", "False", r[4], pilot[1], Now(), "Open", u[19], u[6], u[7] });
             T("cargo").Add(new[] { NewId("cargo"), id, r[0], u[4], u[5], u[10], u[2], u[1], "100", "0" });
             AddEvent(r[0], "Job accepted: " + u[10] + " lbs of " + u[1] + " from " + u[4] + " to " + u[5], pilot[1], Num(u[8]), u[4]);
             return "OK";
@@ -526,7 +766,11 @@ namespace OnlineService
             if (!atDestination && Base(r[1], icao) == null) return "ERROR";
             double moved = Take(job, Num(r[2]), r[8], icao);
             if (moved <= 0) return "Invalid Job";
-            if (atDestination) job[11] = N(Num(job[11]) + moved);
+            if (atDestination)
+            {
+                job[11] = N(Num(job[11]) + moved);
+                job[10] = N(Math.Max(0, Num(job[9]) - Num(job[11])));
+            }
             else Put(job, icao, moved);
             AddEvent(r[1], N(moved) + " lbs of " + job[2] + " unloaded at " + icao + " by " + r[4], r[4], 0, icao);
             return "OK";
@@ -554,6 +798,7 @@ namespace OnlineService
             if (Num(job[11]) >= Num(job[9]))
             {
                 job[16] = "Complete";
+                job[12] = "True";
                 AddCash(r[0], Num(job[7]));
                 AddEvent(r[0], "Job completed: " + job[9] + " lbs of " + job[2] + " to " + job[6], "", Num(job[7]), job[6]);
                 return "COMPLETE";
@@ -718,10 +963,10 @@ namespace OnlineService
         string[] NewPilot(string[] user, string company, bool founder)
         {
             string now = Now(), flag = founder ? "True" : "False";
-            var p = new string[25];
+            var p = new string[26];
             for (int i = 9; i <= 23; i++) p[i] = flag;
             p[0] = user[0]; p[1] = user[1]; p[2] = user[5];
-            p[3] = p[4] = p[5] = p[6] = p[12] = "0";
+            p[3] = p[4] = p[5] = p[6] = p[12] = p[25] = "0";
             p[7] = p[13] = now;
             p[8] = "";
             p[24] = company;
@@ -848,6 +1093,12 @@ namespace OnlineService
             public string this[int i]
             {
                 get { return i < fields.Length ? fields[i].Trim() : ""; }
+            }
+
+            // Fields i to the end, as sent (for a last field that may itself hold ";")
+            public string Rest(int i)
+            {
+                return string.Join(";", fields.Skip(i)).Trim();
             }
 
             public string Query(string key)
