@@ -116,7 +116,6 @@ namespace OnlineService
                 { "VA/getPilotDetails.aspx", GetPilotDetails },
                 { "VA/getPilotList.aspx", GetPilotList },
                 { "VA/POST/VAPilotSet.aspx", VAPilotSet },
-                { "VA/POST/VARemovePilot.aspx", VARemovePilot },
                 { "VA/GetEventRelative.aspx", GetEventRelative },
                 { "VA/POST/EventUp.aspx", EventUp },
                 // bases, fleet, storage
@@ -469,19 +468,6 @@ namespace OnlineService
             pilot[2] = r[4];
             for (int i = 9; i <= 11; i++) pilot[i] = IsTrue(r[i - 4]) ? "True" : "False";
             for (int i = 14; i <= 23; i++) pilot[i] = IsTrue(r[i - 6]) ? "True" : "False";
-            return "OK";
-        }
-
-        // C;E;P;pilotId;  (admin only)
-        string VARemovePilot(Req r)
-        {
-            string[] admin = Member(r[0], "", r[2], r[1]);
-            if (admin == null) return "ERROR";
-            if (!Can(admin, 9)) return "ERROR - PERMISSION";
-            string[] pilot = T("pilots").FirstOrDefault(p => p[24] == r[0] && p[0] == r[3]);
-            if (pilot == null) return "ERROR";
-            T("pilots").Remove(pilot);
-            AddEvent(r[0], pilot[1] + " was removed from the airline", admin[1], 0, "");
             return "OK";
         }
 
