@@ -4,7 +4,7 @@ Imports DevExpress.Utils
 Partial Public Class CargoLoading
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub CargoLoading_Load(sender As Object, e As EventArgs)
+    Private Sub CargoLoading_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim myFleet As New FleetAircraft(myFleetId)
 
         ' With an overridden location the aircraft is treated as being at myNewLoc, and the action
