@@ -5,23 +5,27 @@
 //
 //   users        id;username;email;password;location;rankText;rank
 //   companies    id;name;cash;founder;founderUserId;homeICAO;PIN;hiringInfo;repCargo;repTransport;
-//                repOverall;minRank;salaryScheme;salaryPct;payoutPct;hiring (shown on the hiring
-//                board unless False);joinCode
+//                repOverall;minRank;salaryScheme;salaryPct;joinCode (empty: none until VAGetJoinCode
+//                makes one);payoutPct;hiring (shown on the hiring board unless False)
 //   pilots       (getPilotDetails) userId;name;rank;cargoFlights;paxFlights;cargoDelivered;
 //                paxDelivered;lastLogin;lastFlight;admin;cash;repair;repairCosts;joinDate;uploadJobs;
 //                cancelJobs;acceptUJ;canPax;buyAircraft;sellAircraft;transferAircraft;donateFunds;
-//                commodUp;commodDown;companyId;pay held for the pilot (CheckPay, not sent)
+//                commodUp;commodDown;companyId;payHeld (the pilot's VA holding account, not sent by
+//                getPilotDetails; the pay schedule that fills it is the server's own clock, which
+//                this stand-in does not run, so it holds what a seed puts there)
 //   bases        ICAO;openingCost;rental;storageCapacity;companyId
 //   stock        id;companyId;ICAO;commodId;quantity;condition
 //   fleet        47 fields (GetFleetList): 0 id, 1 companyId, 2 description, 3 registry, 4 sim type,
 //                5 variation, 6 sim title, 7 MTOW, 8 empty weight, 9 fuel capacity, 10 range,
-//                14 condition, 15 fuel, 17 in use, 18 in use by user id, 20 current pilot,
-//                21 purchase cost, 23 config (1 cargo, 2 pax), 24 location, 46 sim (FSX/XP/MFS)
+//                11 pax, 12 capacity, 13 current capacity, 14 condition, 15 fuel, 16 fuel type,
+//                17 in use, 18 booked out to user id, 20 current pilot, 21 purchase cost,
+//                22 purchase date, 23 config (1 cargo, 2 pax), 24 location, 25-40 lat, lon, elev,
+//                seats, speed, fuel and checks as VAAircraft sends them, 46 sim (FSX/XP/MFS)
 //   cargo        id;jobId;companyId;ICAO;toICAO;quantity;cargoType;description;condition;fleetId
 //                (fleetId 0: lying at ICAO)
 //   jobs         (getJobList) id;companyId;cargo;cargoType;distance;from;to;fee;expiry;quantity;
-//                universalJobId;delivered;acceptedByHandle;FSVer;addedBy;addedAt;status;
-//                fromCountry;fromCity;toCity
+//                remaining;delivered;completed;FSVer;addedBy;addedAt;status;fromCountry;fromCity;
+//                toCity
 //   universal    id;cargo;cargoType;distance;from;to;fromCity;toCity;fee;expiry;quantity;fromLat;
 //                fromLon;toLat;toLon;status;acceptedBy;FSVer;toCountry;fromCountry
 //   contract     id;cargo;cargoType;distance;from;to;fromCity;toCity;fee;expiry;quantity
@@ -38,6 +42,7 @@
 //   pax          (getPax) id;companyId;createdBy;createdByName;from;to;type;economy;premium;
 //                business;first;day;time;inFlight;lastFlown;lastFlownBy;service;distance;
 //                durationMins;departMins;flightNo
+//   chat         id;companyId;utc;user;message
 //
 // A VA's logo is kept as the bytes uploaded (UploadFile) and sent back as they are (GetFile, by FileReply).
 //
@@ -61,13 +66,15 @@ namespace OnlineService
         const double NewBaseCapacity = 5000;
         // A radar report older than this is no longer shown.
         static readonly TimeSpan RadarShown = TimeSpan.FromMinutes(5);
+        // How many of the latest chat messages a VA's chat sends at most.
+        const int ChatShown = 100;
 
         static readonly Dictionary<string, int> Widths = new Dictionary<string, int>
         {
             { "users", 7 }, { "companies", 17 }, { "pilots", 26 }, { "bases", 5 }, { "stock", 6 },
             { "fleet", 47 }, { "cargo", 10 }, { "jobs", 20 }, { "universal", 20 }, { "contract", 11 },
             { "community", 12 }, { "deliveries", 8 }, { "pan", 7 }, { "radar", 15 }, { "events", 7 },
-            { "applications", 14 }, { "fleetdata", 11 }, { "pax", 21 },
+            { "applications", 14 }, { "fleetdata", 11 }, { "pax", 21 }, { "chat", 5 },
         };
 
         readonly Dictionary<string, List<string[]>> tables = new Dictionary<string, List<string[]>>();
@@ -89,6 +96,8 @@ namespace OnlineService
                 { "VA/POST/CheckCompaniesForLogin.aspx", CheckCompaniesForLogin },
                 { "VA/POST/CheckPIN.aspx", CheckPIN },
                 { "VA/POST/AddVA.aspx", AddVA },
+                { "VA/POST/CheckAdmin.aspx", CheckAdmin },
+                { "VA/POST/VAJoinCode.aspx", VAJoinCode },
                 { "VA/POST/ping.aspx", r => "OK" },
                 // status and admin
                 { "VA/getItemNums.aspx", GetItemNums },
@@ -98,7 +107,19 @@ namespace OnlineService
                 { "VA/getVAHiring.aspx", GetVAHiring },
                 { "VA/POST/VAApplications.aspx", VAApplications },
                 { "VA/POST/VAAppJoin.aspx", VAAppJoin },
+                { "VA/POST/VAApply.aspx", VAApply },
+                { "VA/POST/VAAppDelete.aspx", VAAppDelete },
+                { "VA/getVAInfo.aspx", GetVAInfo },
+                { "VA/getVADetails.aspx", GetVADetails },
+                { "VA/POST/VACashIn.aspx", VACashIn },
+                { "VA/POST/VACashOut.aspx", VACashOut },
+                { "VA/POST/VARemovePilot.aspx", VARemovePilot },
+                { "VA/POST/CheckPay.aspx", r => Pay(r, false) },
+                { "VA/POST/RetrievePay.aspx", r => Pay(r, true) },
+                { "VA/POST/BaseUp.aspx", r => r.Rest(0) }, // the developer's encoding check: the data1 it sent
                 { "VA/getPilotDetails.aspx", GetPilotDetails },
+                { "VA/getPilotList.aspx", GetPilotList },
+                { "VA/POST/VAPilotSet.aspx", VAPilotSet },
                 { "VA/GetEventRelative.aspx", GetEventRelative },
                 { "VA/POST/EventUp.aspx", EventUp },
                 // bases, fleet, storage
@@ -107,6 +128,10 @@ namespace OnlineService
                 { "VA/getFleetCargo.aspx", GetFleetCargo },
                 { "VA/POST/VASellFleet.aspx", VASellFleet },
                 { "VA/POST/AircraftLocation.aspx", AircraftLocation },
+                { "VA/POST/VAAddFleet.aspx", VAAddFleet },
+                { "VA/POST/VABookOut.aspx", VABookOut },
+                { "VA/POST/BookIn.aspx", BookIn },
+                { "VA/POST/VABookInOverride.aspx", VABookInOverride },
                 { "VA/getCommodList.aspx", GetCommodList },
                 { "VA/POST/BaseCommodDown.aspx", BaseCommodDown },
                 { "VA/getFreeStorage.aspx", GetFreeStorage },
@@ -116,6 +141,8 @@ namespace OnlineService
                 { "VA/POST/VACloseBase.aspx", VACloseBase },
                 // jobs and cargo
                 { "VA/getJobList.aspx", GetJobList },
+                { "VA/POST/VAAddJob.aspx", VAAddJob },
+                { "VA/POST/JobCancel.aspx", JobCancel },
                 { "VA/POST/CargoLoc.aspx", CargoLoc },
                 { "VA/getContractJobList.aspx", r => Lines(T("contract").Where(j => !Expired(j[9]))) },
                 { "VA/getUniversalJobListLoc.aspx", GetUniversalJobListLoc },
@@ -138,18 +165,13 @@ namespace OnlineService
                 { "VA/POST/Radar.aspx", Radar },
                 { "VA/getRadar.aspx", GetRadar },
                 { "VA/getPax.aspx", GetPax },
+                { "VA/getPaxList.aspx", GetPaxList },
                 { "VA/POST/VAPAxStat.aspx", VAPaxStat },
                 { "VA/POST/VAPX.aspx", VAPX },
-                // pandemic map
-                { "Pan/getPanAir.aspx", r => Lines(T("pan")) },
-                { "Pan/getPanInf.aspx", r => Lines(T("pan").Where(p => p[6] == "True")) },
-                // the VA dashboard (frmVA_Main) and the company, admin and pay requests it makes
-                { "VA/getVADetails.aspx", GetVADetails },
-                { "VA/POST/CheckAdmin.aspx", CheckAdmin },
-                { "VA/POST/VACashIn.aspx", VACashIn },
-                { "VA/POST/VACashOut.aspx", VACashOut },
-                { "VA/POST/CheckPay.aspx", r => CheckPay(r, false) },
-                { "VA/POST/RetrievePay.aspx", r => CheckPay(r, true) },
+                // chat
+                { "VA/GetChatRelative.aspx", GetChatRelative },
+                { "VA/POST/ChatUp.aspx", ChatUp },
+                // the VA dashboard (frmVA_Main): pay, advert, logo, applications, join code, leaving
                 { "VA/POST/VAPaySet.aspx", VAPaySet },
                 { "VA/POST/VAAdvert.aspx", VAAdvert },
                 { "VA/POST/UploadFile.aspx", UploadFile },
@@ -157,9 +179,11 @@ namespace OnlineService
                 { "VA/POST/VAAppStatus.aspx", VAAppStatus },
                 { "VA/POST/VAGetJoinCode.aspx", r => JoinCode(r, false) },
                 { "VA/POST/VAResetJoinCode.aspx", r => JoinCode(r, true) },
-                { "VA/POST/VAJoinCode.aspx", VAJoinCode },
                 { "VA/POST/VALeave.aspx", VALeave },
                 { "VA/POST/VADelete.aspx", VADelete },
+                // pandemic map
+                { "Pan/getPanAir.aspx", r => Lines(T("pan")) },
+                { "Pan/getPanInf.aspx", r => Lines(T("pan").Where(p => p[6] == "True")) },
             };
         }
 
@@ -253,11 +277,31 @@ namespace OnlineService
             if (user == null || r[0] == "" || r[4] == "") return "ERROR";
             if (T("companies").Any(c => Eq(c[1], r[0]))) return "ERROR: ALREADY EXISTS";
             string id = NewId("companies");
-            T("companies").Add(new[] { id, r[0], N(Num(r[1])), r[2], user[0], r[4], r[5], "", "0", "0", "0", "0", "None", "0", "0", "True", "" });
+            T("companies").Add(new[] { id, r[0], N(Num(r[1])), r[2], user[0], r[4], r[5], "", "0", "0", "0", "0", "None", "0", "", "0", "True" });
             T("pilots").Add(NewPilot(user, id, true));
             T("bases").Add(new[] { r[4], "0", N(Num(r[6])), N(NewBaseCapacity), id });
             AddEvent(id, r[0] + " founded by " + r[2], user[1], Num(r[1]), r[4]);
             return id;
+        }
+
+        // U;P;E;C;  ->  TRUE for an administrator of the VA
+        string CheckAdmin(Req r)
+        {
+            string[] pilot = Member(r[3], r[0], r[1], r[2]);
+            return pilot != null && IsTrue(pilot[9]) ? "TRUE" : "FALSE";
+        }
+
+        // U;P;E;code;  ->  the id of the VA the code belongs to / ALREADY JOINED / INVALID CODE
+        string VAJoinCode(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            if (user == null) return "ERROR";
+            string[] c = T("companies").FirstOrDefault(x => x[14] != "" && Eq(x[14], r[3]));
+            if (c == null) return "INVALID CODE";
+            if (T("pilots").Any(p => p[0] == user[0] && p[24] == c[0])) return "ALREADY JOINED";
+            T("pilots").Add(NewPilot(user, c[0], false));
+            AddEvent(c[0], user[1] + " joined the airline", user[1], 0, "");
+            return c[0];
         }
 
         // ---- status and admin ----
@@ -297,7 +341,7 @@ namespace OnlineService
         // id;name;founder;hiring info;cargo rep;transport rep;overall rep;min rank<BR>
         string GetVAHiring(Req r)
         {
-            return Lines(T("companies").Where(c => c[15] != "False").Select(c => new[] { c[0], c[1], c[3], c[7], c[8], c[9], c[10], c[11] }));
+            return Lines(T("companies").Where(c => c[16] != "False").Select(c => new[] { c[0], c[1], c[3], c[7], c[8], c[9], c[10], c[11] }));
         }
 
         // U;P;E;
@@ -322,11 +366,135 @@ namespace OnlineService
             return app[1];
         }
 
+        // U;P;E;airlineId;ignored;status;text (the text runs to the end and may hold ";")  ->  OK.
+        // A new application takes the status sent; on one already made, an empty status keeps its
+        // status and only the text is replaced.
+        string VAApply(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            string[] c = Company(r[3]);
+            if (user == null || c == null) return "ERROR";
+            string text = r.Rest(6).Replace(";", ","), now = Now();
+            string[] app = T("applications").FirstOrDefault(a => a[1] == c[0] && a[2] == user[0]);
+            if (app == null)
+            {
+                if (r[5] == "") return "ERROR";
+                T("applications").Add(app = new[] { NewId("applications"), c[0], user[0], now, "", "", "", "", "", "", "", "", "", c[1] });
+            }
+            if (r[5] != "") app[4] = r[5];
+            app[6] = now;
+            app[7] = text;
+            app[8] = user[1];
+            app[9] = IsTrue(r[4]) ? "True" : "False";
+            return "OK";
+        }
+
+        // U;P;E;applyId;
+        string VAAppDelete(Req r)
+        {
+            string[] user = Login(r[0], r[1], r[2]);
+            if (user == null) return "ERROR";
+            return T("applications").RemoveAll(a => a[0] == r[3] && a[2] == user[0]) > 0 ? "OK" : "ERROR";
+        }
+
+        // GET ?co=C  ->  id;name;min rank;bases;pilots;hiring description;type,type,...
+        string GetVAInfo(Req r)
+        {
+            string[] c = Company(r.Query("co"));
+            if (c == null) return "ERROR";
+            string types = string.Join(",", T("fleet").Where(f => f[1] == c[0] && f[4] != "").Select(f => f[4]).Distinct(StringComparer.OrdinalIgnoreCase));
+            return string.Join(";", c[0], c[1], c[11], T("bases").Count(b => b[4] == c[0]).ToString(Inv),
+                               T("pilots").Count(p => p[24] == c[0]).ToString(Inv), c[7], types);
+        }
+
+        // C;E;P;  ->  id;name;cash;founder;hiring info;cargo rep;transport rep;overall rep;min rank;
+        // salary scheme;salary;payout %;hiring;cargo jobs completed;pax flights flown
+        string GetVADetails(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            string[] c = Company(r[0]);
+            int cargoDone = T("jobs").Count(j => j[1] == c[0] && j[16] == "Complete");
+            double paxDone = T("pilots").Where(p => p[24] == c[0]).Sum(p => Num(p[4]));
+            return string.Join(";", new[] { c[0], c[1], c[2], c[3], c[7], c[8], c[9], c[10], c[11], c[12], N(Num(c[13])), N(Num(c[15])),
+                                            c[16] == "False" ? "False" : "True", cargoDone.ToString(Inv), N(paxDone) });
+        }
+
+        // C;U;P;amount;  (the program logs the event itself, through EventUp)
+        string VACashIn(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], "");
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 21)) return "PERMISSIONS";
+            double amount = Num(r[3]);
+            if (amount <= 0) return "ERROR";
+            AddCash(r[0], amount);
+            return "OK";
+        }
+
+        // C;U;P;amount;PIN;
+        string VACashOut(Req r)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], "");
+            if (pilot == null) return "ERROR";
+            if (Company(r[0])[6] != r[4]) return "FALSE";
+            if (!Can(pilot, 10)) return "PERMISSIONS";
+            double amount = Num(r[3]);
+            if (amount <= 0) return "ERROR";
+            if (Num(Company(r[0])[2]) < amount) return "NOCASH";
+            AddCash(r[0], -amount);
+            return "OK";
+        }
+
+        // C;E;P;pilotId;  (the founder stays)
+        string VARemovePilot(Req r)
+        {
+            string[] admin = Member(r[0], "", r[2], r[1]);
+            if (admin == null) return "ERROR";
+            if (!IsTrue(admin[9])) return "ERROR - PERMISSION";
+            string[] pilot = T("pilots").FirstOrDefault(p => p[0] == r[3] && p[24] == r[0]);
+            if (pilot == null || pilot[0] == Company(r[0])[4]) return "ERROR";
+            T("pilots").Remove(pilot);
+            AddEvent(r[0], pilot[1] + " removed from the airline", admin[1], 0, "");
+            return "OK";
+        }
+
+        // C;U;P;E;  ->  the pay in the pilot's holding account (RetrievePay releases it)
+        string Pay(Req r, bool release)
+        {
+            string[] pilot = Member(r[0], r[1], r[2], r[3]);
+            if (pilot == null) return "ERROR";
+            string held = N(Num(pilot[25]));
+            if (release) pilot[25] = "0";
+            return held;
+        }
+
         // C;pilotId  ->  the 24 fields of that pilot
         string GetPilotDetails(Req r)
         {
             string[] pilot = T("pilots").FirstOrDefault(p => p[24] == r[0] && p[0] == r[1]);
             return pilot == null ? "ERROR" : string.Join(";", pilot.Take(24));
+        }
+
+        // C;E;P;E;  ->  the VA's pilots, each in the getPilotDetails layout<BR>
+        string GetPilotList(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            return Lines(T("pilots").Where(p => p[24] == r[0]).Select(p => p.Take(24)));
+        }
+
+        // C;E;P;pilotId;rank;admin;cash;repair;uploadJobs;cancelJobs;acceptUJ;canPax;buyAircraft;
+        // sellAircraft;transferAircraft;donateFunds;commodUp;commodDown;  (admin only)
+        string VAPilotSet(Req r)
+        {
+            string[] admin = Member(r[0], "", r[2], r[1]);
+            if (admin == null) return "ERROR";
+            if (!Can(admin, 9)) return "ERROR - PERMISSION";
+            string[] pilot = T("pilots").FirstOrDefault(p => p[24] == r[0] && p[0] == r[3]);
+            if (pilot == null) return "ERROR";
+            pilot[2] = r[4];
+            for (int i = 9; i <= 11; i++) pilot[i] = IsTrue(r[i - 4]) ? "True" : "False";
+            for (int i = 14; i <= 23; i++) pilot[i] = IsTrue(r[i - 6]) ? "True" : "False";
+            return "OK";
         }
 
         // C;U;P;E;maxId  ->  the VA's events after maxId
@@ -348,7 +516,10 @@ namespace OnlineService
         // ---- bases, fleet, storage ----
 
         // POST C;E;P;E;  ->  ICAO;opening cost;rental;capacity<BR>
-        // GET ?co=C      ->  ICAO;ICAO;...  (two of the three GET callers split this reply on ";")
+        // GET ?co=C      ->  ICAO;ICAO;...  Four callers send the same GET: frmVAContractJobs and
+        // frmVAUniversalJobs split the reply on ";", frmSD_VAChooseBase and frmVA_BBSMap on "<BR>",
+        // and nothing in the request tells them apart. No one reply suits both once a VA has two
+        // bases; this one lists every base to the first two and the first base to the others.
         string GetBaseList(Req r)
         {
             string co = r.Query("co");
@@ -394,6 +565,70 @@ namespace OnlineService
             ac[14] = N(Math.Round(Num(r[2])));
             if (r[3] != "") ac[24] = r[3];
             return "OK";
+        }
+
+        // C;E;P; then fields 1 to 46 of the fleet record  ->  the new aircraft's id
+        string VAAddFleet(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 18)) return "ERROR - PERMISSION";
+            var ac = new string[47];
+            ac[0] = NewId("fleet");
+            for (int i = 1; i <= 46; i++) ac[i] = r[i + 2];
+            ac[1] = r[0];
+            ac[17] = "False";
+            ac[18] = "0";
+            ac[19] = ac[20] = "";
+            T("fleet").Add(ac);
+            return ac[0];
+        }
+
+        // C;E;P;fleetId;  ->  OK (also when already booked out to this pilot) / ERROR - BOOKEDOUT
+        string VABookOut(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            string[] ac = T("fleet").FirstOrDefault(f => f[0] == r[3] && f[1] == r[0]);
+            if (ac == null) return "ERROR";
+            if (IsTrue(ac[17]) && ac[18] != pilot[0]) return "ERROR - BOOKEDOUT";
+            ac[17] = "True";
+            ac[18] = pilot[0];
+            ac[20] = pilot[1];
+            return "OK";
+        }
+
+        // C;E;P;fleetId;condition;ICAO;  the pilot hands back an aircraft booked out to him
+        string BookIn(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            string[] ac = T("fleet").FirstOrDefault(f => f[0] == r[3] && f[1] == r[0]);
+            if (ac == null || !IsTrue(ac[17]) || ac[18] != pilot[0]) return "ERROR";
+            ac[14] = N(Math.Round(Num(r[4])));
+            if (r[5] != "") ac[24] = r[5];
+            Release(ac);
+            return "OK";
+        }
+
+        // C;E;P;fleetId;  an administrator cancels whoever's booking
+        string VABookInOverride(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!IsTrue(pilot[9])) return "ERROR - PERMISSION";
+            string[] ac = T("fleet").FirstOrDefault(f => f[0] == r[3] && f[1] == r[0]);
+            if (ac == null) return "ERROR";
+            if (IsTrue(ac[17])) AddEvent(r[0], ac[2] + " booked back in from " + ac[20], pilot[1], 0, ac[24]);
+            Release(ac);
+            return "OK";
+        }
+
+        static void Release(string[] ac)
+        {
+            ac[17] = "False";
+            ac[18] = "0";
+            ac[20] = "";
         }
 
         // C;U;P;ICAO;  ->  id;C;ICAO;commodId;quantity;condition, joined by ";;;"
@@ -490,6 +725,38 @@ namespace OnlineService
             return Lines(T("jobs").Where(j => j[1] == r[0] && j[16] == "Open"));
         }
 
+        // C;E;P;cargo;cargoType;distance;from;to;fee;expiry;quantity;remaining;delivered;completed;
+        // fromCity;toCity;  ->  the new job's id. Its cargo (what remains) lies at the departure.
+        string VAAddJob(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 14)) return "ERROR - PERMISSION";
+            if (r[6] == "" || r[7] == "" || Num(r[10]) <= 0) return "ERROR";
+            string id = NewId("jobs");
+            string[] job = { id, r[0], r[3], r[4], r[5], r[6].ToUpperInvariant(), r[7].ToUpperInvariant(), r[8], r[9], r[10], r[11],
+                             r[12], IsTrue(r[13]) ? "True" : "False", "", pilot[1], Now(), "Open", "", r[14], r[15] };
+            T("jobs").Add(job);
+            if (Num(job[10]) > 0) T("cargo").Add(new[] { NewId("cargo"), id, r[0], job[5], job[6], job[10], job[3], job[2], "100", "0" });
+            AddEvent(r[0], "Job added: " + job[9] + " lbs of " + job[2] + " from " + job[5] + " to " + job[6], pilot[1], 0, job[5]);
+            return id;
+        }
+
+        // C;E;P;jobId;  the job leaves the list with the cargo lying at airports; cargo on board
+        // is refused at unloading
+        string JobCancel(Req r)
+        {
+            string[] pilot = Member(r[0], "", r[2], r[1]);
+            if (pilot == null) return "ERROR";
+            if (!Can(pilot, 15)) return "ERROR - PERMISSION";
+            string[] job = Job(r[0], r[3]);
+            if (job == null || job[16] != "Open") return "ERROR";
+            job[16] = "Cancelled";
+            T("cargo").RemoveAll(c => c[1] == job[0] && c[9] == "0");
+            AddEvent(r[0], "Job cancelled: " + job[2] + " from " + job[5] + " to " + job[6], pilot[1], 0, job[5]);
+            return "OK";
+        }
+
         // jobId;C;  ->  the job's cargo lying at airports, one record a line, then OK
         string CargoLoc(Req r)
         {
@@ -514,7 +781,7 @@ namespace OnlineService
             u[16] = r[5];
             u[17] = r[4];
             string id = NewId("jobs");
-            T("jobs").Add(new[] { id, r[0], u[1], u[2], u[3], u[4], u[5], u[8], u[9], u[10], u[0], "0", r[5], r[4], pilot[1], Now(), "Open", u[19], u[6], u[7] });
+            T("jobs").Add(new[] { id, r[0], u[1], u[2], u[3], u[4], u[5], u[8], u[9], u[10], u[10], "0", "False", r[4], pilot[1], Now(), "Open", u[19], u[6], u[7] });
             T("cargo").Add(new[] { NewId("cargo"), id, r[0], u[4], u[5], u[10], u[2], u[1], "100", "0" });
             AddEvent(r[0], "Job accepted: " + u[10] + " lbs of " + u[1] + " from " + u[4] + " to " + u[5], pilot[1], Num(u[8]), u[4]);
             return "OK";
@@ -556,7 +823,11 @@ namespace OnlineService
             if (!atDestination && Base(r[1], icao) == null) return "ERROR";
             double moved = Take(job, Num(r[2]), r[8], icao);
             if (moved <= 0) return "Invalid Job";
-            if (atDestination) job[11] = N(Num(job[11]) + moved);
+            if (atDestination)
+            {
+                job[11] = N(Num(job[11]) + moved);
+                job[10] = N(Math.Max(0, Num(job[9]) - Num(job[11])));
+            }
             else Put(job, icao, moved);
             AddEvent(r[1], N(moved) + " lbs of " + job[2] + " unloaded at " + icao + " by " + r[4], r[4], 0, icao);
             return "OK";
@@ -584,6 +855,7 @@ namespace OnlineService
             if (Num(job[11]) >= Num(job[9]))
             {
                 job[16] = "Complete";
+                job[12] = "True";
                 AddCash(r[0], Num(job[7]));
                 AddEvent(r[0], "Job completed: " + job[9] + " lbs of " + job[2] + " to " + job[6], "", Num(job[7]), job[6]);
                 return "COMPLETE";
@@ -686,6 +958,13 @@ namespace OnlineService
             return route == null ? "" : string.Join(";", route);
         }
 
+        // C;E;P;  ->  the VA's passenger routes, each in the getPax layout<BR>
+        string GetPaxList(Req r)
+        {
+            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
+            return Lines(T("pax").Where(p => p[1] == r[0]));
+        }
+
         // C;E;P;routeId;Flying;
         string VAPaxStat(Req r)
         {
@@ -720,61 +999,27 @@ namespace OnlineService
             return r[22] == "Passed" ? "OK" : "OK - FAIL";
         }
 
-        // ---- the VA dashboard ----
+        // ---- chat ----
 
-        // C;E;P;  ->  id;name;cash;founder;hiring info;cargo rep;transport rep;overall rep;min rank;
-        // salary scheme;salary;payout %;hiring;cargo jobs completed;pax flights flown
-        string GetVADetails(Req r)
+        // C;U;P;E;maxId  ->  the VA's latest chat messages after maxId: id;companyId;utc;user;message<BR>
+        string GetChatRelative(Req r)
         {
-            if (Member(r[0], "", r[2], r[1]) == null) return "ERROR";
-            string[] c = Company(r[0]);
-            int cargoDone = T("jobs").Count(j => j[1] == c[0] && j[16] == "Complete");
-            double paxDone = T("pilots").Where(p => p[24] == c[0]).Sum(p => Num(p[4]));
-            return string.Join(";", new[] { c[0], c[1], c[2], c[3], c[7], c[8], c[9], c[10], c[11], c[12], N(Num(c[13])), N(Num(c[14])),
-                                            c[15] == "False" ? "False" : "True", cargoDone.ToString(Inv), N(paxDone) });
+            if (Member(r[0], r[1], r[2], r[3]) == null) return "ERROR";
+            double after = Num(r[4]);
+            var messages = T("chat").Where(m => m[1] == r[0] && Num(m[0]) > after).ToList();
+            return Lines(messages.Skip(Math.Max(0, messages.Count - ChatShown)));
         }
 
-        // U;P;E;C;  ->  TRUE for an administrator of the VA
-        string CheckAdmin(Req r)
-        {
-            string[] pilot = Member(r[3], r[0], r[1], r[2]);
-            return pilot != null && IsTrue(pilot[9]) ? "TRUE" : "FALSE";
-        }
-
-        // C;U;P;amount;  (a member's deposit from the personal account)
-        string VACashIn(Req r)
-        {
-            if (Member(r[0], r[1], r[2], "") == null) return "ERROR";
-            double amount = Num(r[3]);
-            if (amount <= 0) return "ERROR";
-            AddCash(r[0], amount);
-            return "OK";
-        }
-
-        // C;U;P;amount;PIN;
-        string VACashOut(Req r)
-        {
-            string[] pilot = Member(r[0], r[1], r[2], "");
-            if (pilot == null) return "ERROR";
-            if (!Can(pilot, 10)) return "ERROR - PERMISSION";
-            string[] c = Company(r[0]);
-            if (c[6] != r[4]) return "ERROR - PIN";
-            double amount = Num(r[3]);
-            if (amount <= 0) return "ERROR";
-            if (Num(c[2]) < amount) return "NOCASH";
-            AddCash(r[0], -amount);
-            return "OK";
-        }
-
-        // C;U;P;E;  ->  the pay held for the pilot; RetrievePay releases it and holds nothing more
-        string CheckPay(Req r, bool release)
+        // C;U;P;E;message;
+        string ChatUp(Req r)
         {
             string[] pilot = Member(r[0], r[1], r[2], r[3]);
-            if (pilot == null) return "ERROR";
-            string held = N(Num(pilot[25]));
-            if (release) pilot[25] = "0";
-            return held;
+            if (pilot == null || r[4] == "") return "ERROR";
+            T("chat").Add(new[] { NewId("chat"), r[0], Now(), pilot[1], r[4].Replace("<BR>", " ") });
+            return "OK";
         }
+
+        // ---- the VA dashboard ----
 
         // C;E;P;percentage;
         string VAPaySet(Req r)
@@ -784,7 +1029,7 @@ namespace OnlineService
             if (!Can(pilot, 9)) return "ERROR - PERMISSION";
             double pct = Num(r[3]);
             if (pct < 0 || pct > 100) return "ERROR";
-            Company(r[0])[14] = N(pct);
+            Company(r[0])[15] = N(pct);
             return "OK";
         }
 
@@ -795,9 +1040,9 @@ namespace OnlineService
             if (pilot == null) return "ERROR";
             if (!Can(pilot, 9)) return "ERROR - PERMISSION";
             string[] c = Company(r[0]);
-            c[15] = IsTrue(r[3]) ? "True" : "False";
+            c[16] = IsTrue(r[3]) ? "True" : "False";
             c[11] = N(Math.Round(Num(r[4])));
-            c[7] = r.From(5).Replace(";", ",").Replace("<BR>", " ");
+            c[7] = r.Rest(5).Replace(";", ",").Replace("<BR>", " ");
             return "OK";
         }
 
@@ -849,7 +1094,7 @@ namespace OnlineService
             if (r[4] != "")
             {
                 app[4] = r[4];
-                app[5] = r.From(6).Replace(";", ",").Replace("<BR>", " ");
+                app[5] = r.Rest(6).Replace(";", ",").Replace("<BR>", " ");
                 app[6] = Now();
                 app[8] = pilot[1];
             }
@@ -864,26 +1109,13 @@ namespace OnlineService
             if (pilot == null) return "ERROR";
             if (!Can(pilot, 9)) return "ERROR - PERMISSION";
             string[] c = Company(r[0]);
-            if (reset || c[16] == "")
+            if (reset || c[14] == "")
             {
                 const string chars = "ABCDEFGHJKLMNPQRSTUVWXYZ23456789";
-                do c[16] = new string(Enumerable.Range(0, 8).Select(i => chars[random.Next(chars.Length)]).ToArray());
-                while (T("companies").Any(o => o != c && o[16] == c[16]));
+                do c[14] = new string(Enumerable.Range(0, 8).Select(i => chars[random.Next(chars.Length)]).ToArray());
+                while (T("companies").Any(o => o != c && Eq(o[14], c[14])));
             }
-            return c[16];
-        }
-
-        // U;P;E;code;  ->  the id of the VA the code belongs to
-        string VAJoinCode(Req r)
-        {
-            string[] user = Login(r[0], r[1], r[2]);
-            if (user == null || r[3] == "") return "ERROR";
-            string[] c = T("companies").FirstOrDefault(o => o[16] != "" && Eq(o[16], r[3]));
-            if (c == null) return "FALSE";
-            if (T("pilots").Any(p => p[0] == user[0] && p[24] == c[0])) return "ALREADY JOINED";
-            T("pilots").Add(NewPilot(user, c[0], false));
-            AddEvent(c[0], user[1] + " joined the airline", user[1], 0, "");
-            return c[0];
+            return c[14];
         }
 
         // C;E;P;  (the aircraft the pilot has booked out are booked in)
@@ -891,12 +1123,7 @@ namespace OnlineService
         {
             string[] pilot = Member(r[0], "", r[2], r[1]);
             if (pilot == null) return "ERROR";
-            foreach (string[] ac in T("fleet").Where(f => f[1] == r[0] && f[18] == pilot[0]))
-            {
-                ac[17] = "False";
-                ac[18] = "0";
-                ac[20] = "";
-            }
+            foreach (string[] ac in T("fleet").Where(f => f[1] == r[0] && IsTrue(f[17]) && f[18] == pilot[0])) Release(ac);
             T("pilots").Remove(pilot);
             AddEvent(r[0], pilot[1] + " left the airline", pilot[1], 0, "");
             return "OK";
@@ -919,6 +1146,7 @@ namespace OnlineService
             T("events").RemoveAll(x => x[1] == c);
             T("applications").RemoveAll(x => x[1] == c);
             T("pax").RemoveAll(x => x[1] == c);
+            T("chat").RemoveAll(x => x[1] == c);
             logos.Remove(c);
             return "OK";
         }
@@ -1083,10 +1311,10 @@ namespace OnlineService
                 get { return i < fields.Length ? fields[i].Trim() : ""; }
             }
 
-            // Field i and every field after it, joined again (a last field that may hold ";").
-            public string From(int i)
+            // Fields i to the end, as sent (for a last field that may itself hold ";")
+            public string Rest(int i)
             {
-                return i < fields.Length ? string.Join(";", fields.Skip(i)).Trim() : "";
+                return string.Join(";", fields.Skip(i)).Trim();
             }
 
             public string Query(string key)
