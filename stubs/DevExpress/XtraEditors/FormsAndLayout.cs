@@ -29,6 +29,16 @@ namespace DevExpress.XtraEditors
         {
             get { return new AppearanceObject { ForeColor = ForeColor, BackColor = BackColor, Font = Font }; }
         }
+
+        /// <summary>
+        /// A form may close itself in its Load handler. Mono's Form then still reads the handle of
+        /// the closed form while it finishes showing it; the form is gone, so that step is over.
+        /// </summary>
+        protected override void SetVisibleCore(bool value)
+        {
+            try { base.SetVisibleCore(value); }
+            catch (ObjectDisposedException) { if (!IsDisposed) throw; }
+        }
     }
 
     /// <summary>Shows a real message box and returns the user's answer.</summary>

@@ -63,6 +63,8 @@ namespace DevExpress.XtraEditors
 
         protected override void OnTextChanged(EventArgs e)
         {
+            // Designers set values between BeginInit and EndInit; no change event is raised then.
+            if (properties.IsInitializing) return;
             base.OnTextChanged(e);
             var h = EditValueChanged;
             if (h != null) h(this, EventArgs.Empty);
@@ -85,6 +87,12 @@ namespace DevExpress.XtraEditors
     public partial class ComboBoxEdit : ComboBox
     {
         private readonly RepositoryItemComboBox properties;
+
+        protected override void OnSelectedIndexChanged(EventArgs e)
+        {
+            if (properties.IsInitializing) return;
+            base.OnSelectedIndexChanged(e);
+        }
 
         public ComboBoxEdit()
         {
@@ -123,6 +131,12 @@ namespace DevExpress.XtraEditors
     public partial class LookUpEdit : ComboBox
     {
         private readonly RepositoryItemLookUpEdit properties = new RepositoryItemLookUpEdit();
+
+        protected override void OnSelectedIndexChanged(EventArgs e)
+        {
+            if (properties.IsInitializing) return;
+            base.OnSelectedIndexChanged(e);
+        }
 
         public LookUpEdit()
         {
@@ -240,6 +254,8 @@ namespace DevExpress.XtraEditors
 
         protected override void OnValueChanged(EventArgs e)
         {
+            // Designers set values between BeginInit and EndInit; no change event is raised then.
+            if (properties.IsInitializing) return;
             base.OnValueChanged(e);
             var h = EditValueChanged;
             if (h != null) h(this, EventArgs.Empty);
@@ -280,6 +296,8 @@ namespace DevExpress.XtraEditors
 
         protected override void OnValueChanged(EventArgs e)
         {
+            // Designers set values between BeginInit and EndInit; no change event is raised then.
+            if (properties.IsInitializing) return;
             base.OnValueChanged(e);
             var h = EditValueChanged;
             if (h != null) h(this, EventArgs.Empty);

@@ -52,6 +52,8 @@ namespace DevExpress.XtraEditors
 
         protected override void OnCheckedChanged(EventArgs e)
         {
+            // Designers set values between BeginInit and EndInit; no change event is raised then.
+            if (properties.IsInitializing) return;
             if (Checked && InRadioGroup && Parent != null)
             {
                 foreach (Control c in Parent.Controls)
@@ -238,6 +240,8 @@ namespace DevExpress.XtraEditors
 
         protected override void OnValueChanged(EventArgs e)
         {
+            // Designers set values between BeginInit and EndInit; no change event is raised then.
+            if (properties.IsInitializing) return;
             base.OnValueChanged(e);
             var h = EditValueChanged;
             if (h != null) h(this, EventArgs.Empty);
