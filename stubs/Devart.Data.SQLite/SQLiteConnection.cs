@@ -110,7 +110,9 @@ namespace Devart.Data.SQLite
                         break;
                     case "journal mode": parts.Add(Pair("Journal Mode", value)); break;
                     case "failifmissing": parts.Add(Pair("FailIfMissing", value)); break;
-                    case "pooling": parts.Add(Pair("Pooling", value)); break;
+                    // Mono's pool hands back handles that SQLite then refuses ("library used
+                    // incorrectly"), so each connection opens its own.
+                    case "pooling": break;
                     case "max pool size": parts.Add(Pair("Max Pool Size", value)); break;
                     case "default command timeout": parts.Add(Pair("Default Timeout", value)); break;
                     case "datetime format": parts.Add(Pair("DateTimeFormat", value)); break;

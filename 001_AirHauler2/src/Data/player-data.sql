@@ -8,7 +8,14 @@ INSERT INTO Env (EnvItem, EnvStr, EnvValue, EnvBool) VALUES
   ('MasterVolume', '', 100.0, 0),
   ('ShowFSTraffic', '', 0.0, 1),
   ('LoadFLTFromPath', '', 0.0, 1),
-  ('AidMissionLastId', '', 0.0, 0);
+  ('AidMissionLastId', '', 0.0, 0),
+  ('LineColour', 'Blue', 0.0, 0),
+  ('LineInboundColour', 'Green', 0.0, 0),
+  ('HighlightColour', 'Yellow', 0.0, 0),
+  ('AcceptedColour', 'Red', 0.0, 0),
+  ('BaseToBaseColour', 'Purple', 0.0, 0),
+  ('PaxSectorColor', 'Orange', 0.0, 0),
+  ('MissionColor', 'Magenta', 0.0, 0);
 
 -- Ledger categories (CompanyLedgerType / PLedgerType).
 INSERT INTO L_Nominal (L_NominalId, L_NominalDesc) VALUES

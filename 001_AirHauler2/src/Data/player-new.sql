@@ -5,7 +5,7 @@
 -- BlankPlayer.db, which the AH1 import copies, leaves these out: the import inserts Company 1, Pilot 1 and Player 1 itself.
 
 INSERT INTO Player (PlayerId, PlayerHandle, PlayerName, PlayerTwitter, PlayerCash, PlayerExp, PlayerRank, PlayerRankText, PlayerGameType, PlayerHasCompany, PlayerTT) VALUES
-  (1, 'Pilot', 'New Pilot', '', 100000.0, 0, 1, 'Student Pilot', 0, 0, 0);
+  (1, 'Pilot', 'New Pilot', '', 250000.0, 0, 1, 'Student Pilot', 0, 0, 0);
 
 INSERT INTO Pilot (PilotId, PilotName, PilotRank, PilotLocation, PilotStatus, PilotDeleted, PilotJoinDate, PilotLastPayDay, HomeAirport)
   VALUES (1, 'New Pilot', 1, 'KSEA', 'Idle', 0, datetime('now'), datetime('now'), 'KSEA');
