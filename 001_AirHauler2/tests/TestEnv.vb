@@ -1,3 +1,6 @@
+' The program keeps its state in modules and opens windows: its tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' What frmMain's Load sets up after the licence check (which always refuses here), so tests
 ''' begin behind it: the paths beside the program, a fresh copy of the shipped static data and a
