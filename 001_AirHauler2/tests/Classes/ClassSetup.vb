@@ -1,0 +1,39 @@
+''' <summary>
+''' Set-up for the class tests: rows made through the program's own dialogs and functions.
+''' </summary>
+Public Module ClassSetup
+    ''' <summary>
+    ''' Opens a factory at a base through the new-factory dialog (frmFactories' New Factory
+    ''' button), as the player would, and returns its id.
+    ''' </summary>
+    Public Function OpenFactory(icao As String, name As String, ParamArray products() As String) As Integer
+        Answer(Of frmNewFactory)(Sub(f)
+                                     f.cboBase.EditValue = icao
+                                     f.txtName.Text = name
+                                     Dim combos = {f.cboItem1, f.cboItem2, f.cboItem3}
+                                     For i As Integer = 0 To products.Length - 1
+                                         combos(i).EditValue = products(i)
+                                     Next
+                                     f.SimpleButton1.PerformClick()
+                                 End Sub)
+        AnswerMessageBoxes(DialogResult.OK)
+        Using dialog As New frmNewFactory(0)
+            dialog.ShowDialog()
+        End Using
+        AnswerMessageBoxes()
+        Return CInt(PlayerScalar("SELECT IFNULL(MAX(FactoryId), 0) FROM Factory"))
+    End Function
+
+    ''' <summary>Runs a statement on the open company save (for time that has to pass).</summary>
+    Public Sub PlayerExecute(sql As String, ParamArray values() As Object)
+        Using con As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
+            con.Open()
+            Using cmd As New Devart.Data.SQLite.SQLiteCommand(sql, con)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i.ToString, values(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+End Module
