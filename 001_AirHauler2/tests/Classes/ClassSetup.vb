@@ -36,4 +36,18 @@ Public Module ClassSetup
             End Using
         End Using
     End Sub
+
+    ''' <summary>The rows of a query on the open static data.</summary>
+    Public Function StaticRows(sql As String) As DataRowCollection
+        Dim table As New DataTable
+        Using con As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
+            con.Open()
+            Using cmd As New Devart.Data.SQLite.SQLiteCommand(sql, con)
+                Using reader = cmd.ExecuteReader()
+                    table.Load(reader)
+                End Using
+            End Using
+        End Using
+        Return table.Rows
+    End Function
 End Module
