@@ -1,0 +1,31 @@
+Public Class AircraftTests
+    ' Aircraft: a finished build at a construction facility joins the company fleet
+    ' (ConFac_check_Queue) as a new aircraft of its catalogue type: at the facility, idle, in
+    ' cargo seating, partly fuelled, crewed by two pilots above 20,000 lbs, at its build cost.
+    <Fact>
+    Public Sub AFinishedBuildJoinsTheFleet()
+        NewCompany("Test Air", "KAWO")
+        ' A DC-3 queued at the facility as the construction screen queues it, finished a minute ago.
+        PlayerExecute("INSERT INTO ConFacQueue (ConFacQueueType, ConFacQueueUIVar, ConFacQueueFactoryId, ConFacQueueICAO, ConFacQueueCompleteAt, ConFacQueueScheduledAt, ConFacQueueBuildCost, ConFacQueuePercentComplete, ConFacQueueAircraftId) VALUES ('DC3', 'Silver', 1, 'KAWO', @p0, @p1, 1800000, 0, 7)",
+                      Now.AddMinutes(-1), Now.AddHours(-5))
+
+        ConFac_check_Queue()
+
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM ConFacQueue"))
+        Dim fleetId As Integer = CInt(PlayerScalar("SELECT FleetId FROM Fleet WHERE FleetAircraftId = 7"))
+        Dim built As New FleetAircraft(fleetId)
+        Assert.Equal("KAWO", built.Location)
+        Assert.Equal("Idle", built.Status)
+        Assert.Equal(100, CInt(built.Condition))
+        Assert.Equal(2, CInt(PlayerScalar("SELECT FleetPilotsRequired FROM Fleet WHERE FleetId = " & fleetId)))
+        Assert.Equal(1800000.0, CDbl(PlayerScalar("SELECT FleetPurchaseCost FROM Fleet WHERE FleetId = " & fleetId)))
+        Assert.Equal(1L, PlayerScalar("SELECT FleetConfig FROM Fleet WHERE FleetId = " & fleetId))
+        Assert.Equal(0L, PlayerScalar("SELECT FleetClass4 FROM Fleet WHERE FleetId = " & fleetId))
+        Assert.False(CBool(PlayerScalar("SELECT FleetPersonal FROM Fleet WHERE FleetId = " & fleetId)))
+        ' Avgas at 6.02 lbs a gallon; 10-70% of the 822 gallons aboard.
+        Assert.InRange(CDbl(PlayerScalar("SELECT FleetFuelCapacityLBS FROM Fleet WHERE FleetId = " & fleetId)), 822 * 6.02 - 1, 822 * 6.02)
+        Dim fuel As Double = CDbl(PlayerScalar("SELECT FleetFuelCurrentUSG FROM Fleet WHERE FleetId = " & fleetId))
+        Assert.InRange(fuel, 82, 576)
+        Assert.InRange(CDbl(PlayerScalar("SELECT FleetFuelCurrentLBS FROM Fleet WHERE FleetId = " & fleetId)), fuel * 6.02 - 1, fuel * 6.02)
+    End Sub
+End Class
