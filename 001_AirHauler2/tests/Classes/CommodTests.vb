@@ -17,8 +17,18 @@ Public Class CommodTests
         Call New Commod(0, "Steel").AddStockToFactory(id, 5)
         Assert.Equal(7L, PlayerScalar("SELECT SUM(FactoryStockQuantity) FROM FactoryStock WHERE FactoryStockCargoItem = 79"))
 
-        ' Ten ovens queued an hour ago (at one per 6-minute cycle, ten are due).
-        PlayerExecute("INSERT INTO FactoryQueue (FactoryQueueFactoryId, FactoryQueueItemId, FactoryQueueQuantity, FactoryQueueStartedAt, FactoryQueueStatus, FactoryQuantityProduced, FactoryQueueLastProcessed) VALUES (" & id & ", 20, 10, @p0, 'Pending', 0, @p0)", Now.AddHours(-1))
+        ' Ten ovens queued through the factory's Manufacture dialog an hour ago (at one per
+        ' 6-minute cycle, ten are due).
+        Answer(Of frmManufacture)(Sub(f)
+                                      f.speQuantity.Value = 10
+                                      f.btnOk.PerformClick()
+                                  End Sub)
+        AnswerMessageBoxes(DialogResult.Yes)
+        Using dialog As New frmManufacture("KAWO", id)
+            Assert.Equal(DialogResult.OK, dialog.ShowDialog())
+        End Using
+        AnswerMessageBoxes()
+        PlayerExecute("UPDATE FactoryQueue SET FactoryQueueLastProcessed = @p0", Now.AddHours(-1))
         Assert.True(Factory_Process_All_now(Now))
 
         Assert.Equal(3L, PlayerScalar("SELECT FactoryStockQuantity FROM FactoryStock WHERE FactoryStockCargoItem = 20 AND FactoryStockFactoryId = " & id))
