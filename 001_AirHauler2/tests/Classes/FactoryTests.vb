@@ -18,4 +18,26 @@ Public Class FactoryTests
         Assert.True(built.Completed)
         Assert.Equal("Idle", built.Status)
     End Sub
+
+    ' clsFactory: the factories screen's Close Factory refuses while the factory holds stock and
+    ' removes it once empty.
+    <Fact>
+    Public Sub AFactoryClosesOnlyOnceItHoldsNoStock()
+        NewCompany("Test Air", "KAWO")
+        Dim id As Integer = OpenFactory("KAWO", "Works", "Microwave Ovens")
+        Call New Commod(0, "Steel").AddStockToFactory(id, 5)
+        Using screen As New frmFactories
+            screen.Show()
+            Application.DoEvents()
+            AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
+            ClickItem(screen.BarButtonItem7)
+            Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM Factory"))
+
+            PlayerExecute("DELETE FROM FactoryStock")
+            ClickItem(screen.BarButtonItem7)
+            AnswerMessageBoxes()
+            Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM Factory"))
+            screen.Close()
+        End Using
+    End Sub
 End Class
