@@ -8,7 +8,8 @@ Public Class CommodTests
         PlayerExecute("UPDATE Factory SET FactoryCompletedAt = @p0 WHERE FactoryId = " & id, Now.AddMinutes(-1))
         Factory_check_Construction()
 
-        ' Stock as the factory's Add Stock dialog puts it in; a second lot joins the first line.
+        ' Stock as the factories screen's stock dialog (frmDevAddStock) puts it in; a second lot
+        ' joins the first line.
         ' A microwave oven takes 2 electronic components, 1 plastic resin and 1 steel: enough for 3.
         Dim parts As New Commod(0, "Electronic Components")
         parts.AddStockToFactory(id, 4)
