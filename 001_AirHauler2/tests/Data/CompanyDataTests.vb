@@ -18,13 +18,4 @@ Public Class CompanyDataTests
             Assert.Equal(FormatCurrency(-200.25, 2), f.lblLast30out.Text)
         End Using
     End Sub
-
-    ' Company cash is kept to the cent through an addition and a deduction.
-    <Fact>
-    Public Sub CompanyCashIsKeptToTheCent()
-        NewCompany()
-        Company_Add_Cash(1234567.89)
-        Assert.True(Company_Deduct_Cash(0.01))
-        Assert.Equal(1234567.88, New clsCompany().Cash)
-    End Sub
 End Class

@@ -43,7 +43,9 @@ Public Module DataSetup
         probe.Start()
         Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
         probe.Stop()
-        Dim exe As String = Path.GetFullPath(Path.Combine(BinDir, "../../../../../stubs/OnlineService/bin/Debug/net48/OnlineService.exe"))
+        ' Built beside the tests' own build, under the same configuration (tests/bin/<config>/net48/).
+        Dim config As String = New DirectoryInfo(BinDir).Parent.Name
+        Dim exe As String = Path.GetFullPath(Path.Combine(BinDir, "../../../../../stubs/OnlineService/bin", config, "net48/OnlineService.exe"))
         Dim service = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         ' It prints one line once it listens.
         service.StandardOutput.ReadLine()
