@@ -486,10 +486,10 @@ CREATE TABLE Fleet (
   FleetMaxPax INTEGER DEFAULT 0,
   FleetVAAircraftId INTEGER DEFAULT 0,
   FleetPurchaseCost DOUBLE DEFAULT 0,
-  FleetTimeTo50HourCheck INTEGER DEFAULT 0,
-  FleetTimeTo100HourCheck INTEGER DEFAULT 0,
+  FleetTimeTo50HourCheck DOUBLE DEFAULT 0,
+  FleetTimeTo100HourCheck DOUBLE DEFAULT 0,
   FleetPurchaseDate DATETIME,
-  FleetTimeToAnnualCheck INTEGER DEFAULT 0,
+  FleetTimeToAnnualCheck DOUBLE DEFAULT 0,
   FleetVAAirlineID TEXT,
   FleetTurnaroundTime INTEGER DEFAULT 0
 );
