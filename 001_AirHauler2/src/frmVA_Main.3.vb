@@ -73,7 +73,7 @@ Partial Public Class frmVA_Main
                 If amt > 0 Then
                     MessageBox(FormatCurrency(amt, 2) & " was added to your Personal Bank Account", "Success!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ' now place it in the players Personal Bank Account..
-
+                    player_add_cash(amt)
                     Personal_finance_add_entry(amt, 18, "Virtual Airline Pay", Now, 1, 0) ' add it to bank account
 
                     ' An open personal-finance screen is refreshed so it shows the new entry.
