@@ -17,7 +17,7 @@ Public Class VAClassTests
             Dim seen As New List(Of String)
             Dim dash As frmVA_Main = OpenDashboard()
             Try
-                Answer(Of frmDepositIntoVA)(Sub(f)
+                AnswerOrCancel(Of frmDepositIntoVA)(Sub(f)
                                                 f.CalcEdit1.Value = 5000
                                                 f.SimpleButton1.PerformClick()
                                             End Sub)
@@ -33,7 +33,7 @@ Public Class VAClassTests
 
             ' bob may not donate funds to the VA: the service refuses and he gets his cash back.
             SignIn(2, "bob", 1)
-            Answer(Of frmDepositIntoVA)(Sub(f)
+            AnswerOrCancel(Of frmDepositIntoVA)(Sub(f)
                                             f.CalcEdit1.Value = 5000
                                             f.SimpleButton1.PerformClick()
                                         End Sub)
@@ -56,14 +56,14 @@ Public Class VAClassTests
             Dim seen As New List(Of String)
             Dim dash As frmVA_Main = OpenDashboard()
             Try
-                Answer(Of frmWithdrawFromVA)(Sub(f)
+                AnswerOrCancel(Of frmWithdrawFromVA)(Sub(f)
                                                  f.CalcEdit1.Value = 4000
-                                                 Answer(Of frmPINCode)(Sub(p)
+                                                 AnswerOrCancel(Of frmPINCode)(Sub(p)
                                                                            p.txtPin.Text = "9999"
                                                                            p.SimpleButton1.PerformClick()
                                                                        End Sub)
                                                  f.SimpleButton1.PerformClick()
-                                                 Answer(Of frmPINCode)(Sub(p)
+                                                 AnswerOrCancel(Of frmPINCode)(Sub(p)
                                                                            p.txtPin.Text = "1234"
                                                                            p.SimpleButton1.PerformClick()
                                                                        End Sub)

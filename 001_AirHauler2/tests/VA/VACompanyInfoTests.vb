@@ -8,11 +8,11 @@ Public Class VACompanyInfoTests
         NewCompany()
         Company_Add_Cash(100000)
         Using va As New VAServiceStandIn()
-            Answer(Of frmEmail)(Sub(f)
+            AnswerOrCancel(Of frmEmail)(Sub(f)
                                     f.txtEmail.Text = "bob@example.com"
                                     f.SimpleButton1.PerformClick()
                                 End Sub)
-            Answer(Of frmNewVAUser)(Sub(f)
+            AnswerOrCancel(Of frmNewVAUser)(Sub(f)
                                         f.txtUsername.Text = "bob"
                                         f.txtConfEmail.Text = "bob@example.com"
                                         f.txtPassword.Text = "pw"
@@ -20,8 +20,8 @@ Public Class VACompanyInfoTests
                                         f.txtLocation.Text = "Walla Walla"
                                         f.SimpleButton1.PerformClick()
                                     End Sub)
-            Answer(Of frmJoinCreateDialog)(Sub(f) f.btnCreate.PerformClick())
-            Answer(Of frmNewVACompany)(Sub(f)
+            AnswerOrCancel(Of frmJoinCreateDialog)(Sub(f) f.btnCreate.PerformClick())
+            AnswerOrCancel(Of frmNewVACompany)(Sub(f)
                                            f.txtCompany.Text = "Bob Air"
                                            f.txtICAO.Text = "KAWO"
                                            f.txtPin.Text = "4321"
@@ -58,11 +58,11 @@ Public Class VACompanyInfoTests
         NewCompany()
         Using va As New VAServiceStandIn(AnnAirSeed())
             Dim seen As New List(Of String)
-            Answer(Of frmEmail)(Sub(f)
+            AnswerOrCancel(Of frmEmail)(Sub(f)
                                     f.txtEmail.Text = "ann@example.com"
                                     f.SimpleButton1.PerformClick()
                                 End Sub)
-            Answer(Of frmLogin)(Sub(f)
+            AnswerOrCancel(Of frmLogin)(Sub(f)
                                     f.txtUsername.Text = "ann"
                                     f.txtPassword.Text = "wrong"
                                     f.SimpleButton1.PerformClick()

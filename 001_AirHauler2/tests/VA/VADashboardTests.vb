@@ -93,8 +93,8 @@ Public Class VADashboardTests
             SignIn(2, "bob", 0)
             seen.Clear()
             For Each code As String In codes
-                Answer(Of frmJoinCreateDialog)(Sub(f) f.btnJoinCode.PerformClick())
-                Answer(Of frmJoinCode)(Sub(f)
+                AnswerOrCancel(Of frmJoinCreateDialog)(Sub(f) f.btnJoinCode.PerformClick())
+                AnswerOrCancel(Of frmJoinCode)(Sub(f)
                                            f.TextEdit1.Text = code
                                            f.SimpleButton1.PerformClick()
                                        End Sub)
@@ -152,14 +152,14 @@ Public Class VADashboardTests
                 dash.XtraTabControl1.SelectedTabPage = dash.tabAdmin
                 NoteMessageBoxes(seen, DialogResult.OK)
                 For Each pct As String In {"150", "25"}
-                    Answer(Of frmSDText)(Sub(f)
+                    AnswerOrCancel(Of frmSDText)(Sub(f)
                                              f.TextEdit1.Text = pct
                                              f.SimpleButton1.PerformClick()
                                          End Sub)
                     dash.SimpleButton8.PerformClick()
                 Next
                 ' The "None" scheme pays nothing, whatever percentage was left in the dialog.
-                Answer(Of frmPaySchedule)(Sub(f)
+                AnswerOrCancel(Of frmPaySchedule)(Sub(f)
                                               f.ComboBoxEdit1.Text = "None"
                                               f.CalcEdit1.Value = 10
                                               f.SimpleButton2.PerformClick()

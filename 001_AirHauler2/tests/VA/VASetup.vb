@@ -181,6 +181,17 @@ Public Module VASetup
         Return ShowMdiChild(Of frmVA_Main)()
     End Function
 
+    ''' <summary>
+    ''' As Answer; a dialog the act leaves without a result is then cancelled, so a step that
+    ''' breaks fails the test instead of leaving the dialog waiting.
+    ''' </summary>
+    Public Sub AnswerOrCancel(Of T As Form)(act As Action(Of T))
+        Answer(Of T)(Sub(f)
+                         act(f)
+                         If Not f.IsDisposed AndAlso f.Modal AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
+                     End Sub)
+    End Sub
+
     Private noting As Timer
 
     ''' <summary>
