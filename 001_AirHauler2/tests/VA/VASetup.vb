@@ -68,7 +68,13 @@ Public NotInheritable Class VAServiceStandIn
         Loop
     End Sub
 
+    ''' <summary>Stops the stand-in; windows the program left on the hidden main window (a test
+    ''' that failed before showing them) are closed with it.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In myMainForm.MdiChildren
+            f.Close()
+            f.Dispose()
+        Next
         If Not service.HasExited Then service.Kill()
         service.WaitForExit(5000)
         service.Dispose()
