@@ -93,6 +93,11 @@ Public Module TestEnv
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
+    ' Clicks a bar or ribbon item as the user does, raising its ItemClick.
+    Public Sub ClickItem(item As DevExpress.XtraBars.BarItem)
+        item.GetType().GetMethod("PerformItemClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(item, {Nothing})
+    End Sub
+
     ''' <summary>One value from the open company save.</summary>
     Public Function PlayerScalar(sql As String) As Object
         Using con As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)

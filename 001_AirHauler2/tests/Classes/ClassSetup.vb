@@ -51,8 +51,4 @@ Public Module ClassSetup
         Return table.Rows
     End Function
 
-    ''' <summary>Clicks a ribbon/bar item as the user would (the DevExpress stand-in's click).</summary>
-    Public Sub ClickItem(item As DevExpress.XtraBars.BarItem)
-        item.GetType().GetMethod("PerformItemClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(item, {Nothing})
-    End Sub
 End Module

@@ -155,8 +155,4 @@ Public Module FleetSetup
         Assert.Equal(fleetId, CInt(f.GridView1.GetFocusedRowCellValue("FleetId")))
     End Sub
 
-    ''' <summary>Raises a bar item's ItemClick as a click on it does.</summary>
-    Public Sub ClickItem(item As DevExpress.XtraBars.BarItem)
-        item.GetType().GetMethod("PerformItemClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(item, {Nothing})
-    End Sub
 End Module

@@ -30,7 +30,7 @@ Public Class VACompanyInfoTests
                                        End Sub)
             AnswerMessageBoxes(DialogResult.OK)
             Dim companyCash As Double = Company_get_cash()
-            ClickBarItem(myMainForm.BarButtonItem1)
+            ClickItem(myMainForm.BarButtonItem1)
             AnswerMessageBoxes()
 
             Dim p As New Player
@@ -70,7 +70,7 @@ Public Class VACompanyInfoTests
                                     f.SimpleButton1.PerformClick()
                                 End Sub)
             NoteMessageBoxes(seen, DialogResult.Yes, DialogResult.OK)
-            ClickBarItem(myMainForm.BarButtonItem1)
+            ClickItem(myMainForm.BarButtonItem1)
             NoteMessageBoxes(seen)
 
             Assert.Equal({"We could not log you in - check your details!", "You are already member of Ann Air!  Associate it with this company?"}, seen)

@@ -79,8 +79,8 @@ Public Class VADashboardTests
             Dim dash As frmVA_Main = OpenDashboard()
             Try
                 NoteMessageBoxes(seen, DialogResult.Yes, DialogResult.OK)
-                ClickBarItem(dash.BarButtonItem11)
-                ClickBarItem(dash.E)
+                ClickItem(dash.BarButtonItem11)
+                ClickItem(dash.E)
                 NoteMessageBoxes(seen)
             Finally
                 CloseMdiChild(dash)
@@ -99,7 +99,7 @@ Public Class VADashboardTests
                                            f.SimpleButton1.PerformClick()
                                        End Sub)
                 NoteMessageBoxes(seen, DialogResult.OK)
-                ClickBarItem(myMainForm.BarButtonItem1)
+                ClickItem(myMainForm.BarButtonItem1)
                 NoteMessageBoxes(seen)
             Next
             Assert.Equal({"That join code is not valid!", "You are now a member of this VA!"}, seen)
@@ -188,8 +188,8 @@ Public Class VADashboardTests
             Dim dash As frmVA_Main = OpenDashboard()
             Try
                 NoteMessageBoxes(seen, DialogResult.Yes, DialogResult.OK)
-                ClickBarItem(dash.BarButtonItem13)
-                ClickBarItem(dash.BarButtonItem14)
+                ClickItem(dash.BarButtonItem13)
+                ClickItem(dash.BarButtonItem14)
                 NoteMessageBoxes(seen)
                 Assert.True(dash.IsDisposed)
             Finally
@@ -214,7 +214,7 @@ Public Class VADashboardTests
             Dim dash As frmVA_Main = OpenDashboard()
             Try
                 NoteMessageBoxes(seen, DialogResult.Yes, DialogResult.OK)
-                ClickBarItem(dash.BarButtonItem13)
+                ClickItem(dash.BarButtonItem13)
                 NoteMessageBoxes(seen)
             Finally
                 CloseMdiChild(dash)

@@ -151,11 +151,6 @@ Public Module VASetup
         Return Split(s, ";")(i)
     End Function
 
-    ''' <summary>Raises a bar item's ItemClick as a click on it does.</summary>
-    Public Sub ClickBarItem(item As DevExpress.XtraBars.BarItem)
-        item.GetType().GetMethod("PerformItemClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(item, {Nothing})
-    End Sub
-
     Private host As Form
 
     ''' <summary>
