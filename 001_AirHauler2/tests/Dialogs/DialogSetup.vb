@@ -45,6 +45,38 @@ Public Module DialogSetup
         Return id
     End Function
 
+    ''' <summary>Accepts a generated cargo job of 300 lbs or more out of icao on the Available Jobs screen; returns its id.</summary>
+    Public Function AcceptJobFrom(icao As String) As Integer
+        ' Job sizes are drawn at random: the generation runs again until one is big enough.
+        For attempt = 1 To 5
+            Assert.True(NEW_Generate_Jobs())
+            If CLng(PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobInProgress = 0 AND JobFromICAO = '" & icao & "' AND JobWeightLbs >= 300")) > 0 Then Exit For
+        Next
+        Ribbon(myMainForm.btnCargoJobs)
+        Dim avail = myAvailCargoJobs
+        For r = 0 To avail.GridView1.RowCount - 1
+            If CStr(avail.GridView1.GetRowCellValue(r, "From ICAO")) = icao AndAlso CDbl(avail.GridView1.GetRowCellValue(r, "Quantity")) >= 300 Then
+                avail.GridView1.FocusedRowHandle = r
+                Exit For
+            End If
+        Next
+        Dim jobId As Integer = avail.get_job_id()
+        AnswerMessageBoxes(DialogResult.Yes)
+        avail.btnAccept.PerformClick()
+        AnswerMessageBoxes()
+        Assert.Equal(icao, CargoJob_get_StartICAO(jobId))
+        Return jobId
+    End Function
+
+    ''' <summary>Answers the next airport chooser: searches for icao and takes it.</summary>
+    Public Sub ChooseAirport(icao As String)
+        Answer(Of frmSDAirportChooser)(Sub(f)
+                                           f.txtICAO.Text = icao
+                                           f.btnSearch.PerformClick()
+                                           f.btnOK.PerformClick()
+                                       End Sub)
+    End Sub
+
     ''' <summary>Closes every window but the main one and hides the main one again.</summary>
     Public Sub CloseDialogs()
         AnswerMessageBoxes()

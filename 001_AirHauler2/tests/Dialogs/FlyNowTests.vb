@@ -13,7 +13,6 @@ Public Class FlyNowTests
         NewCompany()
         Dim fleetId = RatedAircraft("KAWO")
         Dim unrated = New Aircraft(2).Add_to_Fleet("KAWO", 0, Now, 1, 0, False, False)
-        Assert.True(NEW_Generate_Jobs())
 
         ' The simulator runs on another machine (networked mode), its folder set in Options.
         Directory.CreateDirectory(simDir)
@@ -27,17 +26,8 @@ Public Class FlyNowTests
         File.WriteAllLines(state, {"PLANE LATITUDE = 48.1607", "PLANE LONGITUDE = -122.159", "SIM ON GROUND = 1"})
         Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", state)
 
-        ' Accept a job out of KAWO on the Available Jobs screen.
-        Ribbon(myMainForm.btnCargoJobs)
-        Dim avail = myAvailCargoJobs
-        For r = 0 To avail.GridView1.RowCount - 1
-            If CStr(avail.GridView1.GetRowCellValue(r, "From ICAO")) = "KAWO" Then avail.GridView1.FocusedRowHandle = r : Exit For
-        Next
-        Dim jobId As Integer = avail.get_job_id()
+        Dim jobId As Integer = AcceptJobFrom("KAWO")
         Dim toICAO As String = CargoJob_get_EndICAO(jobId)
-        AnswerMessageBoxes(DialogResult.Yes)
-        avail.btnAccept.PerformClick()
-        AnswerMessageBoxes()
 
         Ribbon(myMainForm.btnAcceptedCargoJobs)
         For r = 0 To myCargoJobs.GridView1.RowCount - 1
