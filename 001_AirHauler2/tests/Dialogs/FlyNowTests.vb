@@ -69,6 +69,7 @@ Public Class FlyNowTests
                                                   Do While t.lblMon.Text <> "Connected!" AndAlso Now < until
                                                       PumpFor(100)
                                                   Loop
+                                                  Screenshot(t, "flynow-tracker.png")
                                                   tracked = t.lblFrom.Text & " " & t.lblTo.Text & " " & t.lblMon.Text
                                                   t.Close()
                                               End Sub)
