@@ -12,6 +12,9 @@ Public Class FlyNowTests
     Public Sub AnAcceptedCargoJobIsFlownThroughTheDialogsToTheTracker()
         NewCompany()
         Dim fleetId = RatedAircraft("KAWO")
+        ' It has stood at KAWO before (a last position), so no gate is drawn for it at random.
+        Dim parked As New FleetAircraft(fleetId) With {.Lat = 48.1607, .Lon = -122.159}
+        parked.Save()
         Dim unrated = New Aircraft(2).Add_to_Fleet("KAWO", 0, Now, 1, 0, False, False)
 
         ' The simulator runs on another machine (networked mode), its folder set in Options.
