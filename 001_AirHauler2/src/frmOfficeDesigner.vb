@@ -135,8 +135,12 @@ Public Class frmOfficeDesigner
 
 
         Try
-            ' Returning here happens before the archive is opened, so nothing is added to it.
-            PictureEdit1.Image.Save(myAppPath & "\Office\Office.png", System.Drawing.Imaging.ImageFormat.Png)
+            ' Returning here happens before the archive is opened, so nothing is added to it. The
+            ' image goes through a stream: the file calls resolve this path, the image library would
+            ' take it as written.
+            Using myStream As New FileStream(myAppPath & "\Office\Office.png", FileMode.Create)
+                PictureEdit1.Image.Save(myStream, System.Drawing.Imaging.ImageFormat.Png)
+            End Using
         Catch ex As Exception
             Return False
         End Try
@@ -237,11 +241,15 @@ Public Class frmOfficeDesigner
             newBoxes = Reader.Deserialize(XReader)
             XReader.Close()
 
-            Dim myBitMap As Bitmap = System.Drawing.Image.FromFile(myAppPath & "\Office\Office.png")
-            ' Copying and then disposing the loaded bitmap releases the file lock that
-            ' Image.FromFile holds, so Office.png can be deleted below.
+            ' Read through a stream, as Layout.xml is: the image library would take the path as
+            ' written.
+            Dim myBitMapFS As New FileStream(myAppPath & "\Office\Office.png", FileMode.Open)
+            Dim myBitMap As Bitmap = System.Drawing.Image.FromStream(myBitMapFS)
+            ' Copying and then disposing the loaded bitmap and its stream releases the file, so
+            ' Office.png can be deleted below.
             PictureEdit1.Image = New Bitmap(myBitMap)
             myBitMap.Dispose()
+            myBitMapFS.Close()
             GC.Collect()
 
             'convert the newBoxes into pixel co-ords

@@ -78,13 +78,17 @@ Public Class frmOfficeTest
             Dim objBoxes As BoxStruct() = DirectCast(XmlSer.Deserialize(myFS), BoxStruct())
             myFS.Close()
 
-            Dim myImage As Bitmap = Bitmap.FromFile(myAppPath + "\Office\Office.png")
+            ' Read through a stream, as Layout.xml is: the image library would take the path as
+            ' written.
+            Dim myImageFS As New System.IO.FileStream(myAppPath + "\Office\Office.png", IO.FileMode.Open)
+            Dim myImage As Bitmap = Bitmap.FromStream(myImageFS)
             ' The displayed image is a copy, so the bitmap read from Office.png can be disposed at
-            ' once. Bitmap.FromFile keeps the file open until disposal, and the Kill calls at the
-            ' end need it closed.
+            ' once. The stream stays open until then, and the Kill calls at the end need it
+            ' closed.
             PictureEdit1.Image = New Bitmap(myImage)
 
             myImage.Dispose()
+            myImageFS.Close()
             GC.Collect()
             ' The lists are cleared only after the layout and picture have both loaded. If
             ' anything above throws, the catch swallows it and the previous zones and image stay
