@@ -1,0 +1,48 @@
+''' <summary>
+''' Set-up for the housekeeping tests: rows made through the program's own functions, and the few
+''' changes it has no function for, by parameterised SQL.
+''' </summary>
+Public Module HousekeepingSetup
+    ''' <summary>A new aircraft of catalogue id 1 (the C172) at icao, bought as the purchase forms do.</summary>
+    Public Function HkBuyAircraft(icao As String) As Integer
+        Return New Aircraft(1).Add_to_Fleet(icao, 100000, Now, 1, 0, False, False)
+    End Function
+
+    ''' <summary>A cargo job offer from the first base (KAWO) to toICAO for the aircraft, as job generation makes it.</summary>
+    Public Function HkNewJob(fleetId As Integer, toICAO As String) As Integer
+        NEW_generate_job_code("KAWO", 0, toICAO, fleetId)
+        Return CInt(PlayerScalar("SELECT MAX(JobId) FROM CargoJobs"))
+    End Function
+
+    ''' <summary>Accepts a job as the job screens do: in progress, its goods waiting at its departure airport.</summary>
+    Public Sub HkAcceptJob(jobId As Integer)
+        HkExec("UPDATE CargoJobs SET JobInProgress = 1 WHERE JobId = @p0", jobId)
+        CargoJob_Move_JobGoods_to_BaseCargo(jobId)
+    End Sub
+
+    ''' <summary>Runs one statement on the open company save; @p0, @p1… take the values.</summary>
+    Public Sub HkExec(sql As String, ParamArray values() As Object)
+        Using con As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
+            con.Open()
+            Using cmd As New Devart.Data.SQLite.SQLiteCommand(sql, con)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>How many rows of the open company save match; @p0, @p1… take the values.</summary>
+    Public Function HkCount(sql As String, ParamArray values() As Object) As Long
+        Using con As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
+            con.Open()
+            Using cmd As New Devart.Data.SQLite.SQLiteCommand(sql, con)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return CLng(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+End Module
