@@ -20,6 +20,37 @@ Public Module HousekeepingSetup
         CargoJob_Move_JobGoods_to_BaseCargo(jobId)
     End Sub
 
+    ''' <summary>
+    ''' When the next open or save file dialog shows, types fileName as its file name and clicks
+    ''' Open or Save, as the user does.
+    ''' </summary>
+    Public Sub HkAnswerFileDialog(fileName As String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm")
+                                   If f Is Nothing Then Return
+                                   timer.Stop()
+                                   timer.Dispose()
+                                   Dim inside = HkControls(f).ToList()
+                                   inside.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                   inside.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Public Function HkControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(HkControls(x)))
+    End Function
+
+    ''' <summary>Runs the message loop until done() or the seconds have passed.</summary>
+    Public Sub HkPumpUntil(done As Func(Of Boolean), Optional seconds As Double = 10)
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do Until done() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     ''' <summary>Runs one statement on the open company save; @p0, @p1… take the values.</summary>
     Public Sub HkExec(sql As String, ParamArray values() As Object)
         Using con As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
