@@ -382,12 +382,16 @@ Module Helper_functions_fn
     End Sub
     Public Sub fn_play_ding()
 
-        ' This sound has no Try, so a missing or unreadable file throws to the caller.
-        Dim outputDevice As New NAudio.Wave.WaveOutEvent()
-        Dim audioFile As New NAudio.Wave.AudioFileReader(myAppPath & "Sounds\Seatbelt.wav")
-        outputDevice.Init(audioFile)
-        outputDevice.Volume = masterVolume / 100
-        outputDevice.Play()
+        ' As with the other sounds, a missing file or sound device plays nothing.
+        Try
+            Dim outputDevice As New NAudio.Wave.WaveOutEvent()
+            Dim audioFile As New NAudio.Wave.AudioFileReader(myAppPath & "Sounds\Seatbelt.wav")
+            outputDevice.Init(audioFile)
+            outputDevice.Volume = masterVolume / 100
+            outputDevice.Play()
+        Catch ex As Exception
+            ' ignore
+        End Try
 
     End Sub
     Function WriteToEventLog(ByVal Entry As String,

@@ -10,7 +10,7 @@ Public Module HousekeepingSetup
 
     ''' <summary>A cargo job offer from the first base (KAWO) to toICAO for the aircraft, as job generation makes it.</summary>
     Public Function HkNewJob(fleetId As Integer, toICAO As String) As Integer
-        NEW_generate_job_code("KAWO", 0, toICAO, fleetId)
+        NEW_generate_job_code("KAWO", 0, toICAO, fleetId, False)
         Return CInt(PlayerScalar("SELECT MAX(JobId) FROM CargoJobs"))
     End Function
 
@@ -22,18 +22,42 @@ Public Module HousekeepingSetup
 
     ''' <summary>
     ''' When the next open or save file dialog shows, types fileName as its file name and clicks
-    ''' Open or Save, as the user does.
+    ''' Open or Save, as the user does, until the dialog has closed.
     ''' </summary>
     Public Sub HkAnswerFileDialog(fileName As String)
-        Dim timer As New Timer With {.Interval = 50}
+        Dim timer As New Timer With {.Interval = 100}
+        Dim dialog As Form = Nothing
         AddHandler timer.Tick, Sub()
-                                   Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm")
-                                   If f Is Nothing Then Return
-                                   timer.Stop()
-                                   timer.Dispose()
-                                   Dim inside = HkControls(f).ToList()
+                                   If dialog Is Nothing Then dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm")
+                                   If dialog Is Nothing Then Return
+                                   If Not dialog.Visible Then
+                                       timer.Stop()
+                                       timer.Dispose()
+                                       Return
+                                   End If
+                                   Dim inside = HkControls(dialog).ToList()
                                    inside.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                                    inside.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' As TestEnv.Answer, but acts only once the window is ready(f): one that fills itself while
+    ''' it loads is left to finish. One never ready is acted on after 30 seconds, so the test fails
+    ''' rather than waits.
+    ''' </summary>
+    Public Sub HkAnswerWhen(Of T As Form)(ready As Func(Of T, Boolean), act As Action(Of T))
+        Dim timer As New Timer With {.Interval = 100}
+        Dim giveUp As Date = Date.MaxValue
+        AddHandler timer.Tick, Sub()
+                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                   If f Is Nothing Then Return
+                                   If giveUp = Date.MaxValue Then giveUp = Now.AddSeconds(30)
+                                   If Not ready(f) AndAlso Now < giveUp Then Return
+                                   timer.Stop()
+                                   timer.Dispose()
+                                   act(f)
                                End Sub
         timer.Start()
     End Sub
@@ -64,16 +88,21 @@ Public Module HousekeepingSetup
         End Using
     End Sub
 
-    ''' <summary>How many rows of the open company save match; @p0, @p1… take the values.</summary>
-    Public Function HkCount(sql As String, ParamArray values() As Object) As Long
+    ''' <summary>One value from the open company save; @p0, @p1… take the values.</summary>
+    Public Function HkScalar(sql As String, ParamArray values() As Object) As Object
         Using con As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
             con.Open()
             Using cmd As New Devart.Data.SQLite.SQLiteCommand(sql, con)
                 For i As Integer = 0 To values.Length - 1
                     cmd.Parameters.AddWithValue("@p" & i, values(i))
                 Next
-                Return CLng(cmd.ExecuteScalar())
+                Return cmd.ExecuteScalar()
             End Using
         End Using
+    End Function
+
+    ''' <summary>How many rows of the open company save match; @p0, @p1… take the values.</summary>
+    Public Function HkCount(sql As String, ParamArray values() As Object) As Long
+        Return CLng(HkScalar(sql, values))
     End Function
 End Module
