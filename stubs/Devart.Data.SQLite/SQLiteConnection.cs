@@ -39,6 +39,8 @@ namespace Devart.Data.SQLite
 
         public override void Open()
         {
+            // Opening an open connection does nothing.
+            if (Inner.State == ConnectionState.Open) return;
             bool readUncommitted;
             string tempStore;
             Inner.ConnectionString = ToMonoConnectionString(_connectionString, out readUncommitted, out tempStore);

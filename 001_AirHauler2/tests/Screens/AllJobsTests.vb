@@ -1,0 +1,30 @@
+Public Class AllJobsTests
+    Inherits ScreenTest
+
+    <Fact>
+    Public Sub TheJobsGeneratedForABaseAreListedAndAnAcceptedOneMovesToTheAcceptedJobs()
+        NewCompany()
+        AddAircraft("KAWO")
+        Assert.True(NEW_Generate_Jobs())
+        ClickRibbon(myMainForm.btnAllJobs)
+        Dim f = OpenScreen(Of frmAllJobs)()
+        Assert.Equal(CInt(PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobInProgress = 0 AND JobCompleted = 0")), f.GridView1.RowCount)
+        Dim id As Integer = f.get_job_id()
+        Assert.NotEqual(0, id)
+
+        AnswerMessageBoxes(DialogResult.Yes)
+        f.btnAccept.PerformClick()
+        AnswerMessageBoxes()
+
+        Assert.Equal(1L, CLng(PlayerScalar("SELECT JobInProgress FROM CargoJobs WHERE JobId = " & id)))
+        Assert.Equal(id, CInt(PlayerScalar("SELECT BaseCargoJobId FROM BaseCargo")))
+        For r = 0 To f.GridView1.RowCount - 1
+            Assert.NotEqual(id, CInt(f.GridView1.GetRowCellValue(r, "JobId")))
+        Next
+
+        ClickRibbon(myMainForm.btnAcceptedCargoJobs)
+        Dim accepted = OpenScreen(Of frmAcceptedCargoJobs)()
+        Assert.Equal(1, accepted.GridView1.RowCount)
+        Assert.Equal(id, CInt(accepted.GridView1.GetRowCellValue(0, "JobId")))
+    End Sub
+End Class
