@@ -44,6 +44,28 @@ Public Module ScreenSetup
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Hires a pilot from the crew market (the first applicant) and deploys them to a base, as
+    ''' the crew market's Hire does; returns the new pilot's id.
+    ''' </summary>
+    Public Function HirePilot(icao As String) As Integer
+        Generate_Crew_List()
+        ClickRibbon(myMainForm.btnCrewMarketplace)
+        Dim market = OpenScreen(Of frmAvailCrew)()
+        Answer(Of frmSDChooseBase)(Sub(d)
+                                       For r = 0 To d.GridView1.RowCount - 1
+                                           If CStr(d.GridView1.GetRowCellValue(r, "ICAO")) = icao Then d.GridView1.FocusedRowHandle = r
+                                       Next
+                                       d.btnUseSelected.PerformClick()
+                                   End Sub)
+        AnswerMessageBoxes(DialogResult.OK)
+        market.SimpleButton1.PerformClick()
+        AnswerMessageBoxes()
+        market.Close()
+        market.Dispose()
+        Return CInt(PlayerScalar("SELECT MAX(PilotId) FROM Pilot"))
+    End Function
+
     ''' <summary>A fleet aircraft of catalogue type aircraftId at icao (config 1 cargo, 2 passengers).</summary>
     Public Function AddAircraft(icao As String, Optional aircraftId As Integer = 1, Optional config As Integer = 1) As Integer
         Return New Aircraft(aircraftId).Add_to_Fleet(icao, 0, Now, config, 0, False, False)
