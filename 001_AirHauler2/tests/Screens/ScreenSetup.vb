@@ -23,7 +23,12 @@ Public Module ScreenSetup
     ''' <summary>Clicks a ribbon item of the main window (its ItemClick handler runs).</summary>
     Public Sub ClickRibbon(item As DevExpress.XtraBars.BarItem)
         ShowMainWindow()
-        item.GetType().GetMethod("PerformItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, {Nothing})
+        ClickBarItem(item)
+    End Sub
+
+    ''' <summary>Clicks a bar item of a screen's menu bar (its ItemClick handler runs).</summary>
+    Public Sub ClickBarItem(item As DevExpress.XtraBars.BarItem)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, {Nothing})
         Application.DoEvents()
     End Sub
 
@@ -67,8 +72,8 @@ Public Module ScreenSetup
     End Function
 
     ''' <summary>A fleet aircraft of catalogue type aircraftId at icao (config 1 cargo, 2 passengers).</summary>
-    Public Function AddAircraft(icao As String, Optional aircraftId As Integer = 1, Optional config As Integer = 1) As Integer
-        Return New Aircraft(aircraftId).Add_to_Fleet(icao, 0, Now, config, 0, False, False)
+    Public Function AddAircraft(icao As String, Optional aircraftId As Integer = 1, Optional config As Integer = 1, Optional personal As Boolean = False) As Integer
+        Return New Aircraft(aircraftId).Add_to_Fleet(icao, 0, Now, config, 0, personal, False)
     End Function
 End Module
 
