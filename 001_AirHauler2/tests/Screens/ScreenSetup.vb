@@ -32,6 +32,12 @@ Public Module ScreenSetup
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Presses the right mouse button on a control at (x, y), as a right-click does.</summary>
+    Public Sub RightClick(c As Control, x As Integer, y As Integer)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(MouseButtons.Right, 1, x, y, 0)})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>The one open window of type T (the one a ribbon item opened).</summary>
     Public Function OpenScreen(Of T As Form)() As T
         Application.DoEvents()
