@@ -53,6 +53,7 @@ Public Module ScreenSetup
         Next
         If myMainForm IsNot Nothing Then myMainForm.Hide()
         Application.DoEvents()
+        StopOnlineService()
     End Sub
 
     ''' <summary>
