@@ -8,6 +8,12 @@ Public Class MissionTests
         Housekeeping_Generate_Missions(True)
         ClickRibbon(myMainForm.btnMission)
         Dim f = OpenScreen(Of frmMission)()
+        ' A contact's offer can come to nothing (no aircraft or destination in range): Refresh
+        ' tops the offers up again.
+        For i = 1 To 20
+            If f.GridView1.RowCount > 0 Then Exit For
+            f.btnRefresh.PerformClick()
+        Next
         Dim offered As Integer = f.GridView1.RowCount
         Assert.True(offered > 0)
         Dim id As Integer = f.get_mission_id()
