@@ -39,6 +39,8 @@ namespace Devart.Data.SQLite
 
         public override void Open()
         {
+            // The program opens a connection again that it left open; it stays open and usable.
+            if (Inner.State == ConnectionState.Open) return;
             bool readUncommitted;
             string tempStore;
             Inner.ConnectionString = ToMonoConnectionString(_connectionString, out readUncommitted, out tempStore);

@@ -206,6 +206,14 @@ namespace DevExpress.XtraEditors
         public TrackBarControl()
         {
             properties.PropertiesChanged += delegate { ApplyProperties(); };
+            // Mono's TrackBar raises ValueChanged without calling OnValueChanged.
+            ValueChanged += delegate
+            {
+                // Designers set values between BeginInit and EndInit; no change event is raised then.
+                if (properties.IsInitializing) return;
+                var h = EditValueChanged;
+                if (h != null) h(this, EventArgs.Empty);
+            };
         }
 
         public event EventHandler EditValueChanged;
@@ -236,15 +244,6 @@ namespace DevExpress.XtraEditors
             TickFrequency = Math.Max(1, properties.TickFrequency);
             // A tick for every unit of a range of thousands would only be a grey band.
             TickStyle = (Maximum - Minimum) / TickFrequency > 100 ? TickStyle.None : TickStyle.BottomRight;
-        }
-
-        protected override void OnValueChanged(EventArgs e)
-        {
-            // Designers set values between BeginInit and EndInit; no change event is raised then.
-            if (properties.IsInitializing) return;
-            base.OnValueChanged(e);
-            var h = EditValueChanged;
-            if (h != null) h(this, EventArgs.Empty);
         }
 
         void ISupportInitialize.BeginInit() { }

@@ -1,0 +1,52 @@
+Imports System.Reflection
+
+Public Class AirportOverviewTests
+    Inherits CargoScreenTest
+
+    ' The Overview Map opens on the company's base; clicking another airport on the map chooses
+    ' it, and its job list, the job's details and its path on the map follow the focused job.
+    ' Accept Job (after a yes) puts the job in progress with its goods at its departure airport,
+    ' and the Accepted Jobs screen then lists it.
+    <Fact>
+    Public Sub AnAirportChosenOnTheMapListsItsJobsAndOneAcceptedThereMovesToTheAcceptedJobs()
+        CargoCompany()
+        Dim jobId As Integer = LightestJobFrom("KAWO")
+        Dim job As New CargoJob(jobId)
+        Dim overview = OpenFromRibbon(Of frmAirportOverview)(myMainForm.btnOverview)
+        Assert.Equal("KAWO", overview.lblICAO.Text)
+
+        ClickAirportMarker(overview.myMap, job.ToICAO)
+        Assert.Equal(job.ToICAO, overview.lblICAO.Text)
+        Dim listed As New List(Of Integer)
+        For r As Integer = 0 To overview.GridView1.RowCount - 1
+            listed.Add(CInt(overview.GridView1.GetRowCellValue(r, "JobId")))
+        Next
+        Assert.Equal(CInt(PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobToICAO = '" & job.ToICAO & "' OR JobFromICAO = '" & job.ToICAO & "'")), listed.Count)
+        overview.GridView1.FocusedRowHandle = listed.IndexOf(jobId)
+        Assert.Equal(FormatCurrency(job.Fee, 2), overview.lblFee.Text)
+        Assert.Equal(1, overview.myMap.Overlays(2).Routes.Count)
+
+        AnswerMessageBoxes(DialogResult.Yes)
+        overview.btnAcceptJob.PerformClick()
+        AnswerMessageBoxes()
+
+        Assert.Equal(1L, PlayerScalar("SELECT JobInProgress FROM CargoJobs WHERE JobId = " & jobId))
+        Assert.Equal(CDbl(job.WeightLBS), CDbl(PlayerScalar("SELECT BaseCargoQuantity FROM BaseCargo WHERE BaseCargoICAO = 'KAWO' AND BaseCargoJobId = " & jobId)))
+        Assert.Equal(jobId, CInt(overview.GridView1.GetFocusedRowCellValue("JobId")))
+        Assert.False(overview.btnAcceptJob.Enabled)
+        Dim accepted = OpenFromRibbon(Of frmAcceptedCargoJobs)(myMainForm.btnAcceptedJobsList)
+        Assert.Equal(1, accepted.GridView1.RowCount)
+        Assert.Equal(jobId, CInt(accepted.GridView1.GetRowCellValue(0, "JobId")))
+    End Sub
+
+    ' A left click on the map at an airport's marker, as the mouse gives it.
+    Private Sub ClickAirportMarker(map As GMap.NET.WindowsForms.GMapControl, icao As String)
+        Dim marker = map.Overlays.SelectMany(Function(o) o.Markers).First(Function(m) "" & m.Tag = "@" & icao)
+        Dim at = map.FromLatLngToLocal(marker.Position)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, CInt(at.X), CInt(at.Y), 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(map, {e})
+        Next
+        Application.DoEvents()
+    End Sub
+End Class
