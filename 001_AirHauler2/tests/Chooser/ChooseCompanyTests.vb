@@ -53,4 +53,36 @@ Public Class ChooseCompanyTests
             Next
         End Try
     End Sub
+
+    ' A New Company whose wizard is cancelled leaves no save behind in Company\, and the chooser
+    ' stays open on the company that was chosen before.
+    <Fact>
+    Public Sub ACancelledNewCompanyLeavesNoSave()
+        NewSave()
+        Dim folder As String = BinDir & "Company"
+        Directory.CreateDirectory(folder)
+        Dim before As String() = Directory.GetFiles(folder)
+        Dim opened As String = playerDBPath
+        Dim left As String() = Nothing
+        Dim stayed As DialogResult
+        Try
+            Answer(Of frmStartCompany)(Sub(f) f.DialogResult = DialogResult.Cancel)
+            Answer(Of frmChooseCompany)(Sub(f)
+                                            f.SimpleButton1.PerformClick()
+                                            left = Directory.GetFiles(folder).Except(before).ToArray()
+                                            stayed = f.DialogResult
+                                            f.DialogResult = DialogResult.Cancel
+                                        End Sub)
+            Using chooser As New frmChooseCompany
+                chooser.ShowDialog()
+            End Using
+            Assert.Empty(left)
+            Assert.Equal(DialogResult.None, stayed)
+            Assert.Equal(opened, playerDBPath)
+        Finally
+            For Each made As String In Directory.GetFiles(folder).Except(before)
+                File.Delete(made)
+            Next
+        End Try
+    End Sub
 End Class
