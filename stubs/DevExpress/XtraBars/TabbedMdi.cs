@@ -1,6 +1,7 @@
 // Stands in for DevExpress (DevExpress.XtraTabbedMdi): a strip above the MDI area of the parent
-// form with one button per open MDI child. A click brings that child to the front, a middle click
-// closes it (when CloseTabOnMiddleClick asks for it), and the close button closes the active child.
+// form with one button per open MDI child. A click brings that child to the front (as does the
+// program's BringToFront), a middle click closes it (when CloseTabOnMiddleClick asks for it), and the
+// close button closes the active child.
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Linq;
@@ -17,6 +18,7 @@ namespace DevExpress.XtraTabbedMdi
         private readonly ToolStrip strip = new ToolStrip { GripStyle = ToolStripGripStyle.Hidden, Dock = DockStyle.Top, Visible = false };
         private readonly HashSet<Form> watched = new HashSet<Form>();
         private Form mdiParent;
+        private Form shownActive;
 
         public XtraTabbedMdiManager() { }
         public XtraTabbedMdiManager(IContainer container) { container.Add(this); }
@@ -46,6 +48,24 @@ namespace DevExpress.XtraTabbedMdi
             // Docking goes from the last control to the first, so the first one sits innermost,
             // next to the MDI area.
             mdiParent.Controls.SetChildIndex(strip, 0);
+            var client = mdiParent.Controls.OfType<MdiClient>().FirstOrDefault();
+            if (client != null) client.Layout += ClientLayout;
+        }
+
+        // A child brought to the front (BringToFront) becomes the selected tab, filling the MDI
+        // area as a click on its tab makes it.
+        private void ClientLayout(object sender, LayoutEventArgs e)
+        {
+            if (mdiParent.Disposing || mdiParent.IsDisposed || !mdiParent.IsHandleCreated || mdiParent.ActiveMdiChild == shownActive) return;
+            mdiParent.BeginInvoke((MethodInvoker)(() =>
+            {
+                if (mdiParent.IsDisposed) return;
+                var front = mdiParent.ActiveMdiChild;
+                if (front == null || front == shownActive || !front.Visible || front.IsDisposed) return;
+                shownActive = front;
+                front.Activate();
+                ShowTabs();
+            }));
         }
 
         private void ChildActivated(object sender, System.EventArgs e) { ShowTabs(); }
@@ -56,6 +76,7 @@ namespace DevExpress.XtraTabbedMdi
             strip.Items.Clear();
             foreach (var item in old) item.Dispose();
             var active = mdiParent.ActiveMdiChild;
+            shownActive = active;
             var children = mdiParent.MdiChildren.Where(c => !c.IsDisposed && c.Visible).ToArray();
             foreach (var child in children)
             {
