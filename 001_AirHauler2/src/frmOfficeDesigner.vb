@@ -237,9 +237,8 @@ Public Class frmOfficeDesigner
             newBoxes = Reader.Deserialize(XReader)
             XReader.Close()
 
-            Dim myBitMap As Bitmap = System.Drawing.Image.FromFile(myAppPath & "\Office\Office.png")
-            ' Copying and then disposing the loaded bitmap releases the file lock that
-            ' Image.FromFile holds, so Office.png can be deleted below.
+            Dim myBitMap As Bitmap = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(myAppPath & "\Office\Office.png")))
+            ' The loaded bitmap is copied and disposed; Office.png is deleted below.
             PictureEdit1.Image = New Bitmap(myBitMap)
             myBitMap.Dispose()
             GC.Collect()

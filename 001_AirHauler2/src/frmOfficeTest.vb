@@ -78,10 +78,10 @@ Public Class frmOfficeTest
             Dim objBoxes As BoxStruct() = DirectCast(XmlSer.Deserialize(myFS), BoxStruct())
             myFS.Close()
 
-            Dim myImage As Bitmap = Bitmap.FromFile(myAppPath + "\Office\Office.png")
+            ' Read through the file API, which finds the backslash path here as elsewhere.
+            Dim myImage As Bitmap = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(myAppPath + "\Office\Office.png")))
             ' The displayed image is a copy, so the bitmap read from Office.png can be disposed at
-            ' once. Bitmap.FromFile keeps the file open until disposal, and the Kill calls at the
-            ' end need it closed.
+            ' once.
             PictureEdit1.Image = New Bitmap(myImage)
 
             myImage.Dispose()

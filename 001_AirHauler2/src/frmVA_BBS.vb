@@ -90,7 +90,7 @@ Public Class frmVA_BBS
                     ' download the image
 
 
-                    Dim bmp As Bitmap = Image.FromFile(Application.StartupPath & "\placeholder.jpg")
+                    Dim bmp As Bitmap = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\placeholder.jpg")))
 
 
                     ' main BBS icon as the logo ...
