@@ -298,7 +298,7 @@ Partial Public Class frmFlightTrackerSimConnect
         update_fuel_level(True)
     End Sub
 
-    Private Sub frmFlightTracker_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frmFlightTracker_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ismyFlightTrackerOpen = False
     End Sub
 

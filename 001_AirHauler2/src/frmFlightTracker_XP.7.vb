@@ -294,7 +294,7 @@ Partial Public Class frmFlightTracker_XP
         update_fuel_level(True)
     End Sub
 
-    Private Sub frmFlightTracker_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmFlightTracker_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ismyFlightTrackerOpen = False
     End Sub
 

@@ -151,8 +151,8 @@ Namespace StaticDataSetTableAdapters
                 "pacity, AircraftFuelStations, AircraftMaxFuelGallons, AircraftRange, AircraftFue"& _ 
                 "lBurnPerHour, AircraftFuelType, AircraftCostNew, AircraftIsDefault, AircraftIsDe"& _ 
                 "luxe, AircraftFSVersion, AircraftRetractable, AircraftSize, AircraftImage, Aircr"& _ 
-                "aftMaxPax, AircraftNumEngines, AircraftIsDefault1, AircraftIsDeluxe1, AircraftRe"& _ 
-                "tractable1 FROM ""main"".Aircraft"
+                "aftMaxPax, AircraftNumEngines, AircraftIsDefault AS AircraftIsDefault1, AircraftIsDeluxe AS AircraftIsDeluxe1, AircraftRe"& _ 
+                "tractable AS AircraftRetractable1 FROM ""main"".Aircraft"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -103,6 +103,14 @@ namespace DevExpress.XtraEditors
         public RepositoryItemComboBox Properties { get { return properties; } }
         public object MenuManager { get; set; }
 
+        /// <summary>The chosen item's index; an index past the items (as 0 on an empty list) chooses
+        /// none (-1), which the program's callers then check for.</summary>
+        public new int SelectedIndex
+        {
+            get { return base.SelectedIndex; }
+            set { base.SelectedIndex = value >= 0 && value < Items.Count ? value : -1; }
+        }
+
         /// <summary>The chosen item, or the typed text when it is not one of the items.</summary>
         public object EditValue
         {
