@@ -1,24 +1,25 @@
 ''' <summary>
 ''' Points the open company at the online-service stand-in on this machine (started once per test
-''' run, stopped when the run ends), as the Env rows VAURL and AH2WebURL do; makes the player a
+''' run, in the tests' own process), as the Env rows VAURL and AH2WebURL do; makes the player a
 ''' member of a new virtual airline through the program's own dialogs.
 ''' </summary>
 Public Module FormsSetup
-    Private service As Process
     Private serviceUrl As String
 
     Public Sub UseOnlineService()
-        If service Is Nothing Then
+        If serviceUrl Is Nothing Then
             Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
             listener.Start()
             Dim port As Integer = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
             listener.Stop()
-            ' The stand-in is built beside the tests' own configuration (bin/<Configuration>/net48).
+            ' The stand-in is built beside the tests' own configuration (bin/<Configuration>/net48);
+            ' it serves from a background thread of this process, so it ends with the run.
             Dim config As String = Path.GetFileName(Path.GetDirectoryName(BinDir.TrimEnd("/"c)))
-            Dim exe As String = Path.GetFullPath(Path.Combine(BinDir, "..", "..", "..", "..", "..", "stubs", "OnlineService", "bin", config, "net48", "OnlineService.exe"))
-            service = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            service.BeginOutputReadLine()
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not service.HasExited Then service.Kill()
+            Dim home As String = Path.GetFullPath(Path.Combine(BinDir, "..", "..", "..", "..", "..", "stubs", "OnlineService", "bin", config, "net48"))
+            Dim main = Reflection.Assembly.LoadFrom(Path.Combine(home, "OnlineService.exe")).EntryPoint
+            Dim args As String() = {port.ToString(), Path.Combine(home, "www"), Path.Combine(home, "seed")}
+            Dim server As New Threading.Thread(Sub() main.Invoke(Nothing, New Object() {args})) With {.IsBackground = True}
+            server.Start()
             serviceUrl = "http://127.0.0.1:" & port & "/"
             ' Ready once it answers.
             For i = 1 To 100
