@@ -39,7 +39,7 @@ namespace Devart.Data.SQLite
 
         public override void Open()
         {
-            // Opening an open connection does nothing.
+            // The program opens a connection again that it left open; it stays open and usable.
             if (Inner.State == ConnectionState.Open) return;
             bool readUncommitted;
             string tempStore;

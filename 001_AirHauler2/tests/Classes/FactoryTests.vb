@@ -1,0 +1,43 @@
+Public Class FactoryTests
+    ' clsFactory: a new factory is saved with the components its products need, and opens once
+    ' its construction time has passed (Module_Parts.Factory_check_Construction).
+    <Fact>
+    Public Sub ANewFactoryNeedsItsProductsComponentsAndOpensOnceBuilt()
+        NewCompany("Test Air", "KAWO")
+        Dim cash As Double = Company_get_cash()
+        Dim id As Integer = OpenFactory("KAWO", "Works", "Microwave Ovens", "Television Sets")
+
+        Assert.Equal("Electronic Components, Plastic Resin, Steel, Glass", PlayerScalar("SELECT FactoryRequires FROM Factory WHERE FactoryId = " & id))
+        ' Tooling is 10,000 times each product's fee (1.4 and 1.6).
+        Assert.Equal(cash - 30000, Company_get_cash(), 0)
+        Assert.False(New clsFactory(id).Completed)
+
+        PlayerExecute("UPDATE Factory SET FactoryCompletedAt = @p0 WHERE FactoryId = " & id, Now.AddMinutes(-1))
+        Factory_check_Construction()
+        Dim built As New clsFactory(id)
+        Assert.True(built.Completed)
+        Assert.Equal("Idle", built.Status)
+    End Sub
+
+    ' clsFactory: the factories screen's Close Factory refuses while the factory holds stock and
+    ' removes it once empty.
+    <Fact>
+    Public Sub AFactoryClosesOnlyOnceItHoldsNoStock()
+        NewCompany("Test Air", "KAWO")
+        Dim id As Integer = OpenFactory("KAWO", "Works", "Microwave Ovens")
+        Call New Commod(0, "Steel").AddStockToFactory(id, 5)
+        Using screen As New frmFactories
+            screen.Show()
+            Application.DoEvents()
+            AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
+            ClickItem(screen.BarButtonItem7)
+            Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM Factory"))
+
+            PlayerExecute("DELETE FROM FactoryStock")
+            ClickItem(screen.BarButtonItem7)
+            AnswerMessageBoxes()
+            Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM Factory"))
+            screen.Close()
+        End Using
+    End Sub
+End Class
