@@ -5,7 +5,7 @@ Public Class OpsTests
     Public Sub TheCompanysAIPilotsAreListedAndTheTypeRatingDialogAddsARating()
         NewCompany()
         AddAircraft("KAWO")
-        Dim pilotId As Integer = HirePilot("KAWO")
+        Dim pilotId As Integer = HireFromCrewMarket("KAWO")
 
         ClickRibbon(myMainForm.btnOps)
         Dim f = OpenScreen(Of frmOps)()

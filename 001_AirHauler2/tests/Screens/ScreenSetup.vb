@@ -1,34 +1,21 @@
-Imports System.ComponentModel
 Imports System.Reflection
 
 ''' <summary>
 ''' Set-up for the screen tests. The screens open as MDI children of the main window, which shows
-''' them only while it is itself shown. The main window is shown here without its Load (which
-''' holds the licence check that always refuses, and whose later set-up TestEnv has done), its
-''' ribbon items are clicked as the ribbon clicks them, and a test's windows are closed after it.
+''' them only while it is itself shown (UISetup.ShowMainBehindLicence shows it without its Load);
+''' its ribbon items are clicked as the ribbon clicks them, and a test's windows are closed after it.
 ''' </summary>
 Public Module ScreenSetup
 
-    ''' <summary>Shows the main window (the MDI host) on the open save, its Load left out.</summary>
-    Public Sub ShowMainWindow()
-        If Not myMainForm.Visible Then
-            Dim key As Object = GetType(Form).GetField("LoadEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-            Dim events = CType(GetType(Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(myMainForm), EventHandlerList)
-            events.RemoveHandler(key, events(key))
-            myMainForm.Show()
-        End If
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Clicks a ribbon item of the main window (its ItemClick handler runs).</summary>
+    ''' <summary>Clicks a ribbon item of the main window, shown as the MDI host behind the licence check.</summary>
     Public Sub ClickRibbon(item As DevExpress.XtraBars.BarItem)
-        ShowMainWindow()
+        If Not myMainForm.Visible Then ShowMainBehindLicence()
         ClickBarItem(item)
     End Sub
 
-    ''' <summary>Clicks a bar item of a screen's menu bar (its ItemClick handler runs).</summary>
+    ''' <summary>Clicks a bar item (its ItemClick handler runs) and lets the windows it opens show.</summary>
     Public Sub ClickBarItem(item As DevExpress.XtraBars.BarItem)
-        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, {Nothing})
+        ClickItem(item)
         Application.DoEvents()
     End Sub
 
@@ -53,14 +40,13 @@ Public Module ScreenSetup
         Next
         If myMainForm IsNot Nothing Then myMainForm.Hide()
         Application.DoEvents()
-        StopOnlineService()
     End Sub
 
     ''' <summary>
     ''' Hires a pilot from the crew market (the first applicant) and deploys them to a base, as
     ''' the crew market's Hire does; returns the new pilot's id.
     ''' </summary>
-    Public Function HirePilot(icao As String) As Integer
+    Public Function HireFromCrewMarket(icao As String) As Integer
         Generate_Crew_List()
         ClickRibbon(myMainForm.btnCrewMarketplace)
         Dim market = OpenScreen(Of frmAvailCrew)()
