@@ -63,23 +63,6 @@ Partial Public Class StaticDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As RunwayRow
-            Get
-                Return CType(Me.Rows(index),RunwayRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event RunwayRowChanging As RunwayRowChangeEventHandler
     End Class
@@ -176,62 +159,6 @@ Partial Public Class StaticDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As ForSaleRow
-            Get
-                Return CType(Me.Rows(index),ForSaleRow)
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddForSaleRow(ByVal row As ForSaleRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddForSaleRow( _
-                    ByVal FSid As Long,  _
-                    ByVal FSAircraftId As Long,  _
-                    ByVal FSName As String,  _
-                    ByVal FSType As String,  _
-                    ByVal FSUiVar As String,  _
-                    ByVal FSCondition As Long,  _
-                    ByVal FSPrice As Double,  _
-                    ByVal FSLocation As String,  _
-                    ByVal FSExpiry As Date,  _
-                    ByVal FSAdvertText As String,  _
-                    ByVal FSCargoCapacity As Double,  _
-                    ByVal FSMTOW As Double,  _
-                    ByVal FSPrivateSale As Boolean,  _
-                    ByVal FSDealerName As String,  _
-                    ByVal FSConfig As Long,  _
-                    ByVal FSConfigDesc As String,  _
-                    ByVal FSVersion As String) As ForSaleRow
-            Dim rowForSaleRow As ForSaleRow = CType(Me.NewRow,ForSaleRow)
-            Dim columnValuesArray() As Object = New Object() {FSid, FSAircraftId, FSName, FSType, FSUiVar, FSCondition, FSPrice, FSLocation, FSExpiry, FSAdvertText, FSCargoCapacity, FSMTOW, FSPrivateSale, FSDealerName, FSConfig, FSConfigDesc, FSVersion}
-            rowForSaleRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowForSaleRow)
-            Return rowForSaleRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByFSid(ByVal FSid As Long) As ForSaleRow
-            Return CType(Me.Rows.Find(New Object() {FSid}),ForSaleRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ForSaleDataTable = CType(MyBase.Clone,ForSaleDataTable)
@@ -311,12 +238,6 @@ Partial Public Class StaticDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewForSaleRow() As ForSaleRow
-            Return CType(Me.NewRow,ForSaleRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ForSaleRow(builder)
         End Function
@@ -361,12 +282,6 @@ Partial Public Class StaticDataSet
             If (Not (Me.ForSaleRowDeletingEvent) Is Nothing) Then
                 RaiseEvent ForSaleRowDeleting(Me, New ForSaleRowChangeEvent(CType(e.Row,ForSaleRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveForSaleRow(ByVal row As ForSaleRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -474,13 +389,6 @@ Partial Public Class StaticDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnID
@@ -502,90 +410,6 @@ Partial Public Class StaticDataSet
                 Return Me.columnSymbol
             End Get
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ExchangeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnExchange
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CountryColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCountry
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property LastUpdateColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLastUpdate
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property LastPriceColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLastPrice
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As StockCodesRow
-            Get
-                Return CType(Me.Rows(index),StockCodesRow)
-            End Get
-        End Property
-    End Class
-    
-    Partial Public Class AircraftRow
-        Inherits Global.System.Data.DataRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AircraftFuelType() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableAircraft.AircraftFuelTypeColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AircraftFuelType' in table 'Aircraft' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAircraft.AircraftFuelTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AircraftCostNew() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableAircraft.AircraftCostNewColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AircraftCostNew' in table 'Aircraft' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAircraft.AircraftCostNewColumn) = value
-            End Set
-        End Property
-        
     End Class
     
 End Class

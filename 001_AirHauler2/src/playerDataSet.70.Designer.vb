@@ -27,13 +27,6 @@ Partial Public Class playerDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property AI_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnAI_id
@@ -152,23 +145,6 @@ Partial Public Class playerDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As AI_DetailRow
-            Get
-                Return CType(Me.Rows(index),AI_DetailRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event AI_DetailRowChanging As AI_DetailRowChangeEventHandler
         
@@ -180,22 +156,6 @@ Partial Public Class playerDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event AI_DetailRowDeleted As AI_DetailRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddAI_DetailRow(ByVal row As AI_DetailRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddAI_DetailRow(ByVal AI_id As Long, ByVal AI_Pilot As Long, ByVal AI_Fleet As Long, ByVal AI_From As String, ByVal AI_To As String, ByVal AI_Type As Long, ByVal AI_Value As Double, ByVal AI_JobId As Long, ByVal AI_Desc As String, ByVal AI_ETD As Date, ByVal AI_ETA As Double, ByVal AI_LandingFee As Decimal, ByVal AI_FuelCost As Decimal, ByVal AI_OtherFee As Decimal, ByVal AI_Completed As Boolean) As AI_DetailRow
-            Dim rowAI_DetailRow As AI_DetailRow = CType(Me.NewRow,AI_DetailRow)
-            Dim columnValuesArray() As Object = New Object() {AI_id, AI_Pilot, AI_Fleet, AI_From, AI_To, AI_Type, AI_Value, AI_JobId, AI_Desc, AI_ETD, AI_ETA, AI_LandingFee, AI_FuelCost, AI_OtherFee, AI_Completed}
-            rowAI_DetailRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowAI_DetailRow)
-            Return rowAI_DetailRow
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -280,12 +240,6 @@ Partial Public Class playerDataSet
             Me.columnAI_OtherFee.AllowDBNull = false
             Me.columnAI_Completed.AllowDBNull = false
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewAI_DetailRow() As AI_DetailRow
-            Return CType(Me.NewRow,AI_DetailRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -496,13 +450,6 @@ Partial Public Class playerDataSet
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

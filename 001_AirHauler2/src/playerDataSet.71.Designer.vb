@@ -159,79 +159,6 @@ Partial Public Class playerDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property JobIsAntiMeridianColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJobIsAntiMeridian
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property JobOriginalFeeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJobOriginalFee
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property JobUD1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJobUD1
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property JobUD2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJobUD2
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property JobUD3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJobUD3
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property JobUD4Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJobUD4
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property JobUD5Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJobUD5
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CargoJobsRow
-            Get
-                Return CType(Me.Rows(index),CargoJobsRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event CargoJobsRowChanging As CargoJobsRowChangeEventHandler
         
@@ -243,65 +170,6 @@ Partial Public Class playerDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event CargoJobsRowDeleted As CargoJobsRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddCargoJobsRow(ByVal row As CargoJobsRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddCargoJobsRow( _
-                    ByVal JobId As Long,  _
-                    ByVal JobToICAO As String,  _
-                    ByVal JobToCity As String,  _
-                    ByVal JobFromICAO As String,  _
-                    ByVal JobFromCity As String,  _
-                    ByVal JobDistance As Long,  _
-                    ByVal JobCargo As Long,  _
-                    ByVal JobCargoDesc As String,  _
-                    ByVal JobTASRequired As Long,  _
-                    ByVal JobWeightLBS As Long,  _
-                    ByVal JobFee As Double,  _
-                    ByVal JobExpiry As String,  _
-                    ByVal JobTime As Long,  _
-                    ByVal JobInProgress As String,  _
-                    ByVal JobIsAI As String,  _
-                    ByVal JobStartLat As Double,  _
-                    ByVal JobStartLon As Double,  _
-                    ByVal JobEndLat As Double,  _
-                    ByVal JobEndLon As Double,  _
-                    ByVal JobCompleted As String,  _
-                    ByVal JobCompletedBy As String,  _
-                    ByVal JobDelivered As Double,  _
-                    ByVal JobCondition As Long,  _
-                    ByVal JobFeePaid As Double,  _
-                    ByVal JobCompletedAt As String,  _
-                    ByVal JobSuggestedAC As String,  _
-                    ByVal JobStatus As Long,  _
-                    ByVal JobFragile As String,  _
-                    ByVal JobWrongDelivery As String,  _
-                    ByVal JobCurrentPilot As Long,  _
-                    ByVal JobIsAntiMeridian As String,  _
-                    ByVal JobOriginalFee As Double,  _
-                    ByVal JobUD1 As String,  _
-                    ByVal JobUD2 As String,  _
-                    ByVal JobUD3 As Long,  _
-                    ByVal JobUD4 As Long,  _
-                    ByVal JobUD5 As String) As CargoJobsRow
-            Dim rowCargoJobsRow As CargoJobsRow = CType(Me.NewRow,CargoJobsRow)
-            Dim columnValuesArray() As Object = New Object() {JobId, JobToICAO, JobToCity, JobFromICAO, JobFromCity, JobDistance, JobCargo, JobCargoDesc, JobTASRequired, JobWeightLBS, JobFee, JobExpiry, JobTime, JobInProgress, JobIsAI, JobStartLat, JobStartLon, JobEndLat, JobEndLon, JobCompleted, JobCompletedBy, JobDelivered, JobCondition, JobFeePaid, JobCompletedAt, JobSuggestedAC, JobStatus, JobFragile, JobWrongDelivery, JobCurrentPilot, JobIsAntiMeridian, JobOriginalFee, JobUD1, JobUD2, JobUD3, JobUD4, JobUD5}
-            rowCargoJobsRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCargoJobsRow)
-            Return rowCargoJobsRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByJobId(ByVal JobId As Long) As CargoJobsRow
-            Return CType(Me.Rows.Find(New Object() {JobId}),CargoJobsRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -320,28 +188,6 @@ Partial Public Class playerDataSet
     
     Partial Public Class EmpDataTable
         Inherits Global.System.Data.TypedTableBase(Of EmpRow)
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddEmpRow(ByVal row As EmpRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddEmpRow(ByVal EmpId As Long, ByVal EmpEmployerName As String, ByVal EmpHomeBaseICAO As String, ByVal EmpMonthlyPay As Decimal, ByVal EmpSectorPay As Decimal, ByVal EmpCurrent As Boolean, ByVal EmpStartDate As Date, ByVal EmpEndDate As Date, ByVal EmpJobsStarted As Long, ByVal EmpJobsPassed As Long, ByVal EmpJobsFailed As Long, ByVal EmpTotalPay As Decimal, ByVal EmpCurrentType As String) As EmpRow
-            Dim rowEmpRow As EmpRow = CType(Me.NewRow,EmpRow)
-            Dim columnValuesArray() As Object = New Object() {EmpId, EmpEmployerName, EmpHomeBaseICAO, EmpMonthlyPay, EmpSectorPay, EmpCurrent, EmpStartDate, EmpEndDate, EmpJobsStarted, EmpJobsPassed, EmpJobsFailed, EmpTotalPay, EmpCurrentType}
-            rowEmpRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowEmpRow)
-            Return rowEmpRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByEmpId(ByVal EmpId As Long) As EmpRow
-            Return CType(Me.Rows.Find(New Object() {EmpId}),EmpRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -412,12 +258,6 @@ Partial Public Class playerDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewEmpRow() As EmpRow
-            Return CType(Me.NewRow,EmpRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New EmpRow(builder)
         End Function
@@ -462,12 +302,6 @@ Partial Public Class playerDataSet
             If (Not (Me.EmpRowDeletingEvent) Is Nothing) Then
                 RaiseEvent EmpRowDeleting(Me, New EmpRowChangeEvent(CType(e.Row,EmpRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveEmpRow(ByVal row As EmpRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

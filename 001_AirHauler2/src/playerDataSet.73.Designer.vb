@@ -223,23 +223,6 @@ Partial Public Class playerDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As MissionRow
-            Get
-                Return CType(Me.Rows(index),MissionRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event MissionRowChanging As MissionRowChangeEventHandler
         
@@ -251,56 +234,6 @@ Partial Public Class playerDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event MissionRowDeleted As MissionRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddMissionRow(ByVal row As MissionRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddMissionRow( _
-                    ByVal MissionId As Long,  _
-                    ByVal MissionType As Long,  _
-                    ByVal MissionStartICAO As String,  _
-                    ByVal MissionEndICAO As String,  _
-                    ByVal MissionDistance As Long,  _
-                    ByVal MissionName As String,  _
-                    ByVal MissionDescription As String,  _
-                    ByVal MissionExpiry As Date,  _
-                    ByVal MissionTimeLimit As Long,  _
-                    ByVal MissionFee As Decimal,  _
-                    ByVal MissionPercentComplete As Long,  _
-                    ByVal MissionResult As Long,  _
-                    ByVal MissionCommodity As Long,  _
-                    ByVal MissionCommodityPrice As Decimal,  _
-                    ByVal MissionCommodityLimit As Long,  _
-                    ByVal MissionSuggestedAC As Long,  _
-                    ByVal MissionQuantity As Integer,  _
-                    ByVal MissionMaxAlt As Long,  _
-                    ByVal MissionLightsOff As Boolean,  _
-                    ByVal MissionPax As Integer,  _
-                    ByVal MissionAccepted As Boolean,  _
-                    ByVal MissionAmountDone As Long,  _
-                    ByVal MissionAid As Boolean,  _
-                    ByVal MissionAidRef As Long,  _
-                    ByVal MissionRepAward As Double,  _
-                    ByVal MissionRepPenalty As Double,  _
-                    ByVal MissionAccepted1 As Long,  _
-                    ByVal MissionNPC As Long) As MissionRow
-            Dim rowMissionRow As MissionRow = CType(Me.NewRow,MissionRow)
-            Dim columnValuesArray() As Object = New Object() {MissionId, MissionType, MissionStartICAO, MissionEndICAO, MissionDistance, MissionName, MissionDescription, MissionExpiry, MissionTimeLimit, MissionFee, MissionPercentComplete, MissionResult, MissionCommodity, MissionCommodityPrice, MissionCommodityLimit, MissionSuggestedAC, MissionQuantity, MissionMaxAlt, MissionLightsOff, MissionPax, MissionAccepted, MissionAmountDone, MissionAid, MissionAidRef, MissionRepAward, MissionRepPenalty, MissionAccepted1, MissionNPC}
-            rowMissionRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowMissionRow)
-            Return rowMissionRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByMissionId(ByVal MissionId As Long) As MissionRow
-            Return CType(Me.Rows.Find(New Object() {MissionId}),MissionRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -360,12 +293,6 @@ Partial Public Class playerDataSet
             If (Not (Me.MissionWaypointRowDeletingEvent) Is Nothing) Then
                 RaiseEvent MissionWaypointRowDeleting(Me, New MissionWaypointRowChangeEvent(CType(e.Row,MissionWaypointRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveMissionWaypointRow(ByVal row As MissionWaypointRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -469,13 +396,6 @@ Partial Public Class playerDataSet
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -111,55 +111,6 @@ Partial Public Class playerDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PilotPaxFlightsCompletedColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPilotPaxFlightsCompleted
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PilotMissionCompletedColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPilotMissionCompleted
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PilotFleetIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPilotFleetId
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PilotCrewIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPilotCrewId
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As PilotRow
-            Get
-                Return CType(Me.Rows(index),PilotRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event PilotRowChanging As PilotRowChangeEventHandler
         
@@ -171,60 +122,6 @@ Partial Public Class playerDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event PilotRowDeleted As PilotRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddPilotRow(ByVal row As PilotRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddPilotRow( _
-                    ByVal PilotId As Long,  _
-                    ByVal PilotName As String,  _
-                    ByVal PilotFlightMin As Long,  _
-                    ByVal PilotRWMin As Long,  _
-                    ByVal PilotRank As Long,  _
-                    ByVal PilotLocation As String,  _
-                    ByVal PilotLocationId As Long,  _
-                    ByVal PilotJobsCompleted As Long,  _
-                    ByVal PilotJobsFailed As Long,  _
-                    ByVal PilotMaxJobSize As Long,  _
-                    ByVal PilotMaxJobDistance As Long,  _
-                    ByVal PilotMaxPayDay As Double,  _
-                    ByVal PilotStatus As String,  _
-                    ByVal PilotMonthlySalary As Double,  _
-                    ByVal PilotPay As Double,  _
-                    ByVal PilotNextPayDay As String,  _
-                    ByVal PilotPayMissed As Long,  _
-                    ByVal PilotPTime As Double,  _
-                    ByVal PilotPDamage As Double,  _
-                    ByVal PilotPPay As Double,  _
-                    ByVal PilotPRepair As Double,  _
-                    ByVal PilotUD1 As String,  _
-                    ByVal PilotUD2 As String,  _
-                    ByVal PilotUD3 As Long,  _
-                    ByVal PilotUD4 As Long,  _
-                    ByVal PilotUD5 As String,  _
-                    ByVal PilotDeleted As Boolean,  _
-                    ByVal PilotJoinDate As Date,  _
-                    ByVal PilotPaxFlightsCompleted As Long,  _
-                    ByVal PilotMissionCompleted As Long,  _
-                    ByVal PilotFleetId As Long,  _
-                    ByVal PilotCrewId As Long) As PilotRow
-            Dim rowPilotRow As PilotRow = CType(Me.NewRow,PilotRow)
-            Dim columnValuesArray() As Object = New Object() {PilotId, PilotName, PilotFlightMin, PilotRWMin, PilotRank, PilotLocation, PilotLocationId, PilotJobsCompleted, PilotJobsFailed, PilotMaxJobSize, PilotMaxJobDistance, PilotMaxPayDay, PilotStatus, PilotMonthlySalary, PilotPay, PilotNextPayDay, PilotPayMissed, PilotPTime, PilotPDamage, PilotPPay, PilotPRepair, PilotUD1, PilotUD2, PilotUD3, PilotUD4, PilotUD5, PilotDeleted, PilotJoinDate, PilotPaxFlightsCompleted, PilotMissionCompleted, PilotFleetId, PilotCrewId}
-            rowPilotRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowPilotRow)
-            Return rowPilotRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByPilotId(ByVal PilotId As Long) As PilotRow
-            Return CType(Me.Rows.Find(New Object() {PilotId}),PilotRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -262,86 +159,6 @@ Partial Public Class playerDataSet
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CargoPriceRegionIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCargoPriceRegionId
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CargoPriceRegionCommodityColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCargoPriceRegionCommodity
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CargoPriceRegionLat1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCargoPriceRegionLat1
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CargoPriceRegionLon1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCargoPriceRegionLon1
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CargoPriceRegionLat2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCargoPriceRegionLat2
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CargoPriceRegionLon2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCargoPriceRegionLon2
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CargoPriceRegionVarianceColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCargoPriceRegionVariance
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CargoPriceRegionRow
-            Get
-                Return CType(Me.Rows(index),CargoPriceRegionRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event CargoPriceRegionRowChanging As CargoPriceRegionRowChangeEventHandler
         
@@ -353,28 +170,6 @@ Partial Public Class playerDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event CargoPriceRegionRowDeleted As CargoPriceRegionRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddCargoPriceRegionRow(ByVal row As CargoPriceRegionRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddCargoPriceRegionRow(ByVal CargoPriceRegionId As Long, ByVal CargoPriceRegionCommodity As Long, ByVal CargoPriceRegionLat1 As Double, ByVal CargoPriceRegionLon1 As Double, ByVal CargoPriceRegionLat2 As Double, ByVal CargoPriceRegionLon2 As Double, ByVal CargoPriceRegionVariance As Double) As CargoPriceRegionRow
-            Dim rowCargoPriceRegionRow As CargoPriceRegionRow = CType(Me.NewRow,CargoPriceRegionRow)
-            Dim columnValuesArray() As Object = New Object() {CargoPriceRegionId, CargoPriceRegionCommodity, CargoPriceRegionLat1, CargoPriceRegionLon1, CargoPriceRegionLat2, CargoPriceRegionLon2, CargoPriceRegionVariance}
-            rowCargoPriceRegionRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCargoPriceRegionRow)
-            Return rowCargoPriceRegionRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByCargoPriceRegionId(ByVal CargoPriceRegionId As Long) As CargoPriceRegionRow
-            Return CType(Me.Rows.Find(New Object() {CargoPriceRegionId}),CargoPriceRegionRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -426,12 +221,6 @@ Partial Public Class playerDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewCargoPriceRegionRow() As CargoPriceRegionRow
-            Return CType(Me.NewRow,CargoPriceRegionRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New CargoPriceRegionRow(builder)
         End Function
@@ -476,12 +265,6 @@ Partial Public Class playerDataSet
             If (Not (Me.CargoPriceRegionRowDeletingEvent) Is Nothing) Then
                 RaiseEvent CargoPriceRegionRowDeleting(Me, New CargoPriceRegionRowChangeEvent(CType(e.Row,CargoPriceRegionRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveCargoPriceRegionRow(ByVal row As CargoPriceRegionRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -585,13 +368,6 @@ Partial Public Class playerDataSet
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
         
     End Class

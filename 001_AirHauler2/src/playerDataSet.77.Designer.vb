@@ -295,23 +295,6 @@ Partial Public Class playerDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As Fleet2Row
-            Get
-                Return CType(Me.Rows(index),Fleet2Row)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Fleet2RowChanging As Fleet2RowChangeEventHandler
         
@@ -322,8 +305,7 @@ Partial Public Class playerDataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    <Global.System.Serializable()>  _
     Partial Public Class PersonalAccHistoryDataTable
         Inherits Global.System.Data.TypedTableBase(Of PersonalAccHistoryRow)
         
@@ -363,62 +345,6 @@ Partial Public Class playerDataSet
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PersonalAccHistoryIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPersonalAccHistoryId
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PersonalAccHistoryTimestampColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPersonalAccHistoryTimestamp
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PersonalAccHistoryCashColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPersonalAccHistoryCash
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PersonalAccHistoryAircraftColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPersonalAccHistoryAircraft
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As PersonalAccHistoryRow
-            Get
-                Return CType(Me.Rows(index),PersonalAccHistoryRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event PersonalAccHistoryRowChanging As PersonalAccHistoryRowChangeEventHandler
         
@@ -430,28 +356,6 @@ Partial Public Class playerDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event PersonalAccHistoryRowDeleted As PersonalAccHistoryRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddPersonalAccHistoryRow(ByVal row As PersonalAccHistoryRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddPersonalAccHistoryRow(ByVal PersonalAccHistoryId As Long, ByVal PersonalAccHistoryTimestamp As Date, ByVal PersonalAccHistoryCash As Double, ByVal PersonalAccHistoryAircraft As Double) As PersonalAccHistoryRow
-            Dim rowPersonalAccHistoryRow As PersonalAccHistoryRow = CType(Me.NewRow,PersonalAccHistoryRow)
-            Dim columnValuesArray() As Object = New Object() {PersonalAccHistoryId, PersonalAccHistoryTimestamp, PersonalAccHistoryCash, PersonalAccHistoryAircraft}
-            rowPersonalAccHistoryRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowPersonalAccHistoryRow)
-            Return rowPersonalAccHistoryRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByPersonalAccHistoryId(ByVal PersonalAccHistoryId As Long) As PersonalAccHistoryRow
-            Return CType(Me.Rows.Find(New Object() {PersonalAccHistoryId}),PersonalAccHistoryRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -491,12 +395,6 @@ Partial Public Class playerDataSet
             Me.columnPersonalAccHistoryId.AllowDBNull = false
             Me.columnPersonalAccHistoryId.Unique = true
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewPersonalAccHistoryRow() As PersonalAccHistoryRow
-            Return CType(Me.NewRow,PersonalAccHistoryRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -544,12 +442,6 @@ Partial Public Class playerDataSet
             If (Not (Me.PersonalAccHistoryRowDeletingEvent) Is Nothing) Then
                 RaiseEvent PersonalAccHistoryRowDeleting(Me, New PersonalAccHistoryRowChangeEvent(CType(e.Row,PersonalAccHistoryRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemovePersonalAccHistoryRow(ByVal row As PersonalAccHistoryRow)
-            Me.Rows.Remove(row)
         End Sub
         
     End Class
