@@ -95,7 +95,8 @@ Public Module VASetup
     ''' <summary>A pilot record of a VA: all permissions True or all False, with the pay held.</summary>
     Public Function SeedPilot(userId As Integer, name As String, company As Integer, admin As Boolean, Optional payHeld As Double = 0) As String
         Dim flag As String = If(admin, "True", "False")
-        Return userId & ";" & name & ";1;0;0;0;0;2024-01-01 00:00:00;;" & String.Join(";", Enumerable.Repeat(flag, 15)) & ";" & company & ";" & payHeld
+        Return userId & ";" & name & ";1;0;0;0;0;2024-01-01 00:00:00;;" & String.Join(";", Enumerable.Repeat(flag, 3)) &
+            ";0;2024-01-01 00:00:00;" & String.Join(";", Enumerable.Repeat(flag, 10)) & ";" & company & ";" & payHeld
     End Function
 
     ''' <summary>A VA aircraft record (47 fields) of VA 1 at KAWO, free or booked out to a user.</summary>
