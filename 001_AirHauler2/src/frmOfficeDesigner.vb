@@ -241,15 +241,10 @@ Public Class frmOfficeDesigner
             newBoxes = Reader.Deserialize(XReader)
             XReader.Close()
 
-            ' Read through a stream, as Layout.xml is: the image library would take the path as
-            ' written.
-            Dim myBitMapFS As New FileStream(myAppPath & "\Office\Office.png", FileMode.Open)
-            Dim myBitMap As Bitmap = System.Drawing.Image.FromStream(myBitMapFS)
-            ' Copying and then disposing the loaded bitmap and its stream releases the file, so
-            ' Office.png can be deleted below.
+            Dim myBitMap As Bitmap = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(myAppPath & "\Office\Office.png")))
+            ' The loaded bitmap is copied and disposed; Office.png is deleted below.
             PictureEdit1.Image = New Bitmap(myBitMap)
             myBitMap.Dispose()
-            myBitMapFS.Close()
             GC.Collect()
 
             'convert the newBoxes into pixel co-ords
