@@ -15,8 +15,8 @@ Public Class CompanyDialogTests
         Dim personal As Double = player_getCash()
 
         Ribbon(myMainForm.btnLedger)
-        Answer(Of frmATMDialog)(Sub(f) f.btnToPersonal.PerformClick())
-        Answer(Of frmTransferCompanyCash)(Sub(f)
+        Reply(Of frmATMDialog)(Sub(f) f.btnToPersonal.PerformClick())
+        Reply(Of frmTransferCompanyCash)(Sub(f)
                                               f.CalcEdit1.Value = CDec(company + 5000)
                                               AnswerMessageBoxes(DialogResult.OK)
                                               f.SimpleButton1.PerformClick()
@@ -34,7 +34,7 @@ Public Class CompanyDialogTests
     <Fact>
     Public Sub OptionsSavedAreReadBackAtTheNextStart()
         NewCompany()
-        Answer(Of frmOptionsForm)(Sub(f)
+        Reply(Of frmOptionsForm)(Sub(f)
                                       f.cboFSVer.EditValue = "P3D4"
                                       f.txtFSPath.Text = "C:\Sims\P3D"
                                       f.chkWideFS.Checked = True
@@ -64,13 +64,13 @@ Public Class CompanyDialogTests
         News_Add_Entry(Now, "Latest news", "latest body")
 
         Dim shown As New List(Of String)
-        Answer(Of frmNewspaper)(Sub(f)
+        Reply(Of frmNewspaper)(Sub(f)
                                     shown.Add(CStr(f.GridView1.GetFocusedRowCellValue("Headline")) & ": " & f.txtBody.Text)
                                     f.btnDelete.PerformClick()
                                     f.Close()
                                 End Sub)
         show_news()
-        Answer(Of frmNewspaper)(Sub(f)
+        Reply(Of frmNewspaper)(Sub(f)
                                     shown.Add(CStr(f.GridView1.GetFocusedRowCellValue("Headline")) & " of " & f.GridView1.RowCount)
                                     f.Close()
                                 End Sub)
@@ -85,7 +85,7 @@ Public Class CompanyDialogTests
         NewCompany()
         Ribbon(myMainForm.BarButtonItem19)
         Dim refusedStaysOpen As Boolean = False
-        Answer(Of frmChangeNameHandle)(Sub(f)
+        Reply(Of frmChangeNameHandle)(Sub(f)
                                            f.txtName.Text = "Ann Smith"
                                            f.txtHandle.Text = ""
                                            AnswerMessageBoxes(DialogResult.OK)

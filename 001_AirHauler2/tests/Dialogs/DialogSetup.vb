@@ -25,6 +25,29 @@ Public Module DialogSetup
         Application.DoEvents()
     End Sub
 
+    Private ReadOnly waiting As New List(Of Timer)
+
+    ''' <summary>
+    ''' As TestEnv.Answer: when a window of type T opens, act on it; a dialog the act leaves
+    ''' without a result is then cancelled, so a broken step fails instead of waiting. An answer
+    ''' still waiting when the test ends is dropped by CloseDialogs, so it cannot take a later
+    ''' test's window.
+    ''' </summary>
+    Public Sub Reply(Of T As Form)(act As Action(Of T))
+        Dim timer As New Timer With {.Interval = 50}
+        waiting.Add(timer)
+        AddHandler timer.Tick, Sub()
+                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                   If f Is Nothing Then Return
+                                   timer.Stop()
+                                   waiting.Remove(timer)
+                                   timer.Dispose()
+                                   act(f)
+                                   If Not f.IsDisposed AndAlso f.Modal AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
+                               End Sub
+        timer.Start()
+    End Sub
+
     ''' <summary>Runs the message loop for a while.</summary>
     Public Sub PumpFor(ms As Integer)
         Dim until = Now.AddMilliseconds(ms)
@@ -70,7 +93,7 @@ Public Module DialogSetup
 
     ''' <summary>Answers the next airport chooser: searches for icao and takes it.</summary>
     Public Sub ChooseAirport(icao As String)
-        Answer(Of frmSDAirportChooser)(Sub(f)
+        Reply(Of frmSDAirportChooser)(Sub(f)
                                            f.txtICAO.Text = icao
                                            f.btnSearch.PerformClick()
                                            f.btnOK.PerformClick()
@@ -80,6 +103,10 @@ Public Module DialogSetup
     ''' <summary>Closes every window but the main one and hides the main one again.</summary>
     Public Sub CloseDialogs()
         AnswerMessageBoxes()
+        For Each t In waiting.ToList()
+            t.Dispose()
+        Next
+        waiting.Clear()
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot myMainForm).ToList()
             f.Close()
             f.Dispose()

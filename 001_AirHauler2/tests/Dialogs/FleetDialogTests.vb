@@ -19,14 +19,14 @@ Public Class FleetDialogTests
         For r = 0 To market.GridView1.RowCount - 1
             If CInt(market.GridView1.GetRowCellValue(r, "ID")) = 2 Then market.GridView1.FocusedRowHandle = r
         Next
-        Answer(Of frmSDCompanyPrivatePurchase)(Sub(f) f.btnPersonal.PerformClick())
-        Answer(Of frmSDAircraftConfig)(Sub(f) f.btnPassenger.PerformClick())
-        Answer(Of frmSDAirportChooser)(Sub(f)
+        Reply(Of frmSDCompanyPrivatePurchase)(Sub(f) f.btnPersonal.PerformClick())
+        Reply(Of frmSDAircraftConfig)(Sub(f) f.btnPassenger.PerformClick())
+        Reply(Of frmSDAirportChooser)(Sub(f)
                                                                               f.txtICAO.Text = "KPAE"
                                            f.btnSearch.PerformClick()
                                            f.btnOK.PerformClick()
                                        End Sub)
-        Answer(Of frmFleetChangeConfig)(Sub(f)
+        Reply(Of frmFleetChangeConfig)(Sub(f)
                                                                                 f.cboClass.SelectedIndex = 1
                                             f.btnOk.PerformClick()
                                         End Sub)
@@ -61,7 +61,7 @@ Public Class FleetDialogTests
 
         Ribbon(myMainForm.btnAcceptedCargoJobs)
         Dim chosen As New List(Of Integer)
-        Answer(Of frmSDFleetChooser2)(Sub(c)
+        Reply(Of frmSDFleetChooser2)(Sub(c)
                                           For r = 0 To c.GridView1.RowCount - 1
                                               chosen.Add(CInt(c.GridView1.GetRowCellValue(r, "ID")))
                                               If chosen.Last() = loaded Then c.GridView1.FocusedRowHandle = r
@@ -69,15 +69,15 @@ Public Class FleetDialogTests
                                           c.SimpleButton1.PerformClick()
                                       End Sub)
         Dim offered As New List(Of Integer)
-        Answer(Of CargoLoading)(Sub(l)
+        Reply(Of CargoLoading)(Sub(l)
                                     l.ListBoxControl1.SelectedIndex = 0
-                                    Answer(Of frmSDQuantity)(Sub(q)
+                                    Reply(Of frmSDQuantity)(Sub(q)
                                                                  q.track1.Value = 300
                                                                  q.DialogResult = DialogResult.OK
                                                              End Sub)
                                     l.SimpleButton3.PerformClick()
                                     l.ListBoxControl2.SelectedIndex = 0
-                                    Answer(Of frmCargoTransfer)(Sub(t)
+                                    Reply(Of frmCargoTransfer)(Sub(t)
                                                                     For r = 0 To t.GridView1.RowCount - 1
                                                                         offered.Add(CInt(t.GridView1.GetRowCellValue(r, "ID")))
                                                                         If offered.Last() = other Then t.GridView1.FocusedRowHandle = r
@@ -110,7 +110,7 @@ Public Class FleetDialogTests
         Ribbon(myMainForm.btnFleet)
         SelectAircraft(myFleetFrm, id)
         Dim refusedStaysOpen As Boolean = False
-        Answer(Of frmFleetRegistry)(Sub(f)
+        Reply(Of frmFleetRegistry)(Sub(f)
                                         f.txtDesc.Text = ""
                                         AnswerMessageBoxes(DialogResult.OK)
                                         f.btnOk.PerformClick()
@@ -139,16 +139,16 @@ Public Class FleetDialogTests
         Using schedule As New frmPaxAircraft(id)
             schedule.Show()
             ChooseAirport("KBLI")
-            Answer(Of frmRouteDetails)(Sub(d)
+            Reply(Of frmRouteDetails)(Sub(d)
                                            d.txtIdent.Text = "TA77"
                                            d.spinEcon.EditValue = 123
                                            d.btnOk.PerformClick()
                                        End Sub)
             ' Its crew is left to assign later.
-            Answer(Of frmCrewing)(Sub(c) c.DialogResult = DialogResult.Cancel)
+            Reply(Of frmCrewing)(Sub(c) c.DialogResult = DialogResult.Cancel)
             AddSectorAt(schedule.SchedulerControl1, 0)
             ChooseAirport("KORS")
-            Answer(Of frmRouteDetails)(Sub(d) d.btnCancel.PerformClick())
+            Reply(Of frmRouteDetails)(Sub(d) d.btnCancel.PerformClick())
             AddSectorAt(schedule.SchedulerControl1, 2)
             schedule.Close()
         End Using
@@ -176,7 +176,7 @@ Public Class FleetDialogTests
     Public Sub TheCompanyIsRenamedWithTheNameTyped()
         NewCompany()
         Ribbon(myMainForm.btnCompanyInfo)
-        Answer(Of frmSDText)(Sub(f)
+        Reply(Of frmSDText)(Sub(f)
                                  f.TextEdit1.Text = "North Air"
                                  f.SimpleButton1.PerformClick()
                              End Sub)
@@ -195,7 +195,7 @@ Public Class FleetDialogTests
         Dim range As Double = New FleetAircraft(pax).Range
 
         Dim chosen As New List(Of Integer)
-        Answer(Of frmSDFleetChooser2)(Sub(c)
+        Reply(Of frmSDFleetChooser2)(Sub(c)
                                           For r = 0 To c.GridView1.RowCount - 1
                                               chosen.Add(CInt(c.GridView1.GetRowCellValue(r, "ID")))
                                           Next
@@ -204,7 +204,7 @@ Public Class FleetDialogTests
                                       End Sub)
         Dim listed As New List(Of String)
         Dim farthest As Integer = 0
-        Answer(Of frmSDAirportChooser)(Sub(a)
+        Reply(Of frmSDAirportChooser)(Sub(a)
                                            For r = 0 To a.GridView1.RowCount - 1
                                                listed.Add(CStr(a.GridView1.GetRowCellValue(r, "ICAO")))
                                                farthest = Math.Max(farthest, CInt(a.GridView1.GetRowCellValue(r, "Distance (NM)")))
@@ -212,12 +212,12 @@ Public Class FleetDialogTests
                                            Next
                                            a.btnOK.PerformClick()
                                        End Sub)
-        Answer(Of frmPaxAdHocSetup)(Sub(f)
+        Reply(Of frmPaxAdHocSetup)(Sub(f)
                                         f.spinEcon.EditValue = 1
                                         f.btnOk.PerformClick()
                                     End Sub)
         Dim aboard As Object = Nothing
-        Answer(Of CargoLoading)(Sub(l)
+        Reply(Of CargoLoading)(Sub(l)
                                     aboard = PlayerScalar("SELECT FleetPaxToICAO || ' ' || FleetPaxTotal FROM FleetPax WHERE FleetPaxFleetId = " & pax)
                                     l.SimpleButton5.PerformClick()
                                 End Sub)

@@ -64,6 +64,8 @@ Public Module FleetSetup
     ''' Returns the new FleetId.
     ''' </summary>
     Public Function BuyAircraft(aircraftId As Integer) As Integer
+        ' Only buying asks who pays: an answer left waiting would take a later test's dialog.
+        Answer(Of frmSDCompanyPrivatePurchase)(Sub(f) f.btnCompany.PerformClick())
         Return Marketplace(aircraftId, Sub(f) f.btnBuy.PerformClick())
     End Function
 
@@ -74,7 +76,6 @@ Public Module FleetSetup
 
     Private Function Marketplace(aircraftId As Integer, act As Action(Of frmBuyAircraft)) As Integer
         Dim before As Long = CLng(PlayerScalar("SELECT IFNULL(MAX(FleetId), 0) FROM Fleet"))
-        Answer(Of frmSDCompanyPrivatePurchase)(Sub(f) f.btnCompany.PerformClick())
         Answer(Of frmSDAircraftConfig)(Sub(f) f.btnCargo.PerformClick())
         Answer(Of frmSDChooseBase)(Sub(f) f.btnUseSelected.PerformClick())
         AnswerBoxes(Function(c) If(c = "Not Type Rated!", DialogResult.No, DialogResult.Yes))

@@ -3,7 +3,7 @@
 ''' dialogs it asks in turn (fleet chooser, cargo loading, flight plan, networked-mode set-up) to
 ''' the flight tracker, with the simulator stand-in running.
 ''' </summary>
-Public Class FlyNowTests
+Public Class FlyNowDialogTests
     Implements IDisposable
 
     Private ReadOnly simDir As String = Path.Combine(Path.GetTempPath(), "ah2sim-" & Guid.NewGuid().ToString("N"))
@@ -19,7 +19,7 @@ Public Class FlyNowTests
 
         ' The simulator runs on another machine (networked mode), its folder set in Options.
         Directory.CreateDirectory(simDir)
-        Answer(Of frmOptionsForm)(Sub(o)
+        Reply(Of frmOptionsForm)(Sub(o)
                                       o.txtFSPath.Text = simDir
                                       o.chkWideFS.Checked = True
                                       o.SimpleButton1.PerformClick()
@@ -38,35 +38,35 @@ Public Class FlyNowTests
         Next
 
         Dim offered As New List(Of Integer)
-        Answer(Of frmSDFleetChooser2)(Sub(c)
+        Reply(Of frmSDFleetChooser2)(Sub(c)
                                           For r = 0 To c.GridView1.RowCount - 1
                                               offered.Add(CInt(c.GridView1.GetRowCellValue(r, "ID")))
                                               If offered.Last() = fleetId Then c.GridView1.FocusedRowHandle = r
                                           Next
                                           c.SimpleButton1.PerformClick()
                                       End Sub)
-        Answer(Of CargoLoading)(Sub(l)
+        Reply(Of CargoLoading)(Sub(l)
                                     l.ListBoxControl1.SelectedIndex = 0
-                                    Answer(Of frmSDQuantity)(Sub(q)
+                                    Reply(Of frmSDQuantity)(Sub(q)
                                                                  q.track1.Value = 300
                                                                  q.DialogResult = DialogResult.OK
                                                              End Sub)
                                     l.SimpleButton3.PerformClick()
                                     l.SimpleButton4.PerformClick()
                                 End Sub)
-        Answer(Of frmPlanFlight)(Sub(p)
+        Reply(Of frmPlanFlight)(Sub(p)
                                      p.txtWaypoint.Text = "PAE"
                                      p.btnAdd.PerformClick()
                                      p.cboGate.SelectedIndex = 2
                                      p.btnOK.PerformClick()
                                  End Sub)
         Dim setUp As String = Nothing
-        Answer(Of NetworkModeDialog)(Sub(n)
+        Reply(Of NetworkModeDialog)(Sub(n)
                                          setUp = n.txtDep.Text & " " & n.txtArr.Text & " " & n.txtPayload.Text
                                          n.SimpleButton1.PerformClick()
                                      End Sub)
         Dim tracked As String = Nothing
-        Answer(Of frmFlightTrackerSimConnect)(Sub(t)
+        Reply(Of frmFlightTrackerSimConnect)(Sub(t)
                                                   ' It connects to the simulator on its connect timer.
                                                   Dim until = Now.AddSeconds(10)
                                                   Do While t.lblMon.Text <> "Connected!" AndAlso Now < until
