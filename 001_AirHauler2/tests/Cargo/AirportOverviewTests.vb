@@ -1,12 +1,11 @@
-Imports System.Reflection
-
 Public Class AirportOverviewTests
-    Inherits CargoScreenTest
+    Inherits WindowTest
 
-    ' The Overview Map opens on the company's base; clicking another airport on the map chooses
-    ' it, and its job list, the job's details and its path on the map follow the focused job.
-    ' Accept Job (after a yes) puts the job in progress with its goods at its departure airport,
-    ' and the Accepted Jobs screen then lists it.
+    ' The Overview Map opens on the company's base; Draw Airports adds the static data's airports
+    ' in view around it, and clicking an airport on the map chooses it, with its name, its job
+    ' list, the job's details and its path on the map following the focused job. Accept Job
+    ' (after a yes) puts the job in progress with its goods at its departure airport, and the
+    ' Accepted Jobs screen then lists it.
     <Fact>
     Public Sub AnAirportChosenOnTheMapListsItsJobsAndOneAcceptedThereMovesToTheAcceptedJobs()
         CargoCompany()
@@ -14,6 +13,12 @@ Public Class AirportOverviewTests
         Dim job As New CargoJob(jobId)
         Dim overview = OpenFromRibbon(Of frmAirportOverview)(myMainForm.btnOverview)
         Assert.Equal("KAWO", overview.lblICAO.Text)
+
+        overview.chkDrawAirports.Checked = True
+        Assert.Contains("@KPAE", overview.myMap.Overlays(0).Markers.Select(Function(m) CStr(m.Tag)))
+        ClickAirportMarker(overview.myMap, "KPAE")
+        Assert.Equal("KPAE", overview.lblICAO.Text)
+        Assert.StartsWith("KPAE, Snohomish County", overview.lblAirportText.Text)
 
         ClickAirportMarker(overview.myMap, job.ToICAO)
         Assert.Equal(job.ToICAO, overview.lblICAO.Text)
@@ -45,7 +50,7 @@ Public Class AirportOverviewTests
         Dim at = map.FromLatLngToLocal(marker.Position)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, CInt(at.X), CInt(at.Y), 0)
         For Each name In {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(map, {e})
+            GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(map, {e})
         Next
         Application.DoEvents()
     End Sub

@@ -1,5 +1,5 @@
 Public Class CargoLoadingTests
-    Inherits CargoScreenTest
+    Inherits WindowTest
 
     ' CargoLoading as the Accepted Jobs screen's Load Cargo opens it (the fly-now path opens it
     ' with the same arguments): at the base the job's goods go from the airport onto the chosen
@@ -10,7 +10,7 @@ Public Class CargoLoadingTests
     Public Sub AJobsCargoGoesAboardAtItsBaseAndIsDeliveredAtItsDestination()
         Dim fleetId As Integer = CargoCompany()
         Dim jobId As Integer = LightestJobFrom("KAWO")
-        AcceptCargoJob(jobId)
+        AcceptJob(jobId)
         Dim job As New CargoJob(jobId)
         Dim fuelBefore As Double = New FleetAircraft(fleetId).FuelCurrentLBS
         Dim cashBefore As Double = Company_get_cash()
@@ -59,7 +59,7 @@ Public Class CargoLoadingTests
     Public Sub APartLoadLeavesTheRestAtTheAirportAndDeliversOnlyPartOfTheJob()
         Dim fleetId As Integer = CargoCompany()
         Dim jobId As Integer = LightestJobFrom("KAWO")
-        AcceptCargoJob(jobId)
+        AcceptJob(jobId)
         Dim job As New CargoJob(jobId)
         Dim part As Integer = CInt(job.WeightLBS) \ 2
         Dim cashBefore As Double = Company_get_cash()

@@ -1,10 +1,12 @@
 Public Class ChooseCompanyTests
     ' The chooser (frmChooseCompany) is the start's first window. New Company runs the
     ' start-company wizard on a new save in Company\ and opens it as a new game; the chooser then
-    ' lists that save by its company's name, and choosing it there names the save set_up_data opens.
+    ' lists that save by its company's name, and choosing it there names the save set_up_data
+    ' opens: the company incorporated, its first base opened, both paid from the player's cash.
     <Fact>
     Public Sub ANewCompanyIsMadeInTheChooserThenListedAndLoaded()
         NewSave()
+        Dim cash As Double = player_getCash()
         Dim folder As String = BinDir & "Company"
         Directory.CreateDirectory(folder)
         Dim before As String() = Directory.GetFiles(folder)
@@ -45,6 +47,7 @@ Public Class ChooseCompanyTests
             myMainForm.set_up_data()
             Assert.Equal("Chooser Air", PlayerScalar("SELECT CompanyName FROM Company WHERE CompanyId = 1"))
             Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM Base WHERE BaseICAO = 'KAWO'"))
+            Assert.True(player_getCash() < cash - 50000)
         Finally
             AnswerMessageBoxes()
             Devart.Data.SQLite.SQLiteConnection.ClearAllPools(True)

@@ -24,19 +24,6 @@ Public Module ClassSetup
         Return CInt(PlayerScalar("SELECT IFNULL(MAX(FactoryId), 0) FROM Factory"))
     End Function
 
-    ''' <summary>Runs a statement on the open company save (for time that has to pass).</summary>
-    Public Sub PlayerExecute(sql As String, ParamArray values() As Object)
-        Using con As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
-            con.Open()
-            Using cmd As New Devart.Data.SQLite.SQLiteCommand(sql, con)
-                For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i.ToString, values(i))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>The rows of a query on the open static data.</summary>
     Public Function StaticRows(sql As String) As DataRowCollection
         Dim table As New DataTable

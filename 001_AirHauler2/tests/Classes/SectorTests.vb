@@ -6,7 +6,7 @@ Public Class SectorTests
     Public Sub APassedCrewedSectorIsFlownByTheDaysProcessing()
         NewCompany("Test Air", "KAWO")
         ' A Beaver in passenger seating, as the purchase screen adds it (paid for there).
-        Dim fleetId As Integer = New Aircraft(3).Add_to_Fleet("KAWO", 0, Now.ToUniversalTime, 2, 0, False, False)
+        Dim fleetId As Integer = AddAircraft("KAWO", 3, 2)
 
         ' The sector departs at 10:00 two days ago, on its weekday of the timetable (Monday 1).
         Dim flown As Date = Now.ToUniversalTime.Date.AddDays(-2)

@@ -27,22 +27,21 @@ Public Class StartUpDataTests
     <Fact>
     Public Sub TheStartUpSequenceRunsOnANewCompany()
         NewCompany()
-        Dim service As Process = StartOnlineService()
-        AnswerMessageBoxes(DialogResult.OK)
-        Try
-            myMainForm.go_Load()
+        Using New OnlineServiceStandIn()
+            AnswerMessageBoxes(DialogResult.OK)
+            Try
+                myMainForm.go_Load()
 
-            Assert.True(CLng(PlayerScalar("SELECT COUNT(*) FROM Crew")) > 0)
-            Assert.StartsWith("Company Cash: ", myMainForm.BarStaticItem1.Caption)
-            Assert.True(myMainForm.AI_Thinker.Enabled)
-            Assert.Same(myMainForm, myOffice.MdiParent)
-        Finally
-            AnswerMessageBoxes()
-            ' Disposing the main form stops its timers and closes the office with it; the next
-            ' set-up makes a new one.
-            myMainForm.Dispose()
-            service.Kill()
-            service.Dispose()
-        End Try
+                Assert.True(CLng(PlayerScalar("SELECT COUNT(*) FROM Crew")) > 0)
+                Assert.StartsWith("Company Cash: ", myMainForm.BarStaticItem1.Caption)
+                Assert.True(myMainForm.AI_Thinker.Enabled)
+                Assert.Same(myMainForm, myOffice.MdiParent)
+            Finally
+                AnswerMessageBoxes()
+                ' Disposing the main form stops its timers and closes the office with it; the next
+                ' set-up makes a new one.
+                myMainForm.Dispose()
+            End Try
+        End Using
     End Sub
 End Class

@@ -3,7 +3,7 @@
 ''' handle), through the screens that open them.
 ''' </summary>
 Public Class CompanyDialogTests
-    Implements IDisposable
+    Inherits WindowTest
 
     ' The ledger's ATM, company to personal: no more than the company holds moves, and both
     ' ledgers book it.
@@ -14,9 +14,9 @@ Public Class CompanyDialogTests
         Dim company As Double = Company_get_cash()
         Dim personal As Double = player_getCash()
 
-        Ribbon(myMainForm.btnLedger)
-        Reply(Of frmATMDialog)(Sub(f) f.btnToPersonal.PerformClick())
-        Reply(Of frmTransferCompanyCash)(Sub(f)
+        ClickRibbon(myMainForm.btnLedger)
+        Answer(Of frmATMDialog)(Sub(f) f.btnToPersonal.PerformClick())
+        Answer(Of frmTransferCompanyCash)(Sub(f)
                                               f.CalcEdit1.Value = CDec(company + 5000)
                                               AnswerMessageBoxes(DialogResult.OK)
                                               f.SimpleButton1.PerformClick()
@@ -34,7 +34,7 @@ Public Class CompanyDialogTests
     <Fact>
     Public Sub OptionsSavedAreReadBackAtTheNextStart()
         NewCompany()
-        Reply(Of frmOptionsForm)(Sub(f)
+        Answer(Of frmOptionsForm)(Sub(f)
                                       f.cboFSVer.EditValue = "P3D4"
                                       f.txtFSPath.Text = "C:\Sims\P3D"
                                       f.chkWideFS.Checked = True
@@ -64,13 +64,13 @@ Public Class CompanyDialogTests
         News_Add_Entry(Now, "Latest news", "latest body")
 
         Dim shown As New List(Of String)
-        Reply(Of frmNewspaper)(Sub(f)
+        Answer(Of frmNewspaper)(Sub(f)
                                     shown.Add(CStr(f.GridView1.GetFocusedRowCellValue("Headline")) & ": " & f.txtBody.Text)
                                     f.btnDelete.PerformClick()
                                     f.Close()
                                 End Sub)
         show_news()
-        Reply(Of frmNewspaper)(Sub(f)
+        Answer(Of frmNewspaper)(Sub(f)
                                     shown.Add(CStr(f.GridView1.GetFocusedRowCellValue("Headline")) & " of " & f.GridView1.RowCount)
                                     f.Close()
                                 End Sub)
@@ -83,9 +83,9 @@ Public Class CompanyDialogTests
     <Fact>
     Public Sub TheNameAndHandleChangedAreThePlayersAndTheHandleNamesTheirPilot()
         NewCompany()
-        Ribbon(myMainForm.BarButtonItem19)
+        ClickRibbon(myMainForm.BarButtonItem19)
         Dim refusedStaysOpen As Boolean = False
-        Reply(Of frmChangeNameHandle)(Sub(f)
+        Answer(Of frmChangeNameHandle)(Sub(f)
                                            f.txtName.Text = "Ann Smith"
                                            f.txtHandle.Text = ""
                                            AnswerMessageBoxes(DialogResult.OK)
@@ -100,9 +100,5 @@ Public Class CompanyDialogTests
         Assert.True(refusedStaysOpen)
         Dim p As New Player
         Assert.Equal({"Ann Smith", "annie", "annie"}, {p.Name, p.Handle, New Pilot(1).Name})
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseDialogs()
     End Sub
 End Class

@@ -2,7 +2,7 @@
 ''' Issue 20: the dialogs the fleet and passenger screens ask through, as those screens use them.
 ''' </summary>
 Public Class FleetDialogTests
-    Implements IDisposable
+    Inherits WindowTest
 
     ' The marketplace asks who pays, how the aircraft is configured, where a personal aircraft is
     ' delivered and, for passengers, its seating: the new fleet row has what was chosen.
@@ -14,27 +14,23 @@ Public Class FleetDialogTests
         Dim price As Double = aircraft_get_price_new(2)
         Dim personal As Double = player_getCash()
 
-        Ribbon(myMainForm.btnBuyAircraft)
+        ClickRibbon(myMainForm.btnBuyAircraft)
         Dim market = myBuyAircraft
         For r = 0 To market.GridView1.RowCount - 1
             If CInt(market.GridView1.GetRowCellValue(r, "ID")) = 2 Then market.GridView1.FocusedRowHandle = r
         Next
-        Reply(Of frmSDCompanyPrivatePurchase)(Sub(f) f.btnPersonal.PerformClick())
-        Reply(Of frmSDAircraftConfig)(Sub(f) f.btnPassenger.PerformClick())
-        Reply(Of frmSDAirportChooser)(Sub(f)
-                                                                              f.txtICAO.Text = "KPAE"
-                                           f.btnSearch.PerformClick()
-                                           f.btnOK.PerformClick()
-                                       End Sub)
-        Reply(Of frmFleetChangeConfig)(Sub(f)
-                                                                                f.cboClass.SelectedIndex = 1
+        Answer(Of frmSDCompanyPrivatePurchase)(Sub(f) f.btnPersonal.PerformClick())
+        Answer(Of frmSDAircraftConfig)(Sub(f) f.btnPassenger.PerformClick())
+        ChooseAirport("KPAE")
+        Answer(Of frmFleetChangeConfig)(Sub(f)
+                                            f.cboClass.SelectedIndex = 1
                                             f.btnOk.PerformClick()
                                         End Sub)
         ' The type-rating test offered at the end is declined.
-        AnswerBoxes(Function(c) If(c = "Not Type Rated!", DialogResult.No, DialogResult.Yes))
+        AnswerMessageBoxes(Function(c) If(c = "Not Type Rated!", DialogResult.No, DialogResult.Yes))
         Dim before = CLng(PlayerScalar("SELECT IFNULL(MAX(FleetId), 0) FROM Fleet"))
         market.btnBuy.PerformClick()
-        StopAnswering()
+        AnswerMessageBoxes()
 
         Dim id = CLng(PlayerScalar("SELECT MAX(FleetId) FROM Fleet"))
         Assert.True(id > before)
@@ -53,31 +49,43 @@ Public Class FleetDialogTests
     <Fact>
     Public Sub CargoLoadedInAChosenAircraftIsTransferredToAnotherAircraftThere()
         NewCompany()
-        Dim loaded = RatedAircraft("KAWO")
-        Dim other = New Aircraft(2).Add_to_Fleet("KAWO", 0, Now, 1, 0, True, False)
-        Dim va = New Aircraft(2).Add_to_Fleet("KAWO", 0, Now, 1, 0, False, True)
-        Dim away = New Aircraft(2).Add_to_Fleet("KPAE", 0, Now, 1, 0, False, False)
-        Dim jobId = AcceptJobFrom("KAWO")
+        Dim loaded = AddAircraft("KAWO", rated:=True)
+        Dim other = AddAircraft("KAWO", 2, personal:=True)
+        Dim va = AddAircraft("KAWO", 2, va:=True)
+        Dim away = AddAircraft("KPAE", 2)
+        ' A generated job of 300 lbs or more out of KAWO, accepted on the Available Jobs screen (job
+        ' sizes are drawn at random: the generation runs again until one is big enough).
+        For attempt = 1 To 5
+            Assert.True(NEW_Generate_Jobs())
+            If CLng(PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobInProgress = 0 AND JobFromICAO = 'KAWO' AND JobWeightLbs >= 300")) > 0 Then Exit For
+        Next
+        ClickRibbon(myMainForm.btnCargoJobs)
+        Dim avail = myAvailCargoJobs
+        For r = 0 To avail.GridView1.RowCount - 1
+            If CStr(avail.GridView1.GetRowCellValue(r, "From ICAO")) = "KAWO" AndAlso CDbl(avail.GridView1.GetRowCellValue(r, "Quantity")) >= 300 Then
+                avail.GridView1.FocusedRowHandle = r
+                Exit For
+            End If
+        Next
+        Dim jobId As Integer = avail.get_job_id()
+        AnswerMessageBoxes(DialogResult.Yes)
+        avail.btnAccept.PerformClick()
+        AnswerMessageBoxes()
+        Assert.Equal("KAWO", CargoJob_get_StartICAO(jobId))
 
-        Ribbon(myMainForm.btnAcceptedCargoJobs)
+        ClickRibbon(myMainForm.btnAcceptedCargoJobs)
         Dim chosen As New List(Of Integer)
-        Reply(Of frmSDFleetChooser2)(Sub(c)
-                                          For r = 0 To c.GridView1.RowCount - 1
-                                              chosen.Add(CInt(c.GridView1.GetRowCellValue(r, "ID")))
-                                              If chosen.Last() = loaded Then c.GridView1.FocusedRowHandle = r
-                                          Next
-                                          c.SimpleButton1.PerformClick()
-                                      End Sub)
+        ChooseFleetAircraft(loaded, chosen)
         Dim offered As New List(Of Integer)
-        Reply(Of CargoLoading)(Sub(l)
+        Answer(Of CargoLoading)(Sub(l)
                                     l.ListBoxControl1.SelectedIndex = 0
-                                    Reply(Of frmSDQuantity)(Sub(q)
+                                    Answer(Of frmSDQuantity)(Sub(q)
                                                                  q.track1.Value = 300
                                                                  q.DialogResult = DialogResult.OK
                                                              End Sub)
                                     l.SimpleButton3.PerformClick()
                                     l.ListBoxControl2.SelectedIndex = 0
-                                    Reply(Of frmCargoTransfer)(Sub(t)
+                                    Answer(Of frmCargoTransfer)(Sub(t)
                                                                     For r = 0 To t.GridView1.RowCount - 1
                                                                         offered.Add(CInt(t.GridView1.GetRowCellValue(r, "ID")))
                                                                         If offered.Last() = other Then t.GridView1.FocusedRowHandle = r
@@ -102,15 +110,15 @@ Public Class FleetDialogTests
     <Fact>
     Public Sub TheRegistryDialogRenamesTheAircraftAndItsSectors()
         NewCompany()
-        Dim id = New Aircraft(2).Add_to_Fleet("KAWO", 0, Now, 2, 0, False, False)
+        Dim id = AddAircraft("KAWO", 2, 2)
         Dim sector As New clsSector With {.FromICAO = "KAWO", .ToICAO = "KBLI", .FleetId = id, .FleetDesc = New FleetAircraft(id).Desc,
             .DepartDay = 1, .DepartMins = 600, .ArrivalMins = 640, .FlightTime = 40, .LastProcessed = Now}
         sector.Save()
 
-        Ribbon(myMainForm.btnFleet)
+        ClickRibbon(myMainForm.btnFleet)
         SelectAircraft(myFleetFrm, id)
         Dim refusedStaysOpen As Boolean = False
-        Reply(Of frmFleetRegistry)(Sub(f)
+        Answer(Of frmFleetRegistry)(Sub(f)
                                         f.txtDesc.Text = ""
                                         AnswerMessageBoxes(DialogResult.OK)
                                         f.btnOk.PerformClick()
@@ -128,55 +136,12 @@ Public Class FleetDialogTests
         Assert.Equal("Blue Maule", New clsSector(sector.ID).FleetDesc)
     End Sub
 
-    ' A sector added on an aircraft's schedule (the scheduler's Add Sector) goes to the airport
-    ' chosen and takes the flight number and fares set in its details; cancelling the details
-    ' drops the sector again.
-    <Fact>
-    Public Sub ANewSectorTakesTheDetailsSetAndIsDroppedWhenTheyAreCancelled()
-        NewCompany()
-        Dim id = New Aircraft(2).Add_to_Fleet("KAWO", 0, Now, 2, 0, False, False)
-        AnswerMessageBoxes(DialogResult.OK)
-        Using schedule As New frmPaxAircraft(id)
-            schedule.Show()
-            ChooseAirport("KBLI")
-            Reply(Of frmRouteDetails)(Sub(d)
-                                           d.txtIdent.Text = "TA77"
-                                           d.spinEcon.EditValue = 123
-                                           d.btnOk.PerformClick()
-                                       End Sub)
-            ' Its crew is left to assign later.
-            Reply(Of frmCrewing)(Sub(c) c.DialogResult = DialogResult.Cancel)
-            AddSectorAt(schedule.SchedulerControl1, 0)
-            ChooseAirport("KORS")
-            Reply(Of frmRouteDetails)(Sub(d) d.btnCancel.PerformClick())
-            AddSectorAt(schedule.SchedulerControl1, 2)
-            schedule.Close()
-        End Using
-        AnswerMessageBoxes()
-
-        Assert.Equal(1L, CLng(PlayerScalar("SELECT COUNT(*) FROM Sector WHERE SectorFleetId = " & id)))
-        Dim sector As New clsSector(CInt(PlayerScalar("SELECT SectorId FROM Sector WHERE SectorFleetId = " & id)))
-        Assert.Equal({"KAWO", "KBLI", "TA77"}, {sector.FromICAO, sector.ToICAO, sector.Ident})
-        Assert.Equal(123.0, sector.PriceEcon)
-    End Sub
-
-    ' A right click on the schedule's first slot of a day, then its menu's Add Sector.
-    Private Sub AddSectorAt(schedule As DevExpress.XtraScheduler.SchedulerControl, day As Integer)
-        Const flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-        Dim dayWidth As Integer = (schedule.Width - 46) \ Math.Max(1, schedule.Views.DayView.DayCount)
-        GetType(Control).GetMethod("OnMouseDown", flags).Invoke(schedule, {New MouseEventArgs(MouseButtons.Right, 1, 46 + day * dayWidth + dayWidth \ 2, 22, 0)})
-        Dim menu = CType(GetType(DevExpress.XtraScheduler.SchedulerControl).GetField("popupMenu", flags).GetValue(schedule), ContextMenuStrip)
-        Dim item = menu.Items.Cast(Of ToolStripItem)().Single(Function(x) x.Text = "Add Sector")
-        menu.Close()
-        item.PerformClick()
-    End Sub
-
     ' Company Info's Change Name asks for the new name with the one-line text dialog.
     <Fact>
     Public Sub TheCompanyIsRenamedWithTheNameTyped()
         NewCompany()
-        Ribbon(myMainForm.btnCompanyInfo)
-        Reply(Of frmSDText)(Sub(f)
+        ClickRibbon(myMainForm.btnCompanyInfo)
+        Answer(Of frmSDText)(Sub(f)
                                  f.TextEdit1.Text = "North Air"
                                  f.SimpleButton1.PerformClick()
                              End Sub)
@@ -189,22 +154,16 @@ Public Class FleetDialogTests
     <Fact>
     Public Sub AnAdHocFlightSellsItsSeatsForTheAircraftAndDestinationChosen()
         NewCompany()
-        Dim pax = RatedAircraft("KAWO", 2, 2)
-        Dim cargo = RatedAircraft("KAWO", 2, 1)
-        Dim unrated = New Aircraft(3).Add_to_Fleet("KAWO", 0, Now, 2, 0, False, False)
+        Dim pax = AddAircraft("KAWO", 2, 2, rated:=True)
+        Dim cargo = AddAircraft("KAWO", 2, 1, rated:=True)
+        Dim unrated = AddAircraft("KAWO", 3, 2)
         Dim range As Double = New FleetAircraft(pax).Range
 
         Dim chosen As New List(Of Integer)
-        Reply(Of frmSDFleetChooser2)(Sub(c)
-                                          For r = 0 To c.GridView1.RowCount - 1
-                                              chosen.Add(CInt(c.GridView1.GetRowCellValue(r, "ID")))
-                                          Next
-                                          c.GridView1.FocusedRowHandle = 0
-                                          c.SimpleButton1.PerformClick()
-                                      End Sub)
+        ChooseFleetAircraft(pax, chosen)
         Dim listed As New List(Of String)
         Dim farthest As Integer = 0
-        Reply(Of frmSDAirportChooser)(Sub(a)
+        Answer(Of frmSDAirportChooser)(Sub(a)
                                            For r = 0 To a.GridView1.RowCount - 1
                                                listed.Add(CStr(a.GridView1.GetRowCellValue(r, "ICAO")))
                                                farthest = Math.Max(farthest, CInt(a.GridView1.GetRowCellValue(r, "Distance (NM)")))
@@ -212,17 +171,17 @@ Public Class FleetDialogTests
                                            Next
                                            a.btnOK.PerformClick()
                                        End Sub)
-        Reply(Of frmPaxAdHocSetup)(Sub(f)
+        Answer(Of frmPaxAdHocSetup)(Sub(f)
                                         f.spinEcon.EditValue = 1
                                         f.btnOk.PerformClick()
                                     End Sub)
         Dim aboard As Object = Nothing
-        Reply(Of CargoLoading)(Sub(l)
+        Answer(Of CargoLoading)(Sub(l)
                                     aboard = PlayerScalar("SELECT FleetPaxToICAO || ' ' || FleetPaxTotal FROM FleetPax WHERE FleetPaxFleetId = " & pax)
                                     l.SimpleButton5.PerformClick()
                                 End Sub)
         AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
-        Ribbon(myMainForm.btnPaxAdHoc)
+        ClickRibbon(myMainForm.btnPaxAdHoc)
         AnswerMessageBoxes()
 
         Assert.Equal({pax}, chosen.ToArray())
@@ -231,9 +190,5 @@ Public Class FleetDialogTests
         Assert.True(farthest <= range)
         Assert.True(myAdHocJob.TotalPax > 0)
         Assert.Equal("KPDX " & myAdHocJob.TotalPax, aboard)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseDialogs()
     End Sub
 End Class

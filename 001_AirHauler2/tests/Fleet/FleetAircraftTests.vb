@@ -76,11 +76,11 @@ Public Class FleetAircraftTests
                                                x.trackFuel.Value = 30
                                                x.SimpleButton1.PerformClick()
                                            End Sub)
-            AnswerBoxesYes()
+            AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
             Using d As New frmFleetOffloadFuel(id, "KAWO")
                 Assert.Equal(DialogResult.OK, d.ShowDialog())
             End Using
-            StopAnswering()
+            AnswerMessageBoxes()
             Dim ac As New FleetAircraft(id)
             Assert.Equal(onBoard - 30, ac.FuelCurrentLBS)
             ' The gallons as stored (the column is declared whole, so a read would round them down).

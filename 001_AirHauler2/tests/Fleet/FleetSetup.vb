@@ -1,55 +1,9 @@
 ''' <summary>
 ''' Set-up for the fleet tests: aircraft come into the company fleet through the marketplace
-''' window (frmBuyAircraft), as the player buys or leases them; message boxes are answered by
-''' their caption and the captions seen are kept.
+''' window (frmBuyAircraft), as the player buys or leases them; the Fleet screen is opened from
+''' the main window's ribbon.
 ''' </summary>
 Public Module FleetSetup
-    ''' <summary>Captions of the message boxes answered since the last AnswerBoxes.</summary>
-    Public ReadOnly BoxesSeen As New List(Of String)
-    Private boxTimer As Timer
-
-    ''' <summary>
-    ''' Answers every message box with answer(caption), or OK where the box has no such button,
-    ''' until StopAnswering.
-    ''' </summary>
-    Public Sub AnswerBoxes(answer As Func(Of String, DialogResult))
-        StopAnswering()
-        BoxesSeen.Clear()
-        boxTimer = New Timer With {.Interval = 50}
-        AddHandler boxTimer.Tick, Sub()
-                                      For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                          If f.Visible AndAlso f.GetType().Name = "MessageBoxForm" Then
-                                              BoxesSeen.Add(f.Text)
-                                              Dim want As DialogResult = answer(f.Text)
-                                              Dim buttons = Buttons_of(f)
-                                              Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = want OrElse x.Text.Replace("&", "") = want.ToString()),
-                                                         buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK OrElse x.Text.Replace("&", "") = "OK"))
-                                              If b IsNot Nothing Then b.PerformClick() Else f.Close()
-                                          End If
-                                      Next
-                                  End Sub
-        boxTimer.Start()
-    End Sub
-
-    ''' <summary>Yes to every question, OK to every notice.</summary>
-    Public Sub AnswerBoxesYes()
-        AnswerBoxes(Function(c) DialogResult.Yes)
-    End Sub
-
-    Public Sub StopAnswering()
-        If boxTimer IsNot Nothing Then boxTimer.Dispose()
-        boxTimer = Nothing
-    End Sub
-
-    Private Function Buttons_of(c As Control) As List(Of Button)
-        Dim found As New List(Of Button)
-        For Each x As Control In c.Controls
-            If TypeOf x Is Button Then found.Add(DirectCast(x, Button))
-            found.AddRange(Buttons_of(x))
-        Next
-        Return found
-    End Function
-
     ''' <summary>
     ''' A new company (TestEnv.NewCompany, first base KAWO) with cash enough for its aircraft.
     ''' </summary>
@@ -78,7 +32,7 @@ Public Module FleetSetup
         Dim before As Long = CLng(PlayerScalar("SELECT IFNULL(MAX(FleetId), 0) FROM Fleet"))
         Answer(Of frmSDAircraftConfig)(Sub(f) f.btnCargo.PerformClick())
         Answer(Of frmSDChooseBase)(Sub(f) f.btnUseSelected.PerformClick())
-        AnswerBoxes(Function(c) If(c = "Not Type Rated!", DialogResult.No, DialogResult.Yes))
+        AnswerMessageBoxes(Function(c) If(c = "Not Type Rated!", DialogResult.No, DialogResult.Yes))
         Using f As New frmBuyAircraft(False)
             f.Show()
             For x As Integer = 0 To f.GridView1.RowCount - 1
@@ -87,7 +41,7 @@ Public Module FleetSetup
             act(f)
             f.Close()
         End Using
-        StopAnswering()
+        AnswerMessageBoxes()
         Dim id As Long = CLng(PlayerScalar("SELECT IFNULL(MAX(FleetId), 0) FROM Fleet"))
         Assert.True(id > before, "the marketplace added no aircraft")
         Return CInt(id)
@@ -113,40 +67,12 @@ Public Module FleetSetup
         Return myPilot.ID
     End Function
 
-    ''' <summary>
-    ''' The Fleet screen as the main window's ribbon opens it (Company ▸ Fleet, mnu_do_fleet). The
-    ''' main window stays hidden behind the licence check, which keeps its MDI children from
-    ''' showing, so the screen is taken out of it and shown on its own (its Load runs then). The
-    ''' caller closes it.
-    ''' </summary>
+    ''' <summary>The Fleet screen as the main window's ribbon opens it (Company ▸ Fleet, mnu_do_fleet), once it has drawn.</summary>
     Public Function OpenFleetScreen() As Fleet
-        ClickItem(myMainForm.btnFleet)
-        Dim f As Fleet = myMainForm.MdiChildren.OfType(Of Fleet)().Single()
-        f.MdiParent = Nothing
-        ' Mono's MDI manager leaves its handlers on the form it lets go; they would still look for
-        ' the parent.
-        Const flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-        Dim events = DirectCast(GetType(ComponentModel.Component).GetProperty("Events", flags).GetValue(f), ComponentModel.EventHandlerList)
-        For Each key In GetType(Control).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).Where(Function(x) x.Name.EndsWith("Event")).Select(Function(x) x.GetValue(Nothing))
-            Dim d = events(key)
-            If d Is Nothing Then Continue For
-            For Each h In d.GetInvocationList().Where(Function(x) x.Target IsNot Nothing AndAlso x.Target.GetType().Name = "MdiWindowManager")
-                events.RemoveHandler(key, h)
-            Next
-        Next
-        f.Show()
+        Dim f = OpenFromRibbon(Of Fleet)(myMainForm.btnFleet)
         Pump(200)
         Return f
     End Function
-
-    ''' <summary>Runs the message loop for a while.</summary>
-    Public Sub Pump(ms As Integer)
-        Dim until = Now.AddMilliseconds(ms)
-        Do While Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
 
     ''' <summary>Focuses the Fleet grid's row of an aircraft, as a click on it does.</summary>
     Public Sub SelectAircraft(f As Fleet, fleetId As Integer)

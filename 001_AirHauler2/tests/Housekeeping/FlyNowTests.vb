@@ -1,11 +1,15 @@
 ''' <summary>
-''' A cargo job flown by the player (Accepted Jobs ▸ Fly Now, do_fly_now): the aircraft is chosen
-''' and loaded, the flight planned, and the FSX/P3D tracker follows the simulator (the SimConnect
-''' stand-in, driven through its state file) from the ramp to the landing, where the cargo is
-''' unloaded and the flight finished.
+''' A cargo job flown by the player from Fly Now on the Accepted Jobs screen (do_fly_now), with the
+''' simulator on another machine (networked mode): the dialogs it asks in turn (fleet chooser,
+''' cargo loading, flight plan, networked-mode set-up), then the FSX/P3D tracker following the
+''' simulator (the SimConnect stand-in, driven through its state file) from the ramp to the
+''' landing, where the cargo is unloaded, the job paid and the flight finished.
 ''' </summary>
 Public Class FlyNowTests
-    Private stateFile As String
+    Inherits WindowTest
+
+    Private ReadOnly simDir As String = Path.Combine(Path.GetTempPath(), "ah2-fs-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly stateFile As String = Path.Combine(simDir, "sim.txt")
     Private aircraftTitle As String
 
     ' Writes the simulator's state: the user aircraft at lat/lon with the given variables.
@@ -29,101 +33,119 @@ Public Class FlyNowTests
     End Function
 
     <Fact>
-    Public Sub ACargoJobIsFlownFromTheRampToItsDestinationAndPaid()
+    Public Sub ACargoJobIsFlownThroughTheDialogsAndTheTrackerToItsDestinationAndPaid()
         NewCompany()
-        Dim fleetId As Integer = HkBuyAircraft("KAWO")
-        aircraftTitle = New FleetAircraft(fleetId).FlightSimAircraft
-        Call New Pilot(1).Add_Type_Rating(New FleetAircraft(fleetId).FlightSimType, Now.AddDays(-1))
-        Dim jobId As Integer = HkNewJob(fleetId, "KPAE")
-        HkAcceptJob(jobId)
-        Dim fee As Double = New CargoJob(jobId).Fee
+        Dim fleetId As Integer = AddAircraft("KAWO", rated:=True)
+        ' It has stood at KAWO before (a last position), so no gate is drawn for it at random.
+        Dim parked As New FleetAircraft(fleetId) With {.Lat = 48.1607, .Lon = -122.159}
+        parked.Save()
+        aircraftTitle = parked.FlightSimAircraft
+        Dim unrated As Integer = AddAircraft("KAWO", 2)
+        Dim jobId As Integer = NewJobOffer(fleetId, "KPAE")
+        AcceptJob(jobId)
+        Dim job As New CargoJob(jobId)
         Dim cash As Double = Company_get_cash()
-        ' The simulator runs on another machine, its folder shared here: the program writes the
-        ' flight files there and shows what to set up in the simulator.
-        Dim simDir As String = Path.Combine(Path.GetTempPath(), "ah2-fs-" & Guid.NewGuid().ToString("N"))
+
+        ' The simulator runs on another machine, its folder shared here and set in Options: the
+        ' program writes the flight files there and shows what to set up in the simulator.
         Directory.CreateDirectory(simDir)
-        myFSPath = simDir & "/"
-        Env_Save_Value("FSPath", myFSPath)
-        Env_Save_Value("WideFS", "", True)
-        isWideFS = True
-        stateFile = Path.Combine(Path.GetTempPath(), "ah2-sim-" & Guid.NewGuid().ToString("N") & ".txt")
+        Answer(Of frmOptionsForm)(Sub(o)
+                                      o.txtFSPath.Text = simDir
+                                      o.chkWideFS.Checked = True
+                                      o.SimpleButton1.PerformClick()
+                                  End Sub)
+        myMainForm.mnu_do_options_options()
         Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
         Dim kawo As New Airport("KAWO")
         Dim kpae As New Airport("KPAE")
         Sim(kawo.Lat, kawo.Lon, "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
-        Try
-            ' The chooser lists the fleet, and the loading window the job's cargo waiting here,
-            ' once they have loaded.
-            HkAnswerWhen(Of frmSDFleetChooser2)(Function(f) f.GridView1.RowCount > 0,
-                                                Sub(f)
-                                                    For i As Integer = 0 To f.GridView1.RowCount - 1
-                                                        If CInt(f.GridView1.GetDataRow(i)("ID")) = fleetId Then f.GridView1.FocusedRowHandle = i
-                                                    Next
-                                                    f.SimpleButton1.PerformClick()
-                                                End Sub)
-            HkAnswerWhen(Of CargoLoading)(Function(f) f.ListBoxControl1.Items.Count > 0,
-                                          Sub(f)
-                                              f.ListBoxControl1.SelectedIndex = 0
-                                              f.SimpleButton1.PerformClick()
-                                              f.SimpleButton4.PerformClick()
-                                          End Sub)
-            Answer(Of frmPlanFlight)(Sub(f) f.btnOK.PerformClick())
-            Answer(Of NetworkModeDialog)(Sub(f) f.SimpleButton1.PerformClick())
-            AnswerMessageBoxes(DialogResult.OK, DialogResult.Yes)
-            Answer(Of frmFlightTrackerSimConnect)(Sub(t) Fly(t, kawo, kpae))
 
-            Assert.True(CBool(do_fly_now(jobId)))
-        Finally
-            AnswerMessageBoxes()
-            Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", Nothing)
-            File.Delete(stateFile)
-            Directory.Delete(simDir, True)
-        End Try
+        Dim jobs = OpenFromRibbon(Of frmAcceptedCargoJobs)(myMainForm.btnAcceptedCargoJobs)
+        For r = 0 To jobs.GridView1.RowCount - 1
+            If CInt(jobs.GridView1.GetRowCellValue(r, "JobId")) = jobId Then jobs.GridView1.FocusedRowHandle = r
+        Next
+        ' The chooser offers the aircraft the player is rated on, and the loading window the job's
+        ' cargo waiting here, once they have loaded.
+        Dim offered As New List(Of Integer)
+        ChooseFleetAircraft(fleetId, offered)
+        Answer(Of CargoLoading)(Sub(l)
+                                    l.ListBoxControl1.SelectedIndex = 0
+                                    l.SimpleButton1.PerformClick()
+                                    l.SimpleButton4.PerformClick()
+                                End Sub, Function(l) l.ListBoxControl1.Items.Count > 0)
+        Answer(Of frmPlanFlight)(Sub(p)
+                                     p.txtWaypoint.Text = "PAE"
+                                     p.btnAdd.PerformClick()
+                                     p.cboGate.SelectedIndex = 2
+                                     p.btnOK.PerformClick()
+                                 End Sub)
+        Dim setUp As String = Nothing
+        Dim aboard As Object = Nothing
+        Answer(Of NetworkModeDialog)(Sub(n)
+                                         setUp = n.txtDep.Text & " " & n.txtArr.Text & " " & n.txtPayload.Text
+                                         aboard = PlayerScalar("SELECT SUM(FleetCargoQuantity) FROM FleetCargo WHERE FleetCargoFleetId = @p0 AND FleetCargoJobId = @p1", fleetId, jobId)
+                                         n.SimpleButton1.PerformClick()
+                                     End Sub)
+        AnswerMessageBoxes(DialogResult.OK, DialogResult.Yes)
+        Dim tracked As String = Nothing
+        Answer(Of frmFlightTrackerSimConnect)(Sub(t)
+                                                  ' It connects to the simulator on its connect timer.
+                                                  PumpUntil(Function() t.lblMon.Text = "Connected!")
+                                                  Screenshot(t, "flynow-tracker.png")
+                                                  tracked = t.lblFrom.Text & " " & t.lblTo.Text & " " & t.lblMon.Text
+                                                  Fly(t, kawo, kpae)
+                                              End Sub)
+        jobs.btnFlyNow.PerformClick()
+        AnswerMessageBoxes()
 
+        Assert.Equal({fleetId}, offered.ToArray())
+        Assert.Equal(CDbl(job.WeightLBS), CDbl(aboard))
+        ' The payload to set up is the cargo, shared out over the C172's three cargo stations in
+        ' whole pounds, and the fixed 170 lbs the program adds to it.
+        Assert.StartsWith("KAWO KPAE ", setUp)
+        Assert.InRange(CDbl(setUp.Split(" "c)(2)), job.WeightLBS + 170 - 1.5, job.WeightLBS + 170 + 1.5)
+        Dim plan = File.ReadAllText(Path.Combine(simDir, "AH2.pln"))
+        Assert.Contains("<DeparturePosition>PARKING 3</DeparturePosition>", plan)
+        Assert.Contains("PAE", plan)
+        Assert.Equal("KAWO KPAE Connected!", tracked)
         Assert.Equal("KPAE", New FleetAircraft(fleetId).Location)
         ' Delivered on time and intact: paid in full, less the landing fee at the destination.
-        Assert.Equal(1L, HkCount("SELECT JobStatus FROM CargoJobs WHERE JobId = @p0 AND JobCompleted <> 0", jobId))
-        Assert.Equal(cash + fee - fleet_get_landing_fees(fleetId, "KPAE"), Company_get_cash(), 2)
-        Assert.Equal(1L, HkCount("SELECT COUNT(*) FROM PilotLog WHERE FromICAO = 'KAWO' AND ToICAO = 'KPAE'"))
+        Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobId = @p0 AND JobCompleted <> 0", jobId))
+        Assert.Equal(cash + job.Fee - fleet_get_landing_fees(fleetId, "KPAE"), Company_get_cash(), 2)
+        Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM PilotLog WHERE FromICAO = 'KAWO' AND ToICAO = 'KPAE'"))
     End Sub
 
     ' Flies the tracker's aircraft through the simulator: each step waits for the tracker's word
     ' in the simulator, then moves the aircraft on; at the end the cargo is unloaded and the
     ' flight finished from the tracker's own buttons.
     Private Sub Fly(t As frmFlightTrackerSimConnect, from As Airport, dest As Airport)
-        Dim steps As New Queue(Of Tuple(Of Func(Of Boolean), Action))
-        Dim [Step] = Sub(ready As Func(Of Boolean), act As Action) steps.Enqueue(Tuple.Create(ready, act))
-        Dim Says = Function(words As String) As Func(Of Boolean)
-                       Return Function() If(SimText(), "").Contains(words)
-                   End Function
-        [Step](Says("Start up and Taxi"), Sub() Sim(from.Lat, from.Lon, "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10", "AIRSPEED INDICATED = 10"))
-        [Step](Says("Taxi and Take Off"), Sub() Sim((from.Lat + dest.Lat) / 2, (from.Lon + dest.Lon) / 2, "SIM ON GROUND = 0", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 1500", "INDICATED ALTITUDE = 1600", "AIRSPEED INDICATED = 110", "GROUND VELOCITY = 110", "VERTICAL SPEED = 5"))
-        [Step](Says("En-Route"), Sub() Sim(dest.Lat, dest.Lon, "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 0", "INDICATED ALTITUDE = 600", "AIRSPEED INDICATED = 60", "GROUND VELOCITY = 55", "VERTICAL SPEED = -2"))
-        [Step](Says("Landed!"), Sub() Sim(dest.Lat, dest.Lon, "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1"))
-        [Step](Says("Alt-Tab back to AirHauler"), Sub()
-                                                          HkAnswerWhen(Of CargoLoading)(Function(f) f.ListBoxControl2.Items.Count > 0,
-                                                                                        Sub(f)
-                                                                                            f.ListBoxControl2.SelectedIndex = 0
-                                                                                            f.SimpleButton2.PerformClick()
-                                                                                            f.SimpleButton4.PerformClick()
-                                                                                        End Sub)
-                                                          t.btnBuyFuel.PerformClick()
-                                                      End Sub)
-        [Step](Function() True, Sub()
-                                    Answer(Of frmFlight_Result)(Sub(f) f.SimpleButton1.PerformClick())
-                                    t.btnFinishFlightMonitoring.PerformClick()
-                                End Sub)
-        Dim timer As New Timer With {.Interval = 200}
         Dim giveUp As Date = Now.AddMinutes(2)
-        AddHandler timer.Tick, Sub()
-                                   If steps.Count = 0 OrElse t.IsDisposed OrElse Now > giveUp Then
-                                       timer.Stop()
-                                       timer.Dispose()
-                                       If Not t.IsDisposed AndAlso t.Visible Then t.Close()
-                                       Return
-                                   End If
-                                   If steps.Peek().Item1.Invoke() Then steps.Dequeue().Item2.Invoke()
-                               End Sub
-        timer.Start()
+        Dim Says = Function(words As String) As Boolean
+                       PumpUntil(Function() t.IsDisposed OrElse If(SimText(), "").Contains(words), (giveUp - Now).TotalSeconds)
+                       Return Not t.IsDisposed AndAlso If(SimText(), "").Contains(words)
+                   End Function
+        If Not Says("Start up and Taxi") Then Return
+        Sim(from.Lat, from.Lon, "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10", "AIRSPEED INDICATED = 10")
+        If Not Says("Taxi and Take Off") Then Return
+        Sim((from.Lat + dest.Lat) / 2, (from.Lon + dest.Lon) / 2, "SIM ON GROUND = 0", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 1500", "INDICATED ALTITUDE = 1600", "AIRSPEED INDICATED = 110", "GROUND VELOCITY = 110", "VERTICAL SPEED = 5")
+        If Not Says("En-Route") Then Return
+        Sim(dest.Lat, dest.Lon, "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 0", "INDICATED ALTITUDE = 600", "AIRSPEED INDICATED = 60", "GROUND VELOCITY = 55", "VERTICAL SPEED = -2")
+        If Not Says("Landed!") Then Return
+        Sim(dest.Lat, dest.Lon, "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
+        If Not Says("Alt-Tab back to AirHauler") Then Return
+        Answer(Of CargoLoading)(Sub(f)
+                                    f.ListBoxControl2.SelectedIndex = 0
+                                    f.SimpleButton2.PerformClick()
+                                    f.SimpleButton4.PerformClick()
+                                End Sub, Function(f) f.ListBoxControl2.Items.Count > 0)
+        t.btnBuyFuel.PerformClick()
+        Answer(Of frmFlight_Result)(Sub(f) f.SimpleButton1.PerformClick())
+        t.btnFinishFlightMonitoring.PerformClick()
+    End Sub
+
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
+        Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", Nothing)
+        If Directory.Exists(simDir) Then Directory.Delete(simDir, True)
     End Sub
 End Class

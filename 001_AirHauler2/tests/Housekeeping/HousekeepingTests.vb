@@ -7,52 +7,52 @@ Public Class HousekeepingTests
     <Fact>
     Public Sub ExpiredJobOffersGoWhileLiveAndAcceptedOnesStay()
         NewCompany()
-        Dim fleetId As Integer = HkBuyAircraft("KAWO")
-        Dim expired As Integer = HkNewJob(fleetId, "KSEA")
-        Dim live As Integer = HkNewJob(fleetId, "KSEA")
-        Dim accepted As Integer = HkNewJob(fleetId, "KSEA")
-        HkAcceptJob(accepted)
-        HkExec("UPDATE CargoJobs SET JobExpiry = @p0 WHERE JobId IN (@p1, @p2)", Now.AddHours(-1), expired, accepted)
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        Dim expired As Integer = NewJobOffer(fleetId, "KSEA")
+        Dim live As Integer = NewJobOffer(fleetId, "KSEA")
+        Dim accepted As Integer = NewJobOffer(fleetId, "KSEA")
+        AcceptJob(accepted)
+        PlayerExecute("UPDATE CargoJobs SET JobExpiry = @p0 WHERE JobId IN (@p1, @p2)", Now.AddHours(-1), expired, accepted)
 
         Assert.Equal(1, Housekeeping_Clear_expired_cargo_Jobs())
 
-        Assert.Equal(0L, HkCount("SELECT COUNT(*) FROM CargoJobs WHERE JobId = @p0", expired))
-        Assert.Equal(2L, HkCount("SELECT COUNT(*) FROM CargoJobs WHERE JobId IN (@p0, @p1)", live, accepted))
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobId = @p0", expired))
+        Assert.Equal(2L, PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobId IN (@p0, @p1)", live, accepted))
     End Sub
 
     <Fact>
     Public Sub AnAcceptedJobPastItsExpiryFailsWithItsWaitingCargoUnlessAnAIPilotFliesIt()
         NewCompany()
-        Dim fleetId As Integer = HkBuyAircraft("KAWO")
-        Dim mine As Integer = HkNewJob(fleetId, "KSEA")
-        Dim ai As Integer = HkNewJob(fleetId, "KSEA")
-        HkAcceptJob(mine)
-        HkAcceptJob(ai)
-        HkExec("INSERT INTO AI_Job (AI_Job_JobId, AI_Job_FleetId, AI_Job_PilotId, AI_Job_AssignedAt) VALUES (@p0, @p1, 2, @p2)", ai, fleetId, Now)
-        HkExec("UPDATE CargoJobs SET JobExpiry = @p0 WHERE JobId IN (@p1, @p2)", Now.AddHours(-1), mine, ai)
-        Assert.Equal(1L, HkCount("SELECT COUNT(*) FROM BaseCargo WHERE BaseCargoJobId = @p0", mine))
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        Dim mine As Integer = NewJobOffer(fleetId, "KSEA")
+        Dim ai As Integer = NewJobOffer(fleetId, "KSEA")
+        AcceptJob(mine)
+        AcceptJob(ai)
+        PlayerExecute("INSERT INTO AI_Job (AI_Job_JobId, AI_Job_FleetId, AI_Job_PilotId, AI_Job_AssignedAt) VALUES (@p0, @p1, 2, @p2)", ai, fleetId, Now)
+        PlayerExecute("UPDATE CargoJobs SET JobExpiry = @p0 WHERE JobId IN (@p1, @p2)", Now.AddHours(-1), mine, ai)
+        Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM BaseCargo WHERE BaseCargoJobId = @p0", mine))
         Dim rep As Double = New clsCompany().CargoRep
         Dim failed As Integer = New Pilot(1).JobsFailed
 
         Assert.Equal(1, Housekeeping_ACCEPTED_expiry_check_cargo_jobs())
 
-        Assert.Equal(0L, HkCount("SELECT COUNT(*) FROM CargoJobs WHERE JobId = @p0", mine))
-        Assert.Equal(0L, HkCount("SELECT COUNT(*) FROM BaseCargo WHERE BaseCargoJobId = @p0", mine))
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobId = @p0", mine))
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM BaseCargo WHERE BaseCargoJobId = @p0", mine))
         Assert.True(New clsCompany().CargoRep < rep)
         Assert.Equal(failed + 1, New Pilot(1).JobsFailed)
-        Assert.Equal(1L, HkCount("SELECT COUNT(*) FROM CargoJobs WHERE JobId = @p0", ai))
-        Assert.Equal(1L, HkCount("SELECT COUNT(*) FROM BaseCargo WHERE BaseCargoJobId = @p0", ai))
+        Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobId = @p0", ai))
+        Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM BaseCargo WHERE BaseCargoJobId = @p0", ai))
     End Sub
 
     <Fact>
     Public Sub ExpiredMissionOffersGoWithTheirWaypointsWhileAcceptedOnesStay()
         NewCompany()
-        HkBuyAircraft("KAWO")
+        AddAircraft("KAWO")
         NPC_Generate_for_ICAO("KAWO")
         Dim npcId As Integer = CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO'"))
         ' A courier offer is dropped when no destination suits the aircraft: asked for until two stand.
         For i As Integer = 1 To 20
-            If HkCount("SELECT COUNT(*) FROM Mission") >= 2 Then Exit For
+            If CLng(PlayerScalar("SELECT COUNT(*) FROM Mission")) >= 2 Then Exit For
             do_mission_detail("KAWO", False, 1, npcId)
         Next
         Dim offered As Integer = CInt(PlayerScalar("SELECT MIN(MissionId) FROM Mission"))
@@ -60,23 +60,23 @@ Public Class HousekeepingTests
         AnswerMessageBoxes(DialogResult.Yes)
         Assert.True(New Mission(accepted).Accept())
         AnswerMessageBoxes()
-        HkExec("UPDATE Mission SET MissionExpiry = @p0 WHERE MissionId IN (@p1, @p2)", Now.AddHours(-1), offered, accepted)
-        HkExec("INSERT INTO MissionWaypoint (MissionWaypointMissionId, MissionWaypointOrder) VALUES (@p0, 1)", offered)
-        Dim others As Long = HkCount("SELECT COUNT(*) FROM Mission WHERE MissionId NOT IN (@p0, @p1)", offered, accepted)
+        PlayerExecute("UPDATE Mission SET MissionExpiry = @p0 WHERE MissionId IN (@p1, @p2)", Now.AddHours(-1), offered, accepted)
+        PlayerExecute("INSERT INTO MissionWaypoint (MissionWaypointMissionId, MissionWaypointOrder) VALUES (@p0, 1)", offered)
+        Dim others As Long = CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionId NOT IN (@p0, @p1)", offered, accepted))
 
         Assert.Equal(1, Housekeeping_Clear_expired_missions())
 
-        Assert.Equal(0L, HkCount("SELECT COUNT(*) FROM Mission WHERE MissionId = @p0", offered))
-        Assert.Equal(0L, HkCount("SELECT COUNT(*) FROM MissionWaypoint WHERE MissionWaypointMissionId = @p0", offered))
-        Assert.Equal(1L, HkCount("SELECT COUNT(*) FROM Mission WHERE MissionId = @p0", accepted))
-        Assert.Equal(others, HkCount("SELECT COUNT(*) FROM Mission WHERE MissionId NOT IN (@p0, @p1)", offered, accepted))
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionId = @p0", offered))
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM MissionWaypoint WHERE MissionWaypointMissionId = @p0", offered))
+        Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionId = @p0", accepted))
+        Assert.Equal(others, CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionId NOT IN (@p0, @p1)", offered, accepted)))
     End Sub
 
     <Fact>
     Public Sub AnUnavailableAircraftComesBackOnItsDateAndNotBefore()
         NewCompany()
-        Dim due As New FleetAircraft(HkBuyAircraft("KAWO"))
-        Dim later As New FleetAircraft(HkBuyAircraft("KAWO"))
+        Dim due As New FleetAircraft(AddAircraft("KAWO"))
+        Dim later As New FleetAircraft(AddAircraft("KAWO"))
         For Each f As FleetAircraft In {due, later}
             f.Unavailable = True
             f.UnavailableReason = "Delivery"
@@ -98,22 +98,22 @@ Public Class HousekeepingTests
     <Fact>
     Public Sub TheBaseGetsAContactWhoOffersMissionsToTheirNumber()
         NewCompany()
-        HkBuyAircraft("KAWO")
-        Assert.Equal(0L, HkCount("SELECT COUNT(*) FROM Mission"))
+        AddAircraft("KAWO")
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM Mission"))
 
         Housekeeping_Generate_Missions(True)
 
         ' An offer no destination suits is dropped, so a run may leave the contact short, never over.
         Dim npc As New NPC(CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO'")))
-        Dim offers As Long = HkCount("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID)
+        Dim offers As Long = CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID))
         Assert.InRange(offers, 1L, CLng(npc.NominalMissions))
-        Assert.Equal(offers, HkCount("SELECT COUNT(*) FROM Mission"))
+        Assert.Equal(offers, CLng(PlayerScalar("SELECT COUNT(*) FROM Mission")))
 
         ' Later runs top up to the contact's number and no further.
         For i As Integer = 1 To 3
             Housekeeping_Generate_Missions(True)
         Next
-        Assert.InRange(HkCount("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID), offers, CLng(npc.NominalMissions))
+        Assert.InRange(CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID)), offers, CLng(npc.NominalMissions))
     End Sub
 
     <Fact>
@@ -133,7 +133,7 @@ Public Class HousekeepingTests
         Dim moved As New Pilot(pilotId)
         Assert.Equal("KPAE", moved.Location)
         Assert.Equal("Idle", moved.Status)
-        Assert.Equal(0L, HkCount("SELECT COUNT(*) FROM AI_Task WHERE AI_TaskPilot = @p0", pilotId))
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM AI_Task WHERE AI_TaskPilot = @p0", pilotId))
         Assert.Equal(cash - CInt(AirportDistance("KAWO", "KPAE")) * 2, Company_get_cash(), 0)
     End Sub
 End Class

@@ -16,7 +16,7 @@ Public Class OfficeDesignerTests
         Try
             Answer(Of frmOfficeDesigner)(Sub(d)
                                              d.TextEdit1.Text = "Test Office"
-                                             HkAnswerFileDialog(picture)
+                                             AnswerFileDialog(picture)
                                              ClickItem(d.BarButtonItem1)
                                              Answer(Of frmDesignerDialog)(Sub(a)
                                                                               a.ComboBoxEdit1.SelectedIndex = 3
@@ -25,7 +25,7 @@ Public Class OfficeDesignerTests
                                              ClickItem(d.BarButtonItem2)
                                              ' A new area is 200 pixels square from the picture's centre.
                                              areaCentre = New Drawing.PointF(0.5F + 100.0F / d.PictureEdit1.Width, 0.5F + 100.0F / d.PictureEdit1.Height)
-                                             HkAnswerFileDialog(template)
+                                             AnswerFileDialog(template)
                                              ClickItem(d.BarButtonItem5)
                                              d.Close()
                                          End Sub)
@@ -35,14 +35,14 @@ Public Class OfficeDesignerTests
             Env_Save_Value("OfficeTemplate", Path.GetFileName(template))
             office = New frmOfficeTest
             office.Show()
-            HkPumpUntil(Function() office.PictureEdit1.Image IsNot Nothing)
+            PumpUntil(Function() office.PictureEdit1.Image IsNot Nothing)
             Assert.Equal(New Drawing.Size(640, 400), office.PictureEdit1.Image.Size)
 
             ' The area keeps its place on the picture and names the screen it opens.
             Dim p As New Drawing.Point(CInt(areaCentre.X * office.PictureEdit1.Width), CInt(areaCentre.Y * office.PictureEdit1.Height))
             Dim caption As String = office.LabelControl1.Text
             Cursor.Position = office.PictureEdit1.PointToScreen(p)
-            HkPumpUntil(Function() office.LabelControl1.Text <> caption, 3)
+            PumpUntil(Function() office.LabelControl1.Text <> caption, 3)
             Assert.Equal("Fleet", office.LabelControl1.Text)
         Finally
             If office IsNot Nothing Then office.Close()

@@ -1,13 +1,12 @@
 Public Class AllJobsTests
-    Inherits ScreenTest
+    Inherits WindowTest
 
     <Fact>
     Public Sub TheJobsGeneratedForABaseAreListedAndAnAcceptedOneMovesToTheAcceptedJobs()
         NewCompany()
         AddAircraft("KAWO")
         Assert.True(NEW_Generate_Jobs())
-        ClickRibbon(myMainForm.btnAllJobs)
-        Dim f = OpenScreen(Of frmAllJobs)()
+        Dim f = OpenFromRibbon(Of frmAllJobs)(myMainForm.btnAllJobs)
         Assert.Equal(CInt(PlayerScalar("SELECT COUNT(*) FROM CargoJobs WHERE JobInProgress = 0 AND JobCompleted = 0")), f.GridView1.RowCount)
         Dim id As Integer = f.get_job_id()
         Assert.NotEqual(0, id)
@@ -22,8 +21,7 @@ Public Class AllJobsTests
             Assert.NotEqual(id, CInt(f.GridView1.GetRowCellValue(r, "JobId")))
         Next
 
-        ClickRibbon(myMainForm.btnAcceptedCargoJobs)
-        Dim accepted = OpenScreen(Of frmAcceptedCargoJobs)()
+        Dim accepted = OpenFromRibbon(Of frmAcceptedCargoJobs)(myMainForm.btnAcceptedCargoJobs)
         Assert.Equal(1, accepted.GridView1.RowCount)
         Assert.Equal(id, CInt(accepted.GridView1.GetRowCellValue(0, "JobId")))
     End Sub

@@ -1,11 +1,10 @@
 Public Class BasesTests
-    Inherits ScreenTest
+    Inherits WindowTest
 
     <Fact>
     Public Sub TheCompanysBasesAreListedAndTheStorageDialogAddsCapacityToTheSelectedBase()
         NewCompany()
-        ClickRibbon(myMainForm.btnCompanyBases)
-        Dim f = OpenScreen(Of frmBases)()
+        Dim f = OpenFromRibbon(Of frmBases)(myMainForm.btnCompanyBases)
         Assert.Equal(1, f.GridView1.RowCount)
         Assert.Equal("KAWO", f.GridView1.GetFocusedRowCellValue("ICAO"))
 

@@ -1,11 +1,10 @@
 Public Class ItemDatabaseTests
-    Inherits ScreenTest
+    Inherits WindowTest
 
     <Fact>
     Public Sub AnItemShowsWhatItIsMadeFromAndWhatItGoesInto()
         NewCompany()
-        ClickRibbon(myMainForm.btnItems)
-        Dim f = OpenScreen(Of frmItemDatabase)()
+        Dim f = OpenFromRibbon(Of frmItemDatabase)(myMainForm.btnItems)
         Assert.Equal(CInt(PlayerScalar("SELECT COUNT(*) FROM CargoType WHERE CargoTypeTier > 0")), f.GridView1.RowCount)
 
         FocusItem(f, "Microwave Ovens")

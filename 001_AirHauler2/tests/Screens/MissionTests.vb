@@ -1,13 +1,12 @@
 Public Class MissionTests
-    Inherits ScreenTest
+    Inherits WindowTest
 
     <Fact>
     Public Sub AnAvailableMissionAcceptedShowsInTheAcceptedMissions()
         NewCompany()
         AddAircraft("KAWO")
         Housekeeping_Generate_Missions(True)
-        ClickRibbon(myMainForm.btnMission)
-        Dim f = OpenScreen(Of frmMission)()
+        Dim f = OpenFromRibbon(Of frmMission)(myMainForm.btnMission)
         ' A contact's offer can come to nothing (no aircraft or destination in range): Refresh
         ' tops the offers up again.
         For i = 1 To 20
@@ -24,8 +23,7 @@ Public Class MissionTests
         AnswerMessageBoxes()
 
         Assert.Equal(offered - 1, f.GridView1.RowCount)
-        ClickRibbon(myMainForm.btnAcceptedMissions)
-        Dim accepted = OpenScreen(Of frmAcceptedMissions)()
+        Dim accepted = OpenFromRibbon(Of frmAcceptedMissions)(myMainForm.btnAcceptedMissions)
         Assert.Equal(1, accepted.GridView1.RowCount)
         Assert.Equal(id, accepted.get_mission_id())
     End Sub

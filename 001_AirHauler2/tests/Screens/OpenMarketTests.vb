@@ -1,12 +1,11 @@
 Public Class OpenMarketTests
-    Inherits ScreenTest
+    Inherits WindowTest
 
     <Fact>
     Public Sub TheMarketAtTheCompanysAirportsIsOfferedAndBuyOpensTheDialogForTheChosenAirport()
         NewCompany()
         AddAircraft("KOLM")
-        ClickRibbon(myMainForm.BarButtonItem45)
-        Dim f = OpenScreen(Of frmOpenMarket)()
+        Dim f = OpenFromRibbon(Of frmOpenMarket)(myMainForm.BarButtonItem45)
         Dim airports = Enumerable.Range(0, f.GridView1.RowCount).Select(Function(r) CStr(f.GridView1.GetRowCellValue(r, "ICAO"))).ToList()
         Assert.Equal({"KAWO", "KOLM"}, airports.Distinct().OrderBy(Function(x) x).ToArray())
         Assert.Equal(5, airports.Where(Function(x) x = "KOLM").Count())

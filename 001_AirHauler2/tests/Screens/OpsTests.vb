@@ -1,5 +1,5 @@
 Public Class OpsTests
-    Inherits ScreenTest
+    Inherits WindowTest
 
     <Fact>
     Public Sub TheCompanysAIPilotsAreListedAndTheTypeRatingDialogAddsARating()
@@ -7,8 +7,7 @@ Public Class OpsTests
         AddAircraft("KAWO")
         Dim pilotId As Integer = HireFromCrewMarket("KAWO")
 
-        ClickRibbon(myMainForm.btnOps)
-        Dim f = OpenScreen(Of frmOps)()
+        Dim f = OpenFromRibbon(Of frmOps)(myMainForm.btnOps)
         Assert.Equal(1, f.GridView1.RowCount)
         Assert.Equal(pilotId, CInt(f.GridView1.GetFocusedRowCellValue("PilotId")))
 
@@ -29,4 +28,23 @@ Public Class OpsTests
         Dim rated = Enumerable.Range(0, f.GridView2.RowCount).Select(Function(r) CStr(f.GridView2.GetRowCellValue(r, "Type"))).ToList()
         Assert.Contains("C172", rated)
     End Sub
+
+    ' Hires a pilot from the crew market (the first applicant) and deploys them to a base, as the
+    ' crew market's Hire does; returns the new pilot's id.
+    Private Function HireFromCrewMarket(icao As String) As Integer
+        Generate_Crew_List()
+        Dim market = OpenFromRibbon(Of frmAvailCrew)(myMainForm.btnCrewMarketplace)
+        Answer(Of frmSDChooseBase)(Sub(d)
+                                       For r = 0 To d.GridView1.RowCount - 1
+                                           If CStr(d.GridView1.GetRowCellValue(r, "ICAO")) = icao Then d.GridView1.FocusedRowHandle = r
+                                       Next
+                                       d.btnUseSelected.PerformClick()
+                                   End Sub)
+        AnswerMessageBoxes(DialogResult.OK)
+        market.SimpleButton1.PerformClick()
+        AnswerMessageBoxes()
+        market.Close()
+        market.Dispose()
+        Return CInt(PlayerScalar("SELECT MAX(PilotId) FROM Pilot"))
+    End Function
 End Class

@@ -1,32 +1,33 @@
 Public Class PaxSectorListTests
-    Inherits ScreenTest
+    Inherits WindowTest
 
+    ' The route list's Aircraft Schedule: a sector added on the aircraft's schedule (the
+    ' calendar's Add Sector) goes from its location to the airport chosen, takes the flight number
+    ' and fares set in its details and shows in the routes; cancelling the details drops the
+    ' sector again.
     <Fact>
-    Public Sub ASectorAddedToAnAircraftsScheduleShowsInTheRoutes()
+    Public Sub ASectorAddedToAnAircraftsScheduleTakesItsDetailsAndShowsInTheRoutes()
         NewCompany()
-        Dim fleetId As Integer = AddAircraft("KAWO", config:=2)
-        ClickRibbon(myMainForm.btnPaxRoutes)
-        Dim f = OpenScreen(Of frmPaxSectorList)()
+        Dim fleetId As Integer = AddAircraft("KAWO", 2, 2)
+        Dim f = OpenFromRibbon(Of frmPaxSectorList)(myMainForm.btnPaxRoutes)
         Assert.Equal(0, f.GridView1.RowCount)
 
-        ' The aircraft's schedule: Add Sector (the calendar's menu) on Monday 00:00 from its
-        ' location to KOLM, priced and named as offered; its crewing is left for later.
         f.cboFleet.SelectedIndex = 1
         Answer(Of frmPaxAircraft)(Sub(d)
-                                      Dim menu As ContextMenuStrip = Nothing
-                                      AddHandler d.SchedulerControl1.PopupMenuShowing, Sub(s, e) menu = e.Menu
-                                      RightClick(d.SchedulerControl1, 50, 22)
-                                      Answer(Of frmSDAirportChooser)(Sub(c)
-                                                                         c.txtICAO.Text = "KOLM"
-                                                                         c.btnSearch.PerformClick()
-                                                                         c.btnOK.PerformClick()
-                                                                     End Sub)
-                                      Answer(Of frmRouteDetails)(Sub(r) r.btnOk.PerformClick())
-                                      Answer(Of frmCrewing)(Sub(c) c.DialogResult = DialogResult.Cancel)
                                       AnswerMessageBoxes(DialogResult.OK)
-                                      menu.Items(0).PerformClick()
+                                      ChooseAirport("KBLI")
+                                      Answer(Of frmRouteDetails)(Sub(r)
+                                                                     r.txtIdent.Text = "TA77"
+                                                                     r.spinEcon.EditValue = 123
+                                                                     r.btnOk.PerformClick()
+                                                                 End Sub)
+                                      ' Its crew is left to assign later.
+                                      Answer(Of frmCrewing)(Sub(c) c.DialogResult = DialogResult.Cancel)
+                                      AddSectorAt(d.SchedulerControl1, 0)
+                                      ChooseAirport("KORS")
+                                      Answer(Of frmRouteDetails)(Sub(r) r.btnCancel.PerformClick())
+                                      AddSectorAt(d.SchedulerControl1, 2)
                                       AnswerMessageBoxes()
-                                      menu.Close()
                                       d.Close()
                                   End Sub)
         Answer(Of frm48Warn)(Sub(w) w.Close())
@@ -35,7 +36,24 @@ Public Class PaxSectorListTests
         Assert.Equal(1, f.GridView1.RowCount)
         Assert.Equal(fleetId, CInt(f.GridView1.GetRowCellValue(0, "FleetId")))
         Assert.Equal("KAWO", f.GridView1.GetRowCellValue(0, "From ICAO"))
-        Assert.Equal("KOLM", f.GridView1.GetRowCellValue(0, "To ICAO"))
+        Assert.Equal("KBLI", f.GridView1.GetRowCellValue(0, "To ICAO"))
         Assert.Equal("Mon, 00:00", f.GridView1.GetRowCellValue(0, "ETD Zulu"))
+        Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM Sector WHERE SectorFleetId = @p0", fleetId))
+        Dim sector As New clsSector(CInt(PlayerScalar("SELECT SectorId FROM Sector WHERE SectorFleetId = @p0", fleetId)))
+        Assert.Equal("TA77", sector.Ident)
+        Assert.Equal(123.0, sector.PriceEcon)
+    End Sub
+
+    ' A right click on the schedule's first slot of a day, then its menu's Add Sector.
+    Private Sub AddSectorAt(schedule As DevExpress.XtraScheduler.SchedulerControl, day As Integer)
+        Dim menu As ContextMenuStrip = Nothing
+        Dim showing As DevExpress.XtraScheduler.PopupMenuShowingEventHandler = Sub(s, e) menu = e.Menu
+        AddHandler schedule.PopupMenuShowing, showing
+        Dim dayWidth As Integer = (schedule.Width - 46) \ Math.Max(1, schedule.Views.DayView.DayCount)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(schedule, {New MouseEventArgs(MouseButtons.Right, 1, 46 + day * dayWidth + dayWidth \ 2, 22, 0)})
+        RemoveHandler schedule.PopupMenuShowing, showing
+        Dim item = menu.Items.Cast(Of ToolStripItem)().Single(Function(x) x.Text = "Add Sector")
+        menu.Close()
+        item.PerformClick()
     End Sub
 End Class

@@ -1,18 +1,17 @@
 Public Class PersonalTests
-    Inherits ScreenTest
+    Inherits WindowTest
 
     <Fact>
     Public Sub ThePlayersOwnAircraftIsListedAndTransferredToTheCompanyFleet()
         NewCompany()
         Dim fleetId As Integer = AddAircraft("KAWO", personal:=True)
-        ClickRibbon(myMainForm.BarButtonItem19)
-        Dim f = OpenScreen(Of frmPersonal)()
+        Dim f = OpenFromRibbon(Of frmPersonal)(myMainForm.BarButtonItem19)
         Assert.Equal(FormatCurrency(player_getCash(), 2), f.lblCash.Text)
         Assert.Equal(1, f.GridView3.RowCount)
         Assert.Equal(fleetId, CInt(f.GridView3.GetFocusedRowCellValue("FleetId")))
 
         AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
-        ClickBarItem(f.BarButtonItem9)
+        ClickItem(f.BarButtonItem9)
         AnswerMessageBoxes()
 
         Assert.Equal(0L, CLng(PlayerScalar("SELECT FleetPersonal FROM Fleet WHERE FleetId = " & fleetId)))

@@ -3,35 +3,19 @@
 ''' and bob.
 ''' </summary>
 Public Class VAScreensTests
-    Inherits ScreenTest
+    Inherits WindowTest
 
-    Private Function AnnAir(ParamArray more() As KeyValuePair(Of String, String())) As VAServiceStandIn
+    Private Function AnnAir(ParamArray more() As KeyValuePair(Of String, String())) As OnlineServiceStandIn
         NewCompany()
-        Dim seed As New Dictionary(Of String, String()) From {
-            {"users", {SeedUser, SeedBob}},
-            {"companies", {SeedCompany}},
-            {"pilots", {Pilot(1, "ann", True), Pilot(2, "bob", False)}}}
-        For Each t In more
-            seed(t.Key) = t.Value
-        Next
-        Dim va As New VAServiceStandIn(seed)
+        Dim va As New OnlineServiceStandIn(AnnAirWithBobSeed(more))
         SignIn(1, "ann", 1)
         Return va
-    End Function
-
-    ' A pilot record of Ann Air in the getPilotDetails layout (repair costs 0, joined 2024-01-01),
-    ' every permission given or none.
-    Private Function Pilot(userId As Integer, name As String, admin As Boolean) As String
-        Dim flags As String = String.Join(";", Enumerable.Repeat(If(admin, "True", "False"), 3))
-        Dim more As String = String.Join(";", Enumerable.Repeat(If(admin, "True", "False"), 10))
-        Return userId & ";" & name & ";1;0;0;0;0;2024-01-01 00:00:00;;" & flags & ";0;2024-01-01 00:00:00;" & more & ";1;0"
     End Function
 
     <Fact>
     Public Sub TheVAsPilotsAreListedAndAPilotsRankEditedInTheDetailsIsSaved()
         Using AnnAir()
-            ClickRibbon(myMainForm.btnVAPilots)
-            Dim f = OpenScreen(Of frmVAPilots)()
+            Dim f = OpenFromRibbon(Of frmVAPilots)(myMainForm.btnVAPilots)
             Dim names = Enumerable.Range(0, f.GridView1.RowCount).Select(Function(r) CStr(f.GridView1.GetRowCellValue(r, "Name"))).ToList()
             Assert.Equal({"ann", "bob"}, names.OrderBy(Function(x) x).ToArray())
 
@@ -40,7 +24,7 @@ Public Class VAScreensTests
                                            d.txtRank.Text = "Captain"
                                            d.SimpleButton2.PerformClick()
                                        End Sub)
-            ClickBarItem(f.BarButtonItem2)
+            ClickItem(f.BarButtonItem2)
 
             Dim row As Integer = Enumerable.Range(0, f.GridView1.RowCount).First(Function(r) CStr(f.GridView1.GetRowCellValue(r, "Name")) = "bob")
             Assert.Equal("Captain", f.GridView1.GetRowCellValue(row, "Rank"))
@@ -50,8 +34,7 @@ Public Class VAScreensTests
     <Fact>
     Public Sub TheVAsPassengerRoutesAreListed()
         Using AnnAir(SeedTable("pax", "1;1;1;ann;KAWO;KOLM;Scheduled;120;20;10;5;Mon;0;False;;;Standard;87;45;600;AAX101"))
-            ClickRibbon(myMainForm.btnVAPax)
-            Dim f = OpenScreen(Of frmVAPax)()
+            Dim f = OpenFromRibbon(Of frmVAPax)(myMainForm.btnVAPax)
             Assert.Equal(1, f.GridView1.RowCount)
             Assert.Equal("AAX101", f.GridView1.GetRowCellValue(0, "Flight No"))
             Assert.Equal("KAWO", f.GridView1.GetRowCellValue(0, "From ICAO"))
@@ -64,8 +47,7 @@ Public Class VAScreensTests
     <Fact>
     Public Sub AMessageSentInTheVAChatShowsAfterTheOthers()
         Using AnnAir(SeedTable("chat", "1;1;2026-01-01 10:00;bob;Anyone flying tonight?"))
-            ClickRibbon(myMainForm.btnVAChat)
-            Dim f = OpenScreen(Of VAChat)()
+            Dim f = OpenFromRibbon(Of VAChat)(myMainForm.btnVAChat)
             Assert.Equal(1, f.GridView1.RowCount)
 
             f.txtMessage.Text = "KAWO to KOLM at 20:00"
