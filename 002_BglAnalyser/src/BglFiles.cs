@@ -41,7 +41,7 @@ namespace BglAnalyser
             /// <summary>
             /// Airports, runways and parking only: the namelist and ILS passes are skipped, and no
             /// names or ILS frequencies are given to the airports. The cache is checked as in
-            /// ReadCacheChecked.
+            /// ReadCacheChecked, and kept in a subfolder of the work directory of its own.
             /// </summary>
             AirportNoNamesOrILS = 3,
         }
@@ -101,6 +101,11 @@ namespace BglAnalyser
             if (!_workdir.Exists)
             {
                 return;
+            }
+            // This mode's caches lack names and ILS, so they are kept apart from the complete ones.
+            if (mode == LoadMode.AirportNoNamesOrILS)
+            {
+                _workdir = _workdir.CreateSubdirectory("NoNamesOrILS");
             }
 
             // initialize internal variables

@@ -113,6 +113,9 @@ namespace BglAnalyser.Tests
                 Assert.Equal(51.472, egll.ParkIx[1].lat, 4);
             }
 
+            // A complete load is not served this mode's cache, which lacks the names.
+            Assert.Equal("Heathrow", Load(BglFiles.LoadMode.ReadCacheChecked)["EGLL"].name);
+
             // A changed .bgl is read again instead of the cache.
             WriteAddon(false);
             Assert.Equal(new[] { "05", "09L", "09R", "23", "27L", "27R" },
