@@ -349,8 +349,10 @@ Module Module_Setup_Environment
         End If
 
         myFSPath = Env_Load_String("FSPath")
-        If Env_Load_String("VAURL") <> "" Then VAURL = Env_Load_String("VAURL")
-        If Env_Load_String("AH2WebURL") <> "" Then AH2WebURL = Env_Load_String("AH2WebURL")
+        Dim myEnvURL As String = Env_Load_String("VAURL")
+        If myEnvURL <> "" Then VAURL = myEnvURL
+        myEnvURL = Env_Load_String("AH2WebURL")
+        If myEnvURL <> "" Then AH2WebURL = myEnvURL
 
         myOverridePath = Env_Load_String("OverridePath")
         useAltExe = Env_Load_bool("UseAltExe", False)
