@@ -5,7 +5,6 @@
 // marker's ToolTipText while the mouse is over it, and reports clicks on markers and routes.
 // Map events are raised once the control has a window, as it has no view before that.
 using System;
-using System.Collections.ObjectModel;
 using System.Drawing;
 using System.Windows.Forms;
 using GMap.NET.MapProviders;
@@ -52,13 +51,13 @@ namespace GMap.NET.WindowsForms
 
         public GMapControl()
         {
-            Overlays = new ObservableOverlays(this);
+            Overlays = new MapItems<GMapOverlay>(o => o.Control = this, o => o.Control = null, RequestRepaint);
             DoubleBuffered = true;
             ResizeRedraw = true;
             BackColor = Color.FromArgb(222, 230, 236);
         }
 
-        public ObservableOverlays Overlays { get; private set; }
+        public MapItems<GMapOverlay> Overlays { get; private set; }
 
         public GMapProvider MapProvider
         {
@@ -428,57 +427,6 @@ namespace GMap.NET.WindowsForms
                 SetPosition(Projection.FromPixelToLatLng(x - (e.X - Width / 2.0), y - (e.Y - Height / 2.0), _zoom));
             }
             if (OnMapZoomChanged != null) OnMapZoomChanged();
-        }
-
-        /// <summary>The overlays of a map; each overlay learns its map, and changes repaint the map.</summary>
-        public class ObservableOverlays : Collection<GMapOverlay>
-        {
-            private readonly GMapControl _map;
-            private readonly object _sync = new object();
-
-            internal ObservableOverlays(GMapControl map)
-            {
-                _map = map;
-            }
-
-            internal GMapOverlay[] Snapshot()
-            {
-                lock (_sync)
-                {
-                    GMapOverlay[] items = new GMapOverlay[Count];
-                    CopyTo(items, 0);
-                    return items;
-                }
-            }
-
-            protected override void InsertItem(int index, GMapOverlay item)
-            {
-                lock (_sync) base.InsertItem(index, item);
-                if (item != null) item.Control = _map;
-                _map.RequestRepaint();
-            }
-
-            protected override void SetItem(int index, GMapOverlay item)
-            {
-                lock (_sync) base.SetItem(index, item);
-                if (item != null) item.Control = _map;
-                _map.RequestRepaint();
-            }
-
-            protected override void RemoveItem(int index)
-            {
-                GMapOverlay old = this[index];
-                lock (_sync) base.RemoveItem(index);
-                if (old != null) old.Control = null;
-                _map.RequestRepaint();
-            }
-
-            protected override void ClearItems()
-            {
-                foreach (GMapOverlay o in this) if (o != null) o.Control = null;
-                lock (_sync) base.ClearItems();
-                _map.RequestRepaint();
-            }
         }
     }
 }

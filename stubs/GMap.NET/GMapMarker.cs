@@ -5,7 +5,7 @@ using System.Drawing;
 
 namespace GMap.NET.WindowsForms
 {
-    public abstract class GMapMarker : IOverlayItem
+    public abstract class GMapMarker
     {
         private PointLatLng _position;
         private bool _isVisible = true;

@@ -1,5 +1,6 @@
 // Stands in for GMap.NET.WindowsForms.GMapOverlay: a layer of markers and routes on a map control.
 // Adding or removing an item repaints the map (from any thread).
+using System;
 using System.Collections.ObjectModel;
 
 namespace GMap.NET.WindowsForms
@@ -9,8 +10,9 @@ namespace GMap.NET.WindowsForms
         public GMapOverlay(string id)
         {
             Id = id;
-            Markers = new OverlayItems<GMapMarker>(this);
-            Routes = new OverlayItems<GMapRoute>(this);
+            // A marker or route keeps its overlay after removal.
+            Markers = new MapItems<GMapMarker>(m => m.Overlay = this, null, Invalidate);
+            Routes = new MapItems<GMapRoute>(r => r.Overlay = this, null, Invalidate);
         }
 
         public string Id { get; set; }
@@ -18,8 +20,8 @@ namespace GMap.NET.WindowsForms
         /// <summary>The map this overlay is on, or null.</summary>
         public GMapControl Control { get; internal set; }
 
-        public OverlayItems<GMapMarker> Markers { get; private set; }
-        public OverlayItems<GMapRoute> Routes { get; private set; }
+        public MapItems<GMapMarker> Markers { get; private set; }
+        public MapItems<GMapRoute> Routes { get; private set; }
 
         internal void Invalidate()
         {
@@ -27,22 +29,27 @@ namespace GMap.NET.WindowsForms
         }
     }
 
-    /// <summary>An overlay's markers or routes; each item learns its overlay, and changes repaint the map.</summary>
-    public class OverlayItems<T> : Collection<T> where T : class, IOverlayItem
+    /// <summary>A map's overlays, or an overlay's markers or routes: each item learns where it is as it
+    /// is added (and, given removed, forgets as it is removed), and every change repaints the map.</summary>
+    public class MapItems<T> : Collection<T> where T : class
     {
-        private readonly GMapOverlay _overlay;
+        private readonly Action<T> _added;
+        private readonly Action<T> _removed;
+        private readonly Action _changed;
 
-        internal OverlayItems(GMapOverlay overlay)
+        internal MapItems(Action<T> added, Action<T> removed, Action changed)
         {
-            _overlay = overlay;
+            _added = added;
+            _removed = removed;
+            _changed = changed;
         }
 
         /// <summary>Held while the list changes, and by the map while it copies the list to paint it.</summary>
-        internal readonly object SyncRoot = new object();
+        private readonly object _sync = new object();
 
         internal T[] Snapshot()
         {
-            lock (SyncRoot)
+            lock (_sync)
             {
                 T[] items = new T[Count];
                 CopyTo(items, 0);
@@ -52,34 +59,31 @@ namespace GMap.NET.WindowsForms
 
         protected override void InsertItem(int index, T item)
         {
-            lock (SyncRoot) base.InsertItem(index, item);
-            if (item != null) item.Overlay = _overlay;
-            _overlay.Invalidate();
+            lock (_sync) base.InsertItem(index, item);
+            if (item != null) _added(item);
+            _changed();
         }
 
         protected override void SetItem(int index, T item)
         {
-            lock (SyncRoot) base.SetItem(index, item);
-            if (item != null) item.Overlay = _overlay;
-            _overlay.Invalidate();
+            lock (_sync) base.SetItem(index, item);
+            if (item != null) _added(item);
+            _changed();
         }
 
         protected override void RemoveItem(int index)
         {
-            lock (SyncRoot) base.RemoveItem(index);
-            _overlay.Invalidate();
+            T old = this[index];
+            lock (_sync) base.RemoveItem(index);
+            if (old != null && _removed != null) _removed(old);
+            _changed();
         }
 
         protected override void ClearItems()
         {
-            lock (SyncRoot) base.ClearItems();
-            _overlay.Invalidate();
+            if (_removed != null) foreach (T item in this) if (item != null) _removed(item);
+            lock (_sync) base.ClearItems();
+            _changed();
         }
-    }
-
-    /// <summary>What a marker or a route shares: the overlay it is on.</summary>
-    public interface IOverlayItem
-    {
-        GMapOverlay Overlay { get; set; }
     }
 }

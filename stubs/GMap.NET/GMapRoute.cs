@@ -5,7 +5,7 @@ using System.Drawing;
 
 namespace GMap.NET.WindowsForms
 {
-    public class GMapRoute : IOverlayItem
+    public class GMapRoute
     {
         public GMapRoute(string name)
         {
