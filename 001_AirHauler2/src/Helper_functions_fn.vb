@@ -383,15 +383,7 @@ Module Helper_functions_fn
     Public Sub fn_play_ding()
 
         ' As with the other sounds, a missing file or sound device plays nothing.
-        Try
-            Dim outputDevice As New NAudio.Wave.WaveOutEvent()
-            Dim audioFile As New NAudio.Wave.AudioFileReader(myAppPath & "Sounds\Seatbelt.wav")
-            outputDevice.Init(audioFile)
-            outputDevice.Volume = masterVolume / 100
-            outputDevice.Play()
-        Catch ex As Exception
-            ' ignore
-        End Try
+        Fn_play_Sound("Seatbelt")
 
     End Sub
     Function WriteToEventLog(ByVal Entry As String,
