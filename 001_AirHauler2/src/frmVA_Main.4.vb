@@ -328,19 +328,11 @@ Partial Public Class frmVA_Main
         End If
     End Sub
 
-    Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click
+    Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click, ApproveToolStripMenuItem.Click
         set_application_status("Approved", False)
     End Sub
 
-    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
-        set_application_status("Rejected", False)
-    End Sub
-
-    Private Sub ApproveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ApproveToolStripMenuItem.Click
-        set_application_status("Approved", False)
-    End Sub
-
-    Private Sub RejectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RejectToolStripMenuItem.Click
+    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click, RejectToolStripMenuItem.Click
         set_application_status("Rejected", False)
     End Sub
 
