@@ -25,6 +25,16 @@ Partial Public Class frmVA_Main
         refresh_radar()
     End Sub
 
+    ''' <summary>
+    ''' VA_CheckAdmin for the actions only an administrator may take; a player who is not one is
+    ''' told so.
+    ''' </summary>
+    Private Function is_admin() As Boolean
+        If VA_CheckAdmin() Then Return True
+        MessageBox("You do not have Admin Permissions!", "No Permission!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Return False
+    End Function
+
 #Region "Company details"
 
     ''' <summary>
@@ -152,10 +162,7 @@ Partial Public Class frmVA_Main
 
     Private Sub SimpleButton8_Click(sender As Object, e As EventArgs) Handles SimpleButton8.Click
         ' Set the percentage of cargo/pax flight income paid out to the pilot
-        If VA_CheckAdmin() = False Then
-            MessageBox("You do not have Admin Permissions!", "No Permission!", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Exit Sub
-        End If
+        If Not is_admin() Then Exit Sub
         Dim Frm As New frmSDText
         Frm.Text = "Pilot Renumeration"
         Frm.LabelControl1.Text = "Percentage Payout for Cargo/Pax Flights (0 - 100):"
@@ -190,10 +197,7 @@ Partial Public Class frmVA_Main
 
     Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
         ' Save Advertising Description
-        If VA_CheckAdmin() = False Then
-            MessageBox("You do not have Admin Permissions!", "No Permission!", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Exit Sub
-        End If
+        If Not is_admin() Then Exit Sub
         ' The advert goes last, so it may itself hold ";".
         Dim myPost As String = myPlayer.VACompanyID & ";" & myPlayer.VAEmailAddress & ";" & myPlayer.VAUserPassword & ";" & chkAdvertising.Checked.ToString & ";" & CInt(spinMinRank.Value).ToString & ";" & txtAdvert.Text
         If post_text_to_web(VAURL & "VA/POST/VAAdvert.aspx", myPost) = "OK" Then
@@ -206,10 +210,7 @@ Partial Public Class frmVA_Main
 
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         ' Upload Image (the VA logo that the hiring board shows)
-        If VA_CheckAdmin() = False Then
-            MessageBox("You do not have Admin Permissions!", "No Permission!", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Exit Sub
-        End If
+        If Not is_admin() Then Exit Sub
         If OpenFileDialog1.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
         Dim myBytes() As Byte
         Dim myImage As Image
@@ -357,10 +358,7 @@ Partial Public Class frmVA_Main
 #Region "Join code, leaving and deleting"
 
     Private Sub show_join_code(ByVal myPage As String)
-        If VA_CheckAdmin() = False Then
-            MessageBox("You do not have Admin Permissions!", "No Permission!", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Exit Sub
-        End If
+        If Not is_admin() Then Exit Sub
         Dim myPost As String = myPlayer.VACompanyID & ";" & myPlayer.VAEmailAddress & ";" & myPlayer.VAUserPassword & ";"
         Dim s As String = post_text_to_web(VAURL & myPage, myPost)
         If s = "" Or s = "LOCAL ERROR" Or s.StartsWith("ERROR") Then
@@ -422,10 +420,7 @@ Partial Public Class frmVA_Main
 
     Private Sub BarButtonItem13_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem13.ItemClick
         ' Delete VA
-        If VA_CheckAdmin() = False Then
-            MessageBox("You do not have Admin Permissions!", "No Permission!", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Exit Sub
-        End If
+        If Not is_admin() Then Exit Sub
         If MessageBox("Do you really want to delete " & txtCompanyName.Text & "?  Its bases, fleet, jobs and pilots all go with it.", "Delete VA?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
         If MessageBox("Really sure????", "Really Delete VA?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Dim myPost As String = myPlayer.VACompanyID & ";" & myPlayer.VAEmailAddress & ";" & myPlayer.VAUserPassword & ";"
