@@ -33,16 +33,7 @@ Partial Module Module_VA_Functions
             Return False
         End If
 
-        Dim myLocal As New List(Of Integer)
-        Dim myConn As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
-        myConn.Open()
-        Dim myCMD As New Devart.Data.SQLite.SQLiteCommand("SELECT FleetVAAircraftId FROM Fleet WHERE FleetIsVA <> 0 AND FleetVAAircraftId > 0", myConn)
-        Dim myR As Devart.Data.SQLite.SQLiteDataReader = myCMD.ExecuteReader
-        While myR.Read
-            myLocal.Add(CInt(myR("FleetVAAircraftId")))
-        End While
-        myR.Close()
-        myConn.Close()
+        Dim myLocal As List(Of Integer) = VA_local_aircraft_ids()
 
         If myLocal.Count = 0 Then
             Return False
@@ -77,6 +68,24 @@ Partial Module Module_VA_Functions
         Next
 
         Return myERtn
+
+    End Function
+    ''' <summary>
+    ''' The VA aircraft ids (FleetVAAircraftId) of the local Fleet copies of VA aircraft.
+    ''' </summary>
+    Friend Function VA_local_aircraft_ids() As List(Of Integer)
+
+        Dim myLocal As New List(Of Integer)
+        Dim myConn As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
+        myConn.Open()
+        Dim myCMD As New Devart.Data.SQLite.SQLiteCommand("SELECT FleetVAAircraftId FROM Fleet WHERE FleetIsVA <> 0 AND FleetVAAircraftId > 0", myConn)
+        Dim myR As Devart.Data.SQLite.SQLiteDataReader = myCMD.ExecuteReader
+        While myR.Read
+            myLocal.Add(CInt(myR("FleetVAAircraftId")))
+        End While
+        myR.Close()
+        myConn.Close()
+        Return myLocal
 
     End Function
     ''' <summary>

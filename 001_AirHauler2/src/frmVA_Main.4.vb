@@ -388,17 +388,7 @@ Partial Public Class frmVA_Main
         myPlayer.VACompanyID = 0
         myPlayer.Save()
 
-        Dim myLocal As New List(Of Integer)
-        Dim myConn As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
-        myConn.Open()
-        Dim myCMD As New Devart.Data.SQLite.SQLiteCommand("SELECT FleetVAAircraftId FROM Fleet WHERE FleetIsVA <> 0 AND FleetVAAircraftId > 0", myConn)
-        Dim myR As Devart.Data.SQLite.SQLiteDataReader = myCMD.ExecuteReader
-        While myR.Read
-            myLocal.Add(CInt(myR("FleetVAAircraftId")))
-        End While
-        myR.Close()
-        myConn.Close()
-        For Each myVAId As Integer In myLocal
+        For Each myVAId As Integer In VA_local_aircraft_ids()
             VA_remove_local_aircraft(myVAId)
         Next
 
