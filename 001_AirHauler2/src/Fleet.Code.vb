@@ -177,13 +177,7 @@ Partial Public Class Fleet
         GridView1.BestFitColumns()
 
         myFleetId = 0
-        Dim x As Integer
-        For x = 0 To GridView1.RowCount - 1
-            If GridView1.GetRowCellValue(x, "FleetId") = keepId Then
-                GridView1.FocusedRowHandle = x
-                Exit For
-            End If
-        Next
+        select_fleet_row(keepId)
         myFleetId = focused_fleet_id()
         isLoading = wasLoading
 
