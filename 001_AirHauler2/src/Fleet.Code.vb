@@ -1009,14 +1009,7 @@ Partial Public Class Fleet
         Dim myPilot As New Pilot(1)
         If myPilot.CanFly(myFleetAircraft.FlightSimType) = False Then
             If XtraMessageBox.Show("You do not have a Type Rating for this aircraft!  Take the Type Rating test now?", "Not Type Rated!", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                If isMyPersonalOpen Then
-                    myPersonalFrm.BringToFront()
-                Else
-                    myPersonalFrm = New frmPersonal
-                    myPersonalFrm.MdiParent = Me.MdiParent
-                    myPersonalFrm.WindowState = FormWindowState.Maximized
-                    myPersonalFrm.Show()
-                End If
+                myMainForm.mnu_do_personal()
                 myPersonalFrm.do_type_rating(myFleetId)
                 Exit Sub
             End If
