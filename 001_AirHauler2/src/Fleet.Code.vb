@@ -457,16 +457,11 @@ Partial Public Class Fleet
 
 #Region "Map"
 
-    Private Sub chkDrawAirports_CheckedChanged(sender As Object, e As EventArgs) Handles chkDrawAirports.CheckedChanged
+    ''' <summary>
+    ''' Drawing airports or range circles switched on or off: the map is drawn afresh.
+    ''' </summary>
+    Private Sub map_option_CheckedChanged(sender As Object, e As EventArgs) Handles chkDrawAirports.CheckedChanged, chkRangeCircles.CheckedChanged
         If isLoading Then Exit Sub
-        Map1.Overlays(0).Markers.Clear()
-        redraw_map()
-    End Sub
-
-    Private Sub chkRangeCircles_CheckedChanged(sender As Object, e As EventArgs) Handles chkRangeCircles.CheckedChanged
-        If isLoading Then Exit Sub
-        ' Overlay 3 holds the range circles.
-        If Not chkRangeCircles.Checked Then Map1.Overlays(3).Markers.Clear()
         redraw_map()
     End Sub
 
