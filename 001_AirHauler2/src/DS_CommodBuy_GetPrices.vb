@@ -7,13 +7,9 @@ Option Explicit On
 <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true)>  _
 Partial Public Class DS_CommodBuy_GetPrices
-    Inherits Global.Devart.Data.SQLite.SQLiteDataSet
+    Inherits FormDataSet
     
     Private tableAirportPrices As AirportPricesDataTable
-    
-    Private _name As String
-    
-    Private _owner As Object
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
@@ -22,26 +18,6 @@ Partial Public Class DS_CommodBuy_GetPrices
         Me.tableAirportPrices = New AirportPricesDataTable()
         MyBase.Tables.Add(Me.tableAirportPrices)
     End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Public Property Name() As String
-        Get
-            Return Me._name
-        End Get
-        Set
-            Me._name = value
-        End Set
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Public Property Owner() As Object
-        Get
-            Return Me._owner
-        End Get
-        Set
-            Me._owner = value
-        End Set
-    End Property
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public ReadOnly Property AirportPrices() As AirportPricesDataTable
@@ -54,9 +30,7 @@ Partial Public Class DS_CommodBuy_GetPrices
     '''The columns of frmCommodBuySell's query, as its data adapter maps them.
     '''</summary>
     Public Class AirportPricesDataTable
-        Inherits Global.System.Data.DataTable
-        
-        Private _owner As Object
+        Inherits FormDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
@@ -68,15 +42,5 @@ Partial Public Class DS_CommodBuy_GetPrices
             MyBase.Columns.Add(New Global.System.Data.DataColumn("AirportPricesStockCurrent", GetType(Long), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("AirportPricesICAO", GetType(String), Nothing, Global.System.Data.MappingType.Element))
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property Owner() As Object
-            Get
-                Return Me._owner
-            End Get
-            Set
-                Me._owner = value
-            End Set
-        End Property
     End Class
 End Class

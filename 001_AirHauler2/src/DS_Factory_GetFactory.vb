@@ -7,13 +7,9 @@ Option Explicit On
 <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true)>  _
 Partial Public Class DS_Factory_GetFactory
-    Inherits Global.Devart.Data.SQLite.SQLiteDataSet
+    Inherits FormDataSet
     
     Private tableFactory As FactoryDataTable
-    
-    Private _name As String
-    
-    Private _owner As Object
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
@@ -22,26 +18,6 @@ Partial Public Class DS_Factory_GetFactory
         Me.tableFactory = New FactoryDataTable()
         MyBase.Tables.Add(Me.tableFactory)
     End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Public Property Name() As String
-        Get
-            Return Me._name
-        End Get
-        Set
-            Me._name = value
-        End Set
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Public Property Owner() As Object
-        Get
-            Return Me._owner
-        End Get
-        Set
-            Me._owner = value
-        End Set
-    End Property
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public ReadOnly Property Factory() As FactoryDataTable
@@ -54,9 +30,7 @@ Partial Public Class DS_Factory_GetFactory
     '''The columns of frmFactories's query, as its data adapter maps them.
     '''</summary>
     Public Class FactoryDataTable
-        Inherits Global.System.Data.DataTable
-        
-        Private _owner As Object
+        Inherits FormDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
@@ -81,15 +55,5 @@ Partial Public Class DS_Factory_GetFactory
             MyBase.Columns.Add(New Global.System.Data.DataColumn("FactoryOpeningCost", GetType(Double), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("FactoryOpeningDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property Owner() As Object
-            Get
-                Return Me._owner
-            End Get
-            Set
-                Me._owner = value
-            End Set
-        End Property
     End Class
 End Class
