@@ -6,46 +6,6 @@ INSERT INTO DBVer (ID, DBVer) VALUES (1, 2024);
 
 INSERT INTO Fuel (FuelId, FuelValue) VALUES (1, 4.78);
 
--- Commodities (the same rows go into every new company save).
-INSERT INTO CargoType (CargoTypeId, CargoTypeDesc, CargoTypeCategory, CargoTypeCanBuy, CargoTypePriority, CargoTypeWeightPerUnit, CargoTypeFee, CargoTypeVolatile, CargoTypeFragile, CargoTypeIllegal, CargoTypeTimeCritical, CargoTypeMinAmount, CargoTypeMaxAmount, CargoTypeTimeModifier, CargoTypeDamageModifier, CargoTypeReputation, CargoTypeMonthMin, CargoTypeMonthMax, CargoTypeMinAirport, CargoTypeTier, CargoTypeRecipe, CargoTypeRecipeTimeMins, CargoTypeNominalCost, CargoTypeVerboseDescription, CargoTypeRecipeKnown) VALUES
-  (1, 'Mail', 1, 0, 0, 1, 1.2, 0, 0, 0, 1, 50, 2000, 1.0, 1.0, 0, 0, 0, 0, 0, NULL, 0, 0, 'Letters and parcels for the postal service.', 0),
-  (2, 'General Freight', 1, 0, 0, 1, 0.8, 0, 0, 0, 0, 100, 8000, 1.0, 1.0, 0, 0, 0, 0, 0, NULL, 0, 0, 'Palletised freight of every kind.', 0),
-  (3, 'Fresh Fish', 2, 1, 0, 50, 1.5, 0, 0, 0, 1, 200, 5000, 1.5, 1.0, 10, 0, 0, 2, 1, NULL, 0, 300, 'Iced seafood that must arrive quickly.', 0),
-  (4, 'Fresh Fruit', 2, 1, 0, 40, 1.3, 0, 0, 0, 1, 200, 6000, 1.5, 1.0, 0, 6, 10, 2, 1, NULL, 0, 120, 'Seasonal fruit from the growers.', 0),
-  (5, 'Timber', 5, 1, 0, 500, 0.5, 0, 0, 0, 0, 1000, 20000, 1.0, 1.0, 0, 0, 0, 1, 1, NULL, 0, 400, 'Sawn lumber.', 0),
-  (6, 'Machinery Parts', 5, 1, 0, 100, 1.0, 0, 0, 0, 0, 200, 6000, 1.0, 1.0, 20, 0, 0, 3, 1, NULL, 0, 900, 'Spares for industrial machinery.', 0),
-  (7, 'Medical Supplies', 3, 1, 1, 20, 2.5, 0, 1, 0, 1, 50, 1500, 1.2, 1.5, 30, 0, 0, 2, 1, NULL, 0, 1500, 'Dressings, drugs and equipment for hospitals.', 0),
-  (8, 'Gold Bullion', 3, 0, 0, 27, 5.0, 0, 0, 0, 0, 50, 500, 1.0, 1.0, 60, 0, 0, 20, 1, NULL, 0, 20000, 'Bars for the bullion vaults.', 0),
-  (9, 'Electronics', 5, 1, 0, 30, 1.8, 0, 1, 0, 0, 100, 3000, 1.0, 1.5, 20, 0, 0, 4, 1, NULL, 0, 800, 'Consumer electronics.', 0),
-  (10, 'Newspapers', 1, 0, 0, 10, 0.9, 0, 0, 0, 1, 100, 2000, 1.5, 1.0, 0, 0, 0, 1, 0, NULL, 0, 0, 'Morning editions for the newsstands.', 0),
-  (11, 'Livestock', 2, 1, 0, 400, 1.4, 0, 1, 0, 1, 500, 6000, 1.2, 1.5, 20, 0, 0, 2, 1, NULL, 0, 1200, 'Live animals in crates.', 0),
-  (12, 'Pharmaceuticals', 3, 1, 0, 10, 2.2, 0, 1, 0, 0, 50, 1000, 1.0, 1.5, 30, 0, 0, 4, 1, NULL, 0, 2500, 'Medicines in bulk packs.', 0),
-  (13, 'Organ Transplant', 3, 0, 0, 10, 6.0, 0, 1, 0, 1, 10, 50, 2.0, 2.0, 40, 0, 0, 8, 0, NULL, 0, 0, 'A donor organ for a waiting patient.', 0),
-  (14, 'Copper Wire', 5, 1, 0, 100, 0.9, 0, 0, 0, 0, 200, 5000, 1.0, 1.0, 10, 0, 0, 2, 1, NULL, 0, 600, 'Drums of copper wire.', 0),
-  (15, 'Coffee', 1, 1, 0, 130, 1.0, 0, 0, 0, 0, 200, 4000, 1.0, 1.0, 0, 0, 0, 1, 1, NULL, 0, 500, 'Sacks of roasted coffee beans.', 0),
-  (16, 'Wine', 1, 1, 0, 35, 1.3, 0, 1, 0, 0, 100, 3000, 1.0, 1.5, 10, 0, 0, 2, 1, NULL, 0, 700, 'Cases of wine.', 0),
-  (17, 'Fireworks', 4, 1, 0, 50, 2.0, 1, 0, 0, 0, 100, 2000, 1.0, 2.0, 30, 6, 7, 3, 1, NULL, 0, 650, 'Display fireworks for the summer festivals.', 0),
-  (18, 'Contraband', 4, 0, 0, 20, 4.0, 0, 0, 1, 0, 50, 800, 1.0, 1.0, 50, 0, 0, 1, 0, NULL, 0, 0, 'Goods nobody wants declared.', 0),
-  (19, 'Television Sets', 7, 1, 0, 40, 1.6, 0, 1, 0, 0, 100, 3000, 1.0, 1.5, 20, 0, 0, 4, 2, '79,80,82', 30, 900, 'Flat screen televisions.', 1),
-  (20, 'Microwave Ovens', 7, 1, 0, 35, 1.4, 0, 1, 0, 0, 100, 3000, 1.0, 1.5, 20, 0, 0, 4, 2, '79,79,80,81', 30, 600, 'Kitchen microwave ovens.', 1),
-  (21, 'Jewellery', 3, 1, 0, 5, 4.5, 0, 1, 0, 0, 10, 200, 1.0, 1.5, 50, 0, 0, 8, 3, '8,8', 60, 30000, 'Fine jewellery.', 1),
-  (22, 'Flowers', 2, 1, 0, 20, 1.6, 0, 1, 0, 1, 50, 2000, 1.5, 1.5, 0, 2, 5, 2, 1, NULL, 0, 200, 'Cut flowers for the markets.', 0),
-  (23, 'Sporting Goods', 1, 1, 0, 60, 0.9, 0, 0, 0, 0, 100, 4000, 1.0, 1.0, 0, 0, 0, 2, 1, NULL, 0, 350, 'Equipment for sports shops.', 0),
-  (24, 'Textiles', 1, 1, 0, 80, 0.8, 0, 0, 0, 0, 200, 5000, 1.0, 1.0, 0, 0, 0, 2, 1, NULL, 0, 300, 'Bolts of cloth.', 0),
-  (25, 'Paper', 1, 1, 0, 200, 0.6, 0, 0, 0, 0, 500, 8000, 1.0, 1.0, 0, 0, 0, 1, 1, NULL, 0, 150, 'Reels of paper.', 0),
-  (46, 'Circuit Boards', 7, 1, 0, 15, 1.8, 0, 1, 0, 0, 50, 2000, 1.0, 1.5, 20, 0, 0, 4, 2, '14,79', 30, 1100, 'Assembled circuit boards.', 1),
-  (47, 'Display Screens', 7, 1, 0, 25, 1.8, 0, 1, 0, 0, 50, 2000, 1.0, 1.5, 20, 0, 0, 4, 2, '79,82', 30, 1000, 'Panels for avionics and televisions.', 1),
-  (79, 'Electronic Components', 5, 1, 0, 10, 1.5, 0, 1, 0, 0, 50, 3000, 1.0, 1.5, 10, 0, 0, 3, 1, NULL, 0, 450, 'Chips, resistors and connectors.', 0),
-  (80, 'Plastic Resin', 5, 1, 0, 50, 0.7, 0, 0, 0, 0, 200, 6000, 1.0, 1.0, 0, 0, 0, 2, 1, NULL, 0, 180, 'Sacks of plastic pellets.', 0),
-  (81, 'Steel', 5, 1, 0, 500, 0.5, 0, 0, 0, 0, 1000, 20000, 1.0, 1.0, 0, 0, 0, 2, 1, NULL, 0, 350, 'Steel sections and plate.', 0),
-  (82, 'Glass', 5, 1, 0, 100, 1.1, 0, 1, 0, 0, 200, 5000, 1.0, 2.0, 10, 0, 0, 2, 1, NULL, 0, 250, 'Sheet glass in crates.', 0),
-  (87, 'Building Materials', 5, 1, 0, 1000, 0.5, 0, 0, 0, 0, 1000, 20000, 1.0, 1.0, 0, 0, 0, 1, 1, NULL, 0, 300, 'Cement, bricks and fittings for construction.', 0),
-  (100, '100LL Fuel', 6, 0, 0, 6, 0.0, 1, 0, 0, 0, 0, 0, 1.0, 1.0, 0, 0, 0, 0, 0, NULL, 0, 0, 'Aviation gasoline in drums.', 0),
-  (101, 'Jet A Fuel', 6, 0, 0, 6.7, 0.0, 1, 0, 0, 0, 0, 0, 1.0, 1.0, 0, 0, 0, 0, 0, NULL, 0, 0, 'Jet fuel in drums.', 0),
-  (300, 'Prefabricated Buildings', 7, 0, 0, 2000, 0.0, 0, 0, 0, 0, 0, 0, 1.0, 1.0, 0, 0, 0, 0, 3, '81,87,87', 20, 5000, 'Sections for hangars and offices.', 1),
-  (301, 'Avionics Units', 7, 0, 0, 20, 0.0, 0, 1, 0, 0, 0, 0, 1.0, 1.5, 0, 0, 0, 0, 3, '14,46,47', 20, 8000, 'Complete avionics boxes.', 1),
-  (302, 'Medical Kits', 7, 0, 1, 15, 0.0, 0, 1, 0, 1, 0, 0, 1.0, 1.5, 0, 0, 0, 0, 3, '12,12', 20, 6000, 'Emergency medical kits.', 1);
-
 -- Airports.
 INSERT INTO Airport (AirportId, AirportICAO, AirportName, AirportCity, AirportRegion, AirportCountry, AirportState, AirportLat, AirportLon, AirportRawLat, AirportRawLon, AirportAlt, AirportRunways, AirportLongestRunway, AirportGates, AirportGatesGA, AirportHasILS, AirportHasLights, AirportBaseOpeningCost, AirportBaseMonthlyRental, AirportLandingFee, AirportGallon100LL, AirportGallonJetA, AirportFSDefault, AirportScenery, AirportFound, AirportPopulation, AirportSize, AirportHasMarket, AirportCustom, AirportDisabled) VALUES
   (1, 'KSEA', 'Seattle-Tacoma Intl', 'Seattle', 'North America', 'United States', 'WA', 47.449, -122.3093, 'N47 26.94', 'W122 18.56', 433.0, 3, 3627.4, 70, 10, 1, 1, 2000000, 80000, 300, 1.19, 0.84, 1, 'Default', 1, 3900000, 9, 1, 0, 0),

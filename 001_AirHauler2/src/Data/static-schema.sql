@@ -113,38 +113,7 @@ CREATE TABLE AirportPrices (
   AirportPricesMaxStock INTEGER DEFAULT 0
 );
 
-CREATE TABLE CargoType (
-  CargoTypeId INTEGER PRIMARY KEY AUTOINCREMENT,
-  CargoTypeDesc TEXT,
-  CargoTypeCategory INTEGER DEFAULT 0,
-  CargoTypeCanBuy BOOLEAN DEFAULT 0,
-  CargoTypePriority BOOLEAN DEFAULT 0,
-  CargoTypeWeightPerUnit DOUBLE DEFAULT 0,
-  CargoTypeFee DOUBLE DEFAULT 0,
-  CargoTypeVolatile INTEGER DEFAULT 0,
-  CargoTypeFragile INTEGER DEFAULT 0,
-  CargoTypeIllegal BOOLEAN DEFAULT 0,
-  CargoTypeTimeCritical INTEGER DEFAULT 0,
-  CargoTypeMinAmount INTEGER DEFAULT 0,
-  CargoTypeMaxAmount INTEGER DEFAULT 0,
-  CargoTypeTimeModifier DOUBLE DEFAULT 0,
-  CargoTypeDamageModifier DOUBLE DEFAULT 0,
-  CargoTypeReputation INTEGER DEFAULT 0,
-  CargoTypeSound TEXT,
-  CargoTypeMonthMin INTEGER DEFAULT 0,
-  CargoTypeMonthMax INTEGER DEFAULT 0,
-  CargoTypeLimitType TEXT,
-  CargoTypeLimitLow INTEGER DEFAULT 0,
-  CargoTypeLimitHigh INTEGER DEFAULT 0,
-  CargoTypeMinAirport INTEGER DEFAULT 0,
-  CargoTypeVerboseDescription TEXT,
-  CargoTypeTier INTEGER DEFAULT 0,
-  CargoTypeRecipe TEXT,
-  CargoTypeRecipeKnown INTEGER DEFAULT 0,
-  CargoTypeImage BLOB,
-  CargoTypeRecipeTimeMins INTEGER DEFAULT 0,
-  CargoTypeNominalCost DECIMAL DEFAULT 0
-);
+-- CargoType: Data/cargotype.sql, shared with the company save.
 
 CREATE TABLE Cities (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
