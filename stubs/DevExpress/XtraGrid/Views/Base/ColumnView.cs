@@ -6,7 +6,6 @@ using System.Collections;
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Data;
-using System.Drawing;
 using System.Globalization;
 using System.Linq;
 using System.Windows.Forms;
@@ -528,24 +527,12 @@ namespace DevExpress.XtraGrid.Views.Base
     // Raised while a cell is painted; what the handler sets on Appearance colours the cell.
     public partial class RowCellCustomDrawEventArgs : EventArgs
     {
-        public RowCellCustomDrawEventArgs(int rowHandle, GridColumn column, object cellValue, string displayText,
-            Graphics graphics, Rectangle bounds, AppearanceObject appearance)
+        public RowCellCustomDrawEventArgs(int rowHandle, AppearanceObject appearance)
         {
             RowHandle = rowHandle;
-            Column = column;
-            CellValue = cellValue;
-            DisplayText = displayText;
-            Graphics = graphics;
-            Bounds = bounds;
             Appearance = appearance;
         }
         public int RowHandle { get; }
-        public GridColumn Column { get; }
-        public object CellValue { get; }
-        public string DisplayText { get; set; }
-        public Graphics Graphics { get; }
-        public Rectangle Bounds { get; }
         public AppearanceObject Appearance { get; }
-        public bool Handled { get; set; }
     }
 }
