@@ -1,7 +1,6 @@
 // Stands in for DevExpress (DevExpress.Data): sort order, unbound column types, the data controller's
 // threading switch and the selection-changed event. Written from the program's calls.
 using System;
-using System.ComponentModel;
 
 namespace DevExpress.Data
 {
@@ -15,19 +14,7 @@ namespace DevExpress.Data
         public static bool DisableThreadingProblemsDetection { get; set; }
     }
 
-    public delegate void SelectionChangedEventHandler(object sender, SelectionChangedEventArgs e);
-
     public partial class SelectionChangedEventArgs : EventArgs
     {
-        public SelectionChangedEventArgs() : this(CollectionChangeAction.Refresh, -1) { }
-
-        public SelectionChangedEventArgs(CollectionChangeAction action, int controllerRow)
-        {
-            Action = action;
-            ControllerRow = controllerRow;
-        }
-
-        public CollectionChangeAction Action { get; private set; }
-        public int ControllerRow { get; private set; }
     }
 }

@@ -130,7 +130,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (next >= 0) selected.Add(next);
             GridControl?.RowsChanged(this);
             if ((fresh && next >= 0) || !Equals(prevKey, focusedKey))
-                FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, next));
+                FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(next));
         }
 
         // The source's fields; a view without columns of its own gets one per field.
@@ -239,7 +239,7 @@ namespace DevExpress.XtraGrid.Views.Base
         object UnboundValue(GridColumn column, int listIndex)
         {
             if (column.UnboundExpression.Length > 0) return Evaluate(column, list[listIndex]);
-            var e = new CustomColumnDataEventArgs(column, listIndex, null, true);
+            var e = new CustomColumnDataEventArgs(column, listIndex, null);
             CustomUnboundColumnData?.Invoke(this, e);
             return e.Value;
         }
@@ -333,7 +333,6 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             int next = rowHandle < 0 || order.Length == 0 ? GridControl.InvalidRowHandle : Math.Min(rowHandle, order.Length - 1);
             if (next == focused) return;
-            int prev = focused;
             focused = next;
             focusedKey = KeyAt(next);
             if (!fromSurface)
@@ -341,7 +340,7 @@ namespace DevExpress.XtraGrid.Views.Base
                 if (MultiSelect) { selected.Clear(); if (next >= 0) selected.Add(next); }
                 GridControl?.FocusChanged(this);
             }
-            FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, next));
+            FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(next));
         }
 
         public void MoveFirst() { FocusedRowHandle = 0; }
@@ -387,7 +386,7 @@ namespace DevExpress.XtraGrid.Views.Base
             var item = list[listIndex];
             if (column != null && column.IsUnbound)
             {
-                CustomUnboundColumnData?.Invoke(this, new CustomColumnDataEventArgs(column, listIndex, value, false));
+                CustomUnboundColumnData?.Invoke(this, new CustomColumnDataEventArgs(column, listIndex, value));
             }
             else if (item is DataRowView drv && drv.Row.Table.Columns.Contains(fieldName))
             {
@@ -400,7 +399,7 @@ namespace DevExpress.XtraGrid.Views.Base
                 pd.SetValue(item, value);
             }
             GridControl?.InvalidateRows();
-            CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(rowHandle, column, value));
+            CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(column, value));
         }
 
         public void SetFocusedRowCellValue(string fieldName, object value) => SetRowCellValue(FocusedRowHandle, fieldName, value);
@@ -486,41 +485,31 @@ namespace DevExpress.XtraGrid.Views.Base
 
     public partial class FocusedRowChangedEventArgs : EventArgs
     {
-        public FocusedRowChangedEventArgs(int prevFocusedRowHandle, int focusedRowHandle)
-        {
-            PrevFocusedRowHandle = prevFocusedRowHandle;
-            FocusedRowHandle = focusedRowHandle;
-        }
-        public int PrevFocusedRowHandle { get; }
+        public FocusedRowChangedEventArgs(int focusedRowHandle) { FocusedRowHandle = focusedRowHandle; }
         public int FocusedRowHandle { get; }
     }
 
     public partial class CellValueChangedEventArgs : EventArgs
     {
-        public CellValueChangedEventArgs(int rowHandle, GridColumn column, object value)
+        public CellValueChangedEventArgs(GridColumn column, object value)
         {
-            RowHandle = rowHandle;
             Column = column;
             Value = value;
         }
-        public int RowHandle { get; }
         public GridColumn Column { get; }
         public object Value { get; }
     }
 
     public partial class CustomColumnDataEventArgs : EventArgs
     {
-        public CustomColumnDataEventArgs(GridColumn column, int listSourceRowIndex, object value, bool isGetData)
+        public CustomColumnDataEventArgs(GridColumn column, int listSourceRowIndex, object value)
         {
             Column = column;
             ListSourceRowIndex = listSourceRowIndex;
             Value = value;
-            IsGetData = isGetData;
         }
         public GridColumn Column { get; }
         public int ListSourceRowIndex { get; }
-        public bool IsGetData { get; }
-        public bool IsSetData => !IsGetData;
         public object Value { get; set; }
     }
 
