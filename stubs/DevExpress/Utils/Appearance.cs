@@ -3,7 +3,6 @@
 // one copy its font, colours and alignment onto their WinForms control when it changes.
 using System;
 using System.Drawing;
-using System.Globalization;
 using System.Windows.Forms;
 
 namespace DevExpress.Utils
@@ -132,32 +131,11 @@ namespace DevExpress.Utils
             var h = Changed;
             if (h != null) h(this, EventArgs.Empty);
         }
-
-        /// <summary>The value as text under this format.</summary>
-        public string GetDisplayText(object value)
-        {
-            if (value == null || value is DBNull) return "";
-            if (formatString.Length == 0) return Convert.ToString(value, CultureInfo.CurrentCulture);
-            try
-            {
-                if (formatType == FormatType.Numeric && !(value is IFormattable))
-                    value = Convert.ToDecimal(value, CultureInfo.CurrentCulture);
-                else if (formatType == FormatType.DateTime && !(value is DateTime))
-                    value = Convert.ToDateTime(value, CultureInfo.CurrentCulture);
-            }
-            catch (FormatException) { }
-            catch (InvalidCastException) { }
-            var f = value as IFormattable;
-            if (f != null) return f.ToString(formatString, CultureInfo.CurrentCulture);
-            return string.Format(CultureInfo.CurrentCulture, "{0:" + formatString + "}", value);
-        }
     }
 
     /// <summary>A keyboard shortcut given to an editor button.</summary>
     public partial class KeyShortcut
     {
-        public KeyShortcut(Keys key) { Key = key; }
-
-        public Keys Key { get; private set; }
+        public KeyShortcut(Keys key) { }
     }
 }
