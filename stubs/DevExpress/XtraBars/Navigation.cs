@@ -30,7 +30,7 @@ namespace DevExpress.XtraBars.Navigation
 
         public new event TileItemClickEventHandler ItemClick;
 
-        internal void PerformItemClick() { ItemClick?.Invoke(this, new TileItemEventArgs(this)); }
+        internal void PerformItemClick() { ItemClick?.Invoke(this, new TileItemEventArgs()); }
     }
 
     public partial class TileBarDropDownContainer : Panel, ISupportInitialize

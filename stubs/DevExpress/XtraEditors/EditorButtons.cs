@@ -3,7 +3,6 @@
 using System;
 using System.Collections.ObjectModel;
 using System.Drawing;
-using System.Windows.Forms;
 using DevExpress.Utils;
 
 namespace DevExpress.XtraEditors.Controls
@@ -117,13 +116,5 @@ namespace DevExpress.XtraEditors.Controls
 
     public partial class ItemCheckEventArgs : EventArgs
     {
-        public ItemCheckEventArgs(int index, CheckState state)
-        {
-            Index = index;
-            State = state;
-        }
-
-        public int Index { get; private set; }
-        public CheckState State { get; private set; }
     }
 }

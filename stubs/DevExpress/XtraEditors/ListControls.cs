@@ -36,16 +36,14 @@ namespace DevExpress.XtraEditors
         protected override void OnItemCheck(System.Windows.Forms.ItemCheckEventArgs ice)
         {
             base.OnItemCheck(ice);
-            int index = ice.Index;
-            var state = ice.NewValue;
-            if (IsHandleCreated) BeginInvoke((MethodInvoker)delegate { RaiseItemCheck(index, state); });
-            else RaiseItemCheck(index, state);
+            if (IsHandleCreated) BeginInvoke((MethodInvoker)RaiseItemCheck);
+            else RaiseItemCheck();
         }
 
-        private void RaiseItemCheck(int index, CheckState state)
+        private void RaiseItemCheck()
         {
             var h = ItemCheck;
-            if (h != null) h(this, new DevExpress.XtraEditors.Controls.ItemCheckEventArgs(index, state));
+            if (h != null) h(this, new DevExpress.XtraEditors.Controls.ItemCheckEventArgs());
         }
 
         void ISupportInitialize.BeginInit() { }

@@ -88,7 +88,6 @@ namespace DevExpress.XtraScheduler
         public AppointmentType Type { get; private set; }
         public DateTime Start { get; set; }
         public TimeSpan Duration { get; set; }
-        public DateTime End { get { return Start + Duration; } }
         public string Subject { get; set; }
         public string Description { get; set; }
         public bool AllDay { get; set; }
@@ -137,6 +136,5 @@ namespace DevExpress.XtraScheduler
 
         public DateTime Start { get; set; }
         public TimeSpan Duration { get; set; }
-        public DateTime End { get { return Start + Duration; } }
     }
 }

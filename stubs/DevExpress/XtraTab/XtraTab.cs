@@ -17,9 +17,6 @@ namespace DevExpress.XtraTab
 
     public partial class TabPageChangedEventArgs : EventArgs
     {
-        public TabPageChangedEventArgs(XtraTabPage prevPage, XtraTabPage page) { PrevPage = prevPage; Page = page; }
-        public XtraTabPage PrevPage { get; }
-        public XtraTabPage Page { get; }
     }
 
     public delegate void TabPageChangedEventHandler(object sender, TabPageChangedEventArgs e);
@@ -136,7 +133,7 @@ namespace DevExpress.XtraTab
             if (page == current) return;
             var prev = current;
             current = page;
-            if (prev != null && page != null) SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(prev, page));
+            if (prev != null && page != null) SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs());
         }
     }
 }
