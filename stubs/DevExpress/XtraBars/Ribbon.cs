@@ -180,7 +180,7 @@ namespace DevExpress.XtraBars.Ribbon
 
         private IEnumerable<RibbonPage> VisiblePages { get { return Pages.Where(p => p.Visible); } }
 
-        private static void ClearItems(ToolStripItemCollection items)
+        internal static void ClearItems(ToolStripItemCollection items)
         {
             var old = items.Cast<ToolStripItem>().ToArray();
             items.Clear();
@@ -263,9 +263,7 @@ namespace DevExpress.XtraBars.Ribbon
             strip.SizeChanged += (s, e) => Height = strip.Height;
             ItemLinks.Changed = () =>
             {
-                var old = strip.Items.Cast<ToolStripItem>().ToArray();
-                strip.Items.Clear();
-                foreach (var item in old) item.Dispose();
+                RibbonControl.ClearItems(strip.Items);
                 ItemLinks.AddViews(strip.Items, BarItemViewKind.Small);
             };
         }
