@@ -149,7 +149,7 @@ Namespace playerDataSetTableAdapters
                 "MissionPercentComplete, MissionResult, MissionCommodity, MissionCommodityPrice, "& _ 
                 "MissionCommodityLimit, MissionSuggestedAC, MissionQuantity, MissionMaxAlt, Missi"& _ 
                 "onLightsOff, MissionPax, MissionAccepted, MissionAmountDone, MissionAid, Mission"& _ 
-                "AidRef, MissionRepAward, MissionRepPenalty, MissionAccepted1, MissionNPC FROM ""m"& _ 
+                "AidRef, MissionRepAward, MissionRepPenalty, MissionAccepted AS MissionAccepted1, MissionNPC FROM ""m"& _ 
                 "ain"".Mission"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
