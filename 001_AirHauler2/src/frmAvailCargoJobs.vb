@@ -384,7 +384,7 @@ Public Class frmAvailCargoJobs
             Exit Sub
         End If
 
-        do_assign_job_to_Ai(intjobId)
+        Module_CargoJob_Functions.do_assign_job_to_Ai(intjobId)
     End Sub
 
     ''' <summary>
