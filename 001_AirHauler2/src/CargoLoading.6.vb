@@ -36,14 +36,17 @@ Partial Public Class CargoLoading
     End Function
 
     ''' <summary>
-    ''' Reloads the aircraft and every panel of the form from the database.
+    ''' Reloads the aircraft and every panel of the form from the database, keeping the fuel
+    ''' chosen on the slider.
     ''' </summary>
     Public Sub populate_all()
+        Dim chosenFuel As Integer = trackFuel.Value
         myFleet = New FleetAircraft(myFleetId)
         populate_pax_info()
         populate_available_cargo()
         populate_fleet_cargo()
         populate_fuel_position()
+        trackFuel.Value = chosenFuel
         update_MTOW_values()
         check_transfer()
     End Sub
