@@ -85,7 +85,6 @@ Partial Class frmSDAirportChooser
         'btnOK
         '
         Me.btnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOK.Location = New System.Drawing.Point(695, 350)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(103, 37)

@@ -1,7 +1,7 @@
 Imports Devart.Data.SQLite
 ''' <summary>
-''' Airport picker. The player types part of an ICAO code, name or city and picks a row; after an
-''' OK result the caller reads myICAO (or get_myICAO), which is "" when no row was picked.
+''' Airport picker. The player types part of an ICAO code, name or city and picks a row; the
+''' dialog answers OK only with a row picked, and the caller then reads myICAO (or get_myICAO).
 ''' </summary>
 Public Class frmSDAirportChooser
 
@@ -142,7 +142,7 @@ Public Class frmSDAirportChooser
         End If
     End Sub
 
-    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles GridControl1.DoubleClick
+    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles GridControl1.DoubleClick, btnOK.Click
         If myICAO <> "" Then Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
