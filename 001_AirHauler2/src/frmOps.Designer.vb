@@ -42,6 +42,7 @@ Partial Class frmOps
         Me.lblJobs = New DevExpress.XtraEditors.LabelControl()
         Me.lblMTOW = New DevExpress.XtraEditors.LabelControl()
         Me.lblSkillPoints = New DevExpress.XtraEditors.LabelControl()
+        Me.btnSkillTree = New DevExpress.XtraEditors.SimpleButton()
         Me.tabTypeRatings = New DevExpress.XtraTab.XtraTabPage()
         Me.gridTypes = New DevExpress.XtraGrid.GridControl()
         Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
@@ -187,6 +188,7 @@ Partial Class frmOps
         '
         'tabDetails
         '
+        Me.tabDetails.Controls.Add(Me.btnSkillTree)
         Me.tabDetails.Controls.Add(Me.lblSkillPoints)
         Me.tabDetails.Controls.Add(Me.lblMTOW)
         Me.tabDetails.Controls.Add(Me.lblJobs)
@@ -295,9 +297,17 @@ Partial Class frmOps
         '
         Me.lblSkillPoints.Location = New System.Drawing.Point(14, 230)
         Me.lblSkillPoints.Name = "lblSkillPoints"
-        Me.lblSkillPoints.Size = New System.Drawing.Size(500, 13)
+        Me.lblSkillPoints.Size = New System.Drawing.Size(300, 13)
         Me.lblSkillPoints.TabIndex = 11
         Me.lblSkillPoints.Text = "Skill Points Available:"
+        '
+        'btnSkillTree
+        '
+        Me.btnSkillTree.Location = New System.Drawing.Point(330, 224)
+        Me.btnSkillTree.Name = "btnSkillTree"
+        Me.btnSkillTree.Size = New System.Drawing.Size(124, 26)
+        Me.btnSkillTree.TabIndex = 12
+        Me.btnSkillTree.Text = "Skill Tree"
         '
         'tabTypeRatings
         '
@@ -496,6 +506,7 @@ Partial Class frmOps
     Friend WithEvents lblJobs As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lblMTOW As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lblSkillPoints As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSkillTree As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents tabTypeRatings As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents gridTypes As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView

@@ -159,6 +159,7 @@ Public Class frmOps
 
         btnAddTypeRating.Enabled = myPilotId > 0
         btnFirePilot.Enabled = myPilotId > 0
+        btnSkillTree.Enabled = myPilotId > 0
 
         myTypeTable.Rows.Clear()
         myJobTable.Rows.Clear()
@@ -329,6 +330,16 @@ Public Class frmOps
         If myResult = Windows.Forms.DialogResult.OK Then
             populate_pilots()
         End If
+    End Sub
+
+    ' The pilot's skill tree, where his points are spent; his details are read again once it closes.
+    Private Sub btnSkillTree_Click(sender As Object, e As EventArgs) Handles btnSkillTree.Click
+        If myPilotId = 0 Then Exit Sub
+        Dim myForm As New frmSkillTree(myPilotId)
+        myForm.StartPosition = FormStartPosition.CenterParent
+        myForm.ShowDialog()
+        myForm.Dispose()
+        populate_pilot_details()
     End Sub
 
     Private Sub btnFirePilot_Click(sender As Object, e As EventArgs) Handles btnFirePilot.Click

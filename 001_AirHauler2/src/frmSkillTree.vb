@@ -48,8 +48,8 @@ Public Class frmSkillTree
 
     ''' <summary>
     ''' Despite its name, this handles MyBase.Load. Populate runs first to draw the levels.
-    ''' Cache_previous then takes the snapshot, and if the pilot has no PilotSkill row yet it
-    ''' inserts one so later updates have a row to change.
+    ''' Cache_previous then takes a company pilot's snapshot, and if he has no PilotSkill row yet
+    ''' it inserts one so later updates have a row to change.
     ''' </summary>
     Private Sub grpA2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         populate_skills()
@@ -57,10 +57,11 @@ Public Class frmSkillTree
     End Sub
 
     ''' <summary>
-    ''' Takes the snapshot that Cancel restores. It always reads PilotSkill by pilot id, whatever
-    ''' isCrew is.
+    ''' Takes the snapshot that Cancel restores. A crew candidate's id is no pilot id, so in crew
+    ''' mode PilotSkill is left alone.
     ''' </summary>
     Public Sub Cache_previous()
+        If isCrew Then Exit Sub
         Dim connection As New SQLiteConnection(myPlayerConnectionString)
         connection.Open()
         Dim command As New SQLiteCommand("SELECT * FROM PilotSkill WHERE PilotSkillPilotId = @id", connection)
@@ -411,10 +412,12 @@ Public Class frmSkillTree
     End Sub
 
     ''' <summary>
-    ''' Cancel writes the load-time snapshot over all 18 skill columns. Each upgrade click was
-    ''' already saved, so this undoes every upgrade made since the dialog opened.
+    ''' For a company pilot, Cancel writes the load-time snapshot over all 18 skill columns. Each
+    ''' upgrade click was already saved, so this undoes every upgrade made since the dialog opened.
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        If isCrew Then Exit Sub
         Dim connection As New SQLiteConnection(myPlayerConnectionString)
         connection.Open()
         Dim command As New SQLiteCommand("UPDATE PilotSkill SET PSM1 = @psm1, PSM2 = @psm2, PSM3 = @psm3, PSC1 = @psc1, PSC2 = @psc2, PSC3 = @psc3, PSC4 = @psc4, PSP1 = @psp1, PSP2 = @psp2, PSP3 = @psp3, PSP4 = @psp4, PSA1 = @psa1, PSA2 = @psa2, PSA3 = @psa3, PSA4 = @psa4, PST1 = @pst1, PST2 = @pst2, PST3 = @pst3 WHERE PilotSkillPilotId = @id", connection)
@@ -441,7 +444,6 @@ Public Class frmSkillTree
         command.Parameters.AddWithValue("@id", myPilotId)
         command.ExecuteNonQuery()
         connection.Close()
-        Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 
     Private Sub rM1_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles rM1.EditValueChanged

@@ -29,11 +29,13 @@ Public Class OpsTests
         Assert.Contains("C172", rated)
     End Sub
 
-    ' Hires a pilot from the crew market (the first applicant) and deploys them to a base, as the
-    ' crew market's Hire does; returns the new pilot's id.
-    Private Function HireFromCrewMarket(icao As String) As Integer
+    ' Hires a pilot from the crew market (the first applicant, or the one focused once inMarket has
+    ' acted on the market) and deploys them to a base, as the crew market's Hire does; returns the
+    ' new pilot's id.
+    Friend Shared Function HireFromCrewMarket(icao As String, Optional inMarket As Action(Of frmAvailCrew) = Nothing) As Integer
         Generate_Crew_List()
         Dim market = OpenFromRibbon(Of frmAvailCrew)(myMainForm.btnCrewMarketplace)
+        If inMarket IsNot Nothing Then inMarket(market)
         Answer(Of frmSDChooseBase)(Sub(d)
                                        For r = 0 To d.GridView1.RowCount - 1
                                            If CStr(d.GridView1.GetRowCellValue(r, "ICAO")) = icao Then d.GridView1.FocusedRowHandle = r
