@@ -90,20 +90,13 @@ namespace DevExpress.XtraGrid.Views.Base
             dirty = false;
         }
 
+        // The rows follow the data source as it changes, so a later read raises nothing; only a row added
+        // beside a focused row, which keeps its focus, waits for the next read to be put in place.
         void OnListChanged(object sender, ListChangedEventArgs e)
         {
             if (e.ListChangedType == ListChangedType.ItemChanged) { GridControl?.InvalidateRows(); return; }
-            switch (e.ListChangedType)
-            {
-                case ListChangedType.Reset:
-                case ListChangedType.PropertyDescriptorAdded:
-                case ListChangedType.PropertyDescriptorDeleted:
-                case ListChangedType.PropertyDescriptorChanged:
-                    ReadSchema();
-                    break;
-            }
-            dirty = true;
-            GridControl?.DataChanged();
+            if (e.ListChangedType == ListChangedType.ItemAdded && focused >= 0) { dirty = true; GridControl?.DataChanged(); return; }
+            Reload(false);
         }
 
         internal override void EnsureRows() { if (dirty) Reload(false); }
@@ -303,8 +296,7 @@ namespace DevExpress.XtraGrid.Views.Base
         internal void SortChanged()
         {
             keepFocusedPosition = !userSorting;
-            dirty = true;
-            GridControl?.ViewChanged(this);
+            Reload(false);
         }
 
         internal void SortByUser(GridColumn column)
