@@ -18,9 +18,8 @@ Partial Public Class frmFlightTrackerSimConnect
             If sw.RawMetar <> "" Then
                 Dim myMetar As String = ""
                 Dim dtZuluTime As Date = s1.ZuluTime
-                ' Day, hour and minute are joined without zero padding. For example, day 5 at
-                ' 09:07 gives "597Z".
-                Dim txtFormattedZuluTime As String = s1.ZuluDayOfMonth.ToString + dtZuluTime.Hour.ToString + CStr(dtZuluTime.Minute) + "Z"
+                ' Day, hour and minute take two digits each. For example, day 5 at 09:07 gives "050907Z".
+                Dim txtFormattedZuluTime As String = s1.ZuluDayOfMonth.ToString("00") + dtZuluTime.Hour.ToString("00") + dtZuluTime.Minute.ToString("00") + "Z"
                 myMetar = sw.ICAO + " " + txtFormattedZuluTime + " " + sw.Wind + " " + sw.Vis + " " + sw.Weather + " " + sw.Temp + " " + sw.Alt
                 lblMetar.Text = myMetar
 
@@ -50,7 +49,7 @@ Partial Public Class frmFlightTrackerSimConnect
                 If lastMetar.RawMetar <> "" Then
                     Dim myMetar As String = ""
                     Dim dtZuluTime As Date = s1.ZuluTime
-                    Dim txtFormattedZuluTime As String = s1.ZuluDayOfMonth.ToString + dtZuluTime.Hour.ToString + CStr(dtZuluTime.Minute) + "Z"
+                    Dim txtFormattedZuluTime As String = s1.ZuluDayOfMonth.ToString("00") + dtZuluTime.Hour.ToString("00") + dtZuluTime.Minute.ToString("00") + "Z"
 
                     Dim closestIcao As String = find_location(CSng(s1.latitude), CSng(s1.longitude), 2, True)
                     Dim wx_enum As TestEnum

@@ -1,0 +1,36 @@
+''' <summary>
+''' The METAR the SimConnect tracker hands to the simulator (set_weather, run by its weather timer):
+''' the simulator's clock is the flight's start, and the report's time group gives its day, hour and
+''' minute in two digits each.
+''' </summary>
+Public Class MetarTimeTests
+    Inherits WindowTest
+
+    Private ReadOnly stateFile As String = Path.Combine(Path.GetTempPath(), "ah2-sim-" & Guid.NewGuid().ToString("N") & ".txt")
+
+    <Fact>
+    Public Sub TheMetarSentToTheSimulatorHasATwoDigitDayHourAndMinute()
+        NewCompany()
+        Using service As New OnlineServiceStandIn()
+            Dim fleetId As Integer = AddAircraft("KSEA", rated:=True)
+            Dim ksea As New Airport("KSEA")
+            Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
+            File.WriteAllLines(stateFile, {"TITLE = " & New FleetAircraft(fleetId).FlightSimAircraft, "SIM ON GROUND = 1",
+                "PLANE LATITUDE = " & ksea.Lat.ToString(Globalization.CultureInfo.InvariantCulture),
+                "PLANE LONGITUDE = " & ksea.Lon.ToString(Globalization.CultureInfo.InvariantCulture)})
+            Dim tracker As New frmFlightTrackerSimConnect(fleetId, "KSEA", New FuelArray() {}, False, #5/5/2024 9:07:00 AM#, EndICAO:="KPAE")
+            tracker.Show()
+            PumpUntil(Function() tracker.lblMon.Text = "Connected!" AndAlso s1.ZuluTime.Date = #5/5/2024#)
+
+            Assert.True(tracker.set_weather("KSEA"))
+            Dim metar As String = File.ReadAllLines(stateFile).Single(Function(l) l.StartsWith("METAR = ")).Substring(8)
+            Assert.StartsWith("KSEA 050907Z ", metar)
+        End Using
+    End Sub
+
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
+        Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", Nothing)
+        File.Delete(stateFile)
+    End Sub
+End Class
