@@ -5,9 +5,16 @@ Public Class NpcContactsTests
     Public Sub ACalledContactListsTheirMissionsAndOneIsAccepted()
         NewCompany()
         AddAircraft("KAWO")
-        Housekeeping_Generate_Missions(True)
-        Dim npcId As Integer = CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO'"))
-        Dim offered As Integer = CInt(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npcId))
+        ' Delivery missions (type 6) can't be accepted from this window: the contact's offers are
+        ' topped up until one of another type stands.
+        Dim npcId, offered As Integer
+        For i = 1 To 20
+            Housekeeping_Generate_Missions(True)
+            PlayerExecute("DELETE FROM Mission WHERE MissionType = 6")
+            npcId = CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO'"))
+            offered = CInt(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npcId))
+            If offered > 0 Then Exit For
+        Next
         Assert.True(offered > 0)
 
         Dim contacts = OpenFromRibbon(Of frm_NPCContacts)(myMainForm.btnContacts)
