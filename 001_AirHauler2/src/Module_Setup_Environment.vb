@@ -63,6 +63,8 @@ Module Module_Setup_Environment
     Public myWxMetarProvider As String = "http://www.weather-feed.example/wx/test2.php?icao="
 
     Public AH2WebURL As String = "https://www.cargo-app.example/process/"
+    ' The quote service's address (Env row StockQuoteURL); empty: the quote addresses in Module_Stock_Functions as written.
+    Public StockQuoteURL As String = ""
 
     Public Env_buildInterval As Integer = 6
     Public AH_Generate_Weather As Boolean = False
@@ -353,6 +355,8 @@ Module Module_Setup_Environment
         If myEnvURL <> "" Then VAURL = myEnvURL
         myEnvURL = Env_Load_String("AH2WebURL")
         If myEnvURL <> "" Then AH2WebURL = myEnvURL
+        myEnvURL = Env_Load_String("StockQuoteURL")
+        If myEnvURL <> "" Then StockQuoteURL = myEnvURL
 
         myOverridePath = Env_Load_String("OverridePath")
         useAltExe = Env_Load_bool("UseAltExe", False)

@@ -19,6 +19,15 @@ Module Module_Stock_Functions
     End Structure
 
 
+    ''' <summary>
+    ''' A quote address as written below, or, with the quote service's address set (StockQuoteURL),
+    ''' its path after that address in place of the host.
+    ''' </summary>
+    Function stock_url(ByVal url As String) As String
+        If StockQuoteURL = "" Then Return url
+        Return StockQuoteURL & Mid(url, InStr(InStr(url, "//") + 2, url, "/") + 1)
+    End Function
+
     Public Sub add_portfolio_entry()
 
     End Sub
@@ -27,7 +36,7 @@ Module Module_Stock_Functions
     Function stock_get_price_for_symbol(ByVal mySymbol As String, myExchange As String) As stockEntryTemplate
         Try
             Dim url As String = ""
-            url = "http://download.finance.yahoo.com/d/quotes.csv?s=[mySymbol]&f=snlmopp2"
+            url = stock_url("http://download.finance.yahoo.com/d/quotes.csv?s=[mySymbol]&f=snlmopp2")
             url = Replace(url, "[mySymbol]", mySymbol)
             Dim strURL As String = url
             Dim strCurrentPrice As String = ""
@@ -173,7 +182,7 @@ Module Module_Stock_Functions
 
         Dim Webreader As New Net.WebClient
         Dim s As IO.Stream
-        Dim cookieUrl As String = "https://uk.finance.yahoo.com/quote/AAPL/history"
+        Dim cookieUrl As String = stock_url("https://uk.finance.yahoo.com/quote/AAPL/history")
         Dim cookieRequest As Net.HttpWebRequest = CType(Net.WebRequest.Create(cookieUrl), Net.HttpWebRequest)
         ' HttpWebResponse.Cookies is only filled when the request has a CookieContainer, so this
         ' line is needed before reading the cookie.
@@ -184,7 +193,7 @@ Module Module_Stock_Functions
             Console.WriteLine("{0} = {1}", cookie.Name, cookie.Value)
         Next
 
-        Dim url As String = "http://query1.finance.yahoo.com/v7/finance/download/[symbol]?interval=1d&events=history"
+        Dim url As String = stock_url("http://query1.finance.yahoo.com/v7/finance/download/[symbol]?interval=1d&events=history&a=[startMonth]&b=[startDay]&c=[startYear]&d=[endMonth]&e=[endDay]&f=[endYear]")
         url = Replace(url, "[symbol]", mySymbol)
         url = Replace(url, "[endMonth]", endDate.Month.ToString)
         url = Replace(url, "[endDay]", endDate.Day)
@@ -216,6 +225,9 @@ Module Module_Stock_Functions
 
         ' The download request sends the "B" cookie taken from the history page response.
         Webreader.Headers.Add(Net.HttpRequestHeader.Cookie, cookieResponse.Cookies("B").Name & "=" & cookieResponse.Cookies("B").Value.ToString)
+        ' Closing it frees its connection (as sr.Close below does the download's): the service
+        ' takes only two at a time from this program.
+        cookieResponse.Close()
 
         Try
             Console.WriteLine(strURL)
@@ -288,6 +300,7 @@ Module Module_Stock_Functions
 
                 strPrice = sr.ReadLine()
             End While
+            sr.Close()
 
             ' Rows are added in the reverse of file order. With no data lines, the arrays keep
             ' their single initial slot, so one row with a default date and zero prices is still
@@ -311,7 +324,7 @@ Module Module_Stock_Functions
     Function stock_get_intraday(ByVal mySymbol As String, myExchange As String) As DataTable
         Dim strCurrentPrice As String
 
-        Dim url As String = "http://download.finance.yahoo.com/d/quotes.csv?s=[symbol]&f=sl1d1t1c1ohgv&e=.csv"
+        Dim url As String = stock_url("http://download.finance.yahoo.com/d/quotes.csv?s=[symbol]&f=sl1d1t1c1ohgv&e=.csv")
         url = Replace(url, "[symbol]", mySymbol)
         Dim strURL As String = url
 

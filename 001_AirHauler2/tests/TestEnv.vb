@@ -316,7 +316,7 @@ End Class
 ''' <summary>
 ''' The online-service stand-in (stubs/OnlineService), started with mono for one test on a free
 ''' port of this machine, with its shipped seed or the records given; the open company save is
-''' pointed at it through its Env rows (VAURL, AH2WebURL) and Initial_company_setup. Dispose stops it.
+''' pointed at it through its Env rows (VAURL, AH2WebURL, StockQuoteURL) and Initial_company_setup. Dispose stops it.
 ''' </summary>
 Public NotInheritable Class OnlineServiceStandIn
     Implements IDisposable
@@ -356,6 +356,7 @@ Public NotInheritable Class OnlineServiceStandIn
 
         Env_Save_Value("VAURL", "http://127.0.0.1:" & Port & "/AH2/")
         Env_Save_Value("AH2WebURL", "http://127.0.0.1:" & Port & "/")
+        Env_Save_Value("StockQuoteURL", "http://127.0.0.1:" & Port & "/")
         Initial_company_setup()
     End Sub
 

@@ -1,12 +1,13 @@
 // Stand-in for the game's online service, which is a host the program talks to over HTTP:
 // the VA server at VAURL (the .aspx endpoints under VA/, VA/POST/ and Pan/) and the web files at
-// AH2WebURL (Server.txt, AidMissLive.txt, IgnoreList.txt, metar/<ICAO>.txt, update/currVer*.txt).
+// AH2WebURL (Server.txt, AidMissLive.txt, IgnoreList.txt, metar/<ICAO>.txt, update/currVer*.txt),
+// and the stock quotes at StockQuoteURL (QuoteService).
 // It listens on 127.0.0.1 only, answers in the plain-text formats the program parses, and keeps
 // in memory what it has been sent. Not a game server: no economy and no schedule of its own.
 //
 // Start:  mono OnlineService.exe <port> [wwwFolder] [seedFolder]
 // (the folders default to www/ and seed/ beside the exe). Point a company at it with the Env rows
-// VAURL = http://127.0.0.1:<port>/AH2/ and AH2WebURL = http://127.0.0.1:<port>/
+// VAURL = http://127.0.0.1:<port>/AH2/, AH2WebURL and StockQuoteURL = http://127.0.0.1:<port>/
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -31,6 +32,8 @@ namespace OnlineService
 
             var service = new VaService();
             service.LoadSeed(seed);
+            var quotes = new QuoteService();
+            quotes.LoadSeed(seed);
 
             var listener = new HttpListener();
             listener.Prefixes.Add("http://127.0.0.1:" + port + "/");
@@ -42,7 +45,7 @@ namespace OnlineService
                 HttpListenerContext ctx = listener.GetContext();
                 try
                 {
-                    Handle(ctx, service, www);
+                    Handle(ctx, service, quotes, www);
                 }
                 catch (Exception ex)
                 {
@@ -53,7 +56,7 @@ namespace OnlineService
             return 0;
         }
 
-        static void Handle(HttpListenerContext ctx, VaService service, string www)
+        static void Handle(HttpListenerContext ctx, VaService service, QuoteService quotes, string www)
         {
             HttpListenerRequest req = ctx.Request;
             string path = Uri.UnescapeDataString(req.Url.AbsolutePath);
@@ -83,6 +86,8 @@ namespace OnlineService
                 return;
             }
 
+            if (quotes.Handle(req, ctx.Response)) return;
+
             // Web files: a plain file under the web root.
             string file = Path.GetFullPath(Path.Combine(www, path.TrimStart('/')));
             bool inside = file.StartsWith(www.TrimEnd(Path.DirectorySeparatorChar) + Path.DirectorySeparatorChar, StringComparison.Ordinal);
@@ -111,7 +116,7 @@ namespace OnlineService
             return form;
         }
 
-        static void Reply(HttpListenerResponse response, int status, byte[] bytes)
+        internal static void Reply(HttpListenerResponse response, int status, byte[] bytes)
         {
             response.StatusCode = status;
             response.ContentType = "text/plain; charset=utf-8";

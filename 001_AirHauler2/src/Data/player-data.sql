@@ -16,9 +16,10 @@ INSERT INTO Env (EnvItem, EnvStr, EnvValue, EnvBool) VALUES
   ('BaseToBaseColour', 'Purple', 0.0, 0),
   ('PaxSectorColor', 'Orange', 0.0, 0),
   ('MissionColor', 'Magenta', 0.0, 0),
-  -- The online service: the stand-in on this machine (stubs/OnlineService, started on port 8421).
+  -- The online service and the quote service: the stand-in on this machine (stubs/OnlineService, started on port 8421).
   ('VAURL', 'http://127.0.0.1:8421/AH2/', 0.0, 0),
-  ('AH2WebURL', 'http://127.0.0.1:8421/', 0.0, 0);
+  ('AH2WebURL', 'http://127.0.0.1:8421/', 0.0, 0),
+  ('StockQuoteURL', 'http://127.0.0.1:8421/', 0.0, 0);
 
 -- Ledger categories (CompanyLedgerType / PLedgerType).
 INSERT INTO L_Nominal (L_NominalId, L_NominalDesc) VALUES
