@@ -125,7 +125,7 @@ namespace OnlineService
             var sb = new StringBuilder("Date,Open,High,Low,Close");
             for (DateTime d = from.Date; d <= to; d = d.AddDays(1))
             {
-                if (d.DayOfWeek == DayOfWeek.Saturday || d.DayOfWeek == DayOfWeek.Sunday) continue;
+                if (Weekend(d)) continue;
                 double close = Close(symbol, d), open = Close(symbol, PreviousTradingDay(d));
                 sb.Append("\n" + d.ToString("yyyy-MM-dd", Inv) + "," + F(open) + "," + F(High(symbol, d)) + "," + F(Low(symbol, d)) + "," + F(close));
             }
@@ -156,18 +156,15 @@ namespace OnlineService
         double High(string symbol, DateTime day) { return Math.Round(Math.Max(Close(symbol, day), Close(symbol, PreviousTradingDay(day))) * 1.005, 2); }
         double Low(string symbol, DateTime day) { return Math.Round(Math.Min(Close(symbol, day), Close(symbol, PreviousTradingDay(day))) * 0.995, 2); }
 
-        static DateTime LastTradingDay()
-        {
-            DateTime d = DateTime.Today;
-            while (d.DayOfWeek == DayOfWeek.Saturday || d.DayOfWeek == DayOfWeek.Sunday) d = d.AddDays(-1);
-            return d;
-        }
+        static DateTime LastTradingDay() { return PreviousTradingDay(DateTime.Today.AddDays(1)); }
 
         static DateTime PreviousTradingDay(DateTime d)
         {
-            do d = d.AddDays(-1); while (d.DayOfWeek == DayOfWeek.Saturday || d.DayOfWeek == DayOfWeek.Sunday);
+            do d = d.AddDays(-1); while (Weekend(d));
             return d;
         }
+
+        static bool Weekend(DateTime d) { return d.DayOfWeek == DayOfWeek.Saturday || d.DayOfWeek == DayOfWeek.Sunday; }
 
         static bool Eq(string a, string b) { return string.Equals(a, b, StringComparison.OrdinalIgnoreCase); }
         static string Q(string s) { return "\"" + s + "\""; }
