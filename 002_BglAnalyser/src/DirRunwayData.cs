@@ -96,6 +96,7 @@ namespace BglAnalyser
             int nHd = (number * 10) % 180;
             int heading180 = (int)heading % 180;
             int diff = Math.Abs(nHd - heading180);
+            if (diff > 90) diff = 180 - diff;
             return diff;
         }
     }

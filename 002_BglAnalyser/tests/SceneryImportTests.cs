@@ -124,6 +124,27 @@ namespace BglAnalyser.Tests
         }
 
         [Fact]
+        public void HigherLayerRunwayAcrossNorthReplacesTheShorterOne()
+        {
+            // Runway 18/36 at true heading 182 in the default layer, and at 178 and longer in the add-on:
+            // both match their numbers within 2 degrees, so the longer one is kept.
+            new BglWriter()
+                .Section(0x03, BglWriter.Airport("EGLL", 51.4775, -0.461389, 25,
+                    BglWriter.Runway(18, 0, 36, 0, "", 51.47, -0.46, 2000, 45, 182f)))
+                .Save(WorldBgl);
+            new BglWriter()
+                .Section(0x03, BglWriter.Airport("EGLL", 51.4775, -0.461389, 25,
+                    BglWriter.Runway(18, 0, 36, 0, "", 51.47, -0.46, 3000, 45, 178f)))
+                .Save(AddonBgl);
+
+            BglAirportData egll = Load(BglFiles.LoadMode.AirportNoNamesOrILS)["EGLL"];
+            Assert.Empty(_errors);
+            Assert.Equal(178, egll.RwyIx["18"].hdg, 3);
+            Assert.Equal(358, egll.RwyIx["36"].hdg, 3);
+            Assert.InRange(egll.RwyIx["36"].lengthInMeters, 2999, 3001);
+        }
+
+        [Fact]
         public void FileByFileImportGivesNamesAndIlsFrequency()
         {
             // The MFS import reads each .bgl itself and combines after every file.
