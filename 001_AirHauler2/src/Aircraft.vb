@@ -527,7 +527,7 @@ Public Class Aircraft
 
         ' Pounds per US gallon by fuel type, as in the purchase forms.
         Dim lbsPerGallon As Double = 6.7
-        If _FuelType = 1 Then lbsPerGallon = 6.02
+        If _FuelType = FuelTypeEnum.AvGas Then lbsPerGallon = 6.02
 
         Dim fuelUSG As Double = fn_getRandom(_MaxFuelGallons * 0.1, _MaxFuelGallons * 0.7)
 

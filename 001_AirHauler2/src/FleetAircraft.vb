@@ -565,7 +565,7 @@ Public Class FleetAircraft
     Public Sub setFuelAmount(ByVal Lbs As Double)
         If Lbs < 0 Then Lbs = 0
         _FuelCurrentLBS = Lbs
-        If _FuelType = 1 Then
+        If _FuelType = FuelTypeEnum.AvGas Then
             _FuelCurrentUSG = Lbs / 6
         Else
             _FuelCurrentUSG = Lbs / 6.7

@@ -206,7 +206,7 @@ Public Class NPC
     ''' ten, otherwise the same draw as any other customer (pick_mission_type).
     ''' </summary>
     Public Function PickMissionType() As Integer
-        If fn_getRandom(1, 11) = 1 Then Return 7
+        If fn_getRandom(1, 11) = 1 Then Return MissionType.Ferry
         Return pick_mission_type()
     End Function
 
