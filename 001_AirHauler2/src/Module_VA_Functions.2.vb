@@ -184,7 +184,7 @@ Partial Module Module_VA_Functions
         Dim myPlayer As New Player
 
         Dim myPost As String = myPlayer.VACompanyID & ";" & myPlayer.VAEmailAddress & ";" & myPlayer.VAUserPassword & ";" & myPlayer.VAEmailAddress & ";"
-        Dim s As String = post_text_to_web(VAURL & "VA/GetBaseList.aspx", myPost.ToString)
+        Dim s As String = post_text_to_web(VAURL & "VA/GetBaseList.aspx", myPost)
 
         If s <> "ERROR" And s <> "" And s <> "LOCAL ERROR" Then
             Dim BaseArray As String() = Split(s, "<BR>")
