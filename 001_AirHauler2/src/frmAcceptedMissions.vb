@@ -119,7 +119,7 @@ Public Class frmAcceptedMissions
         lblMissionLocation.Text = Airport_Get_Long_Name(myMission.StartICAO)
 
         Dim details As String = myMission.Description
-        If myMission.Type = 3 Or myMission.Type = 4 Then
+        If myMission.Type = MissionType.Air_Taxi Or myMission.Type = MissionType.Charter Then
             Dim myClock As Date = DateAdd(DateInterval.Minute, myMission.CommodityLimit, CDate("2016/01/01 00:00:00"))
             details = details & vbNewLine & vbNewLine & "Departure Time: " & myClock.ToShortTimeString & " Z" & ",  Arrival Time:" & DateAdd(DateInterval.Minute, myMission.TimeLimit, myClock).ToShortTimeString & " Z"
         End If

@@ -142,7 +142,7 @@ Public Class frmMission
         Dim details As String = myMission.Description
         ' Routine flights keep their departure time (minutes after midnight) in CommodityLimit and
         ' their length in TimeLimit.
-        If myMission.Type = 3 Or myMission.Type = 4 Then
+        If myMission.Type = MissionType.Air_Taxi Or myMission.Type = MissionType.Charter Then
             Dim myClock As Date = DateAdd(DateInterval.Minute, myMission.CommodityLimit, CDate("2016/01/01 00:00:00"))
             details = details & vbNewLine & vbNewLine & "Departure Time: " & myClock.ToShortTimeString & " Z" & ",  Arrival Time:" & DateAdd(DateInterval.Minute, myMission.TimeLimit, myClock).ToShortTimeString & " Z"
         End If
@@ -171,7 +171,7 @@ Public Class frmMission
             End If
         Else
             btnAcceptMission.Text = "Accept Mission"
-            btnFlyMission.Enabled = (myMission.Type <> 7)
+            btnFlyMission.Enabled = (myMission.Type <> MissionType.Ferry)
         End If
     End Sub
 
@@ -205,9 +205,9 @@ Public Class frmMission
         If myUserChoice <> DialogResult.Yes Then Return False
 
         Dim missionReturn As Boolean = True
-        If myMission.Type = 1 Or myMission.Type = 2 Then
+        If myMission.Type = MissionType.Reposition Or myMission.Type = MissionType.Smuggling Then
             missionReturn = Mission_Move_MissionGoods_to_BaseCargo(missionId)
-        ElseIf myMission.Type = 7 Then
+        ElseIf myMission.Type = MissionType.Ferry Then
             missionReturn = Mission_Move_Aircraft(missionId)
         End If
         If missionReturn = False Then
