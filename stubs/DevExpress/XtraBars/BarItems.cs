@@ -246,7 +246,7 @@ namespace DevExpress.XtraBars
             return link;
         }
 
-        // Builds one view per visible link, with a separator where a link begins a group.
+        // Builds one view per link, with a separator where a link begins a group.
         internal void AddViews(ToolStripItemCollection target, BarItemViewKind kind)
         {
             foreach (var link in this)
