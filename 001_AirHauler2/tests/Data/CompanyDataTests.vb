@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The program's own data functions writing to a company save and reading it back, through the
-''' Devart provider's stand-in over Mono.Data.Sqlite (issue 10).
+''' Devart provider's stand-in over Mono.Data.Sqlite.
 ''' </summary>
 Public Class CompanyDataTests
     ' Ledger entries are written with their dates; the finance window's sums take only those of

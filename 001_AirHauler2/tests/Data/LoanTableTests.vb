@@ -1,6 +1,6 @@
 ''' <summary>
-''' The finance window's Loan table: its TableAdapter fills the typed table from the company save
-''' (issues 16 and 17), and a repayment made in the window is read back by the next fill.
+''' The finance window's Loan table: its TableAdapter fills the typed table from the company save,
+''' and a repayment made in the window is read back by the next fill.
 ''' </summary>
 Public Class LoanTableTests
     <Fact>

@@ -1,6 +1,5 @@
 ''' <summary>
-''' The start-up data steps of frmMain's Load and go_Load, run on the data files the build ships
-''' (issue 26).
+''' The start-up data steps of frmMain's Load and go_Load, run on the data files the build ships.
 ''' </summary>
 Public Class StartUpDataTests
     ' The shipped files already hold every table and column update_schema adds, so it changes no

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Issue 21: the rules the company's own dialogs carry (ATM, Options, newspaper, name and
-''' handle), through the screens that open them.
+''' The rules the company's own dialogs carry (ATM, Options, newspaper, name and handle),
+''' through the screens that open them.
 ''' </summary>
 Public Class CompanyDialogTests
     Inherits WindowTest

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 20: the dialogs the fleet and passenger screens ask through, as those screens use them.
+''' The dialogs the fleet and passenger screens ask through, as those screens use them.
 ''' </summary>
 Public Class FleetDialogTests
     Inherits WindowTest
