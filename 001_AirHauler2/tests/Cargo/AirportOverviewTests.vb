@@ -36,7 +36,7 @@ Public Class AirportOverviewTests
         AnswerMessageBoxes()
 
         Assert.Equal(1L, PlayerScalar("SELECT JobInProgress FROM CargoJobs WHERE JobId = " & jobId))
-        Assert.Equal(CDbl(job.WeightLBS), CDbl(PlayerScalar("SELECT BaseCargoQuantity FROM BaseCargo WHERE BaseCargoICAO = 'KAWO' AND BaseCargoJobId = " & jobId)))
+        Assert.Equal(job.WeightLBS, CDbl(PlayerScalar("SELECT BaseCargoQuantity FROM BaseCargo WHERE BaseCargoICAO = 'KAWO' AND BaseCargoJobId = " & jobId)))
         Assert.Equal(jobId, CInt(overview.GridView1.GetFocusedRowCellValue("JobId")))
         Assert.False(overview.btnAcceptJob.Enabled)
         Dim accepted = OpenFromRibbon(Of frmAcceptedCargoJobs)(myMainForm.btnAcceptedJobsList)

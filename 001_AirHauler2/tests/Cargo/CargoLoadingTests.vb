@@ -32,7 +32,7 @@ Public Class CargoLoadingTests
         Assert.Equal(DialogResult.OK, result)
         Assert.StartsWith(FormatNumber(job.WeightLBS, 0) & " lbs", onboardText)
         Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM BaseCargo"))
-        Assert.Equal(CDbl(job.WeightLBS), CDbl(PlayerScalar("SELECT FleetCargoQuantity FROM FleetCargo WHERE FleetCargoFleetId = " & fleetId & " AND FleetCargoJobId = " & jobId)))
+        Assert.Equal(job.WeightLBS, CDbl(PlayerScalar("SELECT FleetCargoQuantity FROM FleetCargo WHERE FleetCargoFleetId = " & fleetId & " AND FleetCargoJobId = " & jobId)))
         Assert.Equal(job.ToICAO, PlayerScalar("SELECT FleetCargoToICAO FROM FleetCargo WHERE FleetCargoJobId = " & jobId))
         Assert.Equal(fuelBefore + 500, New FleetAircraft(fleetId).FuelCurrentLBS, 3)
         Assert.Equal(cashBefore - 500 * Airport_Get_100LL_Price_LBS("KAWO"), Company_get_cash(), 2)

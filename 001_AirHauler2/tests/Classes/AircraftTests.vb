@@ -16,7 +16,7 @@ Public Class AircraftTests
         Dim built As New FleetAircraft(fleetId)
         Assert.Equal("KAWO", built.Location)
         Assert.Equal("Idle", built.Status)
-        Assert.Equal(100, CInt(built.Condition))
+        Assert.Equal(100, built.Condition)
         Assert.Equal(2, CInt(PlayerScalar("SELECT FleetPilotsRequired FROM Fleet WHERE FleetId = " & fleetId)))
         Assert.Equal(1800000.0, CDbl(PlayerScalar("SELECT FleetPurchaseCost FROM Fleet WHERE FleetId = " & fleetId)))
         Assert.Equal(1L, PlayerScalar("SELECT FleetConfig FROM Fleet WHERE FleetId = " & fleetId))

@@ -99,7 +99,7 @@ Public Class FlyNowTests
         AnswerMessageBoxes()
 
         Assert.Equal({fleetId}, offered.ToArray())
-        Assert.Equal(CDbl(job.WeightLBS), CDbl(aboard))
+        Assert.Equal(job.WeightLBS, CDbl(aboard))
         ' The payload to set up is the cargo, shared out over the C172's three cargo stations in
         ' whole pounds, and the fixed 170 lbs the program adds to it.
         Assert.StartsWith("KAWO KPAE ", setUp)
