@@ -64,7 +64,7 @@ namespace BglAnalyser.Tests
         {
             return Record(4, w =>
             {
-                w.Write((ushort)4); // asphalt
+                w.Write((ushort)BglRunwayData.Surface.Asphalt);
                 w.Write(primary); w.Write(primaryDesignator); w.Write(secondary); w.Write(secondaryDesignator);
                 w.Write(Icao(primaryIls)); w.Write(0u);
                 w.Write(Lon(lon)); w.Write(Lat(lat)); w.Write(25000);
@@ -94,7 +94,7 @@ namespace BglAnalyser.Tests
             return Record(0x33, w =>
             {
                 w.Write(flags); w.Write((byte)runways.Length); w.Write(new byte[3]);
-                foreach (byte[] r in runways) { w.Write((byte)4); w.Write(r); }
+                foreach (byte[] r in runways) { w.Write((byte)BglRunwayData.Surface.Asphalt); w.Write(r); }
             });
         }
 
