@@ -67,7 +67,7 @@ namespace BglAnalyser
         }
 
         /// <summary>
-        /// Adds both ends keyed by ident; a second runway with the same ident makes Add throw.
+        /// Adds both ends keyed by ident; DirRunwayData.Add settles a duplicate ident.
         /// </summary>
         public void extractRunways(DirRunwayData runwayList)
         {

@@ -249,8 +249,7 @@ namespace BglAnalyser
             {
                 try
                 {
-                    // Dictionary.Add throws on a duplicate ICAO. The first airport added wins, and
-                    // the clash is only reported.
+                    // DirAirportData.Add merges a duplicate ICAO into the airport already there.
                     _airports.Add(entry.Key, entry.Value);
                 }
                 catch (Exception ex)
@@ -264,7 +263,7 @@ namespace BglAnalyser
 
             foreach (KeyValuePair<string, string[]> entry in namelist)
             {
-                // Unlike airports, duplicate name or ILS keys throw out of the load here.
+                // Duplicate keys do not throw: the first name and the last ILS are kept.
                 _namelist.Add(entry.Key, entry.Value);
             }
 
@@ -386,8 +385,8 @@ namespace BglAnalyser
             {
                 try
                 {
-                    // Folders are added in layer order, so for a duplicate ICAO the lower layer's
-                    // airport is kept.
+                    // Folders are added in layer order; for a duplicate ICAO the lower layer's
+                    // airport is kept and takes the higher layer's deletions, runways and parking.
                     _airports.Add(entry.Key, entry.Value);
                 }
                 catch (Exception ex)
