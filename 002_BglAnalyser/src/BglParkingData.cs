@@ -155,7 +155,7 @@ namespace BglAnalyser
         #region dump/load cache
 
         /// <summary>
-        /// Writes a fixed 31-byte record: 1+1+2 bytes, three doubles and an Int32. The reading
+        /// Writes a fixed 32-byte record: 1+1+2 bytes, three doubles and an Int32. The reading
         /// constructor must keep the same order.
         /// </summary>
         internal void dump(BinaryWriter stream)

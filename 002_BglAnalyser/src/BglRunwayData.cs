@@ -142,7 +142,7 @@ namespace BglAnalyser
             // Example: runway 13 gives numHdg 130; a stored heading of 314 gives diff 184, which
             // falls in [90,270), so the heading is turned by 180 to 134 to match the number.
             double diff = Math.Abs(numHdg - _heading);
-            //corrected heading orientation - e.g. 13L with heading 134 corrected to 314
+            //corrected heading orientation - e.g. 13L with heading 314 corrected to 134
             if (diff >= 90 && diff < 270)
             {
                 _heading += 180;
