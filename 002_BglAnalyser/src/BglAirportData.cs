@@ -153,7 +153,7 @@ namespace BglAnalyser
         /// </summary>
         internal void dump(BinaryWriter stream)
         {
-            stream.Write((short)0x53);
+            stream.Write(_id);
             stream.Write(_ICAO);
             stream.Write(_name);
             stream.Write(_city);
@@ -172,9 +172,9 @@ namespace BglAnalyser
             // Reads back exactly what dump wrote; a wrong id throws FileLoadException before any
             // field is set.
             short num = stream.ReadInt16();
-            if (num != 0x53)
+            if (num != _id)
             {
-                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + ((short)0x53).ToString("X02"), "0x" + num.ToString("X02"));
+                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + num.ToString("X02"));
                 FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
                 throw exception;
             }

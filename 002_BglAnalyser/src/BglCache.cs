@@ -55,9 +55,9 @@ namespace BglAnalyser
                 // Index layout: id 0x61, an Int32 count, then that many pairs of folder and file
                 // name strings.
                 short num = reader.ReadInt16();
-                if (num != 0x61)
+                if (num != _id)
                 {
-                    string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + ((short)0x61).ToString("X02"), "0x" + num.ToString("X02"));
+                    string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + num.ToString("X02"));
                     FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
                     throw exception;
                 }
@@ -99,7 +99,7 @@ namespace BglAnalyser
                 stream = output;
                 BinaryWriter writer2 = new BinaryWriter(output);
                 writer = writer2;
-                writer.Write((short)0x61);
+                writer.Write(_id);
                 writer.Write(_cache.Count);
                 foreach (KeyValuePair<string, string> pair in _cache)
                 {

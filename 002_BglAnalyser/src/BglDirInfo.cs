@@ -29,9 +29,9 @@ namespace BglAnalyser
         {
             _files.Clear();
             short num = stream.ReadInt16();
-            if (num != 0x67)
+            if (num != _id)
             {
-                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + ((short)0x67).ToString("X02"), "0x" + num.ToString("X02"));
+                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + num.ToString("X02"));
                 FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
                 throw exception;
             }
@@ -47,7 +47,7 @@ namespace BglAnalyser
 
         public void dump(BinaryWriter stream)
         {
-            stream.Write((short)0x67);
+            stream.Write(_id);
             stream.Write(_files.Count);
             foreach (BglFileInfo info in _files)
             {

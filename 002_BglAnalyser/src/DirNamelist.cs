@@ -45,12 +45,12 @@ namespace BglAnalyser
 
                 int nrStrings = stream.ReadInt32();
                 // Any other length means the stream is out of step or the layout differs.
-                if (nrStrings != 5)
+                if (nrStrings != NamelistRecord.NrValueStrings)
                 {
-                    string sExceptionMessage = BglFile.getExceptionStrExpectedFound(this, "size of namelist", "5", nrStrings.ToString());
+                    string sExceptionMessage = BglFile.getExceptionStrExpectedFound(this, "size of namelist", NamelistRecord.NrValueStrings.ToString(), nrStrings.ToString());
                     throw new System.IO.FileLoadException(sExceptionMessage);
                 }
-                var value = new string[5];
+                var value = new string[NamelistRecord.NrValueStrings];
                 for (int index2 = 0; index2 < value.Length; index2++)
                 {
                     value[index2] = stream.ReadString();
