@@ -129,8 +129,8 @@ namespace BglAnalyser
 
         internal BglParkingData(AirportParkingSubRecord parking)
         {
-            _parkType = (ParkType)parking.parkType;
-            _parkName = (ParkName)parking.parkName;
+            _parkType = parking.parkType;
+            _parkName = parking.parkName;
             _parkingNumber = parking.parkingNumber;
             _longitude = parking.longitude;
             _latitude = parking.latitude;
@@ -162,24 +162,24 @@ namespace BglAnalyser
         {
             stream.Write((byte)_parkType);
             stream.Write((byte)_parkName);
-            stream.Write((UInt16)_parkingNumber);
+            stream.Write(_parkingNumber);
 
-            stream.Write((Double)_latitude);
-            stream.Write((Double)_longitude);
-            stream.Write((Double)_heading);
-            stream.Write((Int32)_radius);
+            stream.Write(_latitude);
+            stream.Write(_longitude);
+            stream.Write(_heading);
+            stream.Write(_radius);
         }
 
         internal BglParkingData(BinaryReader stream)
         {
             _parkType = (ParkType)stream.ReadByte();
             _parkName = (ParkName)stream.ReadByte();
-            _parkingNumber = (UInt16)stream.ReadUInt16();
+            _parkingNumber = stream.ReadUInt16();
 
-            _latitude = (Double)(stream.ReadDouble());
-            _longitude = (Double)(stream.ReadDouble());
-            _heading = (Double)(stream.ReadDouble());
-            _radius = (Int32)(stream.ReadInt32());
+            _latitude = stream.ReadDouble();
+            _longitude = stream.ReadDouble();
+            _heading = stream.ReadDouble();
+            _radius = stream.ReadInt32();
 
             // The derived strings are rebuilt rather than cached, so they always follow the enum
             // names.

@@ -120,7 +120,7 @@ namespace BglAnalyser
 
             _ident = genIdent(_number, _designator);
 
-            _surface = (Surface)runway.surface;
+            _surface = runway.surface;
             _longitude = runway.longitude;
             _latitude = runway.latitude;
             _altitude = runway.altitude;
