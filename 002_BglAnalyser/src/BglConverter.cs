@@ -10,8 +10,7 @@ namespace BglAnalyser
         /// </summary>
         public static double longitude(Int32 bglLon)
         {
-            double val = bglLon * 360.0 / (3 * 0x10000000) - 180;
-            return val;
+            return bglLon * 360.0 / (3 * 0x10000000) - 180;
         }
 
         /// <summary>
@@ -19,8 +18,7 @@ namespace BglAnalyser
         /// </summary>
         public static double latitude(Int32 bglLat)
         {
-            double val = 90 - (bglLat * 180.0 / (2 * 0x10000000));
-            return val;
+            return 90 - (bglLat * 180.0 / (2 * 0x10000000));
         }
 
         public static double elevation(Int32 bglAlt)

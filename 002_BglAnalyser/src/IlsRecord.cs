@@ -39,8 +39,7 @@ namespace BglAnalyser
 
         public IlsData extractIlsData()
         {
-            IlsData ret = header.type == IlsType.ILS ? new IlsData(header) : null;
-            return ret;
+            return header.type == IlsType.ILS ? new IlsData(header) : null;
         }
         /// <summary>
         /// Returns null for any other type. A record without a NAME subrecord passes a null name

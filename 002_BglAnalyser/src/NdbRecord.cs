@@ -66,8 +66,7 @@ namespace BglAnalyser
         /// <returns>NavNdbData.</returns>
         public NavNdbData extractNdb()
         {
-            NavNdbData lNdb = new NavNdbData(header, subrecordName);
-            return lNdb;
+            return new NavNdbData(header, subrecordName);
         }
 
         #endregion // Methods

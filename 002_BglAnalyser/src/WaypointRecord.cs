@@ -78,8 +78,7 @@ namespace BglAnalyser
         /// <returns>NavWaypointData.</returns>
         public NavWaypointData extractWaypoint()
         {
-            NavWaypointData lWayPoint = new NavWaypointData(header, routeEntries.ToArray());
-            return lWayPoint;
+            return new NavWaypointData(header, routeEntries.ToArray());
         }
     }
 }

@@ -126,8 +126,7 @@ namespace dorronor.Utils
 			val2Ahead = srewAbove(Value, pCompVal);
 			val2Ahead -= pCompVal;
 
-			double minDiff = (val1Ahead < val2Ahead) ? val1Ahead : -val2Ahead;
-			return minDiff;
+			return (val1Ahead < val2Ahead) ? val1Ahead : -val2Ahead;
 		}
 
 		/// <summary>

@@ -105,9 +105,7 @@ namespace dorronor.Utils
 			// Example: 1 degree of latitude along one meridian gives c = π/180, which is 60 miles.
 			double a = tmp1 * tmp1 + Math.Cos(latr1) * Math.Cos(latr2) * tmp2 * tmp2;
 			double c = 2.0 * Math.Asin(Math.Sqrt(a));
-			double d = RadiansToMiles(c);
-
-			return d;
+			return RadiansToMiles(c);
 		}
 
 		/// <summary>
@@ -495,8 +493,7 @@ namespace dorronor.Utils
 				return null;
 			
 			NullableConverter nullableConverter = new NullableConverter(pNullableType);
-			Type retType =  nullableConverter.UnderlyingType;
-			return retType;
+			return nullableConverter.UnderlyingType;
 		}
 
 
@@ -823,8 +820,7 @@ namespace dorronor.Utils
 				throw new ArgumentOutOfRangeException("percentage");
 
 			// interpolation
-			double retVal = val1 + (val2 - val1) * percentage;
-			return retVal;
+			return val1 + (val2 - val1) * percentage;
 		}
 
 
@@ -914,8 +910,7 @@ namespace dorronor.Utils
 		{
 			// Only quotes are escaped. Existing backslashes are left as they are, so this is not
 			// reversible.
-			string retVal = inString.Replace("\"", "\\\"");
-			return retVal;
+			return inString.Replace("\"", "\\\"");
 		}
 
 		/// <summary>
@@ -927,8 +922,7 @@ namespace dorronor.Utils
 		{
 			// Only the platform NewLine sequence is replaced. A lone "\n" on Windows is left in
 			// place.
-			string retVal = inString.Replace(System.Environment.NewLine, "\\n");
-			return retVal;
+			return inString.Replace(System.Environment.NewLine, "\\n");
 		}
 
 		/// <summary>
@@ -940,8 +934,7 @@ namespace dorronor.Utils
 		{
 			// Every literal backslash-n becomes a newline, including text that was never escaped,
 			// such as a path like "c:\new".
-			string retVal = inString.Replace("\\n", System.Environment.NewLine);
-			return retVal;
+			return inString.Replace("\\n", System.Environment.NewLine);
 		}
 
 		/// <summary>
