@@ -49,7 +49,7 @@ namespace BglAnalyser
 
         public int CompareTo(object o)
         {
-            // Any other type sorts before this one. A null argument throws on GetType.
+            // Any other type sorts after this one. A null argument throws on GetType.
             if (GetType() != o.GetType())
             {
                 return -1;

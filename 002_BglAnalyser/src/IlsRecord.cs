@@ -42,8 +42,8 @@ namespace BglAnalyser
             return header.type == IlsType.ILS ? new IlsData(header) : null;
         }
         /// <summary>
-        /// Returns null for any other type. A record without a NAME subrecord passes a null name
-        /// on.
+        /// Returns null for any other type. A record without a NAME subrecord throws
+        /// NullReferenceException.
         /// </summary>
         public NavDataBase2 extractNavIlsVor()
         {
