@@ -12,7 +12,7 @@ Public Class NpcTests
 
         ' A ferry job needs a destination in another part of the world: a few tries.
         For i As Integer = 1 To 5
-            If do_mission_detail("KAWO", False, 7, npcId) Then Exit For
+            If do_mission_detail("KAWO", False, MissionType.Ferry, npcId) Then Exit For
         Next
         Dim missionId As Integer = CInt(PlayerScalar("SELECT MissionId FROM Mission WHERE MissionType = 7"))
         Dim penalty As Double = CDbl(PlayerScalar("SELECT MissionRepPenalty FROM Mission WHERE MissionId = " & missionId))

@@ -10,7 +10,7 @@ Public Class CompanyDataTests
         NewCompany()
         finance_add_entry(1234.56, 1, "Recent income", Now.AddDays(-3))
         finance_add_entry(500, 1, "Old income", Now.AddMonths(-2))
-        finance_add_entry(-200.25, 7, "Recent repayment", Now.AddDays(-1))
+        finance_add_entry(-200.25, TransactionType.b_LoanRepayment, "Recent repayment", Now.AddDays(-1))
 
         Using f As New frmCompanyFinance
             f.populate_overheads()

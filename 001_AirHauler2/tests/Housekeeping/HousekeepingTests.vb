@@ -53,7 +53,7 @@ Public Class HousekeepingTests
         ' A courier offer is dropped when no destination suits the aircraft: asked for until two stand.
         For i As Integer = 1 To 20
             If CLng(PlayerScalar("SELECT COUNT(*) FROM Mission")) >= 2 Then Exit For
-            do_mission_detail("KAWO", False, 1, npcId)
+            do_mission_detail("KAWO", False, MissionType.Reposition, npcId)
         Next
         Dim offered As Integer = CInt(PlayerScalar("SELECT MIN(MissionId) FROM Mission"))
         Dim accepted As Integer = CInt(PlayerScalar("SELECT MAX(MissionId) FROM Mission"))
