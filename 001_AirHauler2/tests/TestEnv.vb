@@ -19,7 +19,6 @@ Public Module TestEnv
         BoxCaptions.Clear()
         BoxTexts.Clear()
         FreshDataFiles()
-        myMainForm.AppPathDirectoryCheck()
         NavDBPath = myAppPath & "NavDB.db"
         NPCDBPath = myAppPath & "NPC.db"
         myNavConnectionString = "Data Source=" & NavDBPath
@@ -33,8 +32,9 @@ Public Module TestEnv
     End Function
 
     ''' <summary>
-    ''' Paths and fresh copies of StaticTemp.db and blankPlayer.db, as frmMain's Load leaves them
-    ''' before set_up_static_data; no connection string is built and no data step is run.
+    ''' Paths, the folders beside the program (AppPathDirectoryCheck) and fresh copies of StaticTemp.db
+    ''' and blankPlayer.db, as frmMain's Load leaves them before set_up_static_data; no connection
+    ''' string is built and no data step is run.
     ''' </summary>
     Public Sub FreshDataFiles()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ah2-" & Guid.NewGuid().ToString("N"))
@@ -45,6 +45,7 @@ Public Module TestEnv
         File.Copy(BinDir & "StaticTemp.db", staticDBPath)
         playerDBPath = Path.Combine(dir, "company.db")
         File.Copy(BinDir & "blankPlayer.db", playerDBPath)
+        myMainForm.AppPathDirectoryCheck()
     End Sub
 
     ''' <summary>A new save with a company, made through the start-company wizard as the chooser does.</summary>

@@ -7,7 +7,6 @@ Public Class StartUpDataTests
     <Fact>
     Public Sub TheSchemaUpdateFindsTheShippedFilesCurrent()
         FreshDataFiles()
-        myMainForm.AppPathDirectoryCheck()
         Dim staticSchema As String = Schema(staticDBPath)
         Dim playerSchema As String = Schema(playerDBPath)
 
