@@ -18,7 +18,10 @@ Public Class MetarTimeTests
             File.WriteAllLines(stateFile, {"TITLE = " & New FleetAircraft(fleetId).FlightSimAircraft, "SIM ON GROUND = 1",
                 "PLANE LATITUDE = " & ksea.Lat.ToString(Globalization.CultureInfo.InvariantCulture),
                 "PLANE LONGITUDE = " & ksea.Lon.ToString(Globalization.CultureInfo.InvariantCulture)})
-            Dim tracker As New frmFlightTrackerSimConnect(fleetId, "KSEA", New FuelArray() {}, False, #5/5/2024 9:07:00 AM#, EndICAO:="KPAE")
+            ' Held in the program's tracker variable before it is shown, as every Fly Now does (the
+            ' main window's timers read it while the tracker is open).
+            myFlightTracker = New frmFlightTrackerSimConnect(fleetId, "KSEA", New FuelArray() {}, False, #5/5/2024 9:07:00 AM#, EndICAO:="KPAE")
+            Dim tracker As frmFlightTrackerSimConnect = myFlightTracker
             tracker.Show()
             PumpUntil(Function() tracker.lblMon.Text = "Connected!" AndAlso s1.ZuluTime.Date = #5/5/2024#)
 

@@ -103,17 +103,21 @@ Public Class HousekeepingTests
 
         Housekeeping_Generate_Missions(True)
 
-        ' An offer no destination suits is dropped, so a run may leave the contact short, never over.
+        ' An offer no destination suits is dropped and not asked for again, so a run may leave the
+        ' contact short, even with none, but never over.
         Dim npc As New NPC(CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO'")))
         Dim offers As Long = CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID))
-        Assert.InRange(offers, 1L, CLng(npc.NominalMissions))
+        Assert.InRange(offers, 0L, CLng(npc.NominalMissions))
         Assert.Equal(offers, CLng(PlayerScalar("SELECT COUNT(*) FROM Mission")))
 
-        ' Later runs top up to the contact's number and no further.
-        For i As Integer = 1 To 3
-            Housekeeping_Generate_Missions(True)
+        ' Later runs (the base timer's, each Fly Now's) top up to the contact's number and no further.
+        For i As Integer = 1 To 10
+            Housekeeping_Generate_Missions(False)
+            Dim topped As Long = CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID))
+            Assert.InRange(topped, offers, CLng(npc.NominalMissions))
+            offers = topped
         Next
-        Assert.InRange(CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID)), offers, CLng(npc.NominalMissions))
+        Assert.Equal(CLng(npc.NominalMissions), offers)
     End Sub
 
     <Fact>
