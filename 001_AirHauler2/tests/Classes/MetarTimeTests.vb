@@ -20,8 +20,8 @@ Public Class MetarTimeTests
                 "PLANE LONGITUDE = " & ksea.Lon.ToString(Globalization.CultureInfo.InvariantCulture)})
             ' Held in the program's tracker variable before it is shown, as every Fly Now does (the
             ' main window's timers read it while the tracker is open).
-            myFlightTracker = New frmFlightTrackerSimConnect(fleetId, "KSEA", New FuelArray() {}, False, #5/5/2024 9:07:00 AM#, EndICAO:="KPAE")
-            Dim tracker As frmFlightTrackerSimConnect = myFlightTracker
+            Dim tracker As New frmFlightTrackerSimConnect(fleetId, "KSEA", New FuelArray() {}, False, #5/5/2024 9:07:00 AM#, EndICAO:="KPAE")
+            myFlightTracker = tracker
             tracker.Show()
             PumpUntil(Function() tracker.lblMon.Text = "Connected!" AndAlso s1.ZuluTime.Date = #5/5/2024#)
 

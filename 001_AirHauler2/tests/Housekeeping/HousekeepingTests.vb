@@ -106,14 +106,15 @@ Public Class HousekeepingTests
         ' An offer no destination suits is dropped and not asked for again, so a run may leave the
         ' contact short, even with none, but never over.
         Dim npc As New NPC(CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO'")))
-        Dim offers As Long = CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID))
+        Dim offersNow As Func(Of Long) = Function() CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID))
+        Dim offers As Long = offersNow()
         Assert.InRange(offers, 0L, CLng(npc.NominalMissions))
         Assert.Equal(offers, CLng(PlayerScalar("SELECT COUNT(*) FROM Mission")))
 
         ' Later runs (the base timer's, each Fly Now's) top up to the contact's number and no further.
         For i As Integer = 1 To 10
             Housekeeping_Generate_Missions(False)
-            Dim topped As Long = CLng(PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionNPC = @p0", npc.ID))
+            Dim topped As Long = offersNow()
             Assert.InRange(topped, offers, CLng(npc.NominalMissions))
             offers = topped
         Next
