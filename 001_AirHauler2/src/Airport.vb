@@ -698,6 +698,8 @@ Public Class Airport
         rstt.Close()
         cnn.Close()
         cnn = Nothing
+        cn.Close()
+        cn = Nothing
 
         Return retVal
     End Function
