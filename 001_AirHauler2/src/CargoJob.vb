@@ -524,7 +524,7 @@ Public Class CargoJob
         insertCommand.Parameters.Add("@endLat", SQLiteType.Double).Value = Airport_Get_lat(_ToICAO)
         insertCommand.Parameters.Add("@endLon", SQLiteType.Double).Value = Airport_Get_Lon(_ToICAO)
 
-        insertCommand.ExecuteNonQuery()
+        If _ID = 0 Then insertCommand.ExecuteNonQuery()
 
         'Get the ID
         If _ID = 0 Then
@@ -588,16 +588,17 @@ Public Class CargoJob
         myDBConnection.Open()
 
         ' The increment is done in SQL on the stored value, so the row keeps every delivery. The
-        ' completion check below uses _Delivered as loaded with this object plus this amount, and
-        ' _Delivered is not changed here. Example: WeightLBS 1000, _Delivered 600 and myAmount 400
+        ' completion check below uses _Delivered after this amount has been added to it in
+        ' memory. Example: WeightLBS 1000, _Delivered 600 and myAmount 400
         ' reach 1000 and close the job.
         Dim myCommand As SQLiteCommand = New SQLiteCommand("UPDATE CargoJobs SET JobDelivered = (JobDelivered + @myamount) WHERE JobId = @id", myDBConnection)
         myCommand.Parameters.AddWithValue("@myamount", myAmount)
         myCommand.Parameters.AddWithValue("@id", _ID)
         myCommand.ExecuteNonQuery()
+        _Delivered += myAmount
 
         'Check completion
-        If _Delivered + myAmount >= WeightLBS Then
+        If _Delivered >= WeightLBS Then
             'Close job
             CargoJob_check_job_completed(_ID, 0, 0, Now, True, 0)
             isComplete = True
@@ -671,6 +672,7 @@ Public Class CargoJob
         mycommand.ExecuteNonQuery()
         mycommand.CommandText = "DELETE FROM Overland WHERE OverlandCargoJobId = @id"
         mycommand.ExecuteNonQuery()
+        myDBConnection.Close()
         Me.Delete()
         If Silent = False Then XtraMessageBox.Show("Job Cancelled!", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Return True
@@ -781,6 +783,7 @@ Public Class CargoJob
                 Return False
             End If
         Else
+            myForm.Dispose()
             myDBConnection.Close()
             Return False
         End If
