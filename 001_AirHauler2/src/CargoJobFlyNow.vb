@@ -158,6 +158,7 @@ SelectCargo:
             End If
 
         Else
+            fPlan1.Dispose()
             Return False
         End If
 
@@ -262,8 +263,8 @@ SelectCargo:
             End Select
 
 
-            ' The text is turned into a DateTime by implicit conversion under the current culture.
-            mydate = myyear & "-" & strmymonth & "-" & myday & " " & myhour & ":" & myminute & ":00"
+            ' The DateTime is built from the numeric parts, so it does not depend on the current culture.
+            mydate = New Date(myyear, mymonth, myday, myhour, myminute, 0)
             lastpostime = mydate
         Else
             ' Combines the form's date and time pickers through their short string forms.
@@ -459,8 +460,8 @@ SelectCargo:
 
 
         If Not is_XP Then
-            ' Exceptions from building or showing the SimConnect tracker are caught and dropped,
-            ' so housekeeping and map redraws still run. The X-Plane branch has no such handler.
+            ' Exceptions from building or showing the SimConnect tracker are caught, shown to the
+            ' pilot and the function returns False. The X-Plane branch has no such handler.
             Try
                 'Start FRM 
                 myFlightTracker = New frmFlightTrackerSimConnect(myFleetId, MyFleet.Location, myFuelArray, False, lastpostime, 0, False, 0, False, end_icao, False)
@@ -475,7 +476,9 @@ SelectCargo:
                 End If
 
 
-            Catch
+            Catch ex As Exception
+                XtraMessageBox.Show(ex.Message, "Flight Tracker", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
             End Try
         Else
             myFlightTrackerXP = New frmFlightTracker_XP(myFleetId, MyFleet.Location, myFuelArray, False, lastpostime, 0, False, 0, False, end_icao, False)
@@ -1313,9 +1316,9 @@ FuelDone:
                 ' extra 1 to make 334.
                 For mynumber = 1 To UBound(fuel_array)
                     If myfuellines = 59 Then
-                        ' At the cap the running sum uses Floor while the stored share uses CInt.
+                        ' At the cap the running sum adds the stored CInt share.
                         fuel_array(mynumber) = CInt(total_weight / (myfuellines - 1))
-                        sumnumber = sumnumber + Math.Floor(total_weight / (myfuellines - 1))
+                        sumnumber = sumnumber + fuel_array(mynumber)
                     Else
                         fuel_array(mynumber) = CInt(total_weight / (myfuellines - 1))
                         sumnumber = sumnumber + fuel_array(mynumber)
@@ -1337,9 +1340,10 @@ FuelDone:
             End If
         End If
 
-        ' At the 59-station cap the last station is zeroed after the remainder was put on it, so
-        ' cargo sits only in stations 1 to 57.
+        ' At the 59-station cap the last station's load, remainder included, moves to station 57
+        ' and the last station is zeroed, so cargo sits only in stations 1 to 57.
         If myfuellines = 59 Then
+            fuel_array(57) = fuel_array(57) + fuel_array(58)
             fuel_array(58) = 0.0
         End If
 
