@@ -226,6 +226,7 @@ Partial Public Class CargoLoading
 
         mySQlconnect.Open()
 
+        Try
         Dim mySQLcomm As New SQLiteCommand("SELECT * FROM FleetCargo WHERE FleetCargoFleetId = " & myFleetId.ToString, mySQlconnect)
         Dim myReader As SQLiteDataReader
 
@@ -295,9 +296,9 @@ Partial Public Class CargoLoading
             ' Overland applies when the destination is under 200 NM away, is not this airport, and
             ' the cargo was not loaded here. Cargo that started here keeps canOverland at its
             ' default False.
-            If (AirportDistance(myReader.Item("FleetCargoToICAO"), myICAO) < 200) And (myReader.Item("FleetCargoToICAO") <> myICAO) Then
+            If IsDBNull(myReader.Item("FleetCargoToICAO")) = False AndAlso ((AirportDistance(myReader.Item("FleetCargoToICAO"), myICAO) < 200) And (myReader.Item("FleetCargoToICAO") <> myICAO)) Then
 
-                If myReader.Item("FleetCargoFromICAO") <> myICAO Then
+                If IsDBNull(myReader.Item("FleetCargoFromICAO")) OrElse myReader.Item("FleetCargoFromICAO") <> myICAO Then
 
                     myOnBoardItems(myCtr).canOverland = True
                     hasOverland = True
@@ -372,7 +373,9 @@ Partial Public Class CargoLoading
             Me.lblOverlandIndicator.Visible = False
         End If
 
-        mySQlconnect.Close()
+        Finally
+            mySQlconnect.Close()
+        End Try
 
     End Sub
 
