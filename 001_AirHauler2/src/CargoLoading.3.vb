@@ -306,6 +306,7 @@ Partial Public Class CargoLoading
 
                         ' This returns before the stats upload and before skipmission, so the
                         ' aircraft's cargo row is left as it was.
+                        cargo.Close()
                         Exit Sub
                     End If
 
@@ -324,9 +325,11 @@ Partial Public Class CargoLoading
                     ' must still point at this item.
                     Dim myitem_index As Integer = ListBoxControl2.SelectedIndex()
                     do_dump_cargo(myitem_index)
+                    cargo.Close()
                     Exit Sub
                 Else
                     MessageBox("Cargo Unload Error!  Please try again later!", "AirHauler 2", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    cargo.Close()
                     Exit Sub
                 End If
 
@@ -380,7 +383,7 @@ Partial Public Class CargoLoading
                     c8.Parameters.Add("@ICAO", SQLiteType.String).Value = myICAO
                     c8.Parameters.Add("@FromICAO", SQLiteType.String).Value = myOnBoardItems(myitem).CargoFromICAO
                     c8.Parameters.Add("@ToICAO", SQLiteType.String).Value = myOnBoardItems(myitem).CargoToICAO
-                    c8.Parameters.Add("@Quantity", SQLiteType.Integer).Value = cargoQuantity
+                    c8.Parameters.Add("@Quantity", SQLiteType.Real).Value = cargoQuantity
                     c8.Parameters.Add("@Condition", SQLiteType.Integer).Value = myOnBoardItems(myitem).CargoCondition
                     c8.Parameters.Add("@Type", SQLiteType.Integer).Value = myOnBoardItems(myitem).CargoType
                     c8.Parameters.Add("@TypeDesc", SQLiteType.String).Value = myOnBoardItems(myitem).CargoTypeDesc
@@ -410,7 +413,7 @@ Partial Public Class CargoLoading
                     c8.Parameters.Add("@ICAO", SQLiteType.String).Value = myICAO
                     c8.Parameters.Add("@FromICAO", SQLiteType.String).Value = myOnBoardItems(myitem).CargoFromICAO
                     c8.Parameters.Add("@ToICAO", SQLiteType.String).Value = myOnBoardItems(myitem).CargoToICAO
-                    c8.Parameters.Add("@Quantity", SQLiteType.Integer).Value = cargoQuantity
+                    c8.Parameters.Add("@Quantity", SQLiteType.Real).Value = cargoQuantity
                     c8.Parameters.Add("@Condition", SQLiteType.Integer).Value = myOnBoardItems(myitem).CargoCondition
                     c8.Parameters.Add("@Type", SQLiteType.Integer).Value = myOnBoardItems(myitem).CargoType
                     c8.Parameters.Add("@TypeDesc", SQLiteType.String).Value = myOnBoardItems(myitem).CargoTypeDesc
@@ -456,7 +459,7 @@ Partial Public Class CargoLoading
                         c8.Parameters.Add("@ICAO", SQLiteType.String).Value = myICAO
                         c8.Parameters.Add("@FromICAO", SQLiteType.String).Value = myOnBoardItems(myitem).CargoFromICAO
                         c8.Parameters.Add("@ToICAO", SQLiteType.String).Value = myOnBoardItems(myitem).CargoToICAO
-                        c8.Parameters.Add("@Quantity", SQLiteType.Integer).Value = cargoQuantity
+                        c8.Parameters.Add("@Quantity", SQLiteType.Real).Value = cargoQuantity
                         c8.Parameters.Add("@Condition", SQLiteType.Integer).Value = myOnBoardItems(myitem).CargoCondition
                         c8.Parameters.Add("@Type", SQLiteType.Integer).Value = myOnBoardItems(myitem).CargoType
                         c8.Parameters.Add("@TypeDesc", SQLiteType.String).Value = myOnBoardItems(myitem).CargoTypeDesc
@@ -719,6 +722,7 @@ Partial Public Class CargoLoading
                                         Exit Sub
 
                                     End If
+                                    cargoQuantity = 0
 
                                 Else
                                     'Ok - leave with unsold commod
@@ -823,6 +827,7 @@ Partial Public Class CargoLoading
                                 Exit Sub
 
                             End If
+                            cargoQuantity = 0
 
                         Else
                             'Ok - leave with unsold commod
