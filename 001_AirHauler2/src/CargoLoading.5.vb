@@ -24,15 +24,6 @@ Partial Public Class CargoLoading
         Dim read2 As SQLiteDataReader = comm2.ExecuteReader()
         If read2.HasRows Then
             read2.Read()
-            ' Commodity 1001 cargo also has an OwnedPart row, whose id is held in
-            ' FleetCargoOtherId; that row is deleted along with the cargo.
-            If read2("FleetCargoCommodId") = 1001 Then
-                comm2.CommandText = "DELETE FROM OwnedPart WHERE OwnedPartId = @partId"
-                comm2.Parameters.Clear()
-                comm2.Parameters.AddWithValue("@partId", read2("FleetCargoOtherId"))
-                comm2.ExecuteNonQuery()
-            End If
-
             Dim vaJobId As Integer = 0
             ' A NULL VA job id is treated as 0, meaning the cargo is not tied to a VA job.
             If Not IsDBNull(read2("FleetCargoVAJobId")) Then vaJobId = read2("FleetCargoVAJobId")
@@ -48,6 +39,15 @@ Partial Public Class CargoLoading
                     conn.Close()
                     Exit Sub
                 End If
+            End If
+
+            ' Commodity 1001 cargo also has an OwnedPart row, whose id is held in
+            ' FleetCargoOtherId; that row is deleted along with the cargo.
+            If read2("FleetCargoCommodId") = 1001 Then
+                comm2.CommandText = "DELETE FROM OwnedPart WHERE OwnedPartId = @partId"
+                comm2.Parameters.Clear()
+                comm2.Parameters.AddWithValue("@partId", read2("FleetCargoOtherId"))
+                comm2.ExecuteNonQuery()
             End If
 
         End If
@@ -208,8 +208,8 @@ Partial Public Class CargoLoading
                 myTimeDep = myPaxDepart
             End If
 
-            ' The month abbreviation follows the current culture.
-            mybrief.Append("&date=" & myDateDep.ToString("ddMMMyy"))
+            ' The month abbreviation follows the invariant culture.
+            mybrief.Append("&date=" & myDateDep.ToString("ddMMMyy", System.Globalization.CultureInfo.InvariantCulture))
             ' The hour and minute are sent without zero padding, for example 9 and 5.
             mybrief.Append("&deph=" & myTimeDep.TimeOfDay.Hours.ToString)
             mybrief.Append("&depm=" & myTimeDep.TimeOfDay.Minutes.ToString)
@@ -222,9 +222,9 @@ Partial Public Class CargoLoading
                 ' Weights are held in pounds and sent in thousands. For example, 2000 lb becomes
                 ' 0.907 in KGS mode and 2.000 otherwise.
                 If mySBUnit = "KGS" Then
-                    mybrief.Append("&cargo=" & FormatNumber(myZFW * 0.453592 / 1000, 3))
+                    mybrief.Append("&cargo=" & (myZFW * 0.453592 / 1000).ToString("0.000", System.Globalization.CultureInfo.InvariantCulture))
                 Else
-                    mybrief.Append("&cargo=" & FormatNumber(myZFW / 1000, 3))
+                    mybrief.Append("&cargo=" & (myZFW / 1000).ToString("0.000", System.Globalization.CultureInfo.InvariantCulture))
                 End If
 
             End If
@@ -235,6 +235,7 @@ Partial Public Class CargoLoading
             Process.Start(mybrief.ToString)
 
         Catch ex As Exception
+            MessageBox("Could not open the flight plan briefing: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
