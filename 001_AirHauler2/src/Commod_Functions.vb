@@ -99,10 +99,10 @@ Module Commod_Functions
         If DeliverBase Then
             Dim cn As New SQLiteConnection(myPlayerConnectionString)
             cn.Open()
-            ' New stock merges only into a base row that is free, meaning no job, no VA job and
-            ' not in transit, at the same ICAO. Otherwise a new row is inserted with condition 100
-            ' and from/to set to this ICAO.
-            Dim cmdCheck As New SQLiteCommand("SELECT BaseCargoId FROM BaseCargo WHERE BaseCargoType = @id AND BaseCargoICAO = @icao AND BaseCargoJobId = 0 AND BaseCargoVAJobId = 0 AND BaseCargoInTransit = 0", cn)
+            ' New stock merges only into a base row that is free, meaning no job, no mission, no
+            ' VA job and not in transit, at the same ICAO. Otherwise a new row is inserted with
+            ' condition 100 and from/to set to this ICAO.
+            Dim cmdCheck As New SQLiteCommand("SELECT BaseCargoId FROM BaseCargo WHERE BaseCargoType = @id AND BaseCargoICAO = @icao AND BaseCargoJobId = 0 AND BaseCargoMissionId = 0 AND BaseCargoVAJobId = 0 AND BaseCargoInTransit = 0", cn)
             cmdCheck.Parameters.AddWithValue("@id", myId)
             cmdCheck.Parameters.AddWithValue("@icao", myICAO)
             chk = cmdCheck.ExecuteScalar()
@@ -133,7 +133,7 @@ Module Commod_Functions
             cn.Open()
             ' Aircraft cargo merges only with a free row loaded at this same ICAO, so lots bought
             ' at different airports stay as separate rows.
-            Dim cmdCheck As New SQLiteCommand("SELECT FleetCargoId FROM FleetCargo WHERE FleetCargoCommodId = @id AND FleetCargoFleetId = @deliverFleet And FleetCargoJobId = 0 AND FleetCargoVAJobId = 0 AND FleetCargoFromICAO = @from", cn)
+            Dim cmdCheck As New SQLiteCommand("SELECT FleetCargoId FROM FleetCargo WHERE FleetCargoCommodId = @id AND FleetCargoFleetId = @deliverFleet And FleetCargoJobId = 0 AND FleetCargoMissionId = 0 AND FleetCargoVAJobId = 0 AND FleetCargoFromICAO = @from", cn)
             cmdCheck.Parameters.AddWithValue("@id", myId)
             cmdCheck.Parameters.AddWithValue("@deliverFleet", DeliverFleet)
             cmdCheck.Parameters.AddWithValue("@from", myICAO)
@@ -201,7 +201,7 @@ Module Commod_Functions
             Dim cmd1 As New SQLiteCommand("", cn1)
             ' Base cargo reserved for a job or mission, or in transit, is never sold. A given
             ' myBaseCargoId limits the sale to that one row.
-            Dim cmd As New SQLiteCommand("SELECT * FROM BaseCargo WHERE BaseCargoJobId = 0 AND BaseCargoMissionId = 0 AND BaseCargoInTransit = 0 AND BaseCargoICAO = @myICAO AND BaseCargoType = @commodId AND BaseCargoQuantity > 0", cn)
+            Dim cmd As New SQLiteCommand("SELECT * FROM BaseCargo WHERE BaseCargoJobId = 0 AND BaseCargoMissionId = 0 AND BaseCargoVAJobId = 0 AND BaseCargoInTransit = 0 AND BaseCargoICAO = @myICAO AND BaseCargoType = @commodId AND BaseCargoQuantity > 0", cn)
             cmd.Parameters.AddWithValue("@myICAO", myICAO)
             cmd.Parameters.AddWithValue("@commodId", CommodId)
             If myBaseCargoId > 0 Then
@@ -219,13 +219,13 @@ Module Commod_Functions
                     ' subtracted.
                     If bcReader("BaseCargoQuantity") >= diff Then
                         avail = diff
-                        cmd1.CommandText = "UPDATE BaseCargo SET BaseCargoQuantity = (BaseCargoQuantity - " & avail.ToString & ") WHERE BaseCargoId = " & bcReader("BaseCargoId")
+                        cmd1.CommandText = "UPDATE BaseCargo SET BaseCargoQuantity = (BaseCargoQuantity - " & avail.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") WHERE BaseCargoId = " & bcReader("BaseCargoId")
                         cmd1.ExecuteNonQuery()
                         diff -= avail
                         difsell += avail
                     ElseIf bcReader("BaseCargoQuantity") < diff Then
                         avail = bcReader("BaseCargoQuantity")
-                        cmd1.CommandText = "UPDATE BaseCargo SET BaseCargoQuantity = (BaseCargoQuantity - " & avail.ToString & ") WHERE BaseCargoId = " & bcReader("BaseCargoId")
+                        cmd1.CommandText = "UPDATE BaseCargo SET BaseCargoQuantity = (BaseCargoQuantity - " & avail.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") WHERE BaseCargoId = " & bcReader("BaseCargoId")
                         cmd1.ExecuteNonQuery()
                         diff -= avail
                         difsell += avail
@@ -267,14 +267,26 @@ Module Commod_Functions
                 cmd.Parameters.Clear()
             Else
 
-                ' Without a specific row, the full amount is subtracted from each matching free
-                ' row of this aircraft. The cleanup then removes emptied free rows across all
+                ' Without a specific row, the amount is taken from the matching free rows of
+                ' this aircraft in turn. The cleanup then removes emptied free rows across all
                 ' aircraft.
-                Dim cmd As New SQLiteCommand("UPDATE FleetCargo SET FleetCargoQuantity = (FleetCargoQuantity - @myAmount) WHERE FleetCargoCommodId = @commodId AND FleetCargoFleetId = @myFleet AND FleetCargoJobId = 0 AND FleetCargoMissionId = 0 AND FleetCargoVAJobId = 0", cn)
-                cmd.Parameters.AddWithValue("@myAmount", myAmount)
+                Dim cmd As New SQLiteCommand("SELECT FleetCargoId, FleetCargoQuantity FROM FleetCargo WHERE FleetCargoCommodId = @commodId AND FleetCargoFleetId = @myFleet AND FleetCargoJobId = 0 AND FleetCargoMissionId = 0 AND FleetCargoVAJobId = 0 AND FleetCargoQuantity > 0", cn)
                 cmd.Parameters.AddWithValue("@commodId", CommodId)
                 cmd.Parameters.AddWithValue("@myFleet", myFleetId)
-                cmd.ExecuteNonQuery()
+                Dim cn1 As New SQLiteConnection(myPlayerConnectionString)
+                cn1.Open()
+                Dim cmd1 As New SQLiteCommand("UPDATE FleetCargo SET FleetCargoQuantity = (FleetCargoQuantity - @myAmount) WHERE FleetCargoId = @fleetCargoId", cn1)
+                Dim fcReader As SQLiteDataReader = cmd.ExecuteReader()
+                While diff > 0 AndAlso fcReader.Read
+                    Dim avail As Double = Math.Min(CDbl(fcReader("FleetCargoQuantity")), diff)
+                    cmd1.Parameters.Clear()
+                    cmd1.Parameters.AddWithValue("@myAmount", avail)
+                    cmd1.Parameters.AddWithValue("@fleetCargoId", fcReader("FleetCargoId"))
+                    cmd1.ExecuteNonQuery()
+                    diff -= avail
+                End While
+                fcReader.Close()
+                cn1.Close()
                 difsell = myAmount
                 cmd.Parameters.Clear()
 
@@ -424,7 +436,7 @@ Module Commod_Functions
         Dim owned As Double = 0
         Dim cn As New SQLiteConnection(myPlayerConnectionString)
         cn.Open()
-        Dim cmdCheck As New SQLiteCommand("SELECT SUM(BaseCargoQuantity) FROM BaseCargo WHERE BaseCargoICAO = @icao AND BaseCargoJobId = 0 AND BaseCargoType = @commodId AND BaseCargoInTransit = 0", cn)
+        Dim cmdCheck As New SQLiteCommand("SELECT SUM(BaseCargoQuantity) FROM BaseCargo WHERE BaseCargoICAO = @icao AND BaseCargoJobId = 0 AND BaseCargoMissionId = 0 AND BaseCargoVAJobId = 0 AND BaseCargoType = @commodId AND BaseCargoInTransit = 0", cn)
         If SpecificBaseCargoId > 0 Then
             cmdCheck.CommandText &= " AND BaseCargoId = " & SpecificBaseCargoId.ToString
         End If
