@@ -37,8 +37,9 @@ Public Class CrewCandidate
         'instantiate a crew object for a given CrewId
         Dim conn As SQLiteConnection
         Dim cmd As SQLiteCommand
-        Dim dr As SQLiteDataReader
+        Dim dr As SQLiteDataReader = Nothing
         conn = New SQLiteConnection(myPlayerConnectionString)
+        Try
         conn.Open()
         cmd = New SQLiteCommand("SELECT * FROM Crew WHERE CrewId = " & CrewId.ToString, conn)
         dr = cmd.ExecuteReader
@@ -69,9 +70,11 @@ Public Class CrewCandidate
                 _HomeAirport = dr("HomeAirport")
             End If
         End If
-        ' The reader is closed before its connection.
-        dr.Close()
-        conn.Close()
+        Finally
+            ' The reader is closed before its connection.
+            If dr IsNot Nothing Then dr.Close()
+            conn.Close()
+        End Try
     End Sub
 
 
