@@ -25,7 +25,7 @@ Public Class DevForm
 
 
         Dim myConn As New SQLite.SQLiteConnection(myStaticConnectionString)
-        myConn.Close()
+        myConn.Open()
 
         Dim myCMD1 As New SQLite.SQLiteCommand("SELECT AirportId, AirportICAO FROM Airport", myConn)
         Dim myCMD2 As New SQLite.SQLiteCommand("SELECT * FROM Airport", myConn)
@@ -73,7 +73,7 @@ Public Class DevForm
     ''' </summary>
     Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
         Dim myConn As New SQLite.SQLiteConnection(myStaticConnectionString)
-        myConn.Close()
+        myConn.Open()
         Dim myCMD1 As New SQLite.SQLiteCommand("SELECT * FROM Airport", myConn)
         Dim myCMD2 As New SQLite.SQLiteCommand("SELECT * FROM Runway", myConn)
         Dim myCMD3 As New SQLite.SQLiteCommand("", myConn)
@@ -308,6 +308,7 @@ Public Class DevForm
                         ' An airport with no neighbours in the box is also skipped.
                         myTestCheck = True
                     End If
+                    mydata3.Close()
 
 
                 End If
