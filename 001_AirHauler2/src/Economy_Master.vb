@@ -16,10 +16,13 @@ Public Class Economy_Master
     Public Function load_from_XML()
         Console.WriteLine("Market XML Input START: " & Now.ToLongTimeString)
         'load market data from XML for quicker startup
-        Dim fs As New FileStream(myAppPath & "\market.xml", FileMode.OpenOrCreate)
-        Dim xmlSer As New XmlSerializer(GetType(MarketDataStructure()))
-        myMarketData = CType(xmlSer.Deserialize(fs), MarketDataStructure())
-        fs.Close()
+        Dim fs As New FileStream(myAppPath & "\market.xml", FileMode.Open, FileAccess.Read)
+        Try
+            Dim xmlSer As New XmlSerializer(GetType(MarketDataStructure()))
+            myMarketData = CType(xmlSer.Deserialize(fs), MarketDataStructure())
+        Finally
+            fs.Close()
+        End Try
         Console.WriteLine("Market XML Input STOP: " & Now.ToLongTimeString)
         Return True
     End Function
