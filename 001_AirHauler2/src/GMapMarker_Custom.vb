@@ -61,6 +61,9 @@ Public Class GMapMarker_Custom
         ' The whole bitmap is lifted by _yoffset, so markers at the same point can stack their
         ' captions.
         g.DrawImageUnscaled(bmpImage, Convert.ToInt32(Me.LocalPosition.X), Convert.ToInt32(Me.LocalPosition.Y) - _yoffset)
+        gr.Dispose()
+        bmpImage.Dispose()
+        _font.Dispose()
     End Sub
 
     ''' <summary>
@@ -182,6 +185,7 @@ Public Class GMapMarker_Custom
         g.RotateTransform(angle)
         g.TranslateTransform(-cx, -cy)
         g.DrawImage(b, New Point(0, 0))
+        g.Dispose()
         RotateImage = myBitmap
     End Function
 
