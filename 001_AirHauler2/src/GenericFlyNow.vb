@@ -151,9 +151,9 @@ Module GenericFlyNow
             End Select
             ' Parts are not zero padded, giving for example "<year>-MAR-7 14:5:00".
             rndDateTime = rndYear & "-" & monthText & "-" & rndDay & " " & rndHour & ":" & rndMin & ":00"
-            ' The implicit String to Date conversion uses the current culture, which must
-            ' accept these English month abbreviations.
-            rndDate = rndDateTime
+            ' The Date itself is built from the numeric parts, so it does not depend on the
+            ' current culture.
+            rndDate = New Date(rndYear, rndMonth, rndDay, rndHour, rndMin, 0)
             takeOffTime = rndDate
         Else
             ' Joins the date part of date1 and the time part of time1 through short format
@@ -351,5 +351,6 @@ Module GenericFlyNow
         If isMyOverviewOpen = True Then myOverview.redraw_map(False)
         If isMyOpsOpen = True Then myOps.redraw_map()
         If isMyFleetOpen = True Then myFleetFrm.redraw_map()
+        Return True
     End Function
 End Module
