@@ -212,14 +212,15 @@ Public Class Loan
         newCargoCommand.Parameters.Add("@capitalAmount", SQLiteType.Real).Value = Me._CapitalAmount
         newCargoCommand.Parameters.Add("@interestRate", SQLiteType.Real).Value = Me._InterestRate
         newCargoCommand.Parameters.Add("@monthlyRepayment", SQLiteType.Real).Value = Me._MonthlyRepayment
-        ' Start and first due dates come from the clock, not from StartDate and NextDate. Neither
-        ' those fields nor _ID is set afterwards, so another Save on this object inserts another
-        ' row.
+        ' Start and first due dates come from the clock, not from StartDate and NextDate. Those
+        ' fields are not set afterwards.
         newCargoCommand.Parameters.Add("@startDate", SQLiteType.DateTime).Value = Now()
         newCargoCommand.Parameters.Add("@nextDue", SQLiteType.DateTime).Value = Now.AddMonths(1)
         newCargoCommand.Parameters.Add("@settlementFee", SQLiteType.Real).Value = Me._MonthlyRepayment
 
         newCargoCommand.ExecuteNonQuery()
+        Dim idCommand As New SQLiteCommand("SELECT last_insert_rowid()", myPlayerConn)
+        Me._ID = Convert.ToInt32(idCommand.ExecuteScalar())
 
         myPlayerConn.Close()
         myPlayerConn = Nothing
