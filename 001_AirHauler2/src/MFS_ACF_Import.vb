@@ -259,7 +259,7 @@ Public Class MFS_ACF_Import
         barText1.Caption = "Connected!"
         ' StateIndex picks from the designer's state list in order: 0 green, 1 yellow, 2 red, 3
         ' disabled.
-        StateIndicatorComponent1.StateIndex = 3
+        StateIndicatorComponent1.StateIndex = 0
         lblMon.Text = "Connected!"
         TimerConnect.Enabled = False
         SimpleButton1.Enabled = True
@@ -296,6 +296,9 @@ Public Class MFS_ACF_Import
         ' an aircraft has been REMOVED from the simulator
         Dim x As Integer = 0
         Dim objID As Integer = 0
+        If data.uEventID <> CUInt(myEVENT.EVENT_REMOVED_AIRCRAFT) Then
+            Exit Sub
+        End If
 
         ' dwData carries the object ID. Only the first matching slot is cleared, and resetting
         ' Created and ObjectId marks that slot as free.
@@ -539,8 +542,8 @@ Public Class MFS_ACF_Import
 
         ' routine to try and connect to FS, if it can't or we get disconnected, then try again after a bit.
         barText1.Caption = "Attempting to Connect to FS!"
-        ' A new connection is built only when none exists. If one does exist, the reference is
-        ' dropped here and the next tick builds a new one.
+        ' A new connection is built only when none exists. If one does exist, it is disposed
+        ' and dropped here, and the next tick builds a new one.
         If fsx_simconnect Is Nothing = True Then
 
             Try
@@ -560,7 +563,7 @@ Public Class MFS_ACF_Import
                 fsx_simconnect.SubscribeToSystemEvent(EVENT_ID.EVENT_SIM_PAUSED, "Pause")
                 fsx_simconnect.SubscribeToSystemEvent(EVENT_ID.EVENT_SimStart, "SimStart")
 
-                fsx_simconnect.SubscribeToSystemEvent(myEVENT.EVENT_ADDED_AIRCRAFT, "ObjectRemoved")
+                fsx_simconnect.SubscribeToSystemEvent(myEVENT.EVENT_REMOVED_AIRCRAFT, "ObjectRemoved")
                 fsx_simconnect.SubscribeToSystemEvent(myEVENT.EVENT_ADDED_AIRCRAFT, "ObjectAdded")
 
                 '
@@ -704,6 +707,7 @@ Public Class MFS_ACF_Import
             End Try
         Else
             Is_Connected = False
+            fsx_simconnect.Dispose()
             fsx_simconnect = Nothing
         End If
     End Sub
@@ -770,6 +774,7 @@ Public Class MFS_ACF_Import
         Else
             myFuelType = 2
         End If
+        FINAL_FuelType = myFuelType
         FINAL_EmptyWeight = SimConnectBased_Functions.s1.EmptyWeight
         FINAL_MTOW = SimConnectBased_Functions.s1.MaxGrossWeight
         FINAL_NUM_ENG = SimConnectBased_Functions.s1.NumberOfEngines
@@ -1118,6 +1123,10 @@ Public Class MFS_ACF_Import
             Exit Sub
         End If
 
+        If IsNumeric(txtPax.Text) = False Then
+            XtraMessageBox.Show("You must enter a number for Max Passengers!", "Numeric Value Required!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         ' Zero Max Pax needs an explicit Yes. No cancels the save and leaves the form open.
         If CInt(txtPax.Text) = 0 Then
             If MessageBox("You have set this aircraft's Max Pax value to zero.  This means you will never be able to configure it with passenger seats." & vbCrLf & vbCrLf & "If you want to use this aircraft for passenger Ops in the future, please set to a non-zero value" & vbCrLf & vbCrLf & "Do you wish to continue with a Zero Max Passenger value?", "Max Passengers set to Zero?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
