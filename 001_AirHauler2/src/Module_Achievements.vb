@@ -1,13 +1,15 @@
 Module Module_Achievements
     Public Function Check_Achievements() As Boolean
+        Dim myPlayerConnection As Devart.Data.SQLite.SQLiteConnection = Nothing
+        Dim myResults As Devart.Data.SQLite.SQLiteDataReader = Nothing
         Try
 
-            Dim myPlayerConnection As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
+            myPlayerConnection = New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
             myPlayerConnection.Open()
             ' Only rows with AchAwarded = 0 are read, so a milestone already marked won is not
             ' tested again.
             Dim myQuery As New Devart.Data.SQLite.SQLiteCommand("SELECT * FROM Achievement WHERE AchAwarded = 0", myPlayerConnection)
-            Dim myResults As Devart.Data.SQLite.SQLiteDataReader = myQuery.ExecuteReader
+            myResults = myQuery.ExecuteReader
             If myResults.HasRows = True Then
                 Do While myResults.Read
                     ' Each milestone reached is marked won and alerted in the same pass, while the
@@ -25,12 +27,14 @@ Module Module_Achievements
             myPlayerConnection.Close()
             myPlayerConnection = Nothing
         Catch ex As Exception
-
+            If myResults IsNot Nothing Then myResults.Close()
+            If myPlayerConnection IsNot Nothing Then myPlayerConnection.Close()
         End Try
     End Function
 
     Public Function Achievement_Humanitarian_Set() As Boolean
         Dim myPlayerConnection As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
+        Try
         myPlayerConnection.Open()
 
         Dim myUpdater = False
@@ -66,7 +70,9 @@ Module Module_Achievements
         Else
 
         End If
-        myPlayerConnection.Close()
+        Finally
+            myPlayerConnection.Close()
+        End Try
         Return True
     End Function
 
