@@ -46,6 +46,7 @@ Module Module_AidMission_Functions
         Dim myCount As Integer = 0
 
         'Do stuff to create the object of the item
+        Try
         For myCount = 0 To myArray.Count - 2
 
             ' The loop stops at Count-2 because the text after the final ";;;" is not read. The
@@ -111,6 +112,10 @@ Module Module_AidMission_Functions
             End If
 
         Next
+        Catch
+            CON.Dispose()
+            Throw
+        End Try
 
         'Need to log last job as highest ID
         Dim myReturn As Boolean = False
