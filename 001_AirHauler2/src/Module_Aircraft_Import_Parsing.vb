@@ -37,14 +37,14 @@ Module Module_Aircraft_Import_Parsing
         Dim i As Integer = 0
 
         For i = 0 To myNumAircraft - 1
-            ' Both arrays are resized before the selectable test, so variantName always has at
-            ' least one slot.
-            ReDim Preserve variantName(myAircraftCount)
-            ReDim Preserve textureName(myAircraftCount)
+            ' Both arrays are resized after the selectable test, so they hold only the offered
+            ' sections.
             Dim strUserChoice As String = Trim(getIniString("[fltsim." & i & "]", "isUserSelectable", myFilename))
             ' A missing isUserSelectable counts as "0", so that section is not offered.
             If strUserChoice = "" Then strUserChoice = "0"
             If strUserChoice = "0" Then Continue For
+            ReDim Preserve variantName(myAircraftCount)
+            ReDim Preserve textureName(myAircraftCount)
             Dim strVariation As String = Trim(getIniString("[fltsim." & i & "]", "ui_variation", myFilename))
             If strVariation = "TT:AIRCRAFT.LIVERY.DEFAULT" Then strVariation = "Default"
             variantName(myAircraftCount) = strVariation
@@ -454,7 +454,7 @@ Module Module_Aircraft_Import_Parsing
 
                 ' A missing fuel_type is stored as "2". Types 1 and 2 also act as the cost
                 ' multiplier below.
-                Dim myFuelType As String = getIniString("[fuel]", "fuel_type", myFilename)
+                Dim myFuelType As String = getIniString("[fuel]", "fuel_type", myAircraftPath)
                 If myFuelType = "" Then
 
                     myFuelType = "2"
@@ -514,6 +514,7 @@ Module Module_Aircraft_Import_Parsing
                 ' Both terms hold the stored capacity, so UL1 equals capacity plus empty weight.
                 ' Capacity 1330 and empty 4000 give 5330.
                 UL1 = ((myAircraftUsefulLoad + myReader1("AircraftTotalCargoCapacity")) / 2) + myReader1("AircraftEmptyWeight")
+                myReader1.Close()
 
                 ' A stored fuel type of 0 is priced as type 2.
                 If myAircraftFuelType = 0 Then myAircraftFuelType = 2
@@ -628,6 +629,10 @@ Module Module_Aircraft_Import_Parsing
         myManu = ""
         myUIVar = ""
         myType = ""
+        Dim myConnD As Devart.Data.SQLite.SQLiteConnection = Nothing
+        Dim myConnF As Devart.Data.SQLite.SQLiteConnection = Nothing
+        Dim myConn5 As Devart.Data.SQLite.SQLiteConnection = Nothing
+        Try
         For i = 0 To myNumAircraft - 1
             blnUserChoice = False
             For x = 0 To variantName.Length - 1
@@ -817,7 +822,7 @@ Module Module_Aircraft_Import_Parsing
             End If
             ' Deletes and cargo rows go through myConnD, and fuel rows through myConnF. The
             ' capacity and cost updates go back to myConn.
-            Dim myConnD As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
+            myConnD = New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
             myConnD.Open()
 
             ' --- Clear any previous cargo/fuel positions so we don't get duplicates
@@ -873,7 +878,7 @@ Module Module_Aircraft_Import_Parsing
             myConnD.Close()
             ' --  20101006     Get the fuel position for this aircraft.
             Dim myFuelPositions As Array = check_fuel_positions(myFilename)
-            Dim myConnF As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
+            myConnF = New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
             myConnF.Open()
             Dim myCmdF1 As New Devart.Data.SQLite.SQLiteCommand("INSERT INTO Aircraft_Fuel " +
                                                  "(Aircraft_Fuel_Aircraft, " +
@@ -907,7 +912,7 @@ Module Module_Aircraft_Import_Parsing
             End If
             myConnF.Close()
 
-            Dim myConn5 As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
+            myConn5 = New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
             myConn5.Open()
             Dim myCommand5 As New Devart.Data.SQLite.SQLiteCommand("UPDATE Aircraft SET AircraftMaxFuelGallons = @amount WHERE AircraftId = @myid", myConn5)
             myCommand5.Parameters.AddWithValue("@amount", myFuelTotal)
@@ -980,8 +985,13 @@ Module Module_Aircraft_Import_Parsing
             myCmdEndCost.ExecuteNonQuery()
         Next
 
-        ' This version has no Try, so any exception reaches the caller.
-        myConn.Close()
+        Finally
+            ' Any exception still reaches the caller once the connections are closed.
+            myConn.Close()
+            If myConnD IsNot Nothing Then myConnD.Close()
+            If myConnF IsNot Nothing Then myConnF.Close()
+            If myConn5 IsNot Nothing Then myConn5.Close()
+        End Try
         Return myAircraftID
     End Function
 
@@ -1097,9 +1107,9 @@ Module Module_Aircraft_Import_Parsing
                 strLineBuffer = objReader.ReadLine
 
                 ' Collection stops at a line whose trimmed text starts with "[". It also stops
-                ' once the reader reaches end of stream, so the file's final line is not
+                ' at the end of the file, after the file's final line has been
                 ' collected.
-                Do While Left(Trim(strLineBuffer), 1) <> "[" And Not objReader.EndOfStream
+                Do While strLineBuffer IsNot Nothing AndAlso Left(Trim(strLineBuffer), 1) <> "["
                     ' This test is always true, so every line up to the next header is kept, blank
                     ' ones included.
                     If (strLineBuffer <> vbCrLf) Or (strLineBuffer <> "") Then
@@ -1123,9 +1133,9 @@ Module Module_Aircraft_Import_Parsing
         If myFuelPositions Is Nothing Then
             Return ""
         Else
-            ' --- This makes sure we skip a blank line at the end of the file
+            ' --- Blank lines, including one at the end of the section, are skipped by the length check
             ' --- Not really needed, but nice for thoroughness
-            For i = 0 To UBound(myFuelPositions) - 1
+            For i = 0 To UBound(myFuelPositions)
 
                 If Len(myFuelPositions(i).ToString) > 2 Then
                     If InStr(myFuelPositions(i), "=") > 0 Then
@@ -1269,9 +1279,9 @@ Module Module_Aircraft_Import_Parsing
 
                 strLineBuffer = objReader.ReadLine
 
-                ' The [FUEL] section ends at a line starting with "[" in column one. The file's
-                ' last line is not processed.
-                Do Until Left(strLineBuffer, 1) = "[" Or objReader.EndOfStream
+                ' The [FUEL] section ends at a line starting with "[" in column one, or at the
+                ' end of the file, after the file's last line has been processed.
+                Do Until strLineBuffer Is Nothing OrElse Left(strLineBuffer, 1) = "["
 
                     ' The setting-key checks are case-sensitive. Only the four name prefixes below
                     ' can become tanks.
