@@ -322,7 +322,7 @@ Module Module_Airport_functions
         ' LONG NAME is ICAO, NAME, CITY, COUNTRY
 
         'Exit if Specified Airport is NULL or EMPTY
-        If MyICAO = Nothing Then Return False
+        If MyICAO = Nothing Then Return ""
 
         'Declare Variables
         Dim tReturn As String = ""
@@ -410,15 +410,17 @@ Module Module_Airport_functions
         Dim myDetailsReader As SQLiteDataReader
 
         myDetailsReader = myDetailsCommand.ExecuteReader
-        myDetailsReader.Read()
+        Dim tResult As String = ""
+        If myDetailsReader.Read() Then
 
-        'tLat
-        tLat = Trim(CStr(myDetailsReader("AirportRawLat"))).Replace(" ", "* ") & "'"
+            'tLat
+            tLat = Trim(CStr(myDetailsReader("AirportRawLat"))).Replace(" ", "* ") & "'"
 
-        'tLon
-        tLon = Trim(CStr(myDetailsReader("AirportRawLon"))).Replace(" ", "* ") & "'"
+            'tLon
+            tLon = Trim(CStr(myDetailsReader("AirportRawLon"))).Replace(" ", "* ") & "'"
 
-        Dim tResult As String = tLat & ", " & tLon & ", " & myDetailsReader("AirportAlt").ToString
+            tResult = tLat & ", " & tLon & ", " & myDetailsReader("AirportAlt").ToString
+        End If
 
         myDetailsReader.Close()
         myDetailsCon.Close()
@@ -646,7 +648,7 @@ Module Module_Airport_functions
     ''' </summary>
     Public Function fn_find_location(ByVal latitude As Single, ByVal longitude As Single, Optional ByVal variance As Double = 0.5, Optional ByVal requireWX As Boolean = False) As String
 
-        Dim ClosestDistance As Long = 999999999999
+        Dim ClosestDistance As Double = 999999999999
         Dim ClosestICAO As String = ""
 
 
