@@ -587,6 +587,15 @@ Module Module_Base_functions
             Return False
         End If
 
+        ' Check company has enough cash before opening the base...
+
+        If Company_Can_Afford(myOpenCost) = False Then
+            MessageBox("You cannot afford to open this base!", "Not enough company cash!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            staticReader.Close()
+            connStatic.Close()
+            Return False
+        End If
+
         Dim SQL As String = "INSERT INTO Base (BaseICAO, BaseName, BaseCity, BaseState, BaseCountry, BaseOpeningDate, BaseOpeningCost, BaseMonthlyRental, BaseNextRentDue, BaseInactive, BaseFuelStorage, BaseFuelCurrent_JetA1, BaseFuelCurrent_100LL, BaseCommodStorage, BaseStatus)"
         SQL &= " VALUES (@myICAO, @myName, @myCity, @myState, @myCountry, @myOpenDate, @myOpenCost, @myRental, @myRentDue, 0,0,0,0,5000, @status)"
 
@@ -789,6 +798,13 @@ Module Module_Base_functions
 
         ' Generates new jobs at a base asynchronously...
         NEW_generate_job_code(lastBaseICAO, 0, "", 0, True, 1.0F)
+
+    End Sub
+
+    Private Sub Base_initial_gen_for(ByVal icao As Object)
+
+        ' Generates new jobs at the given base asynchronously...
+        NEW_generate_job_code(CStr(icao), 0, "", 0, True, 1.0F)
 
     End Sub
 
@@ -999,8 +1015,7 @@ Module Module_Base_functions
                     [myBase].Inactive = False
                     [myBase].Status = "Active"
                     [myBase].Save()
-                    ' Set before the threads below are started, because Base_initial_gen_async
-                    ' reads this field.
+                    ' Each thread below is given this base's ICAO when it is started.
                     lastBaseICAO = [myBase].ICAO
 
                     ' Generate some RANDOM jobs from this base...
@@ -1009,8 +1024,8 @@ Module Module_Base_functions
                     Dim myCounter As Integer = 0
                     For myCounter = 0 To CreateJobs
                         Dim myThread As System.Threading.Thread
-                        myThread = New Thread(AddressOf Base_initial_gen_async)
-                        myThread.Start()
+                        myThread = New Thread(AddressOf Base_initial_gen_for)
+                        myThread.Start([myBase].ICAO)
                     Next
 
                     ' CHECK ACHIEVEMENTS
@@ -1055,8 +1070,8 @@ Module Module_Base_functions
                         Dim myCounter As Integer = 0
                         For myCounter = 0 To CreateJobs
                             Dim myThread As System.Threading.Thread
-                            myThread = New Thread(AddressOf Base_initial_gen_async)
-                            myThread.Start()
+                            myThread = New Thread(AddressOf Base_initial_gen_for)
+                            myThread.Start([myBase].ICAO)
                         Next
                     End If
 
