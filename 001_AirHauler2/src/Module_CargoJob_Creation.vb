@@ -442,6 +442,7 @@ Module Module_CargoJob_Creation
             Loop
             myReader.Close()
         Loop
+        mybasereader.Close()
         Console.WriteLine("Base to Base Array Gen finished: " & Now.ToLongTimeString)
 
         Dim NumBtoB As Integer = 0
@@ -466,6 +467,7 @@ Module Module_CargoJob_Creation
             ' so no bases match the criteria
             Console.WriteLine(Now.ToString)
             Console.WriteLine("BASE TO BASE END  - NONE TO DO ==============================================================================")
+            MyConnection.Close()
             Return 0
         End If
 
@@ -625,6 +627,7 @@ Module Module_CargoJob_Creation
                     Else
                         ' Only rolls above 60 carry on, so a base with no usable aircraft gets
                         ' a job about 40 percent of the time.
+                        myConnection.Close()
                         Exit Sub
                     End If
                     ' Both the at-base pass and the elsewhere pass came up empty. This re-runs
@@ -855,7 +858,7 @@ Module Module_CargoJob_Creation
             Dim latDegrees As Single = 0
             If gclon < 0 Then
                 latDegrees = Math.Abs(-180 - gclon)
-                latDegrees = -180 - latDegrees
+                latDegrees = 180 + latDegrees
             ElseIf gclon > 0 Then
                 latDegrees = 180 - gclon
                 latDegrees = -180 - latDegrees
@@ -1335,7 +1338,7 @@ Module Module_CargoJob_Creation
         Dim returnGCAirports(0) As Integer
         myCounter = 0
         sqlCommand = "SELECT * FROM Airport WHERE AirportLat BETWEEN @val1 AND @val2"
-        sqlCommand = sqlCommand & " and AirportLon BETWEEN @val3 and @val4 AND AirportId <> @icao AND AirportDisabled = 0"
+        sqlCommand = sqlCommand & " and AirportLon BETWEEN @val3 and @val4 AND AirportICAO <> @icao AND AirportDisabled = 0"
         sqlCommand = sqlCommand & " and AirportLongestRunway >= @runway AND AirportGates >= @gates"
 
         myCounter = 0
@@ -1372,6 +1375,8 @@ Module Module_CargoJob_Creation
         sqlReader.Close()
 
         If myCounter = 0 Then
+            anotherconnection.Close()
+            myConnection.Close()
             ' so no airports meet the first criteria 
             Exit Sub
         End If
@@ -1407,7 +1412,7 @@ Module Module_CargoJob_Creation
         Dim latDegrees2 As Single = 0
         If gclon < 0 Then
             latDegrees2 = Math.Abs(-180 - gclon)
-            latDegrees2 = -180 - latDegrees2
+            latDegrees2 = 180 + latDegrees2
         ElseIf gclon > 0 Then
             latDegrees2 = 180 - gclon
             latDegrees2 = -180 - latDegrees2
@@ -1425,7 +1430,7 @@ Module Module_CargoJob_Creation
         ThirdCommand.Parameters.AddWithValue("@val2", lat + mytime)
         ThirdCommand.Parameters.AddWithValue("@val3", lon - mytime)
         ThirdCommand.Parameters.AddWithValue("@val4", lon + mytime)
-        ThirdCommand.Parameters.AddWithValue("@val5", lon + mytime)
+        ThirdCommand.Parameters.AddWithValue("@val5", latDegrees2 - mytime)
         ThirdCommand.Parameters.AddWithValue("@val6", latDegrees2 + mytime)
         ThirdCommand.Parameters.AddWithValue("@airport", destinationID)
         ThirdCommand.Parameters.AddWithValue("@runway", myAircraft.RwyRequired)
@@ -1446,6 +1451,7 @@ Module Module_CargoJob_Creation
         Loop
         sqlReader.Close()
 
+        anotherconnection.Close()
         myConnection.Close()
 
         ' if no airports were found then exit
