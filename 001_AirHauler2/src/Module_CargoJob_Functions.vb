@@ -48,6 +48,7 @@ Module Module_CargoJob_Functions
         myfrmFleetChooser.StartPosition = FormStartPosition.CenterParent
         tempbool = myfrmFleetChooser.ShowDialog()
         If tempbool <> DialogResult.OK Then
+            myfrmFleetChooser.Dispose()
             do_assign_job_to_Ai = False
             Exit Function
         End If
@@ -82,11 +83,13 @@ Module Module_CargoJob_Functions
             myfrmAIPilotChooser.StartPosition = FormStartPosition.CenterParent
             tempbool = myfrmAIPilotChooser.ShowDialog()
             If tempbool <> DialogResult.OK Then
+                myfrmAIPilotChooser.Dispose()
                 MessageBox("You can not accept jobs unless the aircraft has an assigned pilot!", "Job not assigned to AI", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 do_assign_job_to_Ai = False
                 Exit Function
             End If
             tempint2 = myfrmAIPilotChooser.GetSelectedId
+            myfrmAIPilotChooser.Dispose()
             If tempint2 = 0 Then
                 do_assign_job_to_Ai = False
                 Exit Function
@@ -100,11 +103,13 @@ TryAgain:
                 myfrmAIPilotChooser.StartPosition = FormStartPosition.CenterParent
                 tempbool = myfrmAIPilotChooser.ShowDialog()
                 If tempbool <> DialogResult.OK Then
+                    myfrmAIPilotChooser.Dispose()
                     do_assign_job_to_Ai = False
                     Exit Function
                 End If
                 tempint3 = myfrmAIPilotChooser.GetSelectedId
                 If tempint3 = 0 Then
+                    myfrmAIPilotChooser.Dispose()
                     MessageBox("This aircraft requires two pilots!  You can not accept jobs unless the aircraft is fully crewed!", "Job not assigned to AI", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     do_assign_job_to_Ai = False
                     Exit Function
@@ -212,12 +217,16 @@ TryAgain:
         Dim SQLreader As SQLiteDataReader = SQLcommand.ExecuteReader()
 
         If SQLreader.HasRows Then
+            Dim doneJobIds As New List(Of Integer)
             Do While SQLreader.Read
                 ' A job id wins over a mission id, which wins over a VA job id. The VA job branch
                 ' does nothing.
                 If SQLreader("BaseCargoJobId") > 0 Then
                     'do a job completion
-                    CargoJob_check_job_completed(SQLreader("BaseCargoJobId"), myPilotId, 0, Now)
+                    If doneJobIds.Contains(CInt(SQLreader("BaseCargoJobId"))) = False Then
+                        doneJobIds.Add(CInt(SQLreader("BaseCargoJobId")))
+                        CargoJob_check_job_completed(SQLreader("BaseCargoJobId"), myPilotId, 0, Now)
+                    End If
 
                 ElseIf SQLreader("BaseCargoMissionId") > 0 Then
                     'do a mission completion
@@ -739,6 +748,8 @@ TryAgain:
         ' The local job and its base cargo are removed only after SaveToVA returns True; on
         ' failure the job stays here.
         If myVAJob.SaveToVA = True Then
+            SQLcommand3.CommandText = "DELETE FROM AI_Job WHERE AI_Job_JobId = " & myid.ToString
+            SQLcommand3.ExecuteNonQuery()
             SQLcommand3.CommandText = "DELETE FROM CargoJobs WHERE JobId = " & myid.ToString
             SQLcommand3.ExecuteNonQuery()
             SQLcommand3.CommandText = "DELETE FROM BaseCargo WHERE BaseCargoJobId = " & myid.ToString
