@@ -31,7 +31,7 @@ Module Module_Company_Functions
                     Dim strICAO As String = frmStartNewCompany.cboICAO.EditValue.ToString
 
                     'create company record
-                    Dim mySQLConnection As New SQLiteConnection(myPlayerConnectionString)
+                    Using mySQLConnection As New SQLiteConnection(myPlayerConnectionString)
                     mySQLConnection.Open()
                     Dim myCommand As SQLiteCommand
                     ' The company row always gets CompanyId 1, which every other query in this
@@ -55,6 +55,7 @@ Module Module_Company_Functions
                     End If
 
                     mySQLConnection.Close()
+                    End Using
 
                     'reload player info
                     player_set_company()
