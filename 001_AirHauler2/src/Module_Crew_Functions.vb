@@ -47,6 +47,7 @@ Module Module_Crew_Functions
 
         'Does the player have enough rep to get any pilots?
         If Company_get_rep() < 20 Then
+            myCStaticSQLConnection.Close()
             myCPlayerSQLConnection.Close()
             myCPlayerSQLConnection = Nothing
             Return 0
@@ -63,7 +64,7 @@ Module Module_Crew_Functions
 
             'As there a list of some applicants already, then only add a small number of new crew to keep the number fairly similar
             If myCCrewOnAppList >= 8 Then
-                myCCrewOnAppList = CInt(myCCrewToAdd = fn_getRandom(5, 15)) 'Randomise the list a bit
+                myCCrewOnAppList = fn_getRandom(5, 15) 'Randomise the list a bit
             End If
 
             ' The new amount is centred on how many expired: 3 expired gives a range of -2 to 8.
@@ -89,7 +90,7 @@ Module Module_Crew_Functions
             myCCrewToAdd = CInt(myCCrewToAdd * 2)
         ElseIf myCRep >= 80 And myCRep < 90 Then
             myCCrewToAdd = CInt(myCCrewToAdd * 2.5)
-        ElseIf myCRep > 90 Then
+        ElseIf myCRep >= 90 Then
             myCCrewToAdd = (myCCrewToAdd * 3)
 
         ElseIf myCRep < 20 Then
@@ -101,6 +102,7 @@ Module Module_Crew_Functions
         'If no crew to add (e.g. because we are waiting for a good one)
         'then get out
         If myCCrewToAdd = 0 Then
+            myCStaticSQLConnection.Close()
             myCPlayerSQLConnection.Close()
             myCPlayerSQLConnection = Nothing
             Return 0
@@ -513,6 +515,7 @@ Module Module_Crew_Functions
 
         Dim myStaticConnection As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
         myStaticConnection.Open()
+        Try
 
         Dim mySplit() As String
         ' The first name is everything before the first space; the bio and the gender lookup both
@@ -571,7 +574,7 @@ Module Module_Crew_Functions
         myCities.Add(" says that " & myhe & " is from ")
         myCities.Add(" has always maintained that " & myhe & " is from ")
 
-        Dim myCityName As Integer = fn_getRandom(1, myCities.Count)
+        Dim myCityName As Integer = fn_getRandom(0, myCities.Count)
         myBio.Append(myCities(myCityName))
 
         mycmd.Parameters.Clear()
@@ -599,7 +602,7 @@ Module Module_Crew_Functions
         myInterests.Add(myHe2 & " is interested in ")
         myInterests.Add(myHe2 & " spends every waking minute thinking about ")
 
-        Dim myDice As Integer = fn_getRandom(1, myInterests.Count)
+        Dim myDice As Integer = fn_getRandom(0, myInterests.Count)
         myBio.Append(myInterests(myDice))
 
         'Object of interest
@@ -626,7 +629,7 @@ Module Module_Crew_Functions
         myObject.Add("Culture")
         myObject.Add("World Domination")
 
-        myDice = fn_getRandom(1, myObject.Count)
+        myDice = fn_getRandom(0, myObject.Count)
         myBio.Append(myObject(myDice))
 
         myBio.Append(", ")
@@ -638,7 +641,7 @@ Module Module_Crew_Functions
         myInterests2.Add("and has a strong affinity for ")
         myInterests2.Add("but likes nothing more than ")
 
-        myDice = fn_getRandom(1, myInterests2.Count)
+        myDice = fn_getRandom(0, myInterests2.Count)
         myBio.Append(myInterests2(myDice))
 
 
@@ -658,14 +661,15 @@ Module Module_Crew_Functions
         myObject2.Add("deep see Bass fishing")
         myObject2.Add("lively discussion of political issues")
 
-        myDice = fn_getRandom(1, myObject2.Count)
+        myDice = fn_getRandom(0, myObject2.Count)
         myBio.Append(myObject2(myDice) & ".  ")
 
 
         'Finish
-        myStaticConnection.Close()
-
         Return myBio.ToString
+        Finally
+        myStaticConnection.Close()
+        End Try
 
     End Function
 
@@ -730,6 +734,7 @@ Module Module_Crew_Functions
         'Do a search for crew members without a face pic
         Dim myCmd As New Devart.Data.SQLite.SQLiteCommand("SELECT CrewId FROM Crew WHERE (CrewPic = 0 Or CrewPic IS NULL) Or (CrewBack = 0 Or CrewBack IS NULL) ORDER BY CrewId ASC", myPlayerConnection)
         Dim myReader As Devart.Data.SQLite.SQLiteDataReader = myCmd.ExecuteReader
+        Try
 
         If myReader.HasRows Then
             While myReader.Read
@@ -740,9 +745,11 @@ Module Module_Crew_Functions
             End While
         End If
 
+        Finally
         myReader.Close()
 
         myPlayerConnection.Close()
+        End Try
 
         Return True
 
