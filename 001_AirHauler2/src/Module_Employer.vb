@@ -75,8 +75,8 @@ Module Module_Employer
 
         Dim SqlCommand As New Devart.Data.SQLite.SQLiteCommand
         Dim sqlReader As Devart.Data.SQLite.SQLiteDataReader
-        ' LIMIT 1 means the loop below reads at most one row.
-        SqlCommand = New Devart.Data.SQLite.SQLiteCommand("SELECT * FROM EmployerType WHERE EmployerTypeEmployer = " & CompanyRef.ToString & " ORDER BY Random() LIMIT 1", myPlayerDS)
+        ' The loop below reads every type row for this employer.
+        SqlCommand = New Devart.Data.SQLite.SQLiteCommand("SELECT * FROM EmployerType WHERE EmployerTypeEmployer = " & CompanyRef.ToString & " ORDER BY Random()", myPlayerDS)
         sqlReader = SqlCommand.ExecuteReader
 
         Dim st_Type As String
@@ -197,7 +197,7 @@ Module Module_Employer
                 e_PosRank = 6
             ElseIf e_EmpMTOW >= 1000000 And e_EmpMTOW < 2000000 Then
                 e_PosRank = 7
-            ElseIf e_EmpMTOW > 2000000 Then
+            ElseIf e_EmpMTOW >= 2000000 Then
                 e_PosRank = 8
             End If
 
