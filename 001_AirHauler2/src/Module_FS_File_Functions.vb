@@ -71,8 +71,8 @@ Module Module_FS_File_Functions
                 Return False
             End If
         End If
+        Dim x1 As System.IO.StreamWriter = Nothing
         Try
-            Dim x1 As System.IO.StreamWriter
             If isWideFS = True Or useTempPath Then
                 x1 = System.IO.File.AppendText(myPath & "AHX2.pln")
             Else
@@ -136,6 +136,7 @@ Module Module_FS_File_Functions
 
             x1.Close()
         Catch ex As Exception
+            If x1 IsNot Nothing Then x1.Close()
             Return False
         End Try
 
@@ -150,12 +151,18 @@ Module Module_FS_File_Functions
     ''' </summary>
     Public Function create_FLT(myFromICAO As String, myToICAO As String, myFleetId As Integer, GateId As Integer, myFuelArray() As FuelArray, CargoArray As Array, myDate As DateTime, myRoute As Array, myAlt As Double, UseTempPath As Boolean, Optional isTR As Boolean = False) As Boolean
 
+        Dim x1 As System.IO.StreamWriter = Nothing
+        Dim x0 As System.IO.StreamReader = Nothing
         Try
             Dim myDep As New Airport(myFromICAO)
             Dim myFleet As New FleetAircraft(myFleetId)
             Dim mySim As New Aircraft(myFleet.FlightSimType, myFleet.FlightSimVariation)
             Dim myPath As String = ""
-            myPath = myFSPath
+            If UseTempPath Then
+                myPath = System.IO.Path.GetTempPath & "AH2\"
+            Else
+                myPath = myFSPath
+            End If
 
             If Module_Setup_Environment.FLTOverridePath = "" Then
                 If System.IO.Directory.Exists(myPath) = False Then
@@ -190,7 +197,6 @@ Module Module_FS_File_Functions
             Catch ex As Exception
             End Try
 
-            Dim x1 As System.IO.StreamWriter
             If isWideFS = True Or UseTempPath = True Then
                 x1 = System.IO.File.AppendText(myPath & "AH2.flt")
             Else
@@ -209,7 +215,6 @@ Module Module_FS_File_Functions
                 x1.WriteLine("[ATC_RequestedFlightPlan.0]")
             End If
             Dim A0 As String = ""
-            Dim x0 As System.IO.StreamReader
             If isWideFS = True Or UseTempPath Then
                 ' This reads back the AHX2.pln that create_PLN wrote, so create_PLN must run first
                 ' with matching path settings. If the file is absent, OpenText throws and the
@@ -642,6 +647,8 @@ Module Module_FS_File_Functions
 
             x1.Close()
         Catch ex As Exception
+            If x0 IsNot Nothing Then x0.Close()
+            If x1 IsNot Nothing Then x1.Close()
             Return False
         End Try
         Return True
@@ -698,9 +705,10 @@ Module Module_FS_File_Functions
             End Try
 
 
+            Dim x12 As System.IO.StreamWriter = Nothing
             Try
 
-                Dim x12 As System.IO.StreamWriter = System.IO.File.AppendText(myPath)
+                x12 = System.IO.File.AppendText(myPath)
                 x12.WriteLine("<font face='Courier New' size='2'>")
                 x12.WriteLine("<B>AirHauler2 Flight Briefing</B><BR>")
                 x12.WriteLine("-------------------------<BR>")
@@ -759,6 +767,8 @@ Module Module_FS_File_Functions
                             Dim stream As New System.IO.StreamReader(webClientC.OpenRead(myUri))
                             Dim myFileList As String = ""
                             myFileList = stream.ReadToEnd()
+                            stream.Close()
+                            webClientC.Dispose()
 
                             If myFileList = "" Then
                                 Continue For
@@ -785,10 +795,12 @@ Module Module_FS_File_Functions
                                     ' A failed save skips only this chart, and the rest continue.
                                     Try
                                         imageToSave.Save(JAChartCacheDirectory & "\" & Replace(myFiles23(myCounter), ".jpg", ".bmp"), System.Drawing.Imaging.ImageFormat.Bmp)
-                                        x12.WriteLine("<BR><BR><img src=""" & JAChartCacheDirectory & "#" & myFiles23(myCounter) & """ width=""500"">")
+                                        x12.WriteLine("<BR><BR><img src=""" & JAChartCacheDirectory & "\" & Replace(myFiles23(myCounter), ".jpg", ".bmp") & """ width=""500"">")
                                     Catch ex As Exception
 
                                     End Try
+                                    imageToSave.Dispose()
+                                    img1.Dispose()
                                 Next
                             End If
 
@@ -807,6 +819,7 @@ Module Module_FS_File_Functions
                 ' closes the splash. The function still returns True.
                 Console.WriteLine("Chart Downloading: " & ex.Message)
                 myMainForm.StopSplash()
+                If x12 IsNot Nothing Then x12.Close()
             End Try
 
             Return True
@@ -997,6 +1010,7 @@ Module Module_FS_File_Functions
     ''' gpsWaypoints to the number of route entries.
     ''' </summary>
     Public Function create_PLN_X(myFromICAO As String, myToICAO As String, myRoute As Array, Alt As Double, GateId As Integer, UseTemp As Boolean, isVFR As Boolean) As Boolean
+        Dim x1 As System.IO.StreamWriter = Nothing
         Try
             Dim myPath As String = ""
             If UseTemp Then
@@ -1029,7 +1043,6 @@ Module Module_FS_File_Functions
             Catch ex As Exception
             End Try
 
-            Dim x1 As System.IO.StreamWriter
             If isWideFS = True Or UseTemp Then
                 x1 = System.IO.File.AppendText(myPath & "AH2.pln")
             Else
@@ -1088,7 +1101,7 @@ Module Module_FS_File_Functions
             ' GateId must name an existing gate, whose number becomes the parking spot.
             x1.WriteLine("<DeparturePosition>PARKING " & Gate_Get_Number(GateId).ToString & "</DeparturePosition>")
             x1.WriteLine("<DepartureName>" & Replace(myFrom.Name, "&", "&amp;") & "</DepartureName>")
-            x1.WriteLine("<DestinationName>" & myTo.Name & "</DestinationName>")
+            x1.WriteLine("<DestinationName>" & Replace(myTo.Name, "&", "&amp;") & "</DestinationName>")
 
             x1.WriteLine("<AppVersion>")
             x1.WriteLine("<AppVersionMajor>10</AppVersionMajor>")
@@ -1144,6 +1157,7 @@ Module Module_FS_File_Functions
             x1.Close()
 
         Catch ex As Exception
+            If x1 IsNot Nothing Then x1.Close()
             Return False
         End Try
 
@@ -1156,7 +1170,7 @@ Module Module_FS_File_Functions
     Public Function ConvertLatHex(myLat As Double) As String
 
         Dim myTemp As Double
-        myTemp = 128 * (myLat * 8.998425275576774E-06)
+        myTemp = 128 * (myLat * 111130.55555555556)
         Return Hex(myTemp)
 
     End Function
@@ -1291,6 +1305,7 @@ Module Module_FS_File_Functions
         ' Object id 0 is treated as 1, so both share one file.
         If myObjId = 0 Then myObjId = 1
 
+        Dim x1 As System.IO.StreamWriter = Nothing
         Try
             Dim myIndex As Integer = 0
 
@@ -1304,10 +1319,9 @@ Module Module_FS_File_Functions
             Catch ex As Exception
             End Try
 
-            Dim x1 As System.IO.StreamWriter
             If isWideFS = True Then
                 x1 = System.IO.File.AppendText(myFSPath & Trim(myObjId.ToString) & ".pln")
-                myPath = myFSPath & "AH_" & Trim(myObjId.ToString) & ".pln"
+                myPath = myFSPath & Trim(myObjId.ToString) & ".pln"
             Else
                 If Not System.IO.Directory.Exists(myAppPath & "AIPlan\") Then
                     System.IO.Directory.CreateDirectory(myAppPath & "AIPlan\")
@@ -1346,6 +1360,7 @@ Module Module_FS_File_Functions
             gpsWaypoints = x21
             x1.Close()
         Catch ex As Exception
+            If x1 IsNot Nothing Then x1.Close()
         End Try
 
         Return myPath
@@ -1369,8 +1384,16 @@ Module Module_FS_File_Functions
         If x4.HasRows = True Then
             x4.Read()
 
-            myLat = Trim(CStr(x4("AirportRawLat"))).Replace(" ", "* ") + "'"
-            myLon = Trim(CStr(x4("AirportRawLon"))).Replace(" ", "* ") + "'"
+            If IsDBNull(x4("AirportRawLat")) Then
+                myLat = ReturnDegreesMinutesSecondsFromDecimalDegrees(CDec(x4("AirportLat")))
+            Else
+                myLat = Trim(CStr(x4("AirportRawLat"))).Replace(" ", "* ") + "'"
+            End If
+            If IsDBNull(x4("AirportRawLon")) Then
+                myLon = ReturnDegreesMinutesSecondsFromDecimalDegrees(CDec(x4("AirportLon")))
+            Else
+                myLon = Trim(CStr(x4("AirportRawLon"))).Replace(" ", "* ") + "'"
+            End If
             Dim myRet As String = myLat & ", " & myLon & ", " & x4("AirportAlt").ToString
 
             x4.Close()
@@ -1421,6 +1444,7 @@ Module Module_FS_File_Functions
 
         If myACFPath = "" Then
             MessageBox("The path to the aircraft .acf cannot be found!" & vbCrLf & vbCrLf & "Please re-import this aircraft!", "Can't find ACF file!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            x1.Close()
             Return False
         End If
 
