@@ -5,7 +5,7 @@ Module Module_Factory_Functions
         Dim myConnection As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
         myConnection.Open()
         Dim myTotal As Integer = 0
-        Dim myCountQuery As New Devart.Data.SQLite.SQLiteCommand("SELECT COUNT(FactoryId) FROM Factory", myConnection)
+        Dim myCountQuery As New Devart.Data.SQLite.SQLiteCommand("SELECT COUNT(FactoryId) FROM Factory WHERE FactoryCompleted <> 0", myConnection)
         Dim result As Object = myCountQuery.ExecuteScalar
         If Not IsDBNull(result) Then myTotal = CInt(result)
         Dim cargoMade As Boolean = False
@@ -17,9 +17,9 @@ Module Module_Factory_Functions
 
         Else
             While myReader.Read
-                ' The percentage divides by the count of all factories, while only completed ones
-                ' are looped, so it can stop below 100. For example, with 4 factories and 2
-                ' completed, the second one shows 100 / 4 * 2 = 50%.
+                ' The percentage divides by the count of completed factories, the same ones that
+                ' are looped, so it ends at 100. For example, with 2 completed factories, the
+                ' second one shows 100 / 2 * 2 = 100%.
                 If isSplash Then DevExpress.XtraSplashScreen.SplashScreenManager.Default.SetWaitFormDescription("Processing Factories - " & CStr(CInt(100 / myTotal * myCount)) & "%")
                 If Factory_Process_Queue(CInt(myReader("FactoryId"))) = True Then cargoMade = True
                 myCount += 1
@@ -140,7 +140,7 @@ Module Module_Factory_Functions
                                 End If
                             End If
                         Next
-                        If Not flagAvail Then 'do not have the item in stock
+                        If Not flagAvail AndAlso myRequirements(i2).Quant > 0 Then 'do not have the item in stock
                             flagok = False
                         End If
                     Next
