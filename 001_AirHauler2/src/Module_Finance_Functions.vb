@@ -17,7 +17,7 @@ Module Module_Finance_Functions
         SQLcmd = "INSERT INTO CompanyLedger (CompanyLedgerType, CompanyLedgerAmount, CompanyLedgerDescription, CompanyLedgerDate, CompanyLedgerPilot, CompanyLedgerPilotName) "
         SQLcmd = SQLcmd & " VALUES (@type, @amount, @desc, @date, @pilot, @pilotname)"
 
-        Dim conn = New SQLiteConnection(myPlayerConnectionString)
+        Using conn As New SQLiteConnection(myPlayerConnectionString)
         conn.Open()
         Dim mycmd As SQLiteCommand = New SQLiteCommand(SQLcmd, conn)
         mycmd.Parameters.Add("@type", DbType.Int32)
@@ -43,6 +43,7 @@ Module Module_Finance_Functions
         End If
         rows = mycmd.ExecuteNonQuery
         conn.Close()
+        End Using
         ' Screens are refreshed only when exactly one ledger row was inserted.
         If rows = 1 Then
 
@@ -68,13 +69,14 @@ Module Module_Finance_Functions
         myPLedger.Quantity = myQuantity
         myPLedger.UnitCost = unitCost
         myPLedger.Save()
+        mybool = True
 
         Return mybool
     End Function
 
 
     Public Function finance_update_acc_history()
-        Dim conn = New SQLiteConnection(myPlayerConnectionString)
+        Using conn As New SQLiteConnection(myPlayerConnectionString)
         conn.Open()
         Dim cmd As SQLiteCommand
         Dim myDataReader As SQLiteDataReader
@@ -126,13 +128,12 @@ Module Module_Finance_Functions
             cmd.ExecuteNonQuery()
         End If
 
-        conn.Close()
-        conn.Dispose()
+        End Using
         Return True
     End Function
 
     Public Function Personal_finance_update_acc_history()
-        Dim conn = New SQLiteConnection(myPlayerConnectionString)
+        Using conn As New SQLiteConnection(myPlayerConnectionString)
         conn.Open()
         Dim cmd As SQLiteCommand
         Dim myDataReader As SQLiteDataReader
@@ -170,8 +171,7 @@ Module Module_Finance_Functions
             cmd.ExecuteNonQuery()
         End If
 
-        conn.Close()
-        conn.Dispose()
+        End Using
         Return True
     End Function
 
