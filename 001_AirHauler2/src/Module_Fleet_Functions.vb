@@ -91,7 +91,7 @@ Module Module_Fleet_Functions
     ''' </summary>
     Public Function fleet_getLocation(fleetid As Object) As String
         If IsNothing(fleetid) Then
-            Return False
+            Return ""
         End If
 
         Dim myStr As String = ""
@@ -847,11 +847,13 @@ Module Module_Fleet_Functions
 
         If myResult <> Windows.Forms.DialogResult.OK Then
             'dialog result was canceled
+            myForm.Dispose()
             Return False
         End If
 
         'get the returned ICAO from the form
         myICAO = myForm.myICAO
+        myForm.Dispose()
         'check if nothing was returned, if nothing, get out
         If myICAO = "" Then
             Return False
@@ -1165,7 +1167,7 @@ Module Module_Fleet_Functions
 
         Dim sqlCon As New SQLiteConnection(myPlayerConnectionString)
         sqlCon.Open()
-        Dim sqlcmd As New SQLiteCommand("UPDATE Fleet SET FleetCondition = (FleetCondition - " & CStr(PerDamage) & ") WHERE FleetId = " & CStr(myFleetId), sqlCon)
+        Dim sqlcmd As New SQLiteCommand("UPDATE Fleet SET FleetCondition = (FleetCondition - " & PerDamage.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") WHERE FleetId = " & CStr(myFleetId), sqlCon)
         sqlcmd.ExecuteNonQuery()
 
         'just in case we got a negative condition
@@ -1190,7 +1192,8 @@ Module Module_Fleet_Functions
         sqlcon.Open()
         Dim sqlcmd As New SQLiteCommand("SELECT AVG(AircraftMaxWeight) FROM Aircraft WHERE AircraftType = @type", sqlcon)
         sqlcmd.Parameters.AddWithValue("@type", myTypeString)
-        myMTOW = sqlcmd.ExecuteScalar
+        Dim myresult As Object = sqlcmd.ExecuteScalar
+        If Not IsDBNull(myresult) Then myMTOW = CDbl(myresult)
         sqlcon.Close()
 
         Return myMTOW
@@ -1312,9 +1315,10 @@ Module Module_Fleet_Functions
             Dim sqlcmd As New SQLiteCommand("SELECT * FROM Aircraft WHERE AircraftId = @myid", sqlcon)
             sqlcmd.Parameters.AddWithValue("@myid", AircraftId)
             Dim sqlreader As SQLiteDataReader = sqlcmd.ExecuteReader
-            sqlreader.Read()
-
-            Dim mystring As String = CStr(sqlreader("AircraftFilename"))
+            Dim mystring As String = ""
+            If sqlreader.Read() AndAlso Not IsDBNull(sqlreader("AircraftFilename")) Then
+                mystring = CStr(sqlreader("AircraftFilename"))
+            End If
 
             sqlreader.Close()
             sqlcon.Close()
