@@ -43,7 +43,7 @@ Module Module_ForSale_Functions
             q_base = 60
         ElseIf myCompany.Reputation < 85 Then
             q_base = 80
-        ElseIf myCompany.Reputation > 85 Then
+        ElseIf myCompany.Reputation >= 85 Then
             q_base = 100
         End If
 
