@@ -242,10 +242,10 @@ Module Module_Map_Functions
 
         Dim page As String
         Dim request As System.Net.WebRequest
-        Dim response As System.Net.WebResponse
+        Dim response As System.Net.WebResponse = Nothing
         Dim stream As System.IO.Stream
         Dim encode As System.Text.Encoding
-        Dim readstream As System.IO.StreamReader
+        Dim readstream As System.IO.StreamReader = Nothing
         Dim SearchString As String = ""
 
         ' Mode picks the endpoint and is also sent as the mode query value.
@@ -263,7 +263,7 @@ Module Module_Map_Functions
             response = request.GetResponse
             stream = response.GetResponseStream
             encode = System.Text.Encoding.GetEncoding("utf-8")
-            readstream = New System.IO.StreamReader(stream, System.Text.Encoding.ASCII)
+            readstream = New System.IO.StreamReader(stream, encode)
             page = readstream.ReadToEnd
 
             If Not (response Is Nothing) Then
@@ -290,6 +290,9 @@ Module Module_Map_Functions
             ' throws.
             page = "No Weather Available"
 
+        Finally
+            If Not (readstream Is Nothing) Then readstream.Dispose()
+            If Not (response Is Nothing) Then response.Close()
         End Try
 
         Return page
@@ -504,7 +507,7 @@ Module Module_Map_Functions
             lon2r = lon1r
         Else
 
-            lon2r = ((lon1r - Math.Asin(Sin(bearingR) * Sin(d) / Cos(lat2r)) + PI) Mod (2 * PI)) - PI
+            lon2r = ((lon1r + Math.Asin(Sin(bearingR) * Sin(d) / Cos(lat2r)) + PI) Mod (2 * PI)) - PI
 
         End If
 
