@@ -261,8 +261,10 @@ Module Module_Mission_FlyNow
                     myResult = myCargoLoadingFrm.ShowDialog
 
                     If myResult <> Windows.Forms.DialogResult.OK Then
+                        myCargoLoadingFrm.Dispose()
                         Return False
                     End If
+                    myCargoLoadingFrm.Dispose()
 
                     ' Fuel and cargo are read only after the loading dialog returns OK.
                     Dim fuelLoader As Object = CargoJobFlyNow.populate_fuel_array(myId)
@@ -308,6 +310,7 @@ Module Module_Mission_FlyNow
                         End If
 
                     Else
+                        myPlanFlightFrm.Dispose()
                         Return False
                     End If
 
@@ -422,12 +425,11 @@ Module Module_Mission_FlyNow
                         End Select
 
                         ' The text takes the form year-MMM-d H:m:00 with unpadded numbers, for
-                        ' example "-MAR-7 14:5:00" after the year. The implicit String-to-Date
-                        ' conversion below uses the current culture, so it depends on English
-                        ' month abbreviations being accepted.
+                        ' example "-MAR-7 14:5:00" after the year. The Date itself is built from
+                        ' the numeric parts below, so it does not depend on the current culture.
                         Dim myStartStr As String = myYear & "-" & month_name & "-" & day_value & " " & myHours & ":" & myMinutes & ":00"
 
-                        myDepartTime = myStartStr
+                        myDepartTime = New Date(myYear, month_value, day_value, myHours, myMinutes, 0)
                         myDep = myDepartTime
 
                     Else
@@ -489,9 +491,11 @@ Module Module_Mission_FlyNow
                             myReport = create_briefing(myDepICAO, myArrICAO, cargoArray, myRoute, False, myRelDir, False, False)
 
                         Else
-                            ' Only a failed create_XP_FLT stops here, because the FMS result is
-                            ' replaced before it is tested.
+                            ' A failed create_XP_FMS or create_XP_FLT stops here.
                             Dim myReport As Boolean = create_XP_FMS(myDepICAO, myArrICAO, myRoute, remFuel, False, chkVFR)
+                            If myReport = False Then
+                                Return False
+                            End If
                             myReport = create_XP_FLT(myDepICAO, myArrICAO, myId, myGate, fuelLoader, cargoArray, myDep, myRoute, remFuel, False, LoadingAircraftFirst)
                             If myReport = False Then
                                 Return False
@@ -699,6 +703,7 @@ Module Module_Mission_FlyNow
 
             Else
 
+                myFrm.Dispose()
                 Return False
 
             End If
