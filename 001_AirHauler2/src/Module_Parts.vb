@@ -2,20 +2,25 @@ Imports Devart.Data.SQLite
 
 Module Module_Parts
     Private CurrentPartICAO As String = ""
+    Private ReadOnly CurrentPartLock As New Object
 
     Public Sub Parts_Generate_for_Airport(ICAO As String)
 
-        CurrentPartICAO = ICAO
         ' Not awaited; the caller returns at once and any exception in do_gen stays inside the
         ' task.
-        Dim genTask As Task = Task.Factory.StartNew(Sub() do_gen())
+        Dim genTask As Task = Task.Factory.StartNew(Sub()
+                                                        SyncLock CurrentPartLock
+                                                            CurrentPartICAO = ICAO
+                                                            do_gen()
+                                                        End SyncLock
+                                                    End Sub)
 
     End Sub
 
     Public Sub do_gen()
 
-        ' Copy the shared airport code at once, since a later call to Parts_Generate_for_Airport
-        ' overwrites it.
+        ' The shared airport code is set under CurrentPartLock by the task that runs this, so
+        ' generations run one at a time, each for its own airport.
         Dim ICAO = CurrentPartICAO
 
         'Remove all existing Expired Parts
@@ -113,7 +118,8 @@ Module Module_Parts
                 ' picks a fresh aircraft for every part.
                 Dim sdr As SQLiteDataReader = scmd.ExecuteReader
 
-                ' When no aircraft matches, slot j keeps its default values.
+                ' When no aircraft matches, slot j keeps its default values and is not written
+                ' below.
                 If sdr.HasRows Then
 
                     sdr.Read()
@@ -185,6 +191,7 @@ Module Module_Parts
             pl_cmd.Parameters.AddWithValue("@expiry", Now)
 
             For j = 0 To myParts.Length - 1
+                If myParts(j).Type Is Nothing Then Continue For
                 pl_cmd.Parameters("@icao").Value = ICAO
                 pl_cmd.Parameters("@type").Value = myParts(j).Type
                 pl_cmd.Parameters("@parttype").Value = myParts(j).PartId
@@ -657,6 +664,10 @@ Module Module_Parts
             ' Resale pays 75 percent of cost, rounded; for example 2,500,000 sells for 1,875,000.
             price = CInt(dr("OwnedPartCost") * Drep)
 
+        Else
+            dr.Close()
+            cn.Close()
+            Return False
         End If
 
         Dim drg As DialogResult = MessageBox("Sell " & dr("OwnedPartAircraftType") & " " & dr("OwnedPartName") & " for " & FormatCurrency(price, 0) & "?", "Sell Part?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
