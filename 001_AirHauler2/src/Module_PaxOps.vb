@@ -12,7 +12,7 @@ Module Module_PaxOps
         Dim LastProcess As DateTime
 
         'open connection
-        Dim mycon As New SQLiteConnection(myPlayerConnectionString)
+        Using mycon As New SQLiteConnection(myPlayerConnectionString)
         mycon.Open()
         Dim cmd As New SQLiteCommand("SELECT RouteLastProcess FROM Route WHERE RouteId = " & RouteId.ToString, mycon)
         Dim LP As Object = cmd.ExecuteScalar
@@ -73,6 +73,7 @@ Module Module_PaxOps
         Dim FromCatchment, ToCatchment As Double
         Dim FromICAO As String = ""
 
+        mycon.Open()
         Dim cmdr As New SQLiteCommand("SELECT * FROM Route WHERE RouteId = " & RouteId.ToString, mycon)
         Dim drr As SQLiteDataReader
         drr = cmdr.ExecuteReader
@@ -126,7 +127,7 @@ Module Module_PaxOps
 
         'open the routeres connection
         Dim mycommd As SQLiteCommand
-        mycon.Open()
+        If mycon.State <> ConnectionState.Open Then mycon.Open()
         mycommd = New SQLiteCommand("SELECT * FROM RouteRes", mycon)
         ' These parameters are set by index below (0 = date through 5 = fleet), so their order
         ' here must not change.
@@ -281,12 +282,12 @@ Module Module_PaxOps
                     cmstr = cmstr & seatsbus.ToString & ","
                     cmstr = cmstr & seatsfirst.ToString & ","
                     cmstr = cmstr & NumSeats.ToString & ","
-                    cmstr = cmstr & priceGrossEcon.ToString & ","
-                    cmstr = cmstr & priceGrossPrem.ToString & ","
-                    cmstr = cmstr & priceGrossBus.ToString & ","
-                    cmstr = cmstr & priceGrossFirst.ToString & ","
-                    cmstr = cmstr & RouteLoadFactor.ToString & ","
-                    cmstr = cmstr & RouteRevenueTotal.ToString & ","
+                    cmstr = cmstr & priceGrossEcon.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+                    cmstr = cmstr & priceGrossPrem.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+                    cmstr = cmstr & priceGrossBus.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+                    cmstr = cmstr & priceGrossFirst.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+                    cmstr = cmstr & RouteLoadFactor.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+                    cmstr = cmstr & RouteRevenueTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
                     ' RouteUtilisation holds the four class load factors as text
                     ' "econ/prem/bus/first", each with 2 decimals in regional number format.
                     cmstr = cmstr & "'" & FormatNumber(LoadFactor(0), 2) & "/" & FormatNumber(LoadFactor(1), 2) & "/" & FormatNumber(LoadFactor(2), 2) & "/" & FormatNumber((LoadFactor(3)), 2) & "'"
@@ -295,7 +296,7 @@ Module Module_PaxOps
                     ' The stored ETD combines the processing date with the sector's departure time
                     ' of day. It goes through short date and time strings, so seconds are dropped
                     ' and parsing follows the current culture.
-                    mycommd.Parameters(0).Value = CDate(processingDate.ToUniversalTime.ToShortDateString & " " & CType(DrSector("RouteSectorDeparture"), Date).ToShortTimeString)
+                    mycommd.Parameters(0).Value = CDate(processingDate.ToShortDateString & " " & CType(DrSector("RouteSectorDeparture"), Date).ToShortTimeString)
                     mycommd.Parameters(1).Value = DrSector("RouteSectorFlightNumber")
                     mycommd.Parameters(2).Value = ThisICAO
                     mycommd.Parameters(3).Value = ThatICAO
@@ -329,6 +330,8 @@ Module Module_PaxOps
         'close datareader
         drr.Close()
 
+        End Using
+
         Return True
 
     End Function
@@ -353,8 +356,8 @@ Module Module_PaxOps
         Dim OverallLF As Double
 
         Dim fromAp As New Airport(FromICAO)
-        ' The departure is shifted by the origin airport's UTC offset so the time-of-day and
-        ' weekend bonuses use local time.
+        ' The departure is shifted by the origin airport's UTC offset so the time-of-day bonus
+        ' uses local time.
         ETD = ETD.AddHours(fromAp.SimpleUTCOffset)
 
 
@@ -383,7 +386,7 @@ Module Module_PaxOps
             PopFactor = PopFactor + fn_getRandom(3, 10)
         End If
 
-        If ETD.DayOfWeek = DayOfWeek.Saturday Or ETD.DayOfWeek = DayOfWeek.Sunday Then
+        If DepartureDay = 6 Or DepartureDay = 7 Then
             PopFactor = PopFactor + fn_getRandom(1, 5)
         End If
 
@@ -520,7 +523,7 @@ Module Module_PaxOps
 
             'record a new pax satisfaction entry
             Dim myPaxSat As New clsPaxSat
-            myPaxSat.Value = 0
+            myPaxSat.Value = myPaxGroup.PaxSatisfaction
             myPaxSat.Timestamp = Now
             myPaxSat.Save()
 
