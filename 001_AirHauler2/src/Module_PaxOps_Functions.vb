@@ -407,12 +407,15 @@ Module Module_PaxOps_Functions
             myTicketValue = PaxOps_Base_TicketValue(1, RouteFromICAO, RouteToICAO, rReader("RoutePriceEcon"), rReader("RouteCabinService"), RouteDayOfWeek, RouteStartTime, rReader("RouteFleetId"))
             ' The utilisation percentage and the fairness score are averaged, and the result is
             ' applied as a percentage of seats. Example: 150 seats, utilisation 88 and score 112.5
-            ' give a rate of 100.25, or 150.375 passengers, stored as 150 in the Integer. Only the
-            ' lower bound is clamped here, so a rate above 100 yields more passengers than seats.
+            ' give a rate of 100.25, or 150.375 passengers, stored as 150 in the Integer. The
+            ' count is then clamped between 0 and the seats in the class.
             myRate = (NumPax + myTicketValue) / 2
             LoadFactorEco = (rReader("RouteSeatsEcon") / 100) * myRate
             If LoadFactorEco < 0 Then
                 LoadFactorEco = 0
+            End If
+            If LoadFactorEco > rReader("RouteSeatsEcon") Then
+                LoadFactorEco = rReader("RouteSeatsEcon")
             End If
         End If
         If rReader("RouteSeatsPrem") > 0 Then
@@ -423,6 +426,9 @@ Module Module_PaxOps_Functions
             If LoadFactorPrem < 0 Then
                 LoadFactorPrem = 0
             End If
+            If LoadFactorPrem > rReader("RouteSeatsPrem") Then
+                LoadFactorPrem = rReader("RouteSeatsPrem")
+            End If
         End If
         If rReader("RouteSeatsBus") > 0 Then
             NumPax = PaxOps_Base_Utilisation(RouteFromICAO, RouteToICAO, RouteDayOfWeek, procDate.Month, RouteStartTime)
@@ -432,6 +438,9 @@ Module Module_PaxOps_Functions
             If LoadFactorBus < 0 Then
                 LoadFactorBus = 0
             End If
+            If LoadFactorBus > rReader("RouteSeatsBus") Then
+                LoadFactorBus = rReader("RouteSeatsBus")
+            End If
         End If
         If rReader("RouteSeatsFirst") > 0 Then
             NumPax = PaxOps_Base_Utilisation(RouteFromICAO, RouteToICAO, RouteDayOfWeek, procDate.Month, RouteStartTime)
@@ -440,6 +449,9 @@ Module Module_PaxOps_Functions
             LoadFactorFirst = (rReader("RouteSeatsFirst") / 100) * myRate
             If LoadFactorFirst < 0 Then
                 LoadFactorFirst = 0
+            End If
+            If LoadFactorFirst > rReader("RouteSeatsFirst") Then
+                LoadFactorFirst = rReader("RouteSeatsFirst")
             End If
         End If
 
@@ -557,6 +569,7 @@ Module Module_PaxOps_Functions
         If FromICAO = "" Or ToICAO = "" Then
             ' Empty airport codes also return ten zeros, in the same layout.
             Dim myEmptyResult(9) As Double
+            myConn.Close()
             Return myEmptyResult
         End If
 
