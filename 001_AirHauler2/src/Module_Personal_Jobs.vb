@@ -17,7 +17,7 @@ Module Module_Personal_Jobs
             Return True
         End If
 
-        For z = 0 To numJobs
+        For z = 1 To numJobs
             ' Updates the progress text on the DevExpress wait form.
             SplashScreenManager.Default.SetWaitFormDescription("Generating New Jobs... " & z.ToString & " of " & numJobs.ToString)
 
