@@ -47,6 +47,7 @@ Module Module_Pilot_functions
         If myResult Is Nothing Then
         Else
             If CInt(myResult) > 0 Then
+                myConn.Close()
                 Return False
             End If
         End If
