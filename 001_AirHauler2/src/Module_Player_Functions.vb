@@ -24,7 +24,7 @@ Module Module_Player_Functions
         Return myName
     End Function
     ''' <summary>
-    ''' Returns True whether or not the update succeeded; a failure only shows its message in a box.
+    ''' Returns True when the update succeeded; a failure shows its message in a box and returns False.
     ''' </summary>
     Function player_set_company() As Boolean
         Try
@@ -37,6 +37,7 @@ Module Module_Player_Functions
             myPlayerComm = Nothing
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
         Return True
     End Function
