@@ -55,7 +55,7 @@ Module Module_Setup_Environment
 
     Public rnd As New Random(Environment.TickCount)
 
-    Public nominalDate As Date = "14-FEB-2011 00:00:00"
+    Public nominalDate As Date = #2/14/2011#
     Public fpmeter = 3.28084
     Public USDates As Boolean = False
 
@@ -216,11 +216,13 @@ Module Module_Setup_Environment
     Public isSplash As Boolean = False
 
     Public Function Env_Save_Value(ByVal myItem As String, Optional ByVal myString As String = "", Optional ByVal myBool As Boolean = False, Optional ByVal myVal As Double = 0.0)
+        Dim EnvDB As SQLiteConnection = Nothing
+        Dim EnvCom As SQLiteCommand = Nothing
         Try
 
-            Dim EnvDB As New SQLiteConnection(myPlayerConnectionString)
+            EnvDB = New SQLiteConnection(myPlayerConnectionString)
             EnvDB.Open()
-            Dim EnvCom As New SQLiteCommand("SELECT EnvId FROM Env WHERE EnvItem = @envitem", EnvDB)
+            EnvCom = New SQLiteCommand("SELECT EnvId FROM Env WHERE EnvItem = @envitem", EnvDB)
             EnvCom.Parameters.AddWithValue("@envitem", myItem)
             Dim myResult = EnvCom.ExecuteScalar
             EnvCom.Parameters.Clear()
@@ -269,6 +271,10 @@ Module Module_Setup_Environment
             EnvDB = Nothing
 
         Catch
+            Return False
+        Finally
+            If EnvCom IsNot Nothing Then EnvCom.Dispose()
+            If EnvDB IsNot Nothing Then EnvDB.Close()
         End Try
 
         Return True
@@ -390,7 +396,7 @@ Module Module_Setup_Environment
         REPAIR_LIST.Add("Flaps Left")
         REPAIR_LIST.Add("Flaps Right")
 
-        colJobLineColour = System.Drawing.Color.FromName(Env_Load_String("LineColour"))
+        If Env_Load_String("LineColour") <> "" Then colJobLineColour = System.Drawing.Color.FromName(Env_Load_String("LineColour"))
         colJobLineWidth = Env_Load_Value("LineWidth")
 
         If colJobLineWidth > 0 Then
@@ -415,7 +421,7 @@ Module Module_Setup_Environment
         End If
 
         Try
-            colJobLineInboundColour = System.Drawing.Color.FromName(Env_Load_String("LineInboundColour"))
+            If Env_Load_String("LineInboundColour") <> "" Then colJobLineInboundColour = System.Drawing.Color.FromName(Env_Load_String("LineInboundColour"))
             colJobLineInboundWidth = Env_Load_Value("LineInboundWidth")
 
             If colJobLineInboundWidth > 0 Then
@@ -443,7 +449,7 @@ Module Module_Setup_Environment
 
         End Try
 
-        colHighlightColour = System.Drawing.Color.FromName(Env_Load_String("HighlightColour"))
+        If Env_Load_String("HighlightColour") <> "" Then colHighlightColour = System.Drawing.Color.FromName(Env_Load_String("HighlightColour"))
         colHighlightWidth = Env_Load_Value("HighlightWidth")
 
         If colHighlightWidth > 0 Then
@@ -461,7 +467,7 @@ Module Module_Setup_Environment
 
         If colHighlightStyle = "" Then colHighlightStyle = "Dash"
 
-        colAcceptedColour = System.Drawing.Color.FromName(Env_Load_String("AcceptedColour"))
+        If Env_Load_String("AcceptedColour") <> "" Then colAcceptedColour = System.Drawing.Color.FromName(Env_Load_String("AcceptedColour"))
         colAcceptedWidth = Env_Load_Value("AcceptedWidth")
 
         If colAcceptedWidth > 0 Then
@@ -479,7 +485,7 @@ Module Module_Setup_Environment
 
         If colAcceptedStyle = "" Then colAcceptedStyle = "Dash"
 
-        colBaseToBaseColour = System.Drawing.Color.FromName(Env_Load_String("BaseToBaseColour"))
+        If Env_Load_String("BaseToBaseColour") <> "" Then colBaseToBaseColour = System.Drawing.Color.FromName(Env_Load_String("BaseToBaseColour"))
         colBaseToBaseWidth = Env_Load_Value("BaseToBaseWidth")
 
         If colBaseToBaseWidth > 0 Then
@@ -497,7 +503,7 @@ Module Module_Setup_Environment
 
         If colBaseToBaseStyle = "" Then colBaseToBaseStyle = "Dash"
 
-        If IsDBNull(Env_Load_String("PaxSectorColor")) = False Then
+        If Env_Load_String("PaxSectorColor") <> "" Then
             Try
                 colPaxSectorLineColour = System.Drawing.Color.FromName(Env_Load_String("PaxSectorColor"))
             Catch
@@ -521,7 +527,7 @@ Module Module_Setup_Environment
 
         If colPaxSectorStyle = "" Then colPaxSectorStyle = "Dash"
 
-        If IsDBNull(Env_Load_String("MissionColor")) = False Then
+        If Env_Load_String("MissionColor") <> "" Then
             Try
                 colMissionColor = System.Drawing.Color.FromName(Env_Load_String("MissionColor"))
             Catch
@@ -675,7 +681,7 @@ Module Module_Setup_Environment
 
         envFuelBurn = Env_Load_bool("FuelBurn", False)
 
-        masterVolume = Env_Load_Value("MasterVolume")
+        If Env_Load_bool("MasterVolume", True) = False Then masterVolume = Env_Load_Value("MasterVolume")
 
         PreventPayload = Env_Load_bool("PreventPayload", False)
         mySBUnit = Env_Load_String("SBUnit")
@@ -824,12 +830,14 @@ Module Module_Setup_Environment
             myTargetURL = AH2WebURL & "Server.txt"
             myReq = System.Net.WebRequest.Create(myTargetURL)
             myReq.Timeout = 5000
-            Dim httpResp As System.Net.HttpWebResponse = myReq.GetResponse()
-            Dim streamReader As New IO.StreamReader(httpResp.GetResponseStream)
-            myServer = streamReader.ReadToEnd
-            streamReader.Close()
+            Using httpResp As System.Net.HttpWebResponse = myReq.GetResponse()
+                Using streamReader As New IO.StreamReader(httpResp.GetResponseStream)
+                    myServer = streamReader.ReadToEnd
+                    streamReader.Close()
+                End Using
+            End Using
         Catch
-            Return True
+            myServer = ""
         End Try
 
         myServer = Trim(myServer)
@@ -904,12 +912,14 @@ Module Module_Setup_Environment
 
     Public Function Env_Check_MFSMenu() As Boolean
         Env_Check_MFSMenu = False
+        Dim EnvDB As SQLiteConnection = Nothing
+        Dim r As SQLiteDataReader = Nothing
         Try
 
-            Dim EnvDB As New SQLiteConnection(myPlayerConnectionString)
+            EnvDB = New SQLiteConnection(myPlayerConnectionString)
             EnvDB.Open()
             Dim EnvCom As New SQLiteCommand("SELECT EnvId FROM Env WHERE EnvItem = 'MFSMenu'", EnvDB)
-            Dim r As SQLiteDataReader = EnvCom.ExecuteReader
+            r = EnvCom.ExecuteReader
 
             Dim count As Integer = 0
             Dim myid As Integer = 0
@@ -935,6 +945,9 @@ Module Module_Setup_Environment
 
         Catch
 
+        Finally
+            If r IsNot Nothing Then r.Close()
+            If EnvDB IsNot Nothing Then EnvDB.Close()
         End Try
 
     End Function
