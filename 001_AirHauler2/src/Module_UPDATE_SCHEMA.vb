@@ -32,39 +32,37 @@ Module Module_UPDATE_SCHEMA
             mycon = New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
             mycon.Open()
             mycmd = New Devart.Data.SQLite.SQLiteCommand("", mycon)
-            ' All eleven index statements share one Try. Once an index exists, its CREATE throws
-            ' and every later statement in the block is skipped, including the two player-database
-            ' indexes. A new index added at the end is only created where none of the earlier ones
-            ' exists yet.
-            mycmd.CommandText = "CREATE Index PricesAirport ON AirportPrices( AirportPricesAirport )"
+            ' All eleven index statements share one Try. IF NOT EXISTS passes over an index that
+            ' is already there, so the later statements, including the two player-database
+            ' indexes, still run on every start.
+            mycmd.CommandText = "CREATE Index IF NOT EXISTS PricesAirport ON AirportPrices( AirportPricesAirport )"
             mycmd.ExecuteNonQuery()
-            mycmd.CommandText = "CREATE Index PricesICAO ON AirportPrices( AirportPricesICAO )"
+            mycmd.CommandText = "CREATE Index IF NOT EXISTS PricesICAO ON AirportPrices( AirportPricesICAO )"
             mycmd.ExecuteNonQuery()
-            mycmd.CommandText = "CREATE Index LatLon On NavData(Lat, Lon)"
+            mycmd.CommandText = "CREATE Index IF NOT EXISTS LatLon On NavData(Lat, Lon)"
             mycmd.ExecuteNonQuery()
-            mycmd.CommandText = "CREATE Index LonLat On NavData(Lon, Lat)"
+            mycmd.CommandText = "CREATE Index IF NOT EXISTS LonLat On NavData(Lon, Lat)"
             mycmd.ExecuteNonQuery()
-            mycmd.CommandText = "CREATE Index AirportLatLon On Airport( AirportLat, AirportLon )"
+            mycmd.CommandText = "CREATE Index IF NOT EXISTS AirportLatLon On Airport( AirportLat, AirportLon )"
             mycmd.ExecuteNonQuery()
-            mycmd.CommandText = "CREATE Index AirportLonLat On Airport( AirportLon, AirportLat )"
+            mycmd.CommandText = "CREATE Index IF NOT EXISTS AirportLonLat On Airport( AirportLon, AirportLat )"
             mycmd.ExecuteNonQuery()
-            mycmd.CommandText = "CREATE Index RunwayId ON Runway(RunwayAirportId)"
+            mycmd.CommandText = "CREATE Index IF NOT EXISTS RunwayId ON Runway(RunwayAirportId)"
             mycmd.ExecuteNonQuery()
-            mycmd.CommandText = "CREATE Index RunwayICAO ON Runway(RunwayAirportICAO)"
+            mycmd.CommandText = "CREATE Index IF NOT EXISTS RunwayICAO ON Runway(RunwayAirportICAO)"
             mycmd.ExecuteNonQuery()
-            mycmd.CommandText = "CREATE Index RunwayLatLon On Runway(RunwayLat, RunwayLon)"
+            mycmd.CommandText = "CREATE Index IF NOT EXISTS RunwayLatLon On Runway(RunwayLat, RunwayLon)"
             mycmd.ExecuteNonQuery()
             ' The static connection is closed before the player database is opened. The player
-            ' indexes reuse the same Try, so they are reached only when every static index above
-            ' was newly created.
+            ' indexes reuse the same Try, so a failing static statement above still skips them.
             mycon.Close()
             Dim myPCon As Devart.Data.SQLite.SQLiteConnection
             myPCon = New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
             myPCon.Open()
             Dim myTCmd As Devart.Data.SQLite.SQLiteCommand = New Devart.Data.SQLite.SQLiteCommand("", myPCon)
-            myTCmd.CommandText = "CREATE Index JobCompletedAt ON CargoJobs( JobCompletedAt )"
+            myTCmd.CommandText = "CREATE Index IF NOT EXISTS JobCompletedAt ON CargoJobs( JobCompletedAt )"
             myTCmd.ExecuteNonQuery()
-            myTCmd.CommandText = "CREATE Index JobExpiry ON CargoJobs( JobExpiry )"
+            myTCmd.CommandText = "CREATE Index IF NOT EXISTS JobExpiry ON CargoJobs( JobExpiry )"
             myTCmd.ExecuteNonQuery()
             myPCon.Close()
         Catch ex As Exception
@@ -382,7 +380,7 @@ Module Module_UPDATE_SCHEMA
                             Exit For
                         End If
 
-                        If evaltype.TypeString = myRead("AircraftType") Or Right(evaltype.TypeString, Len(evaltype.Aircraft) - 1) = myRead("AircraftType") Then
+                        If evaltype.TypeString = myRead("AircraftType") Or Right(evaltype.TypeString, Len(evaltype.TypeString) - 1) = myRead("AircraftType") Then
                             Dim myUPcmd As Devart.Data.SQLite.SQLiteCommand
                             myUPcmd = New Devart.Data.SQLite.SQLiteCommand("UPDATE Aircraft SET AircraftSBType = @new WHERE AircraftId = @id", myReadCon)
                             myUPcmd.Parameters.AddWithValue("@new", evaltype.TypeString)
@@ -392,7 +390,7 @@ Module Module_UPDATE_SCHEMA
                         End If
 
 
-                        If evaltype.TypeString = aType Or Right(evaltype.TypeString, Len(evaltype.Aircraft) - 1) = aType Then
+                        If evaltype.TypeString = aType Or Right(evaltype.TypeString, Len(evaltype.TypeString) - 1) = aType Then
 
                             Dim myUPcmd As Devart.Data.SQLite.SQLiteCommand
                             myUPcmd = New Devart.Data.SQLite.SQLiteCommand("UPDATE Aircraft SET AircraftSBType = @new WHERE AircraftId = @id", myReadCon)
@@ -670,7 +668,7 @@ Module Module_UPDATE_SCHEMA
         Try
             ' This compares for equality, so only saves at exactly 1000 run this step.
             If dbver = 1000 Then
-                Dim mycmd As New Devart.Data.SQLite.SQLiteCommand("UPDATE Fleet SET FleetInactive = 0, FleetStatus = 'Idle' WHERE FleetStatus = 'In Transit' AND FleetUnavailable = 0 AND FleetUnavailable IS NULL", mycon)
+                Dim mycmd As New Devart.Data.SQLite.SQLiteCommand("UPDATE Fleet SET FleetInactive = 0, FleetStatus = 'Idle' WHERE FleetStatus = 'In Transit' AND (FleetUnavailable = 0 OR FleetUnavailable IS NULL)", mycon)
                 mycmd.ExecuteNonQuery()
                 mycmd.CommandText = "DELETE FROM AI_Task"
                 mycmd.ExecuteNonQuery()
@@ -1470,6 +1468,9 @@ Module Module_UPDATE_SCHEMA
     ''' reference database, StaticTemp.db. Rows are matched on type plus manufacturer.
     ''' </summary>
     Sub engine_fix()
+        Dim mycon As Devart.Data.SQLite.SQLiteConnection = Nothing
+        Dim myScon As Devart.Data.SQLite.SQLiteConnection = Nothing
+        Dim myPCon As Devart.Data.SQLite.SQLiteConnection = Nothing
 
 
         Try
@@ -1490,13 +1491,13 @@ Module Module_UPDATE_SCHEMA
 
             mysqb.DataSource = Application.StartupPath & "\StaticTemp.db"
             Dim mysqp As String = mysqb.ConnectionString
-            Dim mycon As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
+            mycon = New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
             mycon.Open()
-            Dim myScon As New Devart.Data.SQLite.SQLiteConnection(mysqp)
+            myScon = New Devart.Data.SQLite.SQLiteConnection(mysqp)
             myScon.Open()
             ' Updates go through their own connection to the static database, because mycon holds
             ' the open reader over the rows being fixed.
-            Dim myPCon As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
+            myPCon = New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
             myPCon.Open()
 
 
@@ -1538,6 +1539,9 @@ Module Module_UPDATE_SCHEMA
 
         Catch ex As Exception
             Console.WriteLine(ex.Message)
+            If myPCon IsNot Nothing Then myPCon.Close()
+            If myScon IsNot Nothing Then myScon.Close()
+            If mycon IsNot Nothing Then mycon.Close()
         End Try
 
     End Sub
@@ -1578,10 +1582,11 @@ Module Module_UPDATE_SCHEMA
         myCon.Open()
 
         For Each myFIName In files
+            Dim mycon2 As Devart.Data.SQLite.SQLiteConnection = Nothing
             Try
                 Console.WriteLine("-> COMPANY: " & myFIName.Name)
                 fn = "data source=" & myFIName.FullName
-                Dim mycon2 As New Devart.Data.SQLite.SQLiteConnection(fn)
+                mycon2 = New Devart.Data.SQLite.SQLiteConnection(fn)
                 mycon2.Open()
 
                 ' Only saves that stored the same ProcID are used. ExecuteScalar returns Nothing
@@ -1641,6 +1646,7 @@ Module Module_UPDATE_SCHEMA
                 End If
                 mycon2.Close()
             Catch ex As Exception
+                If mycon2 IsNot Nothing Then mycon2.Close()
             End Try
 
         Next
