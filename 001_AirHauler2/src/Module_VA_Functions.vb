@@ -56,8 +56,10 @@ Partial Module Module_VA_Functions
             myPlayer.Save()
             Return False
         Else
-            ' Any other reply is taken as the user id and saved. It must be numeric to convert
-            ' into VAUserId.
+            ' A numeric reply is taken as the user id and saved. Any other reply returns False.
+            If Not IsNumeric(s) Then
+                Return False
+            End If
             myPlayer.VAUserId = s
             myPlayer.Save()
             Return True
@@ -232,9 +234,8 @@ Partial Module Module_VA_Functions
                     Dim entryArray As Array = Split(entry, ";")
 
                     If CInt(entryArray(3)) = CommodId Then
-                        ' CInt rounds the stock to a whole number before it is returned as a
-                        ' Double.
-                        myERtn = CInt(entryArray(4).ToString)
+                        ' The stock is returned as a Double without rounding.
+                        myERtn = CDbl(entryArray(4).ToString)
                         Exit For
                     End If
 
@@ -417,10 +418,12 @@ Partial Module Module_VA_Functions
                 Dim newCondition As Double = 0
                 ' Condition is averaged by quantity. For example, 10 units at 80 plus 30 units at
                 ' 60 gives (800 + 1800) / 40 = 65. If the existing row has zero condition or
-                ' quantity, the condition is set to 0.
+                ' quantity, the incoming condition is used.
                 If tmpCondition > 0 And tmpQuantity > 0 Then
                     Dim condTotal = (tmpCondition * tmpQuantity) + (Quantity * myCondition)
                     newCondition = condTotal / (Quantity + tmpQuantity)
+                Else
+                    newCondition = myCondition
                 End If
 
                 LocalCMD.CommandText = "UPDATE BaseCargo SET BaseCargoQuantity = (BaseCargoQuantity + @quantity), BaseCargoCondition = @condition WHERE BaseCargoId = @id"
@@ -486,12 +489,12 @@ Partial Module Module_VA_Functions
 
                 Dim newCondition As Double = 0
                 ' Same weighted average as for base storage. When the existing row has no
-                ' condition or quantity, 100 is used instead.
+                ' condition or quantity, the incoming condition is used instead.
                 If tmpCondition > 0 And tmpQuantity > 0 Then
                     Dim condTotal As Double = (tmpCondition * tmpQuantity) + (Quantity * myCondition)
                     newCondition = condTotal / (Quantity + tmpQuantity)
                 Else
-                    newCondition = 100
+                    newCondition = myCondition
                 End If
 
                 LocalCMD.CommandText = "UPDATE FleetCargo SET FleetCargoCondition = 100, FleetCargoQuantity = (FleetCargoQuantity + @quantity), FleetCargoLoadPrice = @price, FleetCargoCondition = @condition WHERE FleetCargoId = @cargoId"
