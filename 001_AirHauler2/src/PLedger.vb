@@ -82,16 +82,20 @@ Public Class PLedger
 
     Public Function Save() As Boolean
         Dim myconnection As New SQLiteConnection(myPlayerConnectionString)
-        myconnection.Open()
-        Dim command As New SQLiteCommand("INSERT INTO PersonalLedger (PLedgerType, PLedgerAmount, PLedgerDescription, PLedgerDate, PLedgerQuantity, PLedgerUnitCost) VALUES (@type, @amount, @description, @mydate, @quantity, @unitcost)", myconnection)
-        command.Parameters.AddWithValue("@type", _Type)
-        command.Parameters.AddWithValue("@amount", _Amount)
-        command.Parameters.AddWithValue("@description", _Description)
-        command.Parameters.AddWithValue("@mydate", _Date)
-        command.Parameters.AddWithValue("@quantity", _Quantity)
-        command.Parameters.AddWithValue("@unitcost", _UnitCost)
-        command.ExecuteNonQuery()
-        myconnection.Close()
+        Try
+            myconnection.Open()
+            Using command As New SQLiteCommand("INSERT INTO PersonalLedger (PLedgerType, PLedgerAmount, PLedgerDescription, PLedgerDate, PLedgerQuantity, PLedgerUnitCost) VALUES (@type, @amount, @description, @mydate, @quantity, @unitcost)", myconnection)
+                command.Parameters.AddWithValue("@type", _Type)
+                command.Parameters.AddWithValue("@amount", _Amount)
+                command.Parameters.AddWithValue("@description", _Description)
+                command.Parameters.AddWithValue("@mydate", _Date)
+                command.Parameters.AddWithValue("@quantity", _Quantity)
+                command.Parameters.AddWithValue("@unitcost", _UnitCost)
+                command.ExecuteNonQuery()
+            End Using
+        Finally
+            myconnection.Close()
+        End Try
         Return True
     End Function
 
