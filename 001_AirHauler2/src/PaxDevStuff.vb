@@ -62,6 +62,7 @@ Module PaxDevStuff
         myFleet.PAX_do_disembark(True)
         ' now continue on load the flight load
         Setup_PAX_SECTOR(SectorID)
+        Return True
     End Function
 
 
@@ -133,19 +134,19 @@ Module PaxDevStuff
                         End If
                     End If
                     ' A sector joins the first block, in roster order, whose window covers both
-                    ' its departure and its arrival. The crew size is then set from this sector's
-                    ' own length: 960 minutes or more adds two and 480 or more adds one. For
-                    ' example, a base of 2 and a 600-minute sector gives 3.
+                    ' its departure and its arrival. The crew size is then raised, never lowered,
+                    ' to this sector's own need: 960 minutes or more adds two and 480 or more adds
+                    ' one. For example, a base of 2 and a 600-minute sector gives 3.
                     If CrewRoster(i).CrewFlyStartTime <= dr("SectorDepartMins") And CrewRoster(i).CrewFlyEndTime >= dr("SectorArrivalMins") Then
                         If dr("SectorArrivalMins") - dr("SectorDepartMins") >= 960 Then
-                            CrewRoster(i).CrewReq = crewReq + 2
+                            currentCrewReq = crewReq + 2
                         ElseIf dr("SectorArrivalMins") - dr("SectorDepartMins") >= 480 Then
-                            CrewRoster(i).CrewReq = crewReq + 1
+                            currentCrewReq = crewReq + 1
                         Else
-                            CrewRoster(i).CrewReq = crewReq
+                            currentCrewReq = crewReq
                         End If
+                        If currentCrewReq > CrewRoster(i).CrewReq Then CrewRoster(i).CrewReq = currentCrewReq
                         currentCrewId = CrewRoster(i).CrewRef
-                        currentCrewReq = CrewRoster(i).CrewReq
                         ExistingCrewFound = True
                         ' so we need to detect new crew/back-to-back lost crew
                         Exit For
@@ -359,7 +360,11 @@ Module PaxDevStuff
                 Next
                 Dim outerLoop As Integer = 0
                 For outerLoop = 0 To crewCount - 1
-                    Dim myAss As New frmCrewing(myFleetId, CrewRoster(outerLoop).CrewRef, CrewRoster(outerLoop).CrewReq, crewCount, outerLoop + 1)
+                    Dim rosterIndex As Integer = 0
+                    Do While CrewRoster(rosterIndex).CrewRef <> outerLoop + 1
+                        rosterIndex = rosterIndex + 1
+                    Loop
+                    Dim myAss As New frmCrewing(myFleetId, CrewRoster(rosterIndex).CrewRef, CrewRoster(rosterIndex).CrewReq, crewCount, outerLoop + 1)
                     myAss.StartPosition = FormStartPosition.CenterParent
                     ' Any result other than OK stops the remaining dialogs. The consistency check
                     ' and the list refresh below still run before False is returned.
@@ -379,6 +384,7 @@ Module PaxDevStuff
         If isMyPaxSectorListOpen Then myPaxSectorList.refresh_all_no_filter()
 
         If cancelled Then Return False
+        Return True
 
     End Function
 
