@@ -22,9 +22,9 @@ Module PaxJobFlyNow
     Dim LOCAL_WIDEFS As Boolean = False
 
     ''' <summary>
-    ''' Runs one passenger flight from cargo loading to the flight tracker. It returns False if the
-    ''' cargo or route dialog is cancelled or a required file fails to write, and True once the
-    ''' tracker is shown.
+    ''' Runs one passenger flight from cargo loading to the flight tracker. It removes the
+    ''' aircraft's passengers and returns False if the position warning, the cargo or route dialog
+    ''' is cancelled or a required file fails to write, and returns True once the tracker is shown.
     ''' </summary>
     Function do_PAX_fly_now(ByVal fleetId, ByVal missionId)
         Dim thisAC As Aircraft
@@ -55,6 +55,8 @@ Module PaxJobFlyNow
             If fromICAO2 <> fromICAO Then
                 resp = XtraMessageBox.Show("This aircraft is not at the flight start location - remember to position it first!", "Aircraft at other location", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                 If resp = DialogResult.Cancel Then
+                    thisFleet.Remove_Pax()
+                    Return False
                 End If
             End If
         End If
@@ -131,6 +133,7 @@ Module PaxJobFlyNow
                 VFR = True
             End If
         Else
+            thisFleet.Remove_Pax()
             Return False
         End If
         routeFrm.Dispose()
@@ -148,16 +151,16 @@ Module PaxJobFlyNow
             If is_XP = False Then
 
                 success = create_PLN(fromICAO, toICAO, myRoute, alt, addCalendar, VFR)
-                If success = False Then Return False
+                If success = False Then thisFleet.Remove_Pax() : Return False
 
                 success = create_PLN_X(fromICAO, toICAO, myRoute, alt, myGate, addCalendar, VFR)
-                If success = False Then Return False
+                If success = False Then thisFleet.Remove_Pax() : Return False
 
                 success = create_FLT(fromICAO, toICAO, myFleetId, myGate, thisFuelArray, cargoArray, fsStartTime, myRoute, alt, addCalendar, addFSX)
-                If success = False Then Return False
+                If success = False Then thisFleet.Remove_Pax() : Return False
 
                 success = create_briefing(fromICAO, toICAO, cargoArray, myRoute, addCalendar, "", False, False)
-                If success = False Then Return False
+                If success = False Then thisFleet.Remove_Pax() : Return False
 
                 Dim FP_folder As String = "FlightPlan\AH2.htm"
                 success = create_briefing(fromICAO, toICAO, cargoArray, myRoute, False, FP_folder, False, False)
@@ -172,7 +175,7 @@ Module PaxJobFlyNow
                 End If
 
                 success = create_XP_FLT(fromICAO, toICAO, myFleetId, myGate, thisFuelArray, cargoArray, fsStartTime, myRoute, alt, False, addFSX)
-                If success = False Then Return False
+                If success = False Then thisFleet.Remove_Pax() : Return False
 
                 Dim FP_folder As String = "FlightPlan\AH2.htm"
                 success = create_briefing(fromICAO, toICAO, cargoArray, myRoute, False, FP_folder, False, False)
