@@ -116,6 +116,8 @@ Public Class PaxRoute
 
         End If
 
+        conn.Close()
+
         Return True
 
     End Function
