@@ -42,6 +42,7 @@ Module Personal_TR_FlyNow
         Dim DialogResult As DialogResult
 
         DialogResult = dlg1.ShowDialog()
+        dlg1.Dispose()
 
 
         If DialogResult <> Windows.Forms.DialogResult.OK Then
@@ -170,7 +171,7 @@ Module Personal_TR_FlyNow
 
                 'Create FS9 version				
                 Dim file As String = "FlightPlan\AH2.htm"
-                Dim okfs9 As Boolean = create_briefing(myFromICAO, myFromICAO, myCargoArray, myRoute, False, file, False, False)
+                Dim okfs9 As Boolean = create_briefing(myFromICAO, myTOICAO, myCargoArray, myRoute, False, file, False, False)
             Else
 
                 'XP FLT
@@ -212,7 +213,7 @@ Module Personal_TR_FlyNow
                         ' balance ends where it started. The company ledger records the transfer
                         ' and the personal ledger records the fee.
                         player_add_cash(myCharge)
-                        finance_add_entry((myCharge * 1.0), 17, "Payment To Personal Account", Now(), 0, False, 1)
+                        finance_add_entry((myCharge * -1.0), 17, "Payment To Personal Account", Now(), 0, False, 1)
                         player_deduct_cash(myCharge)
 
                         'Create Ledger entry
