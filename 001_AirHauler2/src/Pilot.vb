@@ -936,6 +936,7 @@ Public Class Pilot
     cmd.Parameters.AddWithValue("@pilotid", _ID)
     rst = cmd.ExecuteReader
     If rst.HasRows Then hassector = True
+    rst.Close()
     If hassector = True Then
       XtraMessageBox.Show("You can't fire " & _Name & " as they are assigned to Passenger Routes!" & vbCrLf & vbCrLf & "Remove them from the crew for those routes and try again!", "Pilot has Passenger Routes Assigned", MessageBoxButtons.OK, MessageBoxIcon.Information)
       con.Close()
@@ -1166,6 +1167,7 @@ Public Class Pilot
 
     End If
     rankRst.Close()
+    myCon.Close()
 
     'rank up if required
 
@@ -1227,6 +1229,7 @@ Public Class Pilot
 
     End If
     rankRst.Close()
+    myCon.Close()
 
     ' A pilot past every threshold reports 0, not 100.
     If nextRank = 0 Then Return 0
