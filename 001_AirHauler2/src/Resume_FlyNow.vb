@@ -105,6 +105,7 @@ Module Resume_FlyNow
                 myFlightTracker = New frmFlightTrackerSimConnect(CInt(thisFleetid), plane.Location, FuelArray, CBool(isPax), Now.ToUniversalTime, CInt(missionId), False, CInt(paxNum), False, thisTo_ICAO, True)
                 myFlightTracker.StartPosition = FormStartPosition.CenterParent
                 myFlightTracker.ShowDialog()
+                myFlightTracker.Dispose()
             Else
                 myFlightTrackerXP = New frmFlightTracker_XP(CInt(thisFleetid), plane.Location, FuelArray, CBool(isPax), Now.ToUniversalTime, CInt(missionId), False, CInt(paxNum), False, thisTo_ICAO, True)
                 myFlightTrackerXP.StartPosition = FormStartPosition.CenterParent
