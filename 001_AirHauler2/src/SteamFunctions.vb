@@ -14,8 +14,9 @@ Module SteamFunctions
     Private Function GetSteamAppID(AppPath As String) As String
         Dim SteamAppID As String = Nothing
         If File.Exists(AppPath & "\steam_appid.txt") Then
-            Dim Reader As New StreamReader(AppPath & "\steam_appid.txt")
-            SteamAppID = Reader.ReadLine
+            Using Reader As New StreamReader(AppPath & "\steam_appid.txt")
+                SteamAppID = Reader.ReadLine
+            End Using
         Else
 
         End If
