@@ -15,11 +15,11 @@ Public Class UpdateAircraftImage
         ' Only a non-empty picture reaches the UPDATE.
         If PictureEdit1.Image Is Nothing Then
         Else
-            Dim Connection As New SQLiteConnection(myStaticConnectionString)
+            Using Connection As New SQLiteConnection(myStaticConnectionString)
             Connection.Open()
 
             ' Create command
-            Dim Command As New SQLiteCommand("UPDATE Aircraft SET AircraftImage = @image WHERE AircraftId = @id", Connection)
+            Using Command As New SQLiteCommand("UPDATE Aircraft SET AircraftImage = @image WHERE AircraftId = @id", Connection)
 
             ' Add parameters
             Command.Parameters.Add(ImageToBlob("@image", PictureEdit1.Image))
@@ -30,14 +30,16 @@ Public Class UpdateAircraftImage
 
             ' Release resources
             Command.Dispose()
+            End Using
 
             Connection.Close()
-        End If
+            End Using
 
-        ' Shown whether or not the UPDATE ran.
-        XtraMessageBox.Show("Image Updated!", "Completed", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-        ' Setting DialogResult closes the form when it was opened with ShowDialog.
-        Me.DialogResult = DialogResult.OK
+            ' Shown only after the UPDATE ran.
+            XtraMessageBox.Show("Image Updated!", "Completed", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            ' Setting DialogResult closes the form when it was opened with ShowDialog.
+            Me.DialogResult = DialogResult.OK
+        End If
 
     End Sub
 
