@@ -32,29 +32,31 @@ Public Class VABase
         Dim cmd As Devart.Data.SQLite.SQLiteCommand
         cmd = New Devart.Data.SQLite.SQLiteCommand("SELECT * FROM Airport WHERE AirportICAO = :AirportICAO", mysql)
         cmd.Parameters.AddWithValue("AirportICAO", myICAO)
-        Dim dr As Devart.Data.SQLite.SQLiteDataReader
+        Dim dr As Devart.Data.SQLite.SQLiteDataReader = Nothing
+        Try
         dr = cmd.ExecuteReader
         ' With no matching row every field keeps its default, so an ID of 0 means the code was not
         ' found. Only the first matching row is read.
         If dr.HasRows Then
             dr.Read()
             ' The query filters on AirportICAO, but the code is read back from the ICAO column.
-            _ICAO = dr("ICAO")
-            _Name = dr("Name")
-            _City = dr("City")
-            ' Any column holding NULL makes its assignment throw, since DBNull cannot convert to
-            ' these field types.
-            _State = dr("State")
-            _Country = dr("Country")
-            _Deleted = dr("Deleted")
-            _Lat = dr("Lat")
-            _Lon = dr("Lon")
-            _Alt = dr("Elev")
-            _ID = dr("ID")
+            If Not IsDBNull(dr("ICAO")) Then _ICAO = dr("ICAO")
+            If Not IsDBNull(dr("Name")) Then _Name = dr("Name")
+            If Not IsDBNull(dr("City")) Then _City = dr("City")
+            ' Any column holding NULL leaves its field at the default value.
+            If Not IsDBNull(dr("State")) Then _State = dr("State")
+            If Not IsDBNull(dr("Country")) Then _Country = dr("Country")
+            If Not IsDBNull(dr("Deleted")) Then _Deleted = dr("Deleted")
+            If Not IsDBNull(dr("Lat")) Then _Lat = dr("Lat")
+            If Not IsDBNull(dr("Lon")) Then _Lon = dr("Lon")
+            If Not IsDBNull(dr("Elev")) Then _Alt = dr("Elev")
+            If Not IsDBNull(dr("ID")) Then _ID = dr("ID")
         End If
-        dr.Close()
-
-        mysql.Close()
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            cmd.Dispose()
+            mysql.Close()
+        End Try
         mysql = Nothing
 
     End Sub
