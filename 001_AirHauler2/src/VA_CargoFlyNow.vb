@@ -34,6 +34,7 @@ Module VA_CargoFlyNow
         SelectResult = ChooseFleet.ShowDialog
         If SelectResult = Windows.Forms.DialogResult.OK Then
         Else
+            ChooseFleet.Dispose()
             Exit Function
         End If
 
@@ -98,6 +99,7 @@ Module VA_CargoFlyNow
         Dim CargoLoad As New CargoLoading(FleetId, False, False, "", 0, True, myJob)
         CargoLoad.StartPosition = FormStartPosition.CenterParent
         SelectResult = CargoLoad.ShowDialog
+        CargoLoad.Dispose()
         If SelectResult = Windows.Forms.DialogResult.OK Then
         Else
             Exit Function
@@ -137,6 +139,7 @@ Module VA_CargoFlyNow
             If CFSImport.chkLastPos.Checked = True Then load_FLTsim_last = True
 
         Else
+            CFSImport.Dispose()
             Return False
             Exit Function
         End If
