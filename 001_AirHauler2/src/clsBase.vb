@@ -55,10 +55,9 @@ Public Class clsBase
             If IsDBNull(myReader("BaseState")) = False Then _State = myReader("BaseState").ToString
             If IsDBNull(myReader("BaseCountry")) = False Then _Country = CStr(myReader("BaseCountry"))
             _OpeningDate = myReader("BaseOpeningDate")
-            ' CInt rounds to a whole number before the value is stored in the Double field, so
-            ' 1234.6 loads as 1235.
-            _OpeningCost = CInt(myReader("BaseOpeningCost"))
-            _MonthyRental = CInt(myReader("BaseMonthlyRental"))
+            ' CDbl keeps any fractional part, so 1234.6 loads as 1234.6.
+            _OpeningCost = CDbl(myReader("BaseOpeningCost"))
+            _MonthyRental = CDbl(myReader("BaseMonthlyRental"))
             _NextRentDue = myReader("BaseNextRentDue")
             _Inactive = myReader("BaseInactive")
             _FuelStorage = myReader("BaseFuelStorage")
@@ -106,8 +105,8 @@ Public Class clsBase
             _State = myReader("BaseState").ToString
             _Country = myReader("BaseCountry").ToString
             _OpeningDate = CDate(myReader("BaseOpeningDate"))
-            _OpeningCost = CInt(myReader("BaseOpeningCost"))
-            _MonthyRental = CInt(myReader("BaseMonthlyRental"))
+            _OpeningCost = CDbl(myReader("BaseOpeningCost"))
+            _MonthyRental = CDbl(myReader("BaseMonthlyRental"))
             _NextRentDue = myReader("BaseNextRentDue")
             _Inactive = CBool(myReader("BaseInactive"))
             _FuelStorage = CDbl(myReader("BaseFuelStorage"))
@@ -342,6 +341,7 @@ Public Class clsBase
         myConnection.Open()
 
         Dim myCommand As New SQLiteCommand("", myConnection)
+        Try
         Dim myQuery As String = ""
 
         If _ID > 0 Then
@@ -392,7 +392,10 @@ Public Class clsBase
             _ID = myCommand.ExecuteScalar()
         End If
 
-        myConnection.Close()
+        Finally
+            myCommand.Dispose()
+            myConnection.Close()
+        End Try
         myConnection = Nothing
 
         Return True
@@ -424,7 +427,9 @@ Public Class clsBase
         Dim myReader As SQLiteDataReader = myCommand.ExecuteReader
 
         If myReader.HasRows = True Then
-            MessageBox("You cannot close this Base - it has a Factory constructed beside it!", _ICAO & " - Base has Factory!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If isSilent = False Then
+                MessageBox("You cannot close this Base - it has a Factory constructed beside it!", _ICAO & " - Base has Factory!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
             myReader.Close()
             myConnection.Close()
             Return False
