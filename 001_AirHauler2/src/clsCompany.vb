@@ -19,13 +19,15 @@ Public Class clsCompany
     Public Sub New()
         ' Any failure while loading is swallowed. The object is then left with zeros and Nothing,
         ' and no error reaches the caller.
+        Dim myConnection As SQLiteConnection = Nothing
+        Dim myReader As SQLiteDataReader = Nothing
         Try
-            Dim myConnection As New SQLiteConnection(myPlayerConnectionString)
+            myConnection = New SQLiteConnection(myPlayerConnectionString)
             myConnection.Open()
 
             'Get Company Information
             Dim myCommand As New SQLiteCommand("SELECT * FROM Company", myConnection)
-            Dim myReader As SQLiteDataReader = myCommand.ExecuteReader()
+            myReader = myCommand.ExecuteReader()
             ' The result of Read is not checked. An empty Company table makes the field reads
             ' below fail, and the Catch silently absorbs that failure.
             myReader.Read()
@@ -40,10 +42,10 @@ Public Class clsCompany
             _Morale = CDbl(myReader("CompanyMorale"))
             ' AirlineID stays Nothing when the column is null.
             If IsDBNull(myReader("CompanyAirlineID")) = False Then _AirlineID = CStr(myReader("CompanyAirlineID"))
-
-            myReader.Close()
-            myConnection.Close()
         Catch
+        Finally
+            If myReader IsNot Nothing Then myReader.Close()
+            If myConnection IsNot Nothing Then myConnection.Close()
         End Try
     End Sub
 
@@ -196,7 +198,7 @@ Public Class clsCompany
     Public Function AddCash(ByVal Amount As Double) As Boolean
         _Cash = _Cash + Amount
 
-        Save()
+        Return Save()
     End Function
 
     Public Function GetBaseCount() As Double
