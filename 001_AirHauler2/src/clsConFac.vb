@@ -233,7 +233,7 @@ Public Class clsConFac
             statCmd.CommandText = "SELECT AircraftNumEngines FROM Aircraft WHERE AircraftType = @atype"
             statCmd.Parameters("@atype").Value = t
             numEngs = statCmd.ExecuteScalar
-            playerCmd.CommandText = "SELECT Count(OwnedPartId) AS NumEngines FROM OwnedPart WHERE OwnedPartAircraftType = @atype AND OwnedPartType = 7 AND OwnedPartICAO = @icao"
+            playerCmd.CommandText = "SELECT Count(OwnedPartId) AS NumEngines FROM OwnedPart WHERE OwnedPartAircraftType = @atype AND OwnedPartType = 7 AND OwnedPartICAO = @icao AND OwnedPartTransitToICAO IS NULL"
             playerCmd.Parameters("@atype").Value = t
             Dim partCount As Integer = 0
             Dim scr As Object = playerCmd.ExecuteScalar
@@ -249,7 +249,7 @@ Public Class clsConFac
                 ' airport; only types where it stays False are added.
                 Dim hasAllParts As Boolean = False
                 For pt = 1 To 6
-                    playerCmd.CommandText = "SELECT Count(OwnedPartId) FROM OwnedPart WHERE OwnedPartAircraftType = @atype AND OwnedPartType = " & pt & " AND OwnedPartICAO = @icao"
+                    playerCmd.CommandText = "SELECT Count(OwnedPartId) FROM OwnedPart WHERE OwnedPartAircraftType = @atype AND OwnedPartType = " & pt & " AND OwnedPartICAO = @icao AND OwnedPartTransitToICAO IS NULL"
                     scr = playerCmd.ExecuteScalar
                     If Not IsDBNull(scr) Then
                         If CInt(scr) >= 1 Then
