@@ -308,7 +308,7 @@ Public Class clsOverland
 				Company_Deduct_Cash(mycost)
 
 				' The fee is recorded as a negative amount.
-				finance_add_entry(mycost * -1, 19, "Overland transport fee for " & _CargoDesc & " to " & _ToICAO, Now(), 0, False, 1)
+				finance_add_entry(mycost * -1, 19, "Overland transport fee for " & myNew.CargoDesc & " to " & myNew.ToICAO, Now(), 0, False, 1)
                 sqlCmd.CommandText = "UPDATE BaseCargo SET BaseCargoInTransit = @recId WHERE BaseCargoId = @myid"
                 sqlCmd.Parameters.Clear()
                 ' BaseCargoInTransit holds the Overland booking id while the cargo travels;
@@ -327,6 +327,7 @@ Public Class clsOverland
 			End If
 		End If
 		' When the dialog is not confirmed, nothing is saved or charged.
+		myDialog.Dispose()
 		myPlayerConn.Close()
 		Return False
     End Function
