@@ -46,27 +46,31 @@ Public Class clsPaxSat
 	''' is raised.
 	''' </summary>
 	Public Function Save()
-       Dim myPlayerConn As New SQLiteConnection(myPlayerConnectionString)
+       Using myPlayerConn As New SQLiteConnection(myPlayerConnectionString)
 		myPlayerConn.Open()
-        Dim sqlCmd As New SQLiteCommand("INSERT INTO PaxSat (PaxSatValue, PaxSatTimestamp) VALUES (@value, @timestamp)", myPlayerConn)
+        Using sqlCmd As New SQLiteCommand("INSERT INTO PaxSat (PaxSatValue, PaxSatTimestamp) VALUES (@value, @timestamp)", myPlayerConn)
         sqlCmd.Parameters.AddWithValue("@value", _Value)
         sqlCmd.Parameters.AddWithValue("@timestamp", _Timestamp)
         sqlCmd.ExecuteNonQuery()
+        End Using
         myPlayerConn.Close()
+       End Using
 		Return True
 	End Function
 
 	Public Function GetRating() As Double
 		GetRating = 0
-		Dim myPlayerConn As New SQLiteConnection(myPlayerConnectionString)
+		Using myPlayerConn As New SQLiteConnection(myPlayerConnectionString)
 		myPlayerConn.Open()
 		Dim retVal As Object
-        Dim sqlCmd As New SQLiteCommand("SELECT AVG(PaxSatValue) as Rating FROM PaxSat", myPlayerConn)
+        Using sqlCmd As New SQLiteCommand("SELECT AVG(PaxSatValue) as Rating FROM PaxSat", myPlayerConn)
         retVal = sqlCmd.ExecuteScalar()
 		' AVG over an empty PaxSat table yields NULL, so the rating stays 0 until a reading
 		' exists.
 		If IsDBNull(retVal) = False Then GetRating = retVal
+        End Using
 		myPlayerConn.Close()
+		End Using
 	End Function
 #End Region
 
