@@ -3,7 +3,7 @@ Imports Devart.Data.SQLite
 ''' <summary>
 ''' One row of the PilotLog table in the player database. It covers route, times, fuel, flight
 ''' limits, landing details, weather, passengers, cargo and aircraft. The class can be loaded by ID
-''' or filled in through its properties and inserted with Save.
+''' or filled in through its properties and inserted or updated with Save.
 ''' </summary>
 Public Class clsPilotLog
 
@@ -18,7 +18,7 @@ Public Class clsPilotLog
     Sub New(ByVal ID As Integer)
 
         'declare variables
-        Dim reader As SQLiteDataReader
+        Dim reader As SQLiteDataReader = Nothing
         Dim myConnection As New SQLiteConnection(myPlayerConnectionString)
         myConnection.Open()
         ' SELECT * hands back columns in table order, and the reads below index them by position
@@ -26,6 +26,7 @@ Public Class clsPilotLog
         ' field onto the wrong property.
         Dim mysql As String = "SELECT * FROM PilotLog WHERE ID = @id"
         Dim myCommand As New SQLiteCommand(mysql, myConnection)
+        Try
 
         'Add parameters
         myCommand.Parameters.AddWithValue("@id", ID)
@@ -42,11 +43,11 @@ Public Class clsPilotLog
 
             'set properties
             _ID = reader(0)
-            ' Each column is converted implicitly to the field's type. A stored value must
-            ' therefore be convertible to that type, or the assignment throws before the object is
-            ' fully filled.
-            _FromICAO = reader(1)
-            _ToICAO = reader(2)
+            ' A NULL text column leaves its field Nothing. The other columns are converted
+            ' implicitly to the field's type, so a stored value must be convertible to that type,
+            ' or the assignment throws before the object is fully filled.
+            _FromICAO = If(IsDBNull(reader(1)), Nothing, CStr(reader(1)))
+            _ToICAO = If(IsDBNull(reader(2)), Nothing, CStr(reader(2)))
             _TOTime = reader(3)
             _TDTime = reader(4)
             _TOFuel = reader(5)
@@ -61,9 +62,9 @@ Public Class clsPilotLog
             _MaxGExceeded = reader(14)
             _Stall = reader(15)
             _Overspeed = reader(16)
-            _LandingDesc = reader(17)
+            _LandingDesc = If(IsDBNull(reader(17)), Nothing, CStr(reader(17)))
             _GearDown = reader(18)
-            _Surface = reader(19)
+            _Surface = If(IsDBNull(reader(19)), Nothing, CStr(reader(19)))
             _SurfaceDamage = reader(20)
             _LandingDamage = reader(21)
             _VSI = reader(22)
@@ -82,18 +83,21 @@ Public Class clsPilotLog
             _Duration = reader(33)
             _IsPax = reader(34)
             _CargoOnboard = reader(35)
-            _AircraftDesc = reader(36)
-            _AircraftType = reader(37)
-            _AircraftFSType = reader(38)
-            _AircraftManufacturer = reader(39)
+            _AircraftDesc = If(IsDBNull(reader(36)), Nothing, CStr(reader(36)))
+            _AircraftType = If(IsDBNull(reader(37)), Nothing, CStr(reader(37)))
+            _AircraftFSType = If(IsDBNull(reader(38)), Nothing, CStr(reader(38)))
+            _AircraftManufacturer = If(IsDBNull(reader(39)), Nothing, CStr(reader(39)))
 
         End If
 
         ' The reader is closed before its connection, because the connection cannot be closed
         ' cleanly while the reader still holds it open.
-        reader.Close()
+        Finally
+        If reader IsNot Nothing Then reader.Close()
+        myCommand.Dispose()
         myConnection.Close()
         myConnection = Nothing
+        End Try
 
     End Sub
 
@@ -540,9 +544,9 @@ Public Class clsPilotLog
     End Property
 
     ''' <summary>
-    ''' Only a record whose ID is 0 is inserted. For an Integer, Nothing equals 0, so both tests in
-    ''' the condition match the same case. After a successful insert, ID holds the new row's key,
-    ''' and a second Save on the same object no longer takes the insert path.
+    ''' A record whose ID is 0 is inserted; any other ID updates that row. For an Integer, Nothing
+    ''' equals 0, so both tests in the condition match the same case. After a successful insert, ID
+    ''' holds the new row's key, and a second Save on the same object updates that row.
     ''' </summary>
     Public Function Save()
 
@@ -556,12 +560,15 @@ Public Class clsPilotLog
             ' columns, so they must stay in step with the AddWithValue names further down.
             mySQL = "INSERT INTO PilotLog (FromICAO, ToICAO, TOTime, TDTime, TOFuel, TDFuel, MaxAlt, MaxPitch, MaxRoll, MaxSpeed, MinG, MinGExceeded, MaxG, MaxGExceeded, Stall, Overspeed, LandingDesc, GearDown, Surface, SurfaceDamage, LandingDamage, VSI, Speed, Pitch, Roll, Heading, Windspeed, WindDirection, PaxSat, DepartureDelta, ArrivalDelta, NumPax, Duration, IsPax, CargoOnboard, AircraftDesc, AircraftType, AircraftFSType, AircraftManufacturer) " & _
                     "VALUES (@FromICAO, @ToICAO, @TOTime, @TDTime, @TOFuel, @TDFuel, @MaxAlt, @MaxPitch, @MaxRoll, @MaxSpeed, @MinG, @MinGExceeded, @MaxG, @MaxGExceeded, @Stall, @Overspeed, @LandingDesc, @GearDown, @Surface, @SurfaceDamage, @LandingDamage, @VSI, @Speed, @Pitch, @Roll, @Heading, @Windspeed, @WindDirection, @PaxSat, @DepartureDelta, @ArrivalDelta, @NumPax, @Duration, @IsPax, @CargoOnboard, @desc, @type, @fsType, @manufacturer)"
+        Else
+            mySQL = "UPDATE PilotLog SET FromICAO = @FromICAO, ToICAO = @ToICAO, TOTime = @TOTime, TDTime = @TDTime, TOFuel = @TOFuel, TDFuel = @TDFuel, MaxAlt = @MaxAlt, MaxPitch = @MaxPitch, MaxRoll = @MaxRoll, MaxSpeed = @MaxSpeed, MinG = @MinG, MinGExceeded = @MinGExceeded, MaxG = @MaxG, MaxGExceeded = @MaxGExceeded, Stall = @Stall, Overspeed = @Overspeed, LandingDesc = @LandingDesc, GearDown = @GearDown, Surface = @Surface, SurfaceDamage = @SurfaceDamage, LandingDamage = @LandingDamage, VSI = @VSI, Speed = @Speed, Pitch = @Pitch, Roll = @Roll, Heading = @Heading, Windspeed = @Windspeed, WindDirection = @WindDirection, PaxSat = @PaxSat, DepartureDelta = @DepartureDelta, ArrivalDelta = @ArrivalDelta, NumPax = @NumPax, Duration = @Duration, IsPax = @IsPax, CargoOnboard = @CargoOnboard, AircraftDesc = @desc, AircraftType = @type, AircraftFSType = @fsType, AircraftManufacturer = @manufacturer WHERE ID = @ID"
         End If
 
         ' Each save opens its own connection, so no connection state is shared between calls.
         Dim myConnection As New SQLiteConnection(myPlayerConnectionString)
         myConnection.Open()
         Dim myCommand As New SQLiteCommand(mySQL, myConnection)
+        Try
 
         'Add parameters
         myCommand.Parameters.AddWithValue("@ID", _ID)
@@ -624,8 +631,11 @@ Public Class clsPilotLog
             _ID = myCommand.ExecuteScalar
         End If
 
+        Finally
         'tidy up
+        myCommand.Dispose()
         myConnection.Close()
+        End Try
 
         ' Any database error surfaces as an exception from ExecuteNonQuery or ExecuteScalar, so
         ' True is reached only after every command has run.
