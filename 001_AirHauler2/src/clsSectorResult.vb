@@ -391,9 +391,12 @@ Public Class clsSectorResult
 
         ' The row count returned by ExecuteNonQuery is not checked. Success is assumed whenever no
         ' exception is raised.
-        cmd.ExecuteNonQuery()
-
-        sqlConnection1.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            cmd.Dispose()
+            sqlConnection1.Close()
+        End Try
 
         Return True
     End Function
