@@ -24,7 +24,7 @@ Public Class frmAircraftImportChooserFS
         ' is kept in wideFSPath.
         If isWideFS = True Then
             If myFSPath = "" Then
-                MsgBox("AirHauler will now ask you for your Flight Simulator installation path on the network", MsgBoxStyle.OkCancel, AppName)
+                If MsgBox("AirHauler will now ask you for your Flight Simulator installation path on the network", MsgBoxStyle.OkCancel, AppName) = MsgBoxResult.Cancel Then Exit Sub
                 OpenFileDialog1.Title = "Select FS EXE File path"
                 If myFSVer = "X" Then
                     OpenFileDialog1.FileName = "fsx.exe"
