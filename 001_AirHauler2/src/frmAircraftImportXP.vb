@@ -52,7 +52,7 @@ Public Class frmAircraftImportXP
         If isWideFS Then
             If myFSPath = "" Then
                 'get FS path from open file dialog
-                MsgBox("AirHauler will now ask you for your XPlane installation path on the network", MsgBoxStyle.OkCancel, AppName)
+                If MsgBox("AirHauler will now ask you for your XPlane installation path on the network", MsgBoxStyle.OkCancel, AppName) = MsgBoxResult.Cancel Then Exit Sub
                 OpenFileDialog1.Title = "Select FS EXE File path"
                 OpenFileDialog1.FileName = "X-Plane.exe"
                 OpenFileDialog1.InitialDirectory = "C:\"
@@ -393,14 +393,19 @@ Public Class frmAircraftImportXP
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Parsing runs before the duplicate check, so an unreadable config throws before the database
-    ''' is touched.
+    ''' Parsing runs before the duplicate check, so an unreadable config is reported and returns -1
+    ''' before the database is touched.
     ''' </summary>
     Function parse_aircraft_xp(ByVal mypath) 'mypath is masterpath\pathway in FS installation
         Dim myresult As Object 'airId from successfully imported aircraft
         Dim mypath2 As Object = mypath
         Dim myai As airData
-        myai = go_aircraft(mypath2)
+        Try
+            myai = go_aircraft(mypath2)
+        Catch ex As Exception
+            MsgBox("Unable to read aircraft config - aborting import!", MsgBoxStyle.Exclamation, AppName)
+            Return (-1)
+        End Try
         Dim imported As Boolean = False
         If Not check_aircraft_imported(mypath) Then
             'not imported - proceed with import
@@ -417,7 +422,7 @@ Public Class frmAircraftImportXP
             Dim myFilename As String
             ' Stripped the same way as in check_aircraft_imported, so a later check finds this
             ' row.
-            myFilename = Replace(mypath, myFSPath, "")
+            myFilename = Replace(mypath, FSPath, "")
             Dim mList As New SQLiteCommand(mySQL, myConnection)
             mList.Parameters.AddWithValue("@title", myai.Title)
             mList.Parameters.AddWithValue("@manufacturer", myai.Manufacturer)
@@ -491,6 +496,7 @@ Public Class frmAircraftImportXP
                 myImageCommand.Parameters.Add("@id", myai.ID)
                 myImageCommand.ExecuteNonQuery()
                 myImageCommand.Dispose()
+                myImg.Dispose()
                 myConnection2.Close()
             End If
             myresult = myai.ID
@@ -508,7 +514,7 @@ Public Class frmAircraftImportXP
         Dim myconnection As New SQLiteConnection(myStaticConnectionString)
         myconnection.Open()
         Dim myCheck As New SQLiteCommand("SELECT * FROM Aircraft WHERE AircraftFilename = @myfilename", myconnection)
-        Dim myfilename As String = Replace(mypath, myFSPath, "")
+        Dim myfilename As String = Replace(mypath, FSPath, "")
         myCheck.Parameters.AddWithValue("@myfilename", myfilename)
         Dim myCheckReader As SQLiteDataReader = myCheck.ExecuteReader()
         If myCheckReader.HasRows Then
