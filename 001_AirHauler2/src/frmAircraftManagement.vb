@@ -276,7 +276,9 @@ Public Class frmAircraftManagement
                     DevExpress.XtraEditors.XtraMessageBox.Show("You cannot delete an Aircraft when you have that Aircraft type within your fleet!", "Aircraft Type in Current Fleet!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                     ' Exiting here stops the loop. Selections handled earlier in this loop are
-                    ' already deleted, and the grid is not repopulated on this path.
+                    ' already deleted, so the grid is repopulated before leaving.
+                    populate_aircraft()
+
                     Exit Sub
 
                 End If
@@ -288,6 +290,8 @@ Public Class frmAircraftManagement
                 Else
 
                     DevExpress.XtraEditors.XtraMessageBox.Show("This aircraft is in the Fleet of the following companies:" & vbNewLine & vbNewLine & checkCompanies & vbNewLine & vbNewLine & "Sell or return all instances of this aircraft before removing it!", "Aircraft Type in Fleet in other companies!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
+                    populate_aircraft()
 
                     Exit Sub
 
