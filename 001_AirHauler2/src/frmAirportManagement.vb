@@ -156,6 +156,7 @@ Public Class frmAirportManagement
             Dim icao As String = f.TextEdit1.Text.ToUpper
             If icao.Length > 8 Then
                 MessageBox("Please Enter a valid ICAO code!", "Code too long!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                f.Dispose()
                 Exit Sub
             End If
             Dim myQuery As String = ""
