@@ -19,7 +19,11 @@ Partial Public Class frmAirportOverview
 
     Public Sub populate_charts_work()
         Try
+            Dim oldImages As New List(Of Image)(ImageSlider1.Images)
             ImageSlider1.Images.Clear()
+            For Each oldImage As Image In oldImages
+                oldImage.Dispose()
+            Next
             Dim x As String = ""
             ' The slider is cleared first, so an empty list leaves no charts shown.
             If chartICAO.Count = 0 Then Exit Sub
@@ -35,10 +39,10 @@ Partial Public Class frmAirportOverview
                         Next
                     Else ' Download the charts from the web, so we can update the local cache
                         Dim mySite As String = "http://www.chartserver.example/Airport/AirportCache/airport.php?icao=" & x
-                        Dim client As New WebClient()
-                        Dim reader As New StreamReader(client.OpenRead(mySite))
                         Dim siteData As String = ""
-                        siteData = reader.ReadToEnd()
+                        Using client As New WebClient(), reader As New StreamReader(client.OpenRead(mySite))
+                            siteData = reader.ReadToEnd()
+                        End Using
                         ' An empty reply moves straight on to the next ICAO code, and nothing is
                         ' cached for it.
                         If siteData = "" Then GoTo NextOne
@@ -451,7 +455,7 @@ NextOne:
             End Select
             ' The base date only anchors the clock, and only the time of day is shown. For
             ' example, 605 minutes gives 10:05, and 1500 minutes wraps to 01:00.
-            Dim RawTime As Date = "01/DEC/2014 00:00:00"
+            Dim RawTime As Date = New Date(2014, 12, 1, 0, 0, 0)
             RawTime = RawTime.AddMinutes(dr("SectorDepartMins"))
             myTime = myTime & " " & RawTime.ToShortTimeString
             dr2.Item("Scheduled Time (Z)") = myTime
