@@ -397,6 +397,13 @@ Partial Public Class frmAirportOverview
         End If
 
         reader3.Close()
+        conn3.Close()
+        conn3.Dispose()
+
+        If bmpOriginal Is Nothing Then
+            PictureEdit1.Image = Nothing
+            Exit Sub
+        End If
 
         ' The image is drawn onto a new bitmap, so the picture box holds its own copy rather than
         ' the bitmap decoded from the blob.
