@@ -170,6 +170,8 @@ Public Class frmAvailCrew
             myPilot.Save()
             Console.WriteLine("New Pilot Id: " + myPilot.ID.ToString())
         Catch E As Exception
+            XtraMessageBox.Show("The new pilot could not be saved: " & E.Message, "An Error Occured!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return
         End Try
         Threading.Thread.Sleep(1000)
         Dim colTypes As New StringCollection
@@ -227,8 +229,8 @@ Public Class frmAvailCrew
             conn2.Close()
             conn.Close()
         Catch ex As Exception
-            MessageBox("Please post the following details on the AH2 forums as a bug report!", "An Error Occured!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-
+            MessageBox("Please post the following details on the AH2 forums as a bug report!" & vbCrLf & ex.ToString(), "An Error Occured!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return
         End Try
         Fn_play_Sound("crowdcheer")
         Company_Add_Morale(1)
@@ -348,6 +350,11 @@ Public Class frmAvailCrew
 
         End If
         rdr1.Close()
+        connNPC.Close()
+        If pbname Is Nothing Then
+            PictureEdit1.Image = Nothing
+            Return
+        End If
 
         ' The mugshot is first drawn onto a white canvas of the same size, so any see-through
         ' areas in it show as white in the portrait.
