@@ -58,19 +58,21 @@ Public Class frmBaseAddFuelCapacity
         finance_add_entry(cost * -1, 15, "Upgrade " & myicao & " fuel storage to " & newCapacity.ToString & " USG", Now, 0, False, 1)
 
 
-        Dim myConnection As New SQLiteConnection(myPlayerConnectionString)
+        Using myConnection As New SQLiteConnection(myPlayerConnectionString)
 
         myConnection.Open()
 
         Dim CommandText As String = "UPDATE Base SET BaseFuelStorage = @newCap WHERE BaseICAO = @icao"
 
-        Dim cmd As New SQLiteCommand(CommandText, myConnection)
+        Using cmd As New SQLiteCommand(CommandText, myConnection)
 
         cmd.Parameters.AddWithValue("@newCap", newCapacity)
         cmd.Parameters.AddWithValue("@icao", myicao)
         cmd.ExecuteNonQuery()
+        End Using
 
         myConnection.Close()
+        End Using
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
