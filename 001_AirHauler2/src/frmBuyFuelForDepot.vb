@@ -131,6 +131,7 @@ Public Class frmBuyFuelForDepot
 
             'Nope!
             Helper_functions_fn.MessageBox("You cannot afford to buy this amount of fuel!", "Not enough cash!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Me.DialogResult = Windows.Forms.DialogResult.None
 
         Else
 
