@@ -70,7 +70,8 @@ Public Class frmCoLocated
         command3.Parameters.AddWithValue("@lat2", 0.0F)
         command3.Parameters.AddWithValue("@lon1", 0.0F)
         command3.Parameters.AddWithValue("@lon2", 0.0F)
-        Dim checklat As Single = 0.01F
+        ' One nautical mile is one minute of latitude, so the box reaches the full 1 NM test radius.
+        Dim checklat As Single = 1.0F / 60.0F
         Dim mycount, counter As Integer
         mycount = 0
         counter = 0
@@ -82,12 +83,14 @@ Public Class frmCoLocated
                 Dim found1 As String = ""
                 Dim airportseparation As Single = 0.0F
 
+                ' A degree of longitude shrinks with latitude, so the longitude half-width is widened to match.
+                Dim checklon As Double = checklat / Math.Max(Math.Cos(CDbl(reader2("AirportLat")) * Math.PI / 180.0), 0.0001)
                 With command3
                     .Parameters("@icao").Value = reader2("AirportICAO")
                     .Parameters("@lat1").Value = reader2("AirportLat") - checklat
                     .Parameters("@lat2").Value = reader2("AirportLat") + checklat
-                    .Parameters("@lon1").Value = reader2("AirportLon") - checklat
-                    .Parameters("@lon2").Value = reader2("AirportLon") + checklat
+                    .Parameters("@lon1").Value = reader2("AirportLon") - checklon
+                    .Parameters("@lon2").Value = reader2("AirportLon") + checklon
                 End With
 
                 Dim reader3 As SQLiteDataReader = command3.ExecuteReader()
