@@ -3,6 +3,7 @@ Public Class frmCommodBuySell
 
     Dim itemPrice As Double = 0
     Dim itemQuant As Integer = 0
+    Dim itemStock As Integer = 0
 
     Dim myICAO As String = ""
     Dim myCommod As Integer = 0
@@ -298,6 +299,7 @@ Public Class frmCommodBuySell
         getLocReader.Read()
         itemPrice = getLocReader.Item("AirportPricesPrice")
         itemQuant = getLocReader.Item("AirportPricesStockCurrent")
+        itemStock = itemQuant
         getLocReader.Close()
         tmpConn.Close()
 
@@ -395,7 +397,7 @@ Public Class frmCommodBuySell
             storageAmount = fleet_Get_Cargo_Capacity(myFleet)
         End If
 
-        SpinEdit1.Properties.MaxValue = storageAmount
+        SpinEdit1.Properties.MaxValue = Math.Min(storageAmount, itemStock)
 
     End Sub
 
