@@ -89,9 +89,11 @@ Public Class frmCommunityJobs
             ProgressBarControl1.Properties.Minimum = 0
             ProgressBarControl1.Properties.Maximum = 100
             ' Percentage delivered on the 0 to 100 scale set above, e.g. 250 of 1000 gives 25.
-            ProgressBarControl1.EditValue = (100 / .Quantity * .QuantityDelivered)
+            Dim pct As Double = 0
+            If .Quantity <> 0 Then pct = 100 / .Quantity * .QuantityDelivered
+            ProgressBarControl1.EditValue = pct
 
-            lblProgressPercentage.Text = "Progress: " & FormatNumber(100 / .Quantity * .QuantityDelivered, 1)
+            lblProgressPercentage.Text = "Progress: " & FormatNumber(pct, 1)
 
             '"Title"
             lblTitle.Text = .Title
