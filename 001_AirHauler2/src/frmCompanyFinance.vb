@@ -62,6 +62,9 @@ Public Class frmCompanyFinance
             Me.lblLoanRepayments.Text = FormatCurrency(myDBValue, 2)
             myTotal += myDBValue
             ExpValues(3) = myDBValue
+        Else
+            Me.lblLoanRepayments.Text = FormatCurrency(0, 2)
+            ExpValues(3) = 0
         End If
         With myCommand
             ' This parameter is added once and stays on the command, so the outgoing query below
