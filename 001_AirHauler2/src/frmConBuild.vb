@@ -15,7 +15,7 @@ Public Class frmConBuild
 
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        If cboTypes.Text <> "" Then
+        If cboTypes.Text <> "" And cboVariant.SelectedIndex >= 0 Then
             DialogResult = DialogResult.OK
         End If
     End Sub
@@ -52,10 +52,17 @@ Public Class frmConBuild
         myConn.Close()
         ' Setting the index raises cboVariant_SelectedIndexChanged, so details refresh here before
         ' the caller refreshes them again.
-        cboVariant.SelectedIndex = 0
+        If myAir.Count > 0 Then
+            cboVariant.SelectedIndex = 0
+        End If
     End Sub
 
     Public Sub update_type_details()
+        If cboVariant.SelectedIndex < 0 OrElse cboVariant.SelectedIndex >= myAir.Count Then
+            lblCost.Text = ""
+            lblDuration.Text = ""
+            Exit Sub
+        End If
         Dim myAircraft As Aircraft = New Aircraft(myAir.Item(cboVariant.SelectedIndex).id)
         Dim xCost As Double = myAircraft.MaxWeight
         ' Cost is seven per unit of maximum weight; a weight of 10000 gives 70000.
