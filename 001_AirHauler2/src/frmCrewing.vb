@@ -330,7 +330,7 @@ Public Class frmCrewing
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        myCrewId = CurrentCrew
+        myCrewId = CrewId
         myCrewReq = CrewReq
         myFleetId = Fleetid
         myNum = NumCrews
@@ -377,6 +377,7 @@ Public Class frmCrewing
                 tpPilot_unassign = Nothing
             End If
         End If
+        reader.Close()
 
         ' The old pilot is released before the new one is saved. Because of this order, picking
         ' the pilot already in the seat leaves that pilot assigned instead of cleared.
@@ -470,7 +471,7 @@ Public Class frmCrewing
             reader.Read()
             ' With a matching row, the seat's previous pilot is released before the new one is
             ' saved, the same order as pop_1.
-            Dim unassign As Integer = reader("SectorCrewId_3")
+            Dim unassign As Integer = If(IsDBNull(reader("SectorCrewId_3")), 0, reader("SectorCrewId_3"))
             reader.Close()
             comm.Parameters.Clear()
             Dim tpPilotUnassign As New Pilot(unassign)
@@ -517,7 +518,7 @@ Public Class frmCrewing
         reader = comm.ExecuteReader
         If reader.HasRows = True Then
             reader.Read()
-            Dim unassign As Integer = reader("SectorCrewId_4")
+            Dim unassign As Integer = If(IsDBNull(reader("SectorCrewId_4")), 0, reader("SectorCrewId_4"))
             reader.Close()
             comm.Parameters.Clear()
             Dim tpPilotUnassign As New Pilot(unassign)
@@ -593,10 +594,9 @@ Public Class frmCrewing
         comm.ExecuteNonQuery()
 
         'Remove the crew from the sector record
-        comm.CommandText = "UPDATE Sector Set SectorCrewId_1 = 0, SectorCrewId_2 = 0, SectorCrewId_3 = 0, SectorCrewId_4 = 0, SectorCrewName_1 = '', SectorCrewName_2 = '', SectorCrewName_3 = '', SectorCrewName_4 = '' WHERE SectorFleetId = @fleetId"
-        ' The text just set filters on fleet only, so every Sector row of this aircraft is reset,
-        ' whatever its crew id. Ids become 0, which pop_initial_assignments reads as an empty
-        ' seat.
+        comm.CommandText = "UPDATE Sector Set SectorCrewId_1 = 0, SectorCrewId_2 = 0, SectorCrewId_3 = 0, SectorCrewId_4 = 0, SectorCrewName_1 = '', SectorCrewName_2 = '', SectorCrewName_3 = '', SectorCrewName_4 = '' WHERE SectorFleetId = @fleetId AND SectorCrewId = @crewId"
+        ' The text just set filters on fleet and crew, so only this crew's Sector row is reset.
+        ' Ids become 0, which pop_initial_assignments reads as an empty seat.
         comm.ExecuteNonQuery()
 
         'Close database connection
