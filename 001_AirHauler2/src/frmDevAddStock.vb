@@ -29,7 +29,7 @@ Public Class frmDevAddStock
 
         Dim aCommod As New Commod(commodId, "")
 
-        aCommod.AddStockToFactory(factoryId, CInt(TextEdit1.Text))
+        If IsNumeric(TextEdit1.Text) Then aCommod.AddStockToFactory(factoryId, CInt(TextEdit1.Text))
 
     End Sub
 End Class
