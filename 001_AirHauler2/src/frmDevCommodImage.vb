@@ -8,7 +8,7 @@ Public Class frmDevCommodImage
         If PictureEdit1.Image Is Nothing Then
             Exit Sub
         Else
-            Dim aConn As New SQLite.SQLiteConnection(myPlayerConnectionString)
+            Using aConn As New SQLite.SQLiteConnection(myPlayerConnectionString)
             aConn.Open()
 
 
@@ -17,12 +17,15 @@ Public Class frmDevCommodImage
             ' Rows are matched by description, so every row sharing the selected text receives the
             ' image.
             aCmd = New SQLite.SQLiteCommand("UPDATE CargoType SET CargoTypeImage = @image WHERE CargoTypeDesc = @desc", aConn)
+            Using aCmd
 
             aCmd.Parameters.Add(ImageToBlob("@image", PictureEdit1.Image))
             aCmd.Parameters.Add("@desc", SQLite.SQLiteType.VarChar).Value = Me.ComboBoxEdit1.Text
             aCmd.ExecuteNonQuery()
             aCmd.Dispose()
             aConn.Close()
+            End Using
+            End Using
         End If
 
 
@@ -36,23 +39,30 @@ Public Class frmDevCommodImage
         ' Nothing is selected yet, so there is no row to look up.
         If ComboBoxEdit1.Text = "" Then Exit Sub
 
-        Dim aConn As New SQLite.SQLiteConnection(myPlayerConnectionString)
+        Using aConn As New SQLite.SQLiteConnection(myPlayerConnectionString)
         aConn.Open()
 
 
         Dim aCmd As SQLite.SQLiteCommand
 
         aCmd = New SQLite.SQLiteCommand("SELECT * FROM CargoType WHERE CargoTypeDesc = @desc", aConn)
+        Using aCmd
         aCmd.Parameters.Add("@desc", SQLite.SQLiteType.VarChar).Value = ComboBoxEdit1.Text
         Dim aReader As SQLite.SQLiteDataReader
         aReader = aCmd.ExecuteReader
+        Using aReader
         aReader.Read()
-        ' A null image column leaves the picture box showing its previous image.
+        ' A null image column clears the picture box.
         If Not IsDBNull(aReader.Item("CargoTypeImage")) Then
             PictureEdit1.Image = BlobToImage(aReader.Item("CargoTypeImage"))
+        Else
+            PictureEdit1.Image = Nothing
         End If
         aReader.Close()
         aConn.Close()
+        End Using
+        End Using
+        End Using
 
 
     End Sub
