@@ -158,11 +158,11 @@ Public Class frmFactories
         Dim selectedID As Integer = currentId
         factoryTable.Clear()
 
-        Dim SQLconnection As New SQLiteConnection(myPlayerConnectionString)
+        Using SQLconnection As New SQLiteConnection(myPlayerConnectionString)
         SQLconnection.Open()
         'Factories BIG LOOP
-        Dim query As New SQLiteCommand("SELECT * FROM Factory", SQLconnection)
-        Dim reader As SQLiteDataReader = query.ExecuteReader()
+        Using query As New SQLiteCommand("SELECT * FROM Factory", SQLconnection)
+        Using reader As SQLiteDataReader = query.ExecuteReader()
 
         If (reader.HasRows = True) Then
 
@@ -202,9 +202,12 @@ Public Class frmFactories
 
 
         End If
+        End Using
+        End Using
 
         GridControl1.DataSource = factoryTable
         SQLconnection.Close()
+        End Using
 
         GridView1.Columns("ID").Visible = False
         GridView1.Columns("PercentComplete").Visible = False
