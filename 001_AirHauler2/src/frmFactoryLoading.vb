@@ -261,7 +261,7 @@ Public Class frmFactoryLoading
         'check if base already has some of this commodity type for storage
         Dim myDBconnection As New Devart.Data.SQLite.SQLiteConnection(myPlayerConnectionString)
         myDBconnection.Open()
-        Dim myDBcommand As New Devart.Data.SQLite.SQLiteCommand("SELECT BaseCargoId FROM BaseCargo WHERE BaseCargoType = @type AND BaseCargoJobId = 0 AND BaseCargoMissionId = 0 AND BaseCargoICAO = @icao", myDBconnection)
+        Dim myDBcommand As New Devart.Data.SQLite.SQLiteCommand("SELECT BaseCargoId FROM BaseCargo WHERE BaseCargoType = @type AND BaseCargoJobId = 0 AND BaseCargoMissionId = 0 AND BaseCargoInTransit = 0 AND BaseCargoICAO = @icao", myDBconnection)
         myDBcommand.Parameters.AddWithValue("@type", myFactoryItems(myitem).CargoType)
         myDBcommand.Parameters.AddWithValue("@icao", myAirportICAO)
         ' ExecuteScalar gives the BaseCargoId of the first matching row, or Nothing when no row
@@ -281,9 +281,9 @@ Public Class frmFactoryLoading
                     Exit Sub
                 Else
                     'work out amount that can be taken off transport.
-                    Dim canOffload As Integer = quantity
-                    ' canOffload holds quantity converted to a whole Integer, so 250.6 lbs becomes
-                    ' 251. For example, 800 requested with 500 free asks first; Yes moves 500 and
+                    Dim canOffload As Double = quantity
+                    ' canOffload holds quantity as requested, including any fraction of a lb.
+                    ' For example, 800 requested with 500 free asks first; Yes moves 500 and
                     ' leaves 300 at the factory.
                     If canOffload > maxOffload Then
                         'ask whether to offload available quantity
@@ -338,7 +338,7 @@ Public Class frmFactoryLoading
             End If
 
             'work out amount that can be taken off transport.
-            Dim canOffload As Integer = quantity
+            Dim canOffload As Double = quantity
             If canOffload > base Then
                 'ask whether to offload available quantity
                 If XtraMessageBox.Show("There is only " & base.ToString & " lbs storage available.  Offload that amount only?", "Not enough storage available", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -355,7 +355,7 @@ Public Class frmFactoryLoading
             fromCommand.Parameters.Add("@ICAO", Devart.Data.SQLite.SQLiteType.Text).Value = myAirportICAO
             fromCommand.Parameters.Add("@ToICAO", Devart.Data.SQLite.SQLiteType.Text).Value = myAirportICAO
             fromCommand.Parameters.Add("@fromICAO", Devart.Data.SQLite.SQLiteType.Text).Value = myAirportICAO
-            fromCommand.Parameters.Add("@Quantity", Devart.Data.SQLite.SQLiteType.Int32).Value = canOffload
+            fromCommand.Parameters.Add("@Quantity", Devart.Data.SQLite.SQLiteType.Double).Value = canOffload
             fromCommand.Parameters.Add("@Condition", Devart.Data.SQLite.SQLiteType.Int32).Value = 100
             fromCommand.Parameters.Add("@Type", Devart.Data.SQLite.SQLiteType.Int32).Value = myFactoryItems(myitem).CargoType
             fromCommand.Parameters.Add("@TypeDesc", Devart.Data.SQLite.SQLiteType.Text).Value = myFactoryItems(myitem).CargoTypeDesc
