@@ -104,9 +104,10 @@ Public Class frmFleetChangeSeating
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         'Save and exit
         Dim myConn As New SQLite.SQLiteConnection(myPlayerConnectionString)
+        Try
         myConn.Open()
 
-        Dim myCmd As New SQLite.SQLiteCommand("UPDATE Fleet SET FleetClassConfig = @Class, FleetClass1 = @Class1, FleetClass2 = @Class2," _
+        Using myCmd As New SQLite.SQLiteCommand("UPDATE Fleet SET FleetClassConfig = @Class, FleetClass1 = @Class1, FleetClass2 = @Class2," _
                                               & " FleetClass3 = @Class3, FleetClass4 = @Class4 WHERE FleetId = @FleetId", myConn)
         ' Stored as the combo index that update_seating_from_db restores.
         myCmd.Parameters.Add("@Class", SQLite.SQLiteType.Int32).Value = cboClass.SelectedIndex
@@ -116,8 +117,11 @@ Public Class frmFleetChangeSeating
         myCmd.Parameters.Add("@Class4", SQLite.SQLiteType.Int32).Value = class4
         myCmd.Parameters.Add("@FleetId", SQLite.SQLiteType.Int32).Value = myFleetId
         myCmd.ExecuteNonQuery()
+        End Using
 
-        myConn.Close()
+        Finally
+            myConn.Close()
+        End Try
         myConn = Nothing
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
