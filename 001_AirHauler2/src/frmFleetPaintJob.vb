@@ -74,8 +74,8 @@ Public Class frmFleetPaintJob
         Dim myAircraft As Aircraft = New Aircraft(aircraftId)
         Dim myFleet As FleetAircraft = New FleetAircraft(myFleetId)
 
-        ' The list already hides the current livery by name, so this also catches a match by id.
-        If myFleet.AircraftId = aircraftId Then
+        ' The list already hides the current livery by name, and this check compares by name too.
+        If myFleet.FlightSimVariation = myAircraft.UIVar Then
             XtraMessageBox.Show("That is the existing paint job on this aircraft currently", "No Change", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
