@@ -135,6 +135,8 @@ Public Class frmFleetRepair
             tmpCmd.Parameters.AddWithValue("SimType", myFleet.FlightSimType)
             Dim tmpRes As Object = tmpCmd.ExecuteScalar
             If IsDBNull(tmpRes) = False Then tmpCnt = tmpRes
+            tmpCmd.Dispose()
+            tmpCon.Close()
             If tmpCnt = 2 Then
                 repMod = 0.6
             ElseIf tmpCnt = 3 Then
@@ -321,7 +323,7 @@ evalCost:
             XtraMessageBox.Show("Repairs Completed!", "Repairs Complete", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' This refreshes the fleet list if it is open, so it shows the new condition.
             If isMyFleetOpen Then myFleetFrm.populate_fleet_Grid()
-            If myFleet.NumClaims >= 5 Then
+            If useInsurance AndAlso myFleet.NumClaims >= 5 Then
                 MessageBox("Your insurance provided has cancelled your Insurance Policy due to 5 claims on this aircraft!", "Policy Cancelled - 5 Claims!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             Me.DialogResult = Windows.Forms.DialogResult.OK
