@@ -64,7 +64,7 @@ Partial Public Class frmFlightTrackerSimConnect
                 ' attached further down.
                 fsx_simconnect.SubscribeToSystemEvent(EVENT_ID.EVENT_SIM_PAUSED, "Pause")
                 fsx_simconnect.SubscribeToSystemEvent(EVENT_ID.EVENT_SimStart, "SimStart")
-                fsx_simconnect.SubscribeToSystemEvent(myEVENT.EVENT_ADDED_AIRCRAFT, "ObjectRemoved")
+                fsx_simconnect.SubscribeToSystemEvent(myEVENT.EVENT_REMOVED_AIRCRAFT, "ObjectRemoved")
                 fsx_simconnect.SubscribeToSystemEvent(myEVENT.EVENT_ADDED_AIRCRAFT, "ObjectAdded")
 
                 ' The last argument is the datum ID. Struct1 entries run 0 to 86 in order, and
@@ -407,6 +407,7 @@ Partial Public Class frmFlightTrackerSimConnect
             ' Reached when the timer fires while an instance already exists. The instance is
             ' dropped so the following tick builds a new connection from scratch.
             Is_Connected = False
+            fsx_simconnect.Dispose()
             fsx_simconnect = Nothing
         End If
 
