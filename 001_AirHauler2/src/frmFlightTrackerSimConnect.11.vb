@@ -224,9 +224,9 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim conn As New SQLiteConnection(myPlayerConnectionString)
         conn.Open()
 
-        ' The current mission is excluded because it was already added above. There is no
-        ' DISTINCT, so a mission with several cargo rows is added once per row.
-        Dim sqlCommand2 As New SQLiteCommand("SELECT * From FleetCargo " & _
+        ' The current mission is excluded because it was already added above. Each mission id is
+        ' returned once, however many cargo rows it has.
+        Dim sqlCommand2 As New SQLiteCommand("SELECT DISTINCT FleetCargoMissionId From FleetCargo " & _
                                              "WHERE FleetCargoFleetId = @myfleet " & _
                                              "AND FleetCargoMissionId > 0 " & _
                                              "AND FleetCargoMissionId <> @mission", conn)
