@@ -386,9 +386,11 @@ Partial Public Class frmFlightTrackerSimConnect
                                             Dim result As Boolean
                                             ' On success the confirmation is drawn. On failure the
                                             ' same job's details are drawn again from the stored
-                                            ' ID. CurrentMenuPage stays 100 in both cases.
+                                            ' ID. CurrentMenuPage moves to 101 on success and stays
+                                            ' 100 on failure.
                                             result = menu_accept_job(currentID)
                                             If result = True Then
+                                                CurrentMenuPage = 101
                                                 Show_AH_Menu_Page_101()
                                             Else
                                                 Show_AH_Menu_Page_100(currentID)
@@ -437,6 +439,8 @@ Partial Public Class frmFlightTrackerSimConnect
                                                 CurrentMenuSubPage = 0
                                                 Show_AH_Menu_Page_121()
                                             Else
+                                                CurrentMenu = 0
+                                                CurrentMenuPage = 21
                                                 show_AH_Menu_page_21(CurrentMenuSubPage)
                                             End If
 
@@ -470,6 +474,8 @@ Partial Public Class frmFlightTrackerSimConnect
                                                 CurrentMenuSubPage = 0
                                                 Show_AH_Menu_Page_131()
                                             Else
+                                                CurrentMenu = 0
+                                                CurrentMenuPage = 22
                                                 show_AH_Menu_page_22(CurrentMenuSubPage)
                                             End If
 
