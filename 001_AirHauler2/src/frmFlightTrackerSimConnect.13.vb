@@ -125,8 +125,12 @@ Partial Public Class frmFlightTrackerSimConnect
         strMsg.Append(vbNullChar)
         strMsg.Append("<< Back")
 
-        ' Index 4 is the Back row when the passenger line is shown above it.
-        MenuItemBackRegister(4) = True
+        ' Back is index 4 when the passenger line is shown above it, and index 3 without it.
+        If isPax = True Then
+            MenuItemBackRegister(4) = True
+        Else
+            MenuItemBackRegister(3) = True
+        End If
         tmpMsg = strMsg.ToString()
 
         Try
@@ -158,9 +162,9 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim BalanceJobs As Integer
         Dim NumPages As Integer
         BalanceJobs = CInt(num_records Mod 6)
-        ' "/" yields a Double, so Floor does the truncation. 5 jobs give 1 page, 7 give 2, and 12
-        ' give Floor(2) + 1 = 3.
-        NumPages = CInt(System.Math.Floor(CDbl(num_records / 6)) + 1)
+        ' "/" yields a Double, so Ceiling rounds up. 5 jobs give 1 page, 7 give 2, and 12
+        ' give 2. No jobs still give 1 page.
+        NumPages = CInt(System.Math.Max(1, System.Math.Ceiling(num_records / 6)))
 
         ' + binds tighter than &, so the page number is added before it is joined to the text.
         ' Subpage 0 shows "Page 1".
@@ -301,7 +305,7 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim i_tmp As Integer = 0
         Dim menuIDCount As Integer = 0
 
-        For i_tmp = 0 To jobRecords.Length - 1
+        For i_tmp = 0 To i - 1
             If i_tmp < j Then
                 Continue For
             End If
@@ -404,7 +408,7 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim BalanceJobs As Integer
         Dim NumPages As Integer
         BalanceJobs = CInt(num_records Mod 6)
-        NumPages = CInt(System.Math.Floor(CDbl(num_records / 6)) + 1)
+        NumPages = CInt(System.Math.Max(1, System.Math.Ceiling(num_records / 6)))
 
         strMsg.Append("Available Jobs at " & fleet_getLocation(myFleetId) & " - Page " & subpage + 1 & " of " & NumPages)
         strMsg.Append(vbNullChar)
@@ -486,7 +490,7 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim BalanceJobs As Integer
         Dim NumPages As Integer
         BalanceJobs = CInt(num_records Mod 6)
-        NumPages = CInt(System.Math.Floor(CDbl(num_records / 6)) + 1)
+        NumPages = CInt(System.Math.Max(1, System.Math.Ceiling(num_records / 6)))
 
         strMsg.Append("Onboard Cargo Details - Page " & subpage + 1 & " of " & NumPages)
         strMsg.Append(vbNullChar)
