@@ -40,12 +40,13 @@ Partial Public Class frmFlightTrackerSimConnect
 
         Dim record_count As Integer = 0
 
-        ' A page holds 6 items. Floor(n / 6) + 1 gives 1 page for 0 records, 3 for 13, and also 3
-        ' for 12.
+        ' A page holds 6 items. Floor(n / 6) + 1 gives 1 page for 0 records and 3 for 13; an exact
+        ' multiple of 6 drops the extra page, so 12 gives 2.
         Dim extra_records As Integer = total_record Mod 6
         Dim total_pages As Integer = Math.Floor(total_record / 6) + 1
 
-        If extra_records > 0 Then
+        If extra_records = 0 And total_record > 0 Then
+            total_pages -= 1
         End If
 
         ' + binds tighter than &, so this adds 1 to subpage before joining: subpage 0 shows "Page
@@ -175,7 +176,8 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim extra_records As Integer = total_record Mod 6
         Dim total_pages As Integer = Math.Floor(total_record / 6) + 1
 
-        If extra_records > 0 Then
+        If extra_records = 0 And total_record > 0 Then
+            total_pages -= 1
         End If
 
         myBuilder.Append("Unload Cargo Item - Page " & subpage + 1 & " of " & total_pages)
@@ -268,7 +270,8 @@ Partial Public Class frmFlightTrackerSimConnect
         ' entry.
         Dim total_pages As Integer = Math.Floor(total_record / 6) + 1
 
-        If extra_records > 0 Then
+        If extra_records = 0 And total_record > 0 Then
+            total_pages -= 1
         End If
 
         myBuilder.Append("Onboard Passenger Details - Page " & subpage + 1 & " of " & total_pages)
@@ -427,7 +430,8 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim extra_records As Integer = total_record Mod 6
         Dim total_pages As Integer = Math.Floor(total_record / 6) + 1
 
-        If extra_records > 0 Then
+        If extra_records = 0 And total_record > 0 Then
+            total_pages -= 1
         End If
 
         myBuilder.Append("Pilot Details - Page " & subpage + 1 & " of " & total_pages)
@@ -511,7 +515,8 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim extra_records As Integer = total_record Mod 6
         Dim total_pages As Integer = Math.Floor(total_record / 6) + 1
 
-        If extra_records > 0 Then
+        If extra_records = 0 And total_record > 0 Then
+            total_pages -= 1
         End If
 
         myBuilder.Append("Fleet Details - Page " & subpage + 1 & " of " & total_pages)
