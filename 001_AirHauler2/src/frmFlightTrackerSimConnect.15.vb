@@ -528,7 +528,7 @@ Partial Public Class frmFlightTrackerSimConnect
             myCommand2.Parameters.Add("@ICAO", SQLiteType.Text).Value = myLocation
             myCommand2.Parameters.Add("@FromICAO", SQLiteType.Text).Value = myCargoFromICAO
             myCommand2.Parameters.Add("@ToICAO", SQLiteType.Text).Value = myCargoToICAO
-            myCommand2.Parameters.Add("@Quantity", SQLiteType.Integer).Value = CargoToBeRemoved
+            myCommand2.Parameters.Add("@Quantity", SQLiteType.Real).Value = CargoToBeRemoved
             myCommand2.Parameters.Add("@Condition", SQLiteType.Integer).Value = myCargoCondition
             myCommand2.Parameters.Add("@Type", SQLiteType.Integer).Value = myCargoCommodId
             myCommand2.Parameters.Add("@TypeDesc", SQLiteType.Text).Value = myCargoCommodDesc
