@@ -141,7 +141,7 @@ Partial Public Class frmFlightTrackerSimConnect
 
 
                 ' Cancellation is checked once per pass. The Finally block closes the socket on
-                ' every way out, including errors, which are swallowed.
+                ' every way out, including errors, which are shown to the user.
                 If BackgroundWorker1.CancellationPending Then
                     e.Cancel = True
                     client.Close()
@@ -160,12 +160,13 @@ Partial Public Class frmFlightTrackerSimConnect
                         worker.ReportProgress(0, returnData)
                     Else
                         Is_Connected = False
-                        StateIndicatorComponent1.StateIndex = 1
+                        Me.Invoke(Sub() StateIndicatorComponent1.StateIndex = 1)
                     End If
 
                 End If
             End While
         Catch ex As Exception
+            Me.BeginInvoke(Sub() MsgBox(ex.Message))
         Finally
             client.Close()
 
@@ -299,7 +300,7 @@ Partial Public Class frmFlightTrackerSimConnect
 
 
     Public Function XP_send_via_udp(mytext)
-        Dim client As New UdpClient()
+        Using client As New UdpClient()
         Dim sendBytes As [Byte]()
         sendBytes = {}
 
@@ -315,6 +316,7 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim mystr As String = mytext.padright(255)
         sendBytes = Encoding.ASCII.GetBytes(mystr)
         Dim bytesSent As Integer = client.Send(sendBytes, sendBytes.Length)
+        End Using
 
         Return True
     End Function
