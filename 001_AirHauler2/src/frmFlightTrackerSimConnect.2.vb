@@ -300,7 +300,8 @@ Partial Public Class frmFlightTrackerSimConnect
                 End If
 
             Else
-                System.Console.WriteLine("AC NOT YET : (AH" & myFleet.ID.ToString & "), " & myFleet.Location & ", " & myStart.ToString & ", " & s1.ZuluTime.ToString)
+                Dim thisFleet As New FleetAircraft(myAC(a).FleetId)
+                System.Console.WriteLine("AC NOT YET : (AH" & thisFleet.ID.ToString & "), " & thisFleet.Location & ", " & myStart.ToString & ", " & s1.ZuluTime.ToString)
             End If
 
         End If
@@ -399,7 +400,8 @@ Partial Public Class frmFlightTrackerSimConnect
                 End If
 
             Else
-                System.Console.WriteLine("AC - FPL NOT YET : (AH" & myFleet.ID.ToString & "), " & myFleet.Location & ", " & myStart.ToString & ", " & s1.ZuluTime.ToString)
+                Dim thisFleet As New FleetAircraft(myAC(a).FleetId)
+                System.Console.WriteLine("AC - FPL NOT YET : (AH" & thisFleet.ID.ToString & "), " & thisFleet.Location & ", " & myStart.ToString & ", " & s1.ZuluTime.ToString)
             End If
 
         Else
@@ -478,8 +480,8 @@ Partial Public Class frmFlightTrackerSimConnect
                 End If
 
                 ' Stage 1 tolerance is within 100 ft of the target and within 10 degrees of the
-                ' heading, both bounds exclusive.
-                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And s1.heading > (TypeRatingHeading - 10) And s1.heading < (TypeRatingHeading + 10) Then
+                ' heading, both bounds exclusive; the heading wraps past 360.
+                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And Math.Abs((s1.heading - TypeRatingHeading + 540) Mod 360 - 180) < 10 Then
                     TypeRatingStage += 1
                     TypeRatingDing = False
                     TypeRatingMenu = False
@@ -499,7 +501,7 @@ Partial Public Class frmFlightTrackerSimConnect
                 Mission("Turn onto heading " & TypeRatingHeading.ToString.PadLeft(3, "0") & " and level out at " & CInt(TypeRatingAlt).ToString & "ft indicated", 0, "AirHauler2 Message", False)
 
                 ' Stage 2 keeps the 100 ft band but narrows the heading tolerance to 5 degrees.
-                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And s1.heading > (TypeRatingHeading - 5) And s1.heading < (TypeRatingHeading + 5) Then
+                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And Math.Abs((s1.heading - TypeRatingHeading + 540) Mod 360 - 180) < 5 Then
                     TypeRatingStage += 1
                     TypeRatingDing = False
                     TypeRatingMenu = False
@@ -520,7 +522,7 @@ Partial Public Class frmFlightTrackerSimConnect
 
                 ' Stage 3 narrows the heading tolerance to 3 degrees and is the last hold; no new
                 ' targets are drawn after it.
-                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And s1.heading > (TypeRatingHeading - 3) And s1.heading < (TypeRatingHeading + 3) Then
+                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And Math.Abs((s1.heading - TypeRatingHeading + 540) Mod 360 - 180) < 3 Then
                     TypeRatingStage += 1
                     TypeRatingDing = False
                     TypeRatingMenu = False
