@@ -272,6 +272,8 @@ Partial Public Class frmFlightTrackerSimConnect
                                         .failFlag = True
                                         myMission(chosenOne).failFlag = True
                                         myMission(chosenOne).AGLBusts += 1
+                                        .LastEventTime = Now
+                                        myMission(chosenOne).LastEventTime = Now
                                     Else
                                         If .LastEventTime < Now.AddSeconds(-60) Then
                                             Mission("Ohhh man - what are you doing??  You're going to get us busted for sure!!!", 20, "AirHauler2 Message", False)
@@ -303,7 +305,7 @@ Partial Public Class frmFlightTrackerSimConnect
                                     myMission(chosenOne).LastEventTime = Now
 
                                     Dim totalBusts = myMission(chosenOne).AGLBusts + myMission(chosenOne).LightsBusts
-                                    If Not (.IsLightsBusted) Then
+                                    If .LightsBusts = 1 Then
                                         Mission("Turn those Lights off NOW!!!!  Are you trying get us busted??!!? (" & totalBusts.ToString & "/3)", 20, "AirHauler2 Message", False)
                                     Else
                                         Mission("Not again!!!  LIGHTS OFF!!!  Do you have a death wish or something??!!?", 20, "AirHauler2 Message", False)
@@ -370,7 +372,6 @@ Partial Public Class frmFlightTrackerSimConnect
 
             ' Reset for every entry on each pass.
             myMission(chosenOne).completionFlag = False
-            chosenOne += 1
         Next
 
         Return True
