@@ -440,7 +440,7 @@ Partial Public Class frmFlightTrackerSimConnect
                             m.PercentComplete = 100
                             m.Result = 2
                             Dim myNPC As New NPC(m.NPC)
-                            myNPC.DeductRep(m.MissionRepAward)
+                            myNPC.DeductRep(m.MissionRepPenalty)
                             Company_add_rep((m.MissionRepPenalty * -1), 3, Date.Now, "", "Failed Ferry Mission for " & myFleetAircraft.Desc & " from " & m.StartICAO & " to " & m.EndICAO & ", Mission Expiry Exceeded!", False)
                             m.Save()
                             myFleetAircraft.Delete(True)
@@ -454,8 +454,10 @@ Partial Public Class frmFlightTrackerSimConnect
                         'Now connect to the table
                         conn2 = New SQLiteConnection(ConnectionString2)
                         conn2.Open()
-                        command2 = New SQLiteCommand("UPDATE Mission SET MissionResult = 1, MissionPercentComplete = 100 WHERE MissionId = " & Mission.id.ToString, conn2)
+                        command2 = New SQLiteCommand("UPDATE Mission SET MissionResult = @result, MissionPercentComplete = 100 WHERE MissionId = " & Mission.id.ToString, conn2)
+                        command2.Parameters.AddWithValue("@result", m.Result)
                         command2.ExecuteNonQuery()
+                        conn2.Close()
 
                     End If
 
