@@ -531,7 +531,7 @@ Partial Public Class frmFlightTrackerSimConnect
                     ' The touchdown VSI is graded by magnitude, so sign does not matter, after
                     ' scaling by the cargo multiplier.
                     Dim temp3 As Single = Math.Abs(myFlight(Sector).TDVSI)
-                    temp3 = temp3 * VARS_cargo_damage_multiplier
+                    temp3 = temp3 / VARS_cargo_damage_multiplier
 
                     'check the Gear
                     If (Not geargood3 And retract_status = 1) And s1.GearIsRetractable = True And s1.surfaceType <> 2 Then
@@ -555,7 +555,9 @@ Partial Public Class frmFlightTrackerSimConnect
                     ' Water bands sit 200 fpm higher than land bands. With myMod 1, a 350 fpm
                     ' touchdown is Ok on land and a Greaser on water. Every band is multiplied by
                     ' myMod.
-                    If s1.surfaceType = 2 Then 'water - slight shift up in VSI required
+                    If (Not geargood3 And retract_status = 1) And s1.GearIsRetractable = True And s1.surfaceType <> 2 Then
+                        'belly landing already graded above
+                    ElseIf s1.surfaceType = 2 Then 'water - slight shift up in VSI required
                         If temp3 < (400 * myMod) Then
                             myFlight(Sector).VARS_landing_damage = 0
                             TypeRatingLandingResult = True
@@ -948,7 +950,7 @@ Partial Public Class frmFlightTrackerSimConnect
                         FailText = FailText & "Aircaft Stalled." & vbCrLf & vbCrLf
                     End If
 
-                    If Not GPWSBank Then
+                    If Not GPWSBank AndAlso Math.Abs(myFlight(Sector).MaxRoll) < 40 Then
                         myRes.chkBank.Checked = True
                     Else
                         failed = True
@@ -1011,6 +1013,7 @@ Partial Public Class frmFlightTrackerSimConnect
                     myRes.TopMost = True
 
                     myRes.ShowDialog()
+                    myRes.Dispose()
 
                 End If
 
