@@ -29,7 +29,7 @@ Partial Public Class frmFlightTrackerSimConnect
     ''' </summary>
     Public Sub check_PAX_flight_data(s1 As Object)
 
-        Dim HideSlew As Boolean = False
+        Static HideSlew As Boolean = False
 
         Dim msg As String = ""
         Dim engines_are_on As Boolean = CBool(s1.Engine1On) Or CBool(s1.Engine2On) Or CBool(s1.Engine3On) Or CBool(s1.Engine4On)
@@ -426,7 +426,6 @@ Partial Public Class frmFlightTrackerSimConnect
                 If s1.simOnGround = 0 And s1.AltAboveGround > 200 Then
                     ' TAKE OFF!
                     takeOffTime = s1.ZuluTime
-                    myAdHocJob.takeOffTime = s1.ZuluTime
                     PAX_SatLastUpdated = s1.ElapsedTime
                     myFlight(Sector).FuelTO = update_fuel_level(False)
                     ' G extremes start at 1, so the recorded range always includes level flight.
@@ -441,8 +440,8 @@ Partial Public Class frmFlightTrackerSimConnect
 
                     If isPax Then
                         ' Work out Departure Per Minutes Deltas
-                        PAX_DepartDelta = DateDiff(DateInterval.Minute, takeOffTime, myAdHocJob.takeOffTime)
-                        If myFlight(Sector).TOTime > myAdHocJob.takeOffTime Then
+                        PAX_DepartDelta = DateDiff(DateInterval.Minute, myAdHocJob.takeOffTime, takeOffTime)
+                        If takeOffTime > myAdHocJob.takeOffTime Then
 
                             Dim PAXDepLatePenalty As Integer = Math.Abs(DateDiff(DateInterval.Minute, takeOffTime, myAdHocJob.takeOffTime))
                             ' Late-departure ladder: under 5 min is free, 5-19 -10, 20-29 -30,
@@ -465,6 +464,7 @@ Partial Public Class frmFlightTrackerSimConnect
 
                         End If
                     End If
+                    myAdHocJob.takeOffTime = s1.ZuluTime
 
 
                 Else
@@ -773,12 +773,12 @@ Partial Public Class frmFlightTrackerSimConnect
                     Dim local_LandingSpeed As Single = Abs(myFlight(Sector).TDVSI)
 
                     ' The same 0.7 factor scales the touchdown rate before rating, so 700 is rated
-                    ' as 490.
-                    local_LandingSpeed = local_LandingSpeed * fragileMod
+                    ' as 1000.
+                    local_LandingSpeed = local_LandingSpeed / fragileMod
 
                     Dim local_LandingString As String = ""
                     ' The gear-up case requires retractable gear, retract_status 1 and a surface
-                    ' id other than 2.
+                    ' id other than 2. Its damage is kept: the land bands below skip it.
                     If Not GearsDown And retract_status = 1 And s1.GearIsRetractable = True And s1.surfaceType <> 2 Then
                         myFlight(Sector).VARS_landing_damage = fn_getRandom(50, 70)
                         landing_string = "GEAR UP! Heavy Damage!"
@@ -852,7 +852,7 @@ Partial Public Class frmFlightTrackerSimConnect
                             PaxPerformance = True
 
                         End If
-                    Else
+                    ElseIf Not (Not GearsDown And retract_status = 1 And s1.GearIsRetractable = True) Then
 
                         If local_LandingSpeed < 100 * myMod Then
                             myFlight(Sector).VARS_landing_damage = 0
@@ -1001,9 +1001,9 @@ Partial Public Class frmFlightTrackerSimConnect
                                 ElseIf arrLate > 60 Then
                                     arrLatePenalty = -70
                                 End If
-                                If arrLatePenalty > 0 Then
+                                If arrLatePenalty < 0 Then
                                     Pax_Satisfaction(arrLatePenalty, "Late Penalty: " & arrLate.ToString & ", " & arrLatePenalty.ToString)
-                                    PAX_Sat_Log("Late Arrival: " & FormatNumber(arrLate, -1) & " (-" & arrLatePenalty.ToString & "%)  Satisfaction: " & Get_Pax_Satisfaction() & "% " & s1.ZuluTime.ToShortTimeString)
+                                    PAX_Sat_Log("Late Arrival: " & FormatNumber(arrLate, -1) & " (-" & Abs(arrLatePenalty).ToString & "%)  Satisfaction: " & Get_Pax_Satisfaction() & "% " & s1.ZuluTime.ToShortTimeString)
                                 End If
                             Else
                                 ' early
@@ -1015,9 +1015,9 @@ Partial Public Class frmFlightTrackerSimConnect
                                 If arrEarly > 30 Then
                                     arrEarlyPenalty = Math.Round((arrEarly / 3)) * -1
                                 End If
-                                If arrEarlyPenalty > 0 Then
+                                If arrEarlyPenalty < 0 Then
                                     Pax_Satisfaction(arrEarlyPenalty, "Early Penalty: " & arrEarly.ToString & ", " & arrEarlyPenalty.ToString)
-                                    PAX_Sat_Log("Early Arrival: " & FormatNumber(arrEarly, -1) & " (-" & arrEarlyPenalty.ToString & "%)  Satisfaction: " & Get_Pax_Satisfaction() & "% " & s1.ZuluTime.ToShortTimeString)
+                                    PAX_Sat_Log("Early Arrival: " & FormatNumber(arrEarly, -1) & " (-" & Abs(arrEarlyPenalty).ToString & "%)  Satisfaction: " & Get_Pax_Satisfaction() & "% " & s1.ZuluTime.ToShortTimeString)
                                 End If
                             End If
 
@@ -1055,7 +1055,7 @@ Partial Public Class frmFlightTrackerSimConnect
                     If is_MFS Then breakChar = "  "
                     If Abs(PAX_ArriveDelta) = 0 Then
                         msg = msg & breakChar & "Arrival was on time."
-                    ElseIf PAX_ArriveDelta < 5 Then
+                    ElseIf PAX_ArriveDelta < 0 Then
                         msg = msg & breakChar & "Arrival was " & Abs(PAX_ArriveDelta).ToString & " mins early"
                     ElseIf PAX_ArriveDelta > 5 Then
                         msg = msg & breakChar & "Arrival was " & Abs(PAX_ArriveDelta).ToString & " mins late"
@@ -1227,16 +1227,16 @@ Partial Public Class frmFlightTrackerSimConnect
                             do_PAX_Job_Finish()
                         End If
 
-                        ' HideSlew is a local reset to False on each call, so this message is
-                        ' shown on every sample in phase 5.
+                        ' HideSlew keeps its value between calls and is cleared in phase 1, so
+                        ' this message is shown once per shutdown.
                         If Not HideSlew Then
-                            If is_MFS Then msg = "Disembarking passengers - Alt-Tab back to AH to complete flight!" & newLineChar & "You can now go back to the MFS Main Menu."
+                            If is_MFS Then msg = "Disembarking passengers - Alt-Tab back to AH to complete flight!" & newLineChar & "You can now go back to the MFS Main Menu." Else msg = "Disembarking passengers - Alt-Tab back to AH to complete flight!"
                             Mission(msg, 10, "AirHauler2 Message", False)
                             HideSlew = True
                         End If
                     Else
                         If Not HideSlew Then
-                            If is_MFS Then msg = "Engines Shutdown. - Alt-Tab back to AH to complete flight!" & newLineChar & "You can now go back to the MFS Main Menu."
+                            If is_MFS Then msg = "Engines Shutdown. - Alt-Tab back to AH to complete flight!" & newLineChar & "You can now go back to the MFS Main Menu." Else msg = "Engines Shutdown. - Alt-Tab back to AH to complete flight!"
 
                             Mission(msg, 10, "AirHauler2 Message", False)
                             HideSlew = True
