@@ -212,6 +212,8 @@ Partial Public Class frmFlightTrackerSimConnect
                         ' passenger rows stay in the table.
                         If myResult2 = "" Or myResult2 = "ERROR" Or myResult2 = "LOCAL ERROR" Then
                             MessageBox("An Error Occured when disembarking Pax!", "An error occured!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            myrd.Close()
+                            mycon.Close()
                             Exit Sub
                         Else
                             ' Replies other than "OK" and "OK - FAIL" show no message and play no
@@ -335,7 +337,7 @@ Partial Public Class frmFlightTrackerSimConnect
             Case 1
                 msg = "Startup"
             Case 2
-                msg = "Taxi - Started at: " & taxiStartTime.ToLongDateString
+                msg = "Taxi - Started at: " & taxiStartTime.ToLongTimeString
             Case 3
                 msg = "En-route"
             Case 4
@@ -351,10 +353,9 @@ Partial Public Class frmFlightTrackerSimConnect
     End Sub
 
     Public Function find_location(ByVal latitude As Single, ByVal longitude As Single, Optional ByVal variance As Double = 1.0, Optional requireWX As Boolean = False) As String
-        ' closest is a Long, so each stored distance is rounded to a whole unit. For example, if
-        ' the first airport is 2.4 away (stored as 2), a later airport at 2.1 is not closer than
-        ' 2, so the first one is kept.
-        Dim closest As Long = 999999999999
+        ' closest is a Double, so each stored distance keeps its fractional part and the
+        ' comparison between airports is exact.
+        Dim closest As Double = 999999999999
         Dim closestICAO As String = ""
 
         Dim mycon As New SQLiteConnection(myStaticConnectionString)
