@@ -231,6 +231,7 @@ Partial Public Class frmFlightTrackerSimConnect
             'do nothing
         Else
             myAircraft.Location = myLocation
+            myAircraft.Save()
         End If
 
         If myAircraft.VAAircraftID > 0 Then
@@ -353,7 +354,11 @@ Partial Public Class frmFlightTrackerSimConnect
         ' With no runway rows the airport counts as suitable and no damage is applied. Past this
         ' check at least one row exists, so the first surface read always overwrites placeholder
         ' slot 0 of mySurfaceArray.
-        If myDrive.HasRows = False Then Return 0
+        If myDrive.HasRows = False Then
+            myDrive.Close()
+            myCon.Close()
+            Return 0
+        End If
 
         While myDrive.Read
             ReDim Preserve mySurfaceArray(myMax)
@@ -361,6 +366,8 @@ Partial Public Class frmFlightTrackerSimConnect
             mySurfaceArray(myMax) = fn_get_id_from_surface(mySurface)
             myMax += 1
         End While
+        myDrive.Close()
+        myCon.Close()
 
         Dim count As Integer = 0
         Dim isSurfaceCommon As Boolean = False
