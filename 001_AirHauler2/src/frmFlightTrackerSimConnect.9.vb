@@ -94,11 +94,13 @@ Partial Public Class frmFlightTrackerSimConnect
             ' The tick runs on the UI thread, so a slow server can freeze the window for up to 5
             ' seconds.
             httpRequest.Timeout = 5000
-            Dim httpResponse As HttpWebResponse = CType(httpRequest.GetResponse(), HttpWebResponse)
+            Using httpResponse As HttpWebResponse = CType(httpRequest.GetResponse(), HttpWebResponse)
 
-            Dim reader As New System.IO.StreamReader(httpResponse.GetResponseStream())
-            sXML = reader.ReadToEnd()
-            reader.Close()
+                Using reader As New System.IO.StreamReader(httpResponse.GetResponseStream())
+                    sXML = reader.ReadToEnd()
+                    reader.Close()
+                End Using
+            End Using
 
 
             Dim i As Integer = 0
@@ -127,8 +129,8 @@ Partial Public Class frmFlightTrackerSimConnect
 
                     ' A non-numeric latitude or longitude jumps to the outer Catch, skipping the
                     ' remaining lines and leaving the label unchanged.
-                    nLat = CDbl(sLineArray(5))
-                    nLon = CDbl(sLineArray(6))
+                    nLat = Convert.ToDouble(sLineArray(5), Globalization.CultureInfo.InvariantCulture)
+                    nLon = Convert.ToDouble(sLineArray(6), Globalization.CultureInfo.InvariantCulture)
 
                     Try
                         ' An unparsable altitude stays 0.
@@ -163,6 +165,7 @@ Partial Public Class frmFlightTrackerSimConnect
                             fp.ToolTipText = "Alt: " & nAlt.ToString() & "ft  " & "Onboard:" & sLineArray(10)
                             fp.Tag = sLineArray(1) & sLineArray(2)
                             myMap.Overlays(2).Markers.Add(fp)
+                            counter += 1
                         End If
 
                     End If
@@ -171,9 +174,9 @@ Partial Public Class frmFlightTrackerSimConnect
 
             Next
 
-            ' This counts every piece, including empty ones and the skipped own entry, so
-            ' "a<BR>b<BR>" shows 3.
-            lblPilotsFlying.Text = sTextArray.Length.ToString & " Pilots Flying"
+            ' This counts each other pilot added to the radar overlay, so
+            ' "a<BR>b<BR>" shows 2.
+            lblPilotsFlying.Text = counter.ToString & " Pilots Flying"
 
         Catch
 
