@@ -78,6 +78,9 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim myid As Integer = 0
         ' Finds the slot holding the removed object and marks it free, with ObjectId 0 and Created
         ' False. An id that matches no slot changes nothing.
+        If data.uEventID <> CUInt(myEVENT.EVENT_REMOVED_AIRCRAFT) Then
+            Exit Sub
+        End If
         myid = CInt(data.dwData)
         i = 0
         For i = 0 To myAC.Length - 1
@@ -117,12 +120,12 @@ Partial Public Class frmFlightTrackerSimConnect
             Case DATA_REQUESTS.REQUEST_1
 
                 Dim s1 As Struct1 = CType(data.dwData(0), Struct1)
+                ' Samples with latitude and longitude both strictly between 0 and 0.1 are not
+                ' copied to s1 or to sc1Global.
+                If s1.latitudex > 0 And s1.latitudex < 0.1 And s1.longitudex > 0 And s1.longitudex < 0.1 Then Exit Sub
                 ' sc1Global keeps the whole raw struct so fuel loading can change only the tank
                 ' quantities and send back the complete Struct1 definition.
                 If lockGlobal = False Then sc1Global = CType(data.dwData(0), Struct1)
-                ' Samples with latitude and longitude both strictly between 0 and 0.1 are not
-                ' copied to s1. sc1Global has already taken them on the line above.
-                If s1.latitudex > 0 And s1.latitudex < 0.1 And s1.longitudex > 0 And s1.longitudex < 0.1 Then Exit Sub
                 'Process the data in s1
                 SimConnectBased_Functions.s1.title = s1.Titlex
                 SimConnectBased_Functions.s1.FlapPosition = s1.flapsx
@@ -243,6 +246,7 @@ Partial Public Class frmFlightTrackerSimConnect
         ' Blocks OnRecvSimobjectData from overwriting sc1Global until the write below has been
         ' sent.
         lockGlobal = True
+        Try
         If Not is_XP Then
 
 
@@ -280,7 +284,9 @@ Partial Public Class frmFlightTrackerSimConnect
 
 
         End If
-        lockGlobal = False
+        Finally
+            lockGlobal = False
+        End Try
         ' Set even when is_XP skips all loading.
         fuelLoaded = True
         Return True
