@@ -54,7 +54,7 @@ Partial Public Class frmFlightTracker_XP
         Dim remainder As Integer = totalcharters Mod 6 'count remainder
         ' Page count for the header. For example, 7 rows gives 2 pages, and 0 rows still gives 1
         ' page, which shows only Back.
-        Dim totalpages As Integer = Math.Floor(totalcharters / 6) + 1 'get total number of pages
+        Dim totalpages As Integer = Math.Max(1, Math.Ceiling(totalcharters / 6)) 'get total number of pages
         If remainder > 0 Then
 
 
@@ -156,7 +156,7 @@ Partial Public Class frmFlightTracker_XP
         Dim myreader As Devart.Data.SQLite.SQLiteDataReader = myCommand.ExecuteReader
         Dim counter As Integer = 0
         Dim remainder As Integer = totalcharters Mod 6 'count remainder
-        Dim totalpages As Integer = Math.Floor(totalcharters / 6) + 1 'get total number of pages
+        Dim totalpages As Integer = Math.Max(1, Math.Ceiling(totalcharters / 6)) 'get total number of pages
         If remainder > 0 Then
 
 
@@ -226,7 +226,7 @@ Partial Public Class frmFlightTracker_XP
         Dim myreader As Devart.Data.SQLite.SQLiteDataReader = myCommand.ExecuteReader
         Dim counter As Integer = 0
         Dim remainder As Integer = totalcharters Mod 6 'count remainder
-        Dim totalpages As Integer = Math.Floor(totalcharters / 6) + 1 'get total number of pages
+        Dim totalpages As Integer = Math.Max(1, Math.Ceiling(totalcharters / 6)) 'get total number of pages
         If remainder > 0 Then
 
 
@@ -293,7 +293,7 @@ Partial Public Class frmFlightTracker_XP
         Dim myreader As Devart.Data.SQLite.SQLiteDataReader = mycommand.ExecuteReader
         Dim counter As Integer = 0
         Dim remainder As Integer = totalcharters Mod 6 'count remainder
-        Dim totalpages As Integer = Math.Floor(totalcharters / 6) + 1 'get total number of pages
+        Dim totalpages As Integer = Math.Max(1, Math.Ceiling(totalcharters / 6)) 'get total number of pages
         If remainder > 0 Then
 
 
@@ -358,7 +358,7 @@ Partial Public Class frmFlightTracker_XP
         Dim myreader As Devart.Data.SQLite.SQLiteDataReader = mycommand.ExecuteReader
         Dim counter As Integer = 0
         Dim remainder As Integer = totalcharters Mod 6 'count remainder
-        Dim totalpages As Integer = Math.Floor(totalcharters / 6) + 1 'get total number of pages
+        Dim totalpages As Integer = Math.Max(1, Math.Ceiling(totalcharters / 6)) 'get total number of pages
         If remainder > 0 Then
 
 
