@@ -429,7 +429,7 @@ Partial Public Class frmFlightTracker_XP
             mySelectCommand.Parameters.Add("@ICAO", SQLiteType.Text).Value = FromBaseICAO
             mySelectCommand.Parameters.Add("@FromICAO", SQLiteType.Text).Value = tmp_FleetCargoFromICAO
             mySelectCommand.Parameters.Add("@ToICAO", SQLiteType.Text).Value = tmp_FleetCargoToICAO
-            mySelectCommand.Parameters.Add("@Quantity", SQLiteType.Int32).Value = myQuantityToUnload
+            mySelectCommand.Parameters.Add("@Quantity", SQLiteType.Double).Value = myQuantityToUnload
             mySelectCommand.Parameters.Add("@Condition", SQLiteType.Int32).Value = tmp_FleetCargoCondition
             mySelectCommand.Parameters.Add("@Type", SQLiteType.Int32).Value = tmp_FleetCargoType
             mySelectCommand.Parameters.Add("@TypeDesc", SQLiteType.Text).Value = tmp_FleetCargoTypeName
@@ -579,7 +579,7 @@ Partial Public Class frmFlightTracker_XP
                     Dim tmpAirport As New Airport(nearestICAO)
 
                     result = nearestICAO & " " & metarTime & " " & lastMetar.Wind &
-                        " " & lastMetar.Vis & " " & lastMetar.Weather & " " & lastMetar.Clouds & " " & cWeather.Temp & " " & cWeather.Alt
+                        " " & lastMetar.Vis & " " & lastMetar.Weather & " " & lastMetar.Clouds & " " & lastMetar.Temp & " " & lastMetar.Alt
                     lblMetar.Text = result
 
                     lastMetar = cWeather
