@@ -187,8 +187,9 @@ Partial Public Class frmFlightTracker_XP
 
         'Remember that 10-14 are undercarriage and flap failures.
         If CBool(failList(failType)) <> CBool("0") Then
-            ' If the chosen system is already failed in the fleet record, no new failure is added
-            ' and the check is not marked as done.
+            ' If the chosen system is already failed in the fleet record, no new failure is added,
+            ' the roll is cleared and the check is not marked as done.
+            hasFailure = False
             Return False 'oh no you fail to find a failure!
         Else
             ' Indices 10 to 14 are gear and flap failures, which may happen at take-off instead of
@@ -413,7 +414,7 @@ Partial Public Class frmFlightTracker_XP
         For i = 0 To listFlightLog.Items.Count - 1
             sb.AppendLine(CType(listFlightLog.Items(i), String))
         Next
-        Clipboard.SetText(sb.ToString())
+        If sb.Length > 0 Then Clipboard.SetText(sb.ToString())
 
     End Sub
 
