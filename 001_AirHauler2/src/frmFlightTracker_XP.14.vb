@@ -669,13 +669,8 @@ Partial Public Class frmFlightTracker_XP
                                 Case 1 'accept the flight!
                                     Dim success As Boolean = menu_accept_job(currentID)
                                     If success = True Then
-                                        ' This overwrites the saved position with page 100 itself.
-                                        ' The next press on page 101 therefore returns to
-                                        ' show_AH_Menu(0, 100), not to the list the job was picked
-                                        ' from.
-                                        PrevMenu = CurrentMenu
-                                        PrevMenuPage = CurrentMenuPage
-                                        PrevMenuSubPage = CurrentMenuSubPage
+                                        ' The saved position is kept, so the next press on page
+                                        ' 101 returns to the list the job was picked from.
                                         CurrentMenu = 0
                                         CurrentMenuPage = 101 'go to the return page
                                         CurrentMenuSubPage = 0
@@ -712,9 +707,8 @@ Partial Public Class frmFlightTracker_XP
                                 Case 1 'accept the cargo!
                                     Dim success As Boolean = menu_load_cargo(currentID)
 
-                                    ' Unlike the job accept, the saved position is not updated
-                                    ' here. Any press on page 121 goes straight back to the base
-                                    ' menu.
+                                    ' Any press on page 121 goes straight back to the base
+                                    ' menu, not to the saved position.
                                     If success = True Then
                                         CurrentMenu = 0
                                         CurrentMenuPage = 121 'go to the loading page
@@ -724,8 +718,10 @@ Partial Public Class frmFlightTracker_XP
                                     Else
                                         ' The sub-page was cleared to 0 on entry to page 120, so
                                         ' this redraws the first page of the loading list.
-                                        ' CurrentMenuPage stays 120, so the next press is still
-                                        ' handled by the Case 120 branch.
+                                        ' CurrentMenuPage is set to 21, so the next press is
+                                        ' handled by the list branch.
+                                        CurrentMenu = 0
+                                        CurrentMenuPage = 21
                                         show_AH_Menu_page_21(CurrentMenuSubPage)
                                     End If
                             End Select
@@ -761,8 +757,10 @@ Partial Public Class frmFlightTracker_XP
                                         Exit Select
                                     Else
                                         ' The sub-page was cleared to 0 on entry to page 130, so
-                                        ' this redraws the first page of the unloading list while
-                                        ' CurrentMenuPage stays 130.
+                                        ' this redraws the first page of the unloading list and
+                                        ' CurrentMenuPage is set to 22.
+                                        CurrentMenu = 0
+                                        CurrentMenuPage = 22
                                         show_AH_Menu_page_22(CurrentMenuSubPage)
                                     End If
                             End Select
@@ -920,6 +918,7 @@ Partial Public Class frmFlightTracker_XP
         ' padded character count.
         bytesToSend = System.Text.Encoding.ASCII.GetBytes(myString)
         bytesSent = Client.Send(bytesToSend, bytesToSend.Length)
+        Client.Close()
 
         Return True
     End Function
