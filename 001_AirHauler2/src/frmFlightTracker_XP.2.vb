@@ -47,14 +47,19 @@ Partial Public Class frmFlightTracker_XP
 
             XP_Parse_S1_Data(returnData)
 
-            ' This sits inside the Try, so if Receive or parsing throws, no new thread is started
-            ' and reception stops.
-            NewInitialize()
-
+        Catch e As ObjectDisposedException
+            Return
         Catch e As Exception
             Console.WriteLine(e.Message)
         End Try
+        ' Started after the Try, so a failed Receive or parse still leads to a new thread.
+        NewInitialize()
     End Sub
+    Private Function HeadingDiff(ByVal a As Double, ByVal b As Double) As Double
+        Dim d As Double = Math.Abs(a - b) Mod 360
+        If d > 180 Then d = 360 - d
+        Return d
+    End Function
     Sub NewInitialize()
 
         ' Each receive thread handles one datagram and then starts a fresh thread for the next
@@ -122,10 +127,10 @@ Partial Public Class frmFlightTracker_XP
             ElseIf TypeRatingStage = 1 Then
                 ' Headings are padded to three digits, so 45 is shown as "045".
                 Mission("Turn onto heading " & TypeRatingHeading.ToString.PadLeft(3, "0") & " and level out at " & TypeRatingAlt.ToString & "ft indicated", 0, "AirHauler2 Message", False)
-                ' Headings are compared as raw degrees with no wrap past 360, so a target of 005
-                ' with a 10 degree window accepts only headings above 0 and below 15.
+                ' Headings are compared with wrap past 360, so a target of 005 with a 10 degree
+                ' window accepts headings above 355 and below 15.
                 If s1.altitude > TypeRatingAlt - 100 And s1.altitude < TypeRatingAlt + 100 And
-                       s1.heading > TypeRatingHeading - 10 And s1.heading < TypeRatingHeading + 10 Then
+                       HeadingDiff(s1.heading, TypeRatingHeading) < 10 Then
                     TypeRatingStage += 1
                     TypeRatingDing = False
                     TypeRatingMenu = False
@@ -137,7 +142,7 @@ Partial Public Class frmFlightTracker_XP
             ElseIf TypeRatingStage = 2 Then
                 Mission("Turn onto heading " & TypeRatingHeading.ToString.PadLeft(3, "0") & " and level out at " & CInt(TypeRatingAlt).ToString & "ft indicated", 0, "AirHauler2 Message", False)
                 If s1.altitude > TypeRatingAlt - 100 And s1.altitude < TypeRatingAlt + 100 And
-                       s1.heading > TypeRatingHeading - 5 And s1.heading < TypeRatingHeading + 5 Then
+                       HeadingDiff(s1.heading, TypeRatingHeading) < 5 Then
                     TypeRatingStage += 1
                     TypeRatingDing = False
                     TypeRatingMenu = False
@@ -151,7 +156,7 @@ Partial Public Class frmFlightTracker_XP
 
                 Mission("Turn onto heading " & TypeRatingHeading.ToString.PadLeft(3, "0") & " and level out at " & CInt(TypeRatingAlt).ToString & "ft indicated", 0, "AirHauler2 Message", False)
                 If s1.altitude > TypeRatingAlt - 100 And s1.altitude < TypeRatingAlt + 100 And
-                       s1.heading > TypeRatingHeading - 3 And s1.heading < TypeRatingHeading + 3 Then
+                       HeadingDiff(s1.heading, TypeRatingHeading) < 3 Then
                     ' Stage 3 sets no new heading or altitude, because stage 4 only asks for the
                     ' landing.
                     TypeRatingStage += 1
@@ -414,16 +419,17 @@ Partial Public Class frmFlightTracker_XP
                             Mission("Get DOWN!!! Get below " & CInt(mData.MaxAGL).ToString & " AGL!! They can see us on the radar!!!!! (" & Bust_Total.ToString & "/3)", 20, "AirHauler2 Message", False)
                         Else
                             Dim Bust_Total2 As Integer = myMission(i).AGLBusts + myMission(i).LightsBusts
-                            ' LastEventTime is not refreshed in this branch. Once 120 s have
-                            ' passed it fires on every call while the aircraft stays high, adding
-                            ' a bust and setting failFlag each time. The 30 s and 60 s messages
-                            ' also repeat on every call.
+                            ' LastEventTime is refreshed in the 120 s branch, so while the
+                            ' aircraft stays high it adds a bust and sets failFlag once every
+                            ' 120 s. The 30 s and 60 s messages repeat on every call.
                             If mData.LastEventTime < Now.AddSeconds(-120) Then
                                 Mission("Game over man!!!  We're being tracked!!!!  We're going to get arrested!!! (" & Bust_Total2.ToString & "/3)", 20, "AirHauler2 Message", False)
                                 mData.AGLBusts += 1
                                 mData.failFlag = True
                                 myMission(i).failFlag = True
                                 myMission(i).AGLBusts += 1
+                                mData.LastEventTime = Now
+                                myMission(i).LastEventTime = Now
                             ElseIf mData.LastEventTime < Now.AddSeconds(-60) Then
                                 Mission("Ohhh man - what are you doing??  You're going to get us busted for sure!!!", 20, "AirHauler2 Message", False)
                             ElseIf mData.LastEventTime < Now.AddSeconds(-30) Then
@@ -452,7 +458,7 @@ Partial Public Class frmFlightTracker_XP
                             myMission(i).LightsBusts = mData.LightsBusts
                             myMission(i).LastEventTime = Now
                             Bust_Total = myMission(i).LightsBusts + myMission(i).AGLBusts
-                            If mData.IsLightsBusted = False Then
+                            If mData.LightsBusts = 1 Then
                                 Mission("Turn those Lights off NOW!!!!  Are you trying get us busted??!!? (" & Bust_Total.ToString & "/3)", 20, "AirHauler2 Message", False)
                             Else
                                 Mission("Not again!!!  LIGHTS OFF!!!  Do you have a death wish or something??!!?", 20, "AirHauler2 Message", False)
