@@ -584,9 +584,9 @@ Partial Public Class frmFlightTracker_XP
                         Dim result_string As String
 
                         ' The fragile multiplier also scales the graded touchdown rate. With
-                        ' fragile cargo a 500 fpm touchdown is graded as 350 fpm, and every band
+                        ' fragile cargo a 500 fpm touchdown is graded as about 714 fpm, and every band
                         ' below compares against this scaled value.
-                        landing_vsi *= cargoDamageMulti
+                        landing_vsi /= cargoDamageMulti
 
                         'handels gear up landings
                         If gear_up = False And retract_status = 1 And s1.GearIsRetractable = True And s1.surfaceType <> 2 Then
@@ -658,7 +658,7 @@ Partial Public Class frmFlightTracker_XP
                             End If
 
 
-                        Else
+                        ElseIf Not (gear_up = False And retract_status = 1 And s1.GearIsRetractable = True) Then
 
                             ' Land bands in fpm, each scaled by myMod: under 100 greaser, 200
                             ' smooth, 400 ok, then 600, 800, 1000, 1200 and 1400 with rising
@@ -1033,7 +1033,7 @@ Partial Public Class frmFlightTracker_XP
                         End If
 
                         ' Bank angle
-                        If GPWSBank = False Then
+                        If GPWSBank = False And Abs(myFlight(Sector).MaxRoll) < 40 Then
                             result.chkBank.Checked = True
                         Else
                             TypeRatingError = True
