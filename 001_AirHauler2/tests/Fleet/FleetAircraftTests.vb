@@ -118,4 +118,16 @@ Public Class FleetAircraftTests
         Assert.True(ac.hasPax())
         Assert.True(ac.hasCargo())
     End Sub
+
+    ' A commodity sold from an aircraft without a lot chosen (as the airport's sell dialog sells
+    ' it) comes off its lots once, however many airports it was bought at.
+    <Fact>
+    Public Sub ACommoditySoldFromTheAircraftComesOffItsLotsOnce()
+        NewFleetCompany()
+        Dim id As Integer = AddAircraft("KAWO", 3)
+        Assert.True(buy_commod(100, "KAWO", 3, False, id))
+        Assert.True(buy_commod(50, "KSEA", 3, False, id))
+        sell_commod(30, 300, 3, "KSEA", id, False, 0)
+        Assert.Equal(120.0, New FleetAircraft(id).CargoWeightOnBoard)
+    End Sub
 End Class

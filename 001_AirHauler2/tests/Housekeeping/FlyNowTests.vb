@@ -143,6 +143,27 @@ Public Class FlyNowTests
         t.btnFinishFlightMonitoring.PerformClick()
     End Sub
 
+    ' An aircraft type with more cargo stations than the program fills (59) carries the whole of
+    ' its cargo in those it fills: element 0 holds the fixed 170 lbs.
+    <Fact>
+    Public Sub CargoSharedOverTheFirst59StationsLosesNone()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        Using con As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
+            con.Open()
+            For s As Integer = 1 To 60
+                Using cmd As New Devart.Data.SQLite.SQLiteCommand("INSERT INTO Aircraft_Cargo (Aircraft_Cargo_Aircraft, Aircraft_Cargo_Station, Aircraft_Cargo_Weight) VALUES (1, @name, 100)", con)
+                    cmd.Parameters.AddWithValue("@name", "Hold " & s)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        Assert.True(buy_commod(300, "KAWO", 3, False, fleetId))
+        Dim stations As Array = CargoJobFlyNow.populate_Cargo_array(fleetId)
+        Assert.Equal(59, stations.Length)
+        Assert.Equal(300.0 + 170, stations.Cast(Of Double)().Sum())
+    End Sub
+
     Public Overrides Sub Dispose()
         MyBase.Dispose()
         Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", Nothing)
