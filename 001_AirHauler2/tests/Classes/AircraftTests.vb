@@ -1,4 +1,6 @@
 Public Class AircraftTests
+    Inherits WindowTest
+
     ' Aircraft: a finished build at a construction facility joins the company fleet
     ' (ConFac_check_Queue) as a new aircraft of its catalogue type: at the facility, idle, in
     ' cargo seating, partly fuelled, crewed by two pilots above 20,000 lbs, at its build cost.
@@ -27,5 +29,31 @@ Public Class AircraftTests
         Dim fuel As Double = CDbl(PlayerScalar("SELECT FleetFuelCurrentUSG FROM Fleet WHERE FleetId = " & fleetId))
         Assert.InRange(fuel, 82, 576)
         Assert.InRange(CDbl(PlayerScalar("SELECT FleetFuelCurrentLBS FROM Fleet WHERE FleetId = " & fleetId)), fuel * 6.02 - 1, fuel * 6.02)
+    End Sub
+
+    ' Importing a split-file aircraft (frmAircraftImportChooserFS: aircraft.cfg, with
+    ' flight_model.cfg and engines.cfg beside it) adds it to the catalogue with the fuel type and
+    ' tanks its flight_model.cfg gives: Avgas (1) at 6.0 lbs a gallon, 100 gallons, so 6,000 -
+    ' 4,000 - 600 = 1,400 lbs of cargo.
+    <Fact>
+    Public Sub AnImportedAircraftTakesItsFuelFromItsFlightModel()
+        NewSave()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ah2-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        File.WriteAllLines(Path.Combine(dir, "aircraft.cfg"), {"[GENERAL]", "icao_type_designator = TST1", "icao_manufacturer = Test", "",
+                           "[FLTSIM.0]", "title = ""Test Plane""", "ui_variation = Blue", "texture = """"", "isUserSelectable = 1", "ui_max_range = 900", "ui_fuel_burn_rate = 67.1"})
+        File.WriteAllLines(Path.Combine(dir, "flight_model.cfg"), {"[WEIGHT_AND_BALANCE]", "max_gross_weight = 6000", "empty_weight = 4000", "",
+                           "[FUEL]", "fuel_type = 1", "LeftMain = 0, -5, 0, 50, 0", "RightMain = 0, 5, 0, 50, 0"})
+        File.WriteAllLines(Path.Combine(dir, "engines.cfg"), {"[ENGINE.0]"})
+
+        Answer(Of frmChooseVariants)(Sub(f) f.SimpleButton2.PerformClick())
+        AnswerMessageBoxes(DialogResult.OK)
+        Dim id As Integer = parse_aircraft_FS(Path.Combine(dir, "aircraft.cfg"))
+        AnswerMessageBoxes()
+
+        Dim imported As New Aircraft(id)
+        Assert.Equal(1, imported.FuelType)
+        Assert.Equal(100.0, imported.MaxFuelGallons)
+        Assert.Equal(1400.0, imported.TotalCargoCapacity)
     End Sub
 End Class

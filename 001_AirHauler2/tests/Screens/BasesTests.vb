@@ -22,4 +22,25 @@ Public Class BasesTests
         Assert.Equal(cash - 1250, Company_get_cash())
         Assert.EndsWith("/" & FormatNumber(storage + 10000, 0) & " lbs 0.0%", f.lblStock.Text)
     End Sub
+
+    ' Open Base opens one where an aircraft of the company stands, at that airport's opening
+    ' cost: a company that cannot pay it (KPAE's 200,000, beyond no cash and its overdraft)
+    ' gets no base.
+    <Fact>
+    Public Sub ABaseTheCompanyCannotPayForIsNotOpened()
+        NewCompany()
+        AddAircraft("KPAE")
+        Dim cash As Double = Company_get_cash()
+        Dim f = OpenFromRibbon(Of frmBases)(myMainForm.btnCompanyBases)
+        Answer(Of frmSD_CurrentLocations)(Sub(d)
+                                              d.myICAO = "KPAE"
+                                              d.DialogResult = DialogResult.OK
+                                          End Sub)
+        AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
+        f.btnOpenBase.PerformClick()
+        AnswerMessageBoxes()
+
+        Assert.False(Base_check_base_owned("KPAE", True))
+        Assert.Equal(cash, Company_get_cash())
+    End Sub
 End Class
