@@ -924,8 +924,8 @@ Module Module_Missions
         countAirportCommand.Parameters.AddWithValue("@icao", ICAO)
         countAirportCommand.Parameters.AddWithValue("@lat2", betweenPoint_NE.lat)
         countAirportCommand.Parameters.AddWithValue("@lat1", betweenPoint_SW.lat)
-        countAirportCommand.Parameters.AddWithValue("@lon2", betweenPoint_NE.lon)
-        countAirportCommand.Parameters.AddWithValue("@lon1", betweenPoint_SW.lon)
+        countAirportCommand.Parameters.AddWithValue("@lon2", betweenPoint_SW.lon)
+        countAirportCommand.Parameters.AddWithValue("@lon1", betweenPoint_NE.lon)
         countAirportCommand.Parameters.AddWithValue("@runway", myAC.RwyReq)
 
 
