@@ -24,4 +24,16 @@ Public Class ForSaleTests
             Assert.InRange(CDate(offer("FSExpiry")), Now.AddDays(3).AddMinutes(-5), Now.AddDays(30))
         Next
     End Sub
+
+    ' ForSale: a company of reputation exactly 85 gets the largest market, as above 85.
+    <Fact>
+    Public Sub AMarketIsFilledAtReputation85()
+        NewCompany("Test Air", "KAWO")
+        PlayerExecute("UPDATE Company SET CompanyRep = 85")
+        For i As Integer = 1 To 10
+            Housekeeping_GenerateTidy_forSale_Aircraft()
+            If StaticRows("SELECT FSid FROM ForSale").Count > 0 Then Exit For
+        Next
+        Assert.NotEmpty(StaticRows("SELECT FSid FROM ForSale"))
+    End Sub
 End Class

@@ -115,6 +115,28 @@ Public Class FlyNowTests
         Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM PilotLog WHERE FromICAO = 'KAWO' AND ToICAO = 'KPAE'"))
     End Sub
 
+    ' With the temp-folder option (the Fly Now screens' temp path), the flight file is written
+    ' in the temp folder beside the plan it copies, not in the simulator's folder.
+    <Fact>
+    Public Sub TheFlightFileIsWrittenBesideItsPlanInTheTempFolder()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        Dim kawo As New Airport("KAWO")
+        Dim kpae As New Airport("KPAE")
+        Dim route() As CargoJobFlyNow.waypoint = {New CargoJobFlyNow.waypoint With {.Ident = "KAWO", .Lat = kawo.Lat, .Lon = kawo.Lon},
+                                                 New CargoJobFlyNow.waypoint With {.Ident = "KPAE", .Lat = kpae.Lat, .Lon = kpae.Lon}}
+        Dim fsPath As String = myFSPath
+        Directory.CreateDirectory(simDir)
+        myFSPath = simDir & "\"
+        Try
+            Assert.True(create_PLN("KAWO", "KPAE", route, 3000, True, False))
+            Assert.True(create_FLT("KAWO", "KPAE", fleetId, 0, CargoJobFlyNow.populate_fuel_array(fleetId), CargoJobFlyNow.populate_Cargo_array(fleetId), Now, route, 3000, True))
+        Finally
+            myFSPath = fsPath
+        End Try
+        Assert.Contains("description=KAWO, KPAE", File.ReadAllText(Path.Combine(Path.GetTempPath(), "AH2", "AH2.flt")))
+    End Sub
+
     ' Flies the tracker's aircraft through the simulator: each step waits for the tracker's word
     ' in the simulator, then moves the aircraft on; at the end the cargo is unloaded and the
     ' flight finished from the tracker's own buttons.
