@@ -18,9 +18,9 @@ Public Class frmLogin
 
         Dim mytext As String = txtUsername.Text & ";" & txtPassword.Text & ";" & txtEmail.Text & ";"
         Dim retval As String = post_text_to_web(VAURL & "VA/POST/CheckLoginId.aspx", mytext)
-        ' The replies VA_Check_User_Account treats as a failed login, and "ERROR"; anything else
-        ' is the user id.
-        If retval = "" Or retval = "FALSE" Or retval = "ERROR" Or retval = "LOCAL ERROR" Then
+        ' The replies VA_Check_User_Account treats as a failed login, "ERROR" and any other reply
+        ' that is not a number; a number is the user id.
+        If retval = "" Or retval = "FALSE" Or retval = "ERROR" Or retval = "LOCAL ERROR" Or Not IsNumeric(retval) Then
             XtraMessageBox.Show("We could not log you in - check your details!", "Login Failed!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
