@@ -47,7 +47,7 @@ Public Class frmNewVAUser
                 ' OK so user exists with this username already.  Lets try to log them in with the login details!
                 mytext = txtUsername.Text & ";" & txtPassword.Text & ";" & txtEmail.Text & ";"
                 retval = post_text_to_web(VAURL & "VA/POST/CheckLoginId.aspx", mytext)
-                If retval = "" Or retval = "ERROR" Or retval = "LOCAL ERROR" Then
+                If retval = "" Or retval = "ERROR" Or retval = "LOCAL ERROR" Or Not IsNumeric(retval) Then
                     XtraMessageBox.Show("User already exists, however we could not log you in - check your details!!", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 Else
