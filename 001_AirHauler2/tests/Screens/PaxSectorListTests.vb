@@ -44,6 +44,31 @@ Public Class PaxSectorListTests
         Assert.Equal(123.0, sector.PriceEcon)
     End Sub
 
+    ' Crewing: a duty block of a long sector and then a short one asks its crew for what the
+    ' long sector needs (a Beaver needs one, a sector of 8 hours or more one more).
+    <Fact>
+    Public Sub ABlockOfALongThenAShortSectorAsksForTheLongSectorsCrew()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO", 3, 2)
+        Dim longSector As New clsSector With {.FromICAO = "KAWO", .ToICAO = "KBLI", .FleetId = fleetId, .FleetDesc = "DHC2",
+            .DepartDay = 1, .DepartMins = 60, .ArrivalMins = 660, .FlightTime = 600}
+        longSector.Save()
+        Dim shortSector As New clsSector With {.FromICAO = "KBLI", .ToICAO = "KAWO", .FleetId = fleetId, .FleetDesc = "DHC2",
+            .DepartDay = 1, .DepartMins = 700, .ArrivalMins = 760, .FlightTime = 60}
+        shortSector.Save()
+
+        Dim asked As New List(Of String)
+        Answer(Of frmCrewing)(Sub(c)
+                                  asked.Add(c.LabelControl6.Text)
+                                  c.DialogResult = DialogResult.Cancel
+                              End Sub)
+        AnswerMessageBoxes(DialogResult.OK)
+        crew_requirements(fleetId, False)
+        AnswerMessageBoxes()
+
+        Assert.Equal({"Crew members required: 2"}, asked.ToArray())
+    End Sub
+
     ' A right click on the schedule's first slot of a day, then its menu's Add Sector.
     Private Sub AddSectorAt(schedule As DevExpress.XtraScheduler.SchedulerControl, day As Integer)
         Dim menu As ContextMenuStrip = Nothing

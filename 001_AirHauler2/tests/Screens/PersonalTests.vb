@@ -17,4 +17,25 @@ Public Class PersonalTests
         Assert.Equal(0L, CLng(PlayerScalar("SELECT FleetPersonal FROM Fleet WHERE FleetId = " & fleetId)))
         Assert.Equal(0, f.GridView3.RowCount)
     End Sub
+
+    ' A type-rating test in the player's own aircraft, paid through a transfer from the company
+    ' when the personal account is short: the company ledger books the transfer as money out.
+    <Fact>
+    Public Sub ATypeRatingTestPaidByACompanyTransferIsBookedAsMoneyOutOfTheCompany()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO", personal:=True)
+        Dim charge As Double = Math.Ceiling(player_getCash()) + 1000
+        Company_Add_Cash(charge)
+        Dim company As Double = Company_get_cash()
+        myFSPath = Path.GetTempPath()
+
+        ' Loading is confirmed and the transfer accepted; no simulator is found to start.
+        Answer(Of CargoLoading)(Sub(l) l.SimpleButton4.PerformClick())
+        AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
+        do_TR_Fly_Now("KAWO", "KAWO", fleetId, charge)
+        AnswerMessageBoxes()
+
+        Assert.Equal(company - charge, Company_get_cash(), 2)
+        Assert.Equal(-charge, CDbl(PlayerScalar("SELECT CompanyLedgerAmount FROM CompanyLedger WHERE CompanyLedgerDescription = 'Payment To Personal Account'")), 2)
+    End Sub
 End Class
