@@ -161,7 +161,7 @@ Public Class frmImportScenery
         ' trailing backslash becomes fsDirectory. Cancel or a missing file aborts before anything
         ' is written.
         If isWideFS And Not is_MFS Then
-            MsgBox("AirHauler will now ask you for your Flight Simulator installation path on the network", MsgBoxStyle.OkCancel, AppName + " - Flight Simulator Path required")
+            If MsgBox("AirHauler will now ask you for your Flight Simulator installation path on the network", MsgBoxStyle.OkCancel, AppName + " - Flight Simulator Path required") = MsgBoxResult.Cancel Then Exit Sub
             OpenFileDialog1.Title = "Select FS path File"
             If myFSVer = "X" Or myFSVer = "X:SE" Then
                 OpenFileDialog1.FileName = "fsx.exe"
@@ -812,7 +812,7 @@ Public Class frmImportScenery
         Dim fsDirectory As String = myFSPath
 
         If isWideFS And Not is_MFS Then
-            MsgBox("AirHauler will now ask you for your Flight Simulator installation path on the network", MsgBoxStyle.OkCancel, AppName + " - Flight Simulator Path required")
+            If MsgBox("AirHauler will now ask you for your Flight Simulator installation path on the network", MsgBoxStyle.OkCancel, AppName + " - Flight Simulator Path required") = MsgBoxResult.Cancel Then Exit Sub
             OpenFileDialog1.Title = "Select FS path File"
             If myFSVer = "X" Or myFSVer = "X:SE" Then
                 OpenFileDialog1.FileName = "fsx.exe"
