@@ -87,7 +87,7 @@ Public Class frmPaxAircraft
                 ' Sector times are stored as minutes from Monday 01-DEC-2014 00:00. That is the
                 ' same date the scheduler's Start uses, so minute 0 lands on the first column of
                 ' the week view.
-                Dim myStartDate As Date = "01-DEC-2014 00:00:00"
+                Dim myStartDate As Date = New Date(2014, 12, 1)
                 myStartDate = myStartDate.AddMinutes(myData("SectorDepartMins"))
                 Dim myApt As Appointment = SchedulerStorage1.CreateAppointment(AppointmentType.Normal)
                 Dim myDuration As Double = myData("SectorArrivalMins") - myData("SectorDepartMins")
@@ -163,10 +163,10 @@ Public Class frmPaxAircraft
                 End Select
 
                 myRow("Day") = myWeekday
-                Dim myDepart As Date = "01-DEC-2014 00:00"
+                Dim myDepart As Date = New Date(2014, 12, 1)
                 myDepart = myDepart.AddMinutes(myData("SectorDepartMins"))
                 myRow("ETD Zulu") = myWeekday & ", " & myDepart.TimeOfDay.ToString
-                myDepart = "01-DEC-2014 00:00"
+                myDepart = New Date(2014, 12, 1)
                 myDepart = myDepart.AddMinutes(myData("SectorArrivalMins"))
                 ' The arrival day comes from the date rather than SectorDepartDay, because a
                 ' flight can cross midnight. For example, departing at 1400 (Mon 23:20) for 90
@@ -363,10 +363,10 @@ Public Class frmPaxAircraft
             lblTo.Text = myTAirport.ICAO & ", " & myTAirport.Name & ", " & myTAirport.City
             lblDistance.Text = AirportDistance(myData("SectorFromICAO"), myData("SectorToICAO")) & " NM"
             lblDuration.Text = myData("SectorFlightTime") & " mins"
-            Dim myDepart As Date = "01-DEC-2014 00:00"
+            Dim myDepart As Date = New Date(2014, 12, 1)
             myDepart = myDepart.AddMinutes(myData("SectorDepartMins"))
             lblDeparture.Text = WeekdayName(myData("SectorDepartDay"), True) & ", " & myDepart.TimeOfDay.ToString & " Z"
-            myDepart = "01-DEC-2014 00:00"
+            myDepart = New Date(2014, 12, 1)
             myDepart = myDepart.AddMinutes(myData("SectorArrivalMins"))
             ' Weekday and WeekdayName are both given Sunday as the first day, so the number and
             ' the name agree. This is the arrival's own day, which can differ from the departure
@@ -412,8 +412,8 @@ Public Class frmPaxAircraft
 
         ' Both times are the minute offset of the clicked slot from the week anchor. The query
         ' uses it to find the last sector arriving at or before that slot.
-        myArrivalTime = DateDiff(DateInterval.Minute, CDate("01-DEC-2014 00:00"), myStartTime.Start)
-        myDepartureTime = DateDiff(DateInterval.Minute, CDate("01-DEC-2014 00:00"), myStartTime.Start)
+        myArrivalTime = DateDiff(DateInterval.Minute, New Date(2014, 12, 1), myStartTime.Start)
+        myDepartureTime = DateDiff(DateInterval.Minute, New Date(2014, 12, 1), myStartTime.Start)
 
         Dim myDB As New SQLiteConnection(myPlayerConnectionString)
         myDB.Open()
