@@ -63,7 +63,7 @@ Public Class frmPaxAddSectorByAircraft
                 ' Sector times are stored as minutes from the start of the week and drawn against
                 ' the fixed base date the scheduler starts on, so 1500 minutes shows as Tuesday
                 ' 01:00.
-                aStart = CDate("01-DEC-2014 00:00:00").AddMinutes(reader1.Item("SectorDepartMins"))
+                aStart = New Date(2014, 12, 1).AddMinutes(reader1.Item("SectorDepartMins"))
                 Dim myD As Double = reader1.Item("SectorArrivalMins") - reader1.Item("SectorDepartMins")
                 Dim myA As DevExpress.XtraScheduler.Appointment = SchedulerStorage1.CreateAppointment(DevExpress.XtraScheduler.AppointmentType.Normal)
                 myA.Start = aStart
@@ -114,8 +114,8 @@ Public Class frmPaxAddSectorByAircraft
     Private Sub SchedulerControl1_Click(sender As Object, e As EventArgs) Handles SchedulerControl1.Click
         Dim selint As DevExpress.XtraScheduler.TimeInterval = SchedulerControl1.SelectedInterval
 
-        Dim mydif As Integer = DateDiff(DateInterval.Minute, CDate("01-DEC-2014 00:00"), selint.Start)
-        myStart = DateDiff(DateInterval.Minute, CDate("01-DEC-2014 00:00"), selint.Start)
+        Dim mydif As Integer = DateDiff(DateInterval.Minute, New Date(2014, 12, 1), selint.Start)
+        myStart = DateDiff(DateInterval.Minute, New Date(2014, 12, 1), selint.Start)
         Dim myconn As New SQLiteConnection(myPlayerConnectionString)
         myconn.Open()
         ' The departure airport is the destination of the latest sector arriving at or before the
