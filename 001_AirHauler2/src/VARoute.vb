@@ -78,7 +78,7 @@ Public Class VARoute
                 ' Only the time of day is kept, so the base date must stay at midnight. For
                 ' example, 615 minutes gives 10:15, and 1500 minutes rolls into the next day and
                 ' shows 01:00. The output format follows the current culture.
-                _Time = CDate("1-DEC-2104 00:00:00").AddMinutes(CInt(Trim(cells(19)))).ToShortTimeString
+                _Time = New Date(2104, 12, 1).AddMinutes(CInt(Trim(cells(19)))).ToShortTimeString
             End If
         End If
     End Sub
