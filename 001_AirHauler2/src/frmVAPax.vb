@@ -62,7 +62,7 @@ Public Class frmVAPax
                     myrow("Distance") = Trim(cells(17))
                     myrow("Duration Mins") = Trim(cells(18))
                     ' The departure is given in minutes after midnight, shown as VARoute shows it.
-                    myrow("Departs") = CDate("1-DEC-2104 00:00:00").AddMinutes(CInt(Trim(cells(19)))).ToShortTimeString
+                    myrow("Departs") = New Date(2104, 12, 1).AddMinutes(CInt(Trim(cells(19)))).ToShortTimeString
                     myrow("Flight No") = Trim(cells(20))
                     myPaxTable.Rows.Add(myrow)
                 End If
