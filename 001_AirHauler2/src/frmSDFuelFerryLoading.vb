@@ -130,6 +130,7 @@ Public Class frmSDFuelFerryLoading
                 finance_add_entry(myCost * -1, 2, strDescription, Now, 0, False, 1)
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show("You cannot afford this amount of fuel!", "Not enough cash!", Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Me.DialogResult = Windows.Forms.DialogResult.None
                 Exit Sub
             End If
         End If
