@@ -43,4 +43,23 @@ Public Class BasesTests
         Assert.False(Base_check_base_owned("KPAE", True))
         Assert.Equal(cash, Company_get_cash())
     End Sub
+
+    ' Buying depot fuel saves the base again: its rent and opening cost keep their cents.
+    <Fact>
+    Public Sub BuyingDepotFuelKeepsTheBasesRentAndOpeningCost()
+        NewCompany()
+        PlayerExecute("UPDATE Base SET BaseFuelStorage = 1000, BaseMonthlyRental = 1234.56, BaseOpeningCost = 50000.5 WHERE BaseICAO = 'KAWO'")
+        Dim f = OpenFromRibbon(Of frmBases)(myMainForm.btnCompanyBases)
+        Answer(Of frmBuyFuelForDepot)(Sub(d)
+                                          d.TrackBarControl1.EditValue = 100
+                                          d.SimpleButton1.PerformClick()
+                                      End Sub)
+        AnswerMessageBoxes(DialogResult.OK)
+        f.XtraTabControl1.SelectedTabPage = f.tabFuel
+        f.btnBuyFuelForDepot.PerformClick()
+
+        Assert.Equal(100.0, CDbl(PlayerScalar("SELECT BaseFuelCurrent_100LL FROM Base WHERE BaseICAO = 'KAWO'")))
+        Assert.Equal(1234.56, CDbl(PlayerScalar("SELECT BaseMonthlyRental FROM Base WHERE BaseICAO = 'KAWO'")))
+        Assert.Equal(50000.5, CDbl(PlayerScalar("SELECT BaseOpeningCost FROM Base WHERE BaseICAO = 'KAWO'")))
+    End Sub
 End Class
