@@ -14,4 +14,19 @@ Public Class ConstructionTests
         ClickItem(f.BarButtonItem1)
         Assert.Equal(8, f.GridView3.RowCount)
     End Sub
+
+    ' A type is buildable only from parts on hand: an engine on its way to another airport does not count.
+    <Fact>
+    Public Sub APartInTransitDoesNotCountTowardsATypeToBuild()
+        NewCompany()
+        Dim fac As New clsConFac With {.ICAO = "KAWO", .Name = "Works", .Completed = True, .Status = "Active"}
+        fac.Save()
+        ' A DC3 needs one part of each type 1 to 6 and two engines (type 7); the second engine is in transit.
+        For i As Integer = 1 To 8
+            PlayerExecute("INSERT INTO OwnedPart (OwnedPartICAO, OwnedPartAircraftType, OwnedPartType, OwnedPartName, OwnedPartWeight) VALUES ('KAWO', 'DC3', @p0, @p1, 100)", Math.Min(i, 7), "Part " & i)
+        Next
+        PlayerExecute("UPDATE OwnedPart SET OwnedPartTransitToICAO = 'KOLM' WHERE OwnedPartName = 'Part 8'")
+
+        Assert.Empty(fac.TypesCanBuild())
+    End Sub
 End Class
