@@ -40,4 +40,24 @@ Public Class FactoryTests
             screen.Close()
         End Using
     End Sub
+
+    ' frmFactoryLoading: stock moved from the factory back to its base is listed there as
+    ' available, even while cargo of the same type is in transit at that base.
+    <Fact>
+    Public Sub StockMovedBackToTheBaseIsListedBesideCargoInTransit()
+        NewCompany("Test Air", "KAWO")
+        Dim id As Integer = OpenFactory("KAWO", "Works", "Microwave Ovens")
+        Call New Commod(0, "Steel").AddStockToFactory(id, 5)
+        PlayerExecute("INSERT INTO BaseCargo (BaseCargoICAO, BaseCargoQuantity, BaseCargoType, BaseCargoTypeDesc, BaseCargoJobId, BaseCargoMissionId, BaseCargoInTransit) SELECT 'KAWO', 3, FactoryStockCargoItem, 'Steel', 0, 0, 1 FROM FactoryStock")
+        Using f As New frmFactoryLoading("KAWO", id)
+            f.Show()
+            Application.DoEvents()
+            f.ListBoxControl2.SelectedIndex = 0
+            f.btnMoveFrom.PerformClick()
+            Assert.Equal(1, f.ListBoxControl1.Items.Count)
+            Assert.Equal("Steel" & vbTab & "5", f.ListBoxControl1.Items(0).ToString)
+            f.Close()
+        End Using
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM FactoryStock"))
+    End Sub
 End Class
