@@ -69,6 +69,20 @@ Public Class PaxSectorListTests
         Assert.Equal({"Crew members required: 2"}, asked.ToArray())
     End Sub
 
+    ' The crewing dialog's Clear Crew empties the seats of its own crew's sectors only; the
+    ' aircraft's other crew keeps its pilot.
+    <Fact>
+    Public Sub ClearingOneCrewLeavesTheOtherCrewsSectorsSeated()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO", 2, 2)
+        PlayerExecute("INSERT INTO Sector (SectorFleetId, SectorCrewId, SectorCrewId_1) VALUES (@p0, 1, 7), (@p0, 2, 8)", fleetId)
+        Using f As New frmCrewing(fleetId, 2, 1, 2, 2)
+            f.clear_Crew()
+        End Using
+        Assert.Equal(7L, PlayerScalar("SELECT SectorCrewId_1 FROM Sector WHERE SectorFleetId = @p0 AND SectorCrewId = 1", fleetId))
+        Assert.Equal(0L, PlayerScalar("SELECT SectorCrewId_1 FROM Sector WHERE SectorFleetId = @p0 AND SectorCrewId = 2", fleetId))
+    End Sub
+
     ' A right click on the schedule's first slot of a day, then its menu's Add Sector.
     Private Sub AddSectorAt(schedule As DevExpress.XtraScheduler.SchedulerControl, day As Integer)
         Dim menu As ContextMenuStrip = Nothing
