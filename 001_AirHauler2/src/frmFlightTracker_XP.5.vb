@@ -351,7 +351,6 @@ Partial Public Class frmFlightTracker_XP
                 ' bounce or float during the roll does not count.
                 If s1.simOnGround = 0 And s1.AltAboveGround > 200 Then
                     takeOffTime = s1.ZuluTime
-                    myAdHocJob.takeOffTime = s1.ZuluTime
                     'start recording pax satisfaction counter
                     PAX_SatLastUpdated = s1.ElapsedTime
                     ' G extremes start at 1, so only airborne readings move them.
@@ -366,9 +365,9 @@ Partial Public Class frmFlightTracker_XP
                     PAX_finish_flag = False
 
                     If isPax Then
-                        PAX_DepartDelta = DateDiff(DateInterval.Minute, takeOffTime, myAdHocJob.takeOffTime)
+                        PAX_DepartDelta = DateDiff(DateInterval.Minute, myAdHocJob.takeOffTime, takeOffTime)
 
-                        If myFlight(Sector).TOTime > myAdHocJob.takeOffTime Then
+                        If takeOffTime > myAdHocJob.takeOffTime Then
                             Dim mins As Integer = Abs(DateDiff(DateInterval.Minute, takeOffTime, myAdHocJob.takeOffTime))
                             ' Late-departure bands: under 5 minutes costs nothing, 5 to 19 costs
                             ' 10, 20 to 29 costs 30, 30 to 59 costs 50, and 60 or more costs 60.
@@ -390,6 +389,7 @@ Partial Public Class frmFlightTracker_XP
                         End If
 
                     End If
+                    myAdHocJob.takeOffTime = s1.ZuluTime
 
                 ElseIf myEngineOn = False Then
                     update_aircraft(0, False)
@@ -650,10 +650,10 @@ Partial Public Class frmFlightTracker_XP
 
                     ' The absolute value is taken so that descent rate is banded by magnitude.
                     Dim landing_speed As Single = Abs(myFlight(Sector).TDVSI)
-                    ' For fragile loads the touchdown rate is scaled down before it is banded. A
-                    ' 500 touchdown is rated as 350, so it falls in the "Ok" band on land instead
-                    ' of "Positive".
-                    landing_speed *= cargoDamage_quality_multiplier
+                    ' For fragile loads the touchdown rate is scaled up before it is banded. A
+                    ' 350 touchdown is rated as 500, so it falls in the "Positive" band on land
+                    ' instead of "Ok".
+                    landing_speed /= cargoDamage_quality_multiplier
                     Dim landingDesc As String = ""
 
                     If tmpGearDown = False And retract_status = 1 And s1.GearIsRetractable = True And s1.surfaceType <> 2 Then 'not puddle jumper
@@ -724,7 +724,7 @@ Partial Public Class frmFlightTracker_XP
                             Company_add_rep(-2, ASFi, Now(), "", pilot_Get_name(1) & " - Catastrophic Landing @ " & myFlight(Sector).endICAO, False)
                             dangerousLanding = True
                         End If
-                    Else
+                    ElseIf Not (tmpGearDown = False And retract_status = 1 And s1.GearIsRetractable = True) Then
                         ' The land bands sit 200 lower than the water bands at each grade. With
                         ' myMod 1, a touchdown of 450 is "Positive" here: 1 to 7 damage and -10
                         ' satisfaction.
@@ -926,7 +926,7 @@ Partial Public Class frmFlightTracker_XP
                     myMessage = "Landed! - Taxi and park! Landing was " & newLineChar & landing_string
                     If Abs(PAX_ArriveDelta) = 0 Then
                         myMessage &= newLineChar & "Arrival was on time."
-                    ElseIf PAX_ArriveDelta < 5 Then
+                    ElseIf PAX_ArriveDelta < 0 Then
                         myMessage &= newLineChar & "Arrival was " & (Math.Abs(PAX_ArriveDelta)).ToString & " mins early"
                     ElseIf PAX_ArriveDelta > 5 Then
                         myMessage &= newLineChar & "Arrival was " & (Math.Abs(PAX_ArriveDelta)).ToString & " mins late"
