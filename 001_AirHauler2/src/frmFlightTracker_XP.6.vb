@@ -331,7 +331,7 @@ Partial Public Class frmFlightTracker_XP
             Case 1
                 t = "Startup"
             Case 2
-                t = "Taxi - Started at: " & taxiStartTime.ToLongDateString
+                t = "Taxi - Started at: " & taxiStartTime.ToLongTimeString
             Case 3
                 t = "En-route"
             Case 4
@@ -343,7 +343,7 @@ Partial Public Class frmFlightTracker_XP
     End Sub
 
     Public Function find_location(ByVal latitude As Single, ByVal longitude As Single, Optional variance As Double = 1, Optional requireWX As Boolean = False) As String
-        Dim myShortestDistance As Long = 999999999999
+        Dim myShortestDistance As Double = 999999999999
         Dim myClosestICAO As String = ""
         Dim myConn As New SQLiteConnection(myStaticConnectionString)
         myConn.Open()
