@@ -214,12 +214,12 @@ Partial Public Class frmFlightTracker_XP
         'Find out what location we've sat on
         Dim loc As String = find_location(s1.latitude, s1.longitude, 1, False).ToString()
 
-        ' The location is assigned after Save, so here it only feeds the VA post. An empty result
-        ' leaves the location as loaded.
+        ' An empty result leaves the location as loaded.
         If loc = "" Then
             'Not sat on an airport - don't touch record (Was causing ***.***, ***.*** issue)
         Else
             myAC.Location = loc
+            myAC.Save()
         End If
 
         'VA
@@ -362,6 +362,8 @@ Partial Public Class frmFlightTracker_XP
         Dim myData As SQLiteDataReader = myRunwayCMD.ExecuteReader
 
         If myData.HasRows = False Then
+            myData.Close()
+            myRunwayConnection.Close()
             Return 0
         End If
 
@@ -373,6 +375,8 @@ Partial Public Class frmFlightTracker_XP
 
             iCount = iCount + 1
         Loop
+        myData.Close()
+        myRunwayConnection.Close()
 
         'We now have our aircraft's last landing surface
         'and our destination's runway surfaces
