@@ -23,11 +23,11 @@ Partial Public Class frmFlightTracker_XP
 
             Dim r As System.Net.HttpWebRequest = System.Net.WebRequest.Create(url)
             r.Timeout = 5000
-            Dim My_Response As System.Net.HttpWebResponse = CType(r.GetResponse(), System.Net.HttpWebResponse)
-            Dim sr As New System.IO.StreamReader(My_Response.GetResponseStream())
-            response_string = sr.ReadToEnd
-
-            sr.Close()
+            Using My_Response As System.Net.HttpWebResponse = CType(r.GetResponse(), System.Net.HttpWebResponse)
+                Using sr As New System.IO.StreamReader(My_Response.GetResponseStream())
+                    response_string = sr.ReadToEnd
+                End Using
+            End Using
 
             Dim k As Integer = 0
             Dim m As Integer = 0
@@ -60,8 +60,8 @@ Partial Public Class frmFlightTracker_XP
                     ' A record needs at least seven fields. A shorter one throws here, and the
                     ' outer Catch drops every record after it and leaves the pilot count
                     ' unchanged.
-                    myLat = detailsArray(5)
-                    myLng = detailsArray(6)
+                    myLat = Convert.ToDouble(detailsArray(5), Globalization.CultureInfo.InvariantCulture)
+                    myLng = Convert.ToDouble(detailsArray(6), Globalization.CultureInfo.InvariantCulture)
                     ' A missing or non-numeric altitude leaves it at 0 instead of abandoning the
                     ' record.
                     Try
@@ -103,7 +103,7 @@ Partial Public Class frmFlightTracker_XP
 
             Next
 
-            lblPilotsFlying.Text = stringArray.Length.ToString & " Pilots Flying"
+            lblPilotsFlying.Text = myMap.Overlays(2).Markers.Count.ToString & " Pilots Flying"
 
         Catch
 
@@ -333,9 +333,9 @@ Partial Public Class frmFlightTracker_XP
         Dim myPilotConnection As New SQLiteConnection(myPlayerConnectionString)
         myPilotConnection.Open()
         ' Excluding the current mission keeps it from being listed twice. A mission with several
-        ' FleetCargo rows is still added once per row.
+        ' FleetCargo rows is added once.
         Dim myPilotCommand As New SQLiteCommand(
-                "SELECT * From FleetCargo WHERE FleetCargoFleetId = @myfleet AND FleetCargoMissionId > 0 AND FleetCargoMissionId <> @mission",
+                "SELECT DISTINCT FleetCargoMissionId From FleetCargo WHERE FleetCargoFleetId = @myfleet AND FleetCargoMissionId > 0 AND FleetCargoMissionId <> @mission",
                 myPilotConnection)
         myPilotCommand.Parameters.AddWithValue("@myfleet", myFleetId)
         myPilotCommand.Parameters.AddWithValue("@mission", myMissionId)
