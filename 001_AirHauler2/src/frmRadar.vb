@@ -69,10 +69,11 @@ Public Class frmRadar
             ' GetResponse blocks the UI thread, since timer ticks run there, so a slow server can
             ' freeze the form for up to 5 seconds per tick.
             request.Timeout = 5000
-            Dim response As HttpWebResponse = request.GetResponse()
-            Dim reader As New StreamReader(response.GetResponseStream)
-            handle = reader.ReadToEnd
-            reader.Close()
+            Using response As HttpWebResponse = request.GetResponse()
+                Using reader As New StreamReader(response.GetResponseStream)
+                    handle = reader.ReadToEnd
+                End Using
+            End Using
 
             Dim counter, index, L As Integer
             counter = 0
@@ -99,8 +100,8 @@ Public Class frmRadar
                     Dim MyLong As Double = 0.0
                     Dim MyAlt As Integer = 0
 
-                    MyLat = tmp2(5)
-                    MyLong = tmp2(6)
+                    MyLat = Convert.ToDouble(tmp2(5), Globalization.CultureInfo.InvariantCulture)
+                    MyLong = Convert.ToDouble(tmp2(6), Globalization.CultureInfo.InvariantCulture)
                     ' A missing or non-numeric altitude field leaves the altitude at 0 rather than
                     ' stopping the line.
                     Try
@@ -129,8 +130,8 @@ Public Class frmRadar
 
                 End If
             Next
-            ' This counts every piece, empty ones too, so "a<BR>b<BR>" shows 3.
-            lblPilotsFlying.Text = Lines.Length.ToString & " Pilots Flying"
+            ' This counts the aircraft drawn, so "a<BR>b<BR>" shows 2.
+            lblPilotsFlying.Text = myMap.Overlays(2).Markers.Count.ToString & " Pilots Flying"
         Catch
         End Try
     End Function
