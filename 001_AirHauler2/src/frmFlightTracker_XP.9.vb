@@ -61,11 +61,12 @@ Partial Public Class frmFlightTracker_XP
         Dim mydr As SQLiteDataReader = mycmd.ExecuteReader
         Dim myCounter As Integer = 0
         Dim myModulus As Integer = CountJobs Mod 6
-        ' Pages hold 6 rows, and there is always at least 1 page. For example, 0 jobs give 1 page
-        ' and 7 jobs give Floor(7 / 6) + 1 = 2 pages.
+        ' Pages hold 6 rows, and there is always at least 1 page. For example, 0 jobs give 1 page,
+        ' 7 jobs give Floor(7 / 6) + 1 = 2 pages and 12 jobs give 2.
         Dim numberpage As Integer = CInt(Math.Floor(CountJobs / 6.0) + 1)
-        If myModulus > 0 Then
-            ' they'll be a page with less than 6 items
+        If myModulus = 0 And CountJobs > 0 Then
+            ' no page with less than 6 items, so no extra page
+            numberpage -= 1
         End If
 
         Dim UsedMenuItems As Integer = 1
@@ -325,8 +326,9 @@ Partial Public Class frmFlightTracker_XP
         Dim myCounter As Integer = 0
         Dim myModulus As Integer = CountJobs Mod 6
         Dim numberpage As Integer = CInt(Math.Floor(CountJobs / 6.0) + 1)
-        If myModulus > 0 Then
-            ' they'll be a page with less than 6 items
+        If myModulus = 0 And CountJobs > 0 Then
+            ' no page with less than 6 items, so no extra page
+            numberpage -= 1
         End If
 
         ' The location is fetched again for the title, so it matches the query only if the fleet
@@ -418,8 +420,9 @@ Partial Public Class frmFlightTracker_XP
         Dim myCounter As Integer = 0
         Dim myModulus As Integer = CountJobs Mod 6
         Dim numberpage As Integer = CInt(Math.Floor(CountJobs / 6.0) + 1)
-        If myModulus > 0 Then
-            ' they'll be a page with less than 6 items
+        If myModulus = 0 And CountJobs > 0 Then
+            ' no page with less than 6 items, so no extra page
+            numberpage -= 1
         End If
 
         sBuilder.Append("Onboard Cargo Details - Page " & subpage + 1 & " of " & numberpage)
