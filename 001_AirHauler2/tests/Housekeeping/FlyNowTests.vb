@@ -137,6 +137,17 @@ Public Class FlyNowTests
         Assert.Contains("description=KAWO, KPAE", File.ReadAllText(Path.Combine(Path.GetTempPath(), "AH2", "AH2.flt")))
     End Sub
 
+    <Fact>
+    Public Sub FuelLoadingThatFailsLeavesTheTrackerTakingData()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        ' Not connected to the simulator, so sending it the fuel fails.
+        Using tracker As New frmFlightTrackerSimConnect(fleetId, "KAWO", New FuelArray() {}, False, Now)
+            Assert.ThrowsAny(Of Exception)(Sub() tracker.do_fuel_loading_from_array())
+            Assert.True(tracker.XP_Parse_S1_Data("99"))
+        End Using
+    End Sub
+
     ' Flies the tracker's aircraft through the simulator: each step waits for the tracker's word
     ' in the simulator, then moves the aircraft on; at the end the cargo is unloaded and the
     ' flight finished from the tracker's own buttons.
