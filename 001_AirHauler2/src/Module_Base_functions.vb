@@ -12,8 +12,6 @@ Module Module_Base_functions
 
     ' This module deals with base functions
 
-    Dim lastBaseICAO As String = "" ' Variable to hold the last base ICAO, so we can build stuff if we open a new base...
-
 
     Function Base_check_base_owned(ByVal myICAO As String, Optional ByVal includeInactive As Boolean = False) As Boolean
 
@@ -635,9 +633,6 @@ Module Module_Base_functions
 
             XtraMessageBox.Show("Congratulations! You've opened a base at " & myICAO, "Success!", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
-            ' lastBaseICAO must be set before any job thread starts, since each thread reads it
-            ' when it runs.
-            lastBaseICAO = myICAO
             ' Generate some RANDOM jobs from this base...
             Dim CreateJobs As Integer = fn_getRandom(5, 15)
             Dim myCounter As Integer = 0
@@ -646,7 +641,7 @@ Module Module_Base_functions
             For myCounter = 0 To CreateJobs
                 Dim myThread As System.Threading.Thread
                 myThread = New Thread(AddressOf Base_initial_gen_async)
-                myThread.Start()
+                myThread.Start(myICAO)
             Next
 
             Return True
@@ -772,15 +767,13 @@ Module Module_Base_functions
             finance_add_entry(myOpenCost * -1, 11, "Open Base at " & myICAO, Now, 0, False, 1)
             XtraMessageBox.Show("Congratulations! You've opened a base at " & myICAO, "Success!", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
-            lastBaseICAO = myICAO
-
             ' Generate some RANDOM jobs from this base...
             Dim CreateJobs As Integer = fn_getRandom(5, 15)
             Dim myCounter As Integer = 0
             For myCounter = 0 To CreateJobs
                 Dim myThread As System.Threading.Thread
                 myThread = New Thread(AddressOf Base_initial_gen_async)
-                myThread.Start()
+                myThread.Start(myICAO)
             Next
 
             Return True
@@ -791,19 +784,11 @@ Module Module_Base_functions
     End Function
 
     ''' <summary>
-    ''' Runs on its own thread and takes the ICAO from lastBaseICAO when it runs, not when it is
-    ''' started.
+    ''' Runs on its own thread, for the base ICAO it was started with.
     ''' </summary>
-    Sub Base_initial_gen_async()
+    Sub Base_initial_gen_async(ByVal icao As Object)
 
         ' Generates new jobs at a base asynchronously...
-        NEW_generate_job_code(lastBaseICAO, 0, "", 0, True, 1.0F)
-
-    End Sub
-
-    Private Sub Base_initial_gen_for(ByVal icao As Object)
-
-        ' Generates new jobs at the given base asynchronously...
         NEW_generate_job_code(CStr(icao), 0, "", 0, True, 1.0F)
 
     End Sub
@@ -1015,8 +1000,6 @@ Module Module_Base_functions
                     [myBase].Inactive = False
                     [myBase].Status = "Active"
                     [myBase].Save()
-                    ' Each thread below is given this base's ICAO when it is started.
-                    lastBaseICAO = [myBase].ICAO
 
                     ' Generate some RANDOM jobs from this base...
 
@@ -1024,7 +1007,7 @@ Module Module_Base_functions
                     Dim myCounter As Integer = 0
                     For myCounter = 0 To CreateJobs
                         Dim myThread As System.Threading.Thread
-                        myThread = New Thread(AddressOf Base_initial_gen_for)
+                        myThread = New Thread(AddressOf Base_initial_gen_async)
                         myThread.Start([myBase].ICAO)
                     Next
 
@@ -1063,14 +1046,13 @@ Module Module_Base_functions
 
                         [myBase].PercentageComplete = 100
                         [myBase].Save()
-                        lastBaseICAO = [myBase].ICAO
 
                         ' Generate some RANDOM jobs from this base...
                         Dim CreateJobs As Integer = fn_getRandom(5, 15)
                         Dim myCounter As Integer = 0
                         For myCounter = 0 To CreateJobs
                             Dim myThread As System.Threading.Thread
-                            myThread = New Thread(AddressOf Base_initial_gen_for)
+                            myThread = New Thread(AddressOf Base_initial_gen_async)
                             myThread.Start([myBase].ICAO)
                         Next
                     End If

@@ -522,6 +522,16 @@ Module Module_Map_Functions
 
     End Function
 
+    ''' <summary>
+    ''' The angle between two headings in degrees, 0 to 180, wrapping past 360: 355 and 5 are 10
+    ''' apart.
+    ''' </summary>
+    Public Function HeadingDiff(ByVal a As Double, ByVal b As Double) As Double
+        Dim d As Double = Math.Abs(a - b) Mod 360
+        If d > 180 Then d = 360 - d
+        Return d
+    End Function
+
     Function geo_Get_bearing(ByVal lat1 As Double, ByVal lon1 As Double, ByVal lat2 As Double, ByVal lon2 As Double) As Double
 
         Const earthEqRadius As Double = 110950.58 ' m = 111319.54 * Cos(180 / PI)

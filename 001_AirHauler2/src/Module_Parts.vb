@@ -1,27 +1,16 @@
 Imports Devart.Data.SQLite
 
 Module Module_Parts
-    Private CurrentPartICAO As String = ""
-    Private ReadOnly CurrentPartLock As New Object
 
     Public Sub Parts_Generate_for_Airport(ICAO As String)
 
         ' Not awaited; the caller returns at once and any exception in do_gen stays inside the
         ' task.
-        Dim genTask As Task = Task.Factory.StartNew(Sub()
-                                                        SyncLock CurrentPartLock
-                                                            CurrentPartICAO = ICAO
-                                                            do_gen()
-                                                        End SyncLock
-                                                    End Sub)
+        Dim genTask As Task = Task.Factory.StartNew(Sub() do_gen(ICAO))
 
     End Sub
 
-    Public Sub do_gen()
-
-        ' The shared airport code is set under CurrentPartLock by the task that runs this, so
-        ' generations run one at a time, each for its own airport.
-        Dim ICAO = CurrentPartICAO
+    Public Sub do_gen(ByVal ICAO As String)
 
         'Remove all existing Expired Parts
         Dim nicpe As Integer = Parts_Remove_Expired(ICAO)

@@ -125,9 +125,8 @@ Module Module_PaxOps
         'book each of these offers in as a route sector
         'enter bookings in a routeres table
 
-        'open the routeres connection
+        'the routeres command uses the connection opened above
         Dim mycommd As SQLiteCommand
-        If mycon.State <> ConnectionState.Open Then mycon.Open()
         mycommd = New SQLiteCommand("SELECT * FROM RouteRes", mycon)
         ' These parameters are set by index below (0 = date through 5 = fleet), so their order
         ' here must not change.

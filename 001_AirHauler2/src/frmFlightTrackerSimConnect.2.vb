@@ -481,7 +481,7 @@ Partial Public Class frmFlightTrackerSimConnect
 
                 ' Stage 1 tolerance is within 100 ft of the target and within 10 degrees of the
                 ' heading, both bounds exclusive; the heading wraps past 360.
-                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And Math.Abs((s1.heading - TypeRatingHeading + 540) Mod 360 - 180) < 10 Then
+                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And HeadingDiff(s1.heading, TypeRatingHeading) < 10 Then
                     TypeRatingStage += 1
                     TypeRatingDing = False
                     TypeRatingMenu = False
@@ -501,7 +501,7 @@ Partial Public Class frmFlightTrackerSimConnect
                 Mission("Turn onto heading " & TypeRatingHeading.ToString.PadLeft(3, "0") & " and level out at " & CInt(TypeRatingAlt).ToString & "ft indicated", 0, "AirHauler2 Message", False)
 
                 ' Stage 2 keeps the 100 ft band but narrows the heading tolerance to 5 degrees.
-                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And Math.Abs((s1.heading - TypeRatingHeading + 540) Mod 360 - 180) < 5 Then
+                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And HeadingDiff(s1.heading, TypeRatingHeading) < 5 Then
                     TypeRatingStage += 1
                     TypeRatingDing = False
                     TypeRatingMenu = False
@@ -522,7 +522,7 @@ Partial Public Class frmFlightTrackerSimConnect
 
                 ' Stage 3 narrows the heading tolerance to 3 degrees and is the last hold; no new
                 ' targets are drawn after it.
-                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And Math.Abs((s1.heading - TypeRatingHeading + 540) Mod 360 - 180) < 3 Then
+                If s1.altitude > (TypeRatingAlt - 100) And s1.altitude < (TypeRatingAlt + 100) And HeadingDiff(s1.heading, TypeRatingHeading) < 3 Then
                     TypeRatingStage += 1
                     TypeRatingDing = False
                     TypeRatingMenu = False

@@ -55,11 +55,6 @@ Partial Public Class frmFlightTracker_XP
         ' Started after the Try, so a failed Receive or parse still leads to a new thread.
         NewInitialize()
     End Sub
-    Private Function HeadingDiff(ByVal a As Double, ByVal b As Double) As Double
-        Dim d As Double = Math.Abs(a - b) Mod 360
-        If d > 180 Then d = 360 - d
-        Return d
-    End Function
     Sub NewInitialize()
 
         ' Each receive thread handles one datagram and then starts a fresh thread for the next
