@@ -98,7 +98,7 @@ Public Class frmFlight_Result
             Dim strFile As String = myStartICAO & " - " & myLastICAO & " " & Now.ToString("yyyy-MM-dd HHmmss") & ".txt"
             Console.WriteLine(strFile)
 
-            Dim objWrite As New IO.StreamWriter(myAppPath & "\FlightLogs\" & strFile, True)
+            Using objWrite As New IO.StreamWriter(myAppPath & "\FlightLogs\" & strFile, True)
 
             objWrite.WriteLine("Aircraft Desc: " & myAircraft.Desc)
             objWrite.WriteLine("Aircraft Type: " & myAircraft.FlightSimType)
@@ -113,6 +113,7 @@ Public Class frmFlight_Result
             ' Any exception here is discarded, so the form still shows when the log can't be
             ' written.
             objWrite.Close()
+            End Using
         Catch ex As Exception
 
         End Try
