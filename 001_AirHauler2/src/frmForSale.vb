@@ -470,7 +470,7 @@ Public Class frmForSale
 
 
       For counter = 0 To GridView1.RowCount - 1
-        If GridView1.GetRowCellValue(counter, "Location") = id Then
+        If GridView1.GetRowCellValue(counter, "Location") = Mid(id, 2) Then
           GridView1.FocusedRowHandle = counter
           Exit For
         End If
