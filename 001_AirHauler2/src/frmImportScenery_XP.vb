@@ -115,6 +115,7 @@ Public Class frmImportScenery_XP
         Dim warn As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("If importing scenery after removing scenery from XPlane, ensure aircraft are no longer at removed airports!", "Before you import!", Windows.Forms.MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
         ' Any answer but OK stops before anything is read or written.
         If warn <> DialogResult.OK Then Return
+        Me.SimpleButton1.Enabled = False
 
         do_import_scenery()
     End Sub
@@ -300,15 +301,14 @@ Public Class frmImportScenery_XP
                     'get city/state
                     Dim line2 As String = tidy_line(fileReader(x))
                     Dim splits2 As String() = Split(line2, " ")
-                    ' 1302 rows are key and value metadata. Country, region_code and state join
-                    ' all remaining fields so that multi-word values stay whole, while city takes
-                    ' field 2 alone.
+                    ' 1302 rows are key and value metadata. City, country, region_code and state
+                    ' join all remaining fields so that multi-word values stay whole.
                     If Trim(splits2(0)) = "1302" Then
                         Select Case splits2(1)
                             Case "city"
                                 If splits2.Length < 3 Then
                                 Else
-                                    sAirport.City = Trim(splits2(2))
+                                    sAirport.City = Trim(String.Join(" ", splits2, 2, splits2.Length - 2))
                                 End If
                             Case "country"
                                 If splits2.Length < 3 Then
@@ -441,14 +441,11 @@ Public Class frmImportScenery_XP
                         ElseIf InStr(splits2(17), "S") > 0 Then
                             sRunway.Recip = Replace(splits2(17), "S", "")
                         ElseIf InStr(splits2(17), "W") > 0 Then
-                            sRunway.Number = Replace(splits2(17), "W", "")
-                            sRunway.Designator = "W"
+                            sRunway.Recip = Replace(splits2(17), "W", "")
                         ElseIf InStr(splits2(17), "E") > 0 Then
-                            sRunway.Number = Replace(splits2(17), "E", "")
-                            sRunway.Designator = "E"
+                            sRunway.Recip = Replace(splits2(17), "E", "")
                         ElseIf InStr(splits2(17), "N") > 0 Then
-                            sRunway.Number = Replace(splits2(17), "N", "")
-                            sRunway.Designator = "N"
+                            sRunway.Recip = Replace(splits2(17), "N", "")
 
                         Else
                             sRunway.Recip = splits2(17)
@@ -748,8 +745,8 @@ Public Class frmImportScenery_XP
 
     Sub write_data()
 
-        ' Two connections: cSQL carries the transaction and all writes, and cSQL_Checker is used
-        ' only for the airport existence lookup.
+        ' Two connections: cSQL carries the transaction, all writes and the airport existence
+        ' lookup, and cSQL_Checker is only opened and closed alongside it.
         Dim cSQL As New SQLiteConnection(myStaticConnectionString)
         cSQL.Open()
 
@@ -824,7 +821,8 @@ Public Class frmImportScenery_XP
             For Each sAirport In Airports
 
                 'find if it's in the database
-                Dim mycheck As New SQLiteCommand("SELECT AirportId FROM Airport WHERE AirportICAO = @icao", cSQL_Checker)
+                Dim mycheck As New SQLiteCommand("SELECT AirportId FROM Airport WHERE AirportICAO = @icao", cSQL)
+                mycheck.Transaction = sqlTrans
                 mycheck.Parameters.AddWithValue("@icao", sAirport.ICAO)
                 Dim myid As Object = mycheck.ExecuteScalar
 
