@@ -4,12 +4,13 @@ Public Class frmLedger
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
         Dim msgAns = MessageBox("Do you want to clear the historical transaction ledger?", "Clear All Ledger Entries?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If msgAns = Windows.Forms.DialogResult.Yes Then
-            Dim playerConn As New SQLiteConnection(myPlayerConnectionString)
+            Using playerConn As New SQLiteConnection(myPlayerConnectionString)
             playerConn.Open()
             ' This has no WHERE clause, so every ledger row is removed.
             Dim deleteLedger As SQLiteCommand = New SQLiteCommand("DELETE FROM CompanyLedger", playerConn)
             deleteLedger.ExecuteNonQuery()
             playerConn.Close()
+            End Using
             populate_Ledger()
             MessageBox("Company Ledger Cleared!", "Ledger Cleared", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
@@ -44,12 +45,14 @@ Public Class frmLedger
         ledgerTable.Rows.Clear()
         ' Every path out of this method has to reach EndUpdate, or the grid stays frozen.
         GridControl1.BeginUpdate()
-        Dim playerConn As New SQLiteConnection(myPlayerConnectionString)
+        Try
+        Using playerConn As New SQLiteConnection(myPlayerConnectionString)
         playerConn.Open()
         ' The inner join drops any ledger row whose type has no L_Nominal match. The ascending
         ' order is only the load order; the descending sort set below decides what the grid shows.
-        Dim selComm = New SQLiteCommand("SELECT CompanyLedger.*, L_Nominal.L_NominalDesc FROM CompanyLedger INNER JOIN L_Nominal ON CompanyLedgerType = L_NominalId ORDER BY CompanyLedgerDate ASC", playerConn)
+        Using selComm As SQLiteCommand = New SQLiteCommand("SELECT CompanyLedger.*, L_Nominal.L_NominalDesc FROM CompanyLedger INNER JOIN L_Nominal ON CompanyLedgerType = L_NominalId ORDER BY CompanyLedgerDate ASC", playerConn)
         dr = selComm.ExecuteReader
+        Using dr
         If dr.HasRows Then
             Do While dr.Read = True
                 Dim r As DataRow = ledgerTable.NewRow
@@ -68,7 +71,10 @@ Public Class frmLedger
             Loop
         End If
         dr.Close()
+        End Using
+        End Using
         playerConn.Close()
+        End Using
         ' The column lookups below use names from ledgerTable, so they follow the binding.
         GridControl1.DataSource = ledgerTable
         With GridView2
@@ -81,7 +87,9 @@ Public Class frmLedger
             .Columns("Date/Time").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
             .BestFitColumns()
         End With
+        Finally
         GridControl1.EndUpdate()
+        End Try
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
@@ -97,7 +105,7 @@ Public Class frmLedger
         frmAtm.Dispose()
         ' Yes and No open different transfer forms, and any other result does nothing.
         If frmAns = Windows.Forms.DialogResult.Yes Then
-            Dim fTransferPersonalCash As New frmTransferPersonalCash
+            Using fTransferPersonalCash As New frmTransferPersonalCash
             fTransferPersonalCash.StartPosition = FormStartPosition.CenterParent
             If fTransferPersonalCash.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' The finance window is refreshed only if it is open, and both views reload only
@@ -105,17 +113,19 @@ Public Class frmLedger
                 If isMyCompanyFinanceOpen Then myCompanyFinance.populate_all()
                 populate_Ledger()
             End If
+            End Using
         ElseIf frmAns = Windows.Forms.DialogResult.No Then
             ' Only a strictly negative balance blocks the transfer; zero still opens the form.
             If Company_get_cash() < 0 Then
                 MessageBox("You cannot withdraw money from your bank account with a negative balance!", "No money to withdraw!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
-                Dim fTransferCompanyCash As New frmTransferCompanyCash
+                Using fTransferCompanyCash As New frmTransferCompanyCash
                 fTransferCompanyCash.StartPosition = FormStartPosition.CenterParent
                 If fTransferCompanyCash.ShowDialog = Windows.Forms.DialogResult.OK Then
                     If isMyCompanyFinanceOpen Then myCompanyFinance.populate_all()
                     populate_Ledger()
                 End If
+                End Using
             End If
         End If
     End Sub
