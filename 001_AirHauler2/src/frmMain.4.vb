@@ -198,6 +198,7 @@ Partial Public Class frmMain
                 dontasktoclose = True
 
                 Application.Exit()
+                Return
             End If
 
             frmChooseCompany.Dispose()
