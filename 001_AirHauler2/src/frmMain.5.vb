@@ -535,6 +535,7 @@ Partial Public Class frmMain
 
         Console.WriteLine("ECO STOP:" & Now.ToLongTimeString)
         AI_Thinker.Enabled = True
+        myStaticConnection.Close()
 
         Return True
 
@@ -549,10 +550,10 @@ Partial Public Class frmMain
     Public Sub set_up_static_data()
         If File.Exists(staticDBPath) = False Then
             Try
-                ' A failed copy is ignored here and the connection string is still built.
+                ' A failed copy is passed on to the caller before any connection string is built.
                 File.Copy(Application.StartupPath & "\StaticTemp.db", staticDBPath)
             Catch ex As Exception
-
+                Throw
             End Try
         End If
 
@@ -566,8 +567,7 @@ Partial Public Class frmMain
         sb.MinPoolSize = 10
         sb.MaxPoolSize = 3000
         sb.Pooling = True
-        ' FailIfMissing False lets a connection open and create the file even if the copy above
-        ' failed.
+        ' FailIfMissing False lets a connection open and create the file if it is missing.
         sb.FailIfMissing = False
         sb.LegacyFileFormat = False
         ' With JournalMode Off and Synchronous Off nothing is journaled or flushed, so a write cut
