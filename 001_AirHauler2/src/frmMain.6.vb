@@ -524,7 +524,7 @@ Partial Public Class frmMain
             ' The FleetPax row is written only when there are passengers. Otherwise oldPaxId stays
             ' 0.
             If myAdHocJob.TotalPax > 0 Then
-                Dim sqlconnection2 As New SQLiteConnection(myPlayerConnectionString) 'sets up database connection for SQLite
+                Using sqlconnection2 As New SQLiteConnection(myPlayerConnectionString) 'sets up database connection for SQLite
                 sqlconnection2.Open()
 
                 Dim cmText As String = "INSERT INTO FleetPax (FleetPaxFleetId, FleetPaxFromICAO, FleetPaxToICAO, " & _
@@ -576,6 +576,7 @@ Partial Public Class frmMain
                 End If
 
                 sqlconnection2.Close()
+                End Using
             End If
 
             ' The setup form stays open through the OK path because its time, airport and
@@ -597,12 +598,15 @@ Partial Public Class frmMain
                 'Cleanup/Delete Passenger Record
                 Dim sqlconnection1 As New SQLiteConnection(myPlayerConnectionString)
                 sqlconnection1.Open()
+                Try
 
                 Dim sqlcommand1 As New SQLiteCommand("DELETE FROM FleetPax WHERE FleetPaxId = @id", sqlconnection1)
                 sqlcommand1.Parameters.AddWithValue("@id", oldPaxId)
                 sqlcommand1.ExecuteNonQuery()
 
+                Finally
                 sqlconnection1.Close()
+                End Try
                 sqlconnection1 = Nothing
             End If
 
