@@ -129,6 +129,7 @@ Partial Public Class frmMain
             If frm.ShowDialog() = DialogResult.OK Then
                 email = frm.txtEmail.Text
             Else
+                frm.Dispose()
                 Return False
             End If
             frm.Dispose()
@@ -305,11 +306,13 @@ Partial Public Class frmMain
         ' Both DBNull and a zero count mean there are no humanitarian missions, and in either case
         ' the browser is not opened.
         If IsDBNull(myAidCount) Then
+            myBaseConnectionString.Close()
             XtraMessageBox.Show("There are no Humanitarian Missions available currently.", "No current missions", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 
         If CInt(myAidCount) = 0 Then
+            myBaseConnectionString.Close()
             XtraMessageBox.Show("There are no Humanitarian Missions available currently.", "No current missions", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -561,6 +564,7 @@ Partial Public Class frmMain
             MessageBox(ex.Message, "AirHauler 2", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return False
         End Try
+        Return True
 
     End Function
 
