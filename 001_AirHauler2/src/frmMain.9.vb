@@ -169,12 +169,14 @@ Partial Public Class frmMain
     ''' True either way.
     ''' </summary>
     Public Function FIRE_update_stock_levels()
+        Dim connection As SQLiteConnection = Nothing
+        Dim builder As SQLiteCommand = Nothing
         Try
             Console.WriteLine("Stock Update Fire!")
-            Dim connection As SQLiteConnection = New SQLiteConnection(myStaticConnectionString)
+            connection = New SQLiteConnection(myStaticConnectionString)
             connection.Open()
 
-            Dim builder As SQLiteCommand = New SQLiteCommand("", connection)
+            builder = New SQLiteCommand("", connection)
 
 
             ' Stock grows at AirportPricesPCDelta / 3 / 24 / 60 units per whole minute elapsed
@@ -198,6 +200,9 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             Console.WriteLine(ex.Message)
+        Finally
+            If builder IsNot Nothing Then builder.Dispose()
+            If connection IsNot Nothing Then connection.Dispose()
         End Try
         Return True
     End Function
@@ -608,13 +613,17 @@ Partial Public Class frmMain
         ' equal the number of bytes written.
         myRequest.ContentLength = byteArray.Length
 
-        Dim dataStream As Stream = myRequest.GetRequestStream()
-        dataStream.Write(byteArray, 0, byteArray.Length)
-        dataStream.Close()
+        Using dataStream As Stream = myRequest.GetRequestStream()
+            dataStream.Write(byteArray, 0, byteArray.Length)
+            dataStream.Close()
+        End Using
 
-        Dim myResponse As WebResponse = myRequest.GetResponse()
-        Dim sr As StreamReader = New StreamReader(myResponse.GetResponseStream)
-        Dim mystring As String = sr.ReadToEnd.ToString
+        Dim mystring As String = ""
+        Using myResponse As WebResponse = myRequest.GetResponse()
+            Using sr As StreamReader = New StreamReader(myResponse.GetResponseStream)
+                mystring = sr.ReadToEnd.ToString
+            End Using
+        End Using
 
         MessageBox(mystring, "AirHauler 2", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
