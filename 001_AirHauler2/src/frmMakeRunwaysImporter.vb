@@ -93,6 +93,7 @@ Public Class frmMakeRunwaysImporter
         Dim gCount As Integer = 0
         Dim runCount As Integer = 0
 
+        Try
         While Not infileG.EndOfData
             fieldsG = infileG.ReadFields
             If fieldsG IsNot Nothing Then
@@ -154,7 +155,9 @@ Public Class frmMakeRunwaysImporter
 
         End While
 
+        Finally
         infileG.Dispose()
+        End Try
 
         Dim infileR As New TextFieldParser(InstallLocation & "R5.csv")
         Dim fieldsR() As String
@@ -162,6 +165,7 @@ Public Class frmMakeRunwaysImporter
         infileR.SetDelimiters(",")
         gCount = 0
 
+        Try
         While Not infileR.EndOfData
             fieldsR = infileR.ReadFields
             If fieldsR IsNot Nothing Then
@@ -234,9 +238,9 @@ Public Class frmMakeRunwaysImporter
 
 
 
-                    If CInt(fieldsR(1)) > 18 Then
+                    If .RunwayId > 18 Then
                         .RunwayRecip = .RunwayId - 18
-                    ElseIf CInt(fieldsR(1)) <= 18 Then
+                    ElseIf .RunwayId <= 18 Then
                         .RunwayRecip = .RunwayId + 18
                     End If
                     .Lat = fieldsR(2)
@@ -256,7 +260,9 @@ Public Class frmMakeRunwaysImporter
 
         End While
 
+        Finally
         infileR.Dispose()
+        End Try
 
         Console.WriteLine("Write Data: " & Now.ToLongTimeString)
         Dim objConnection5 As New SQLiteConnection(myStaticConnectionString)
