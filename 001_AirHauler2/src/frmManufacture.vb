@@ -140,6 +140,7 @@ Public Class frmManufacture
         Dim s As String
         s = ""
 
+        If cboItem.SelectedIndex < 0 Then Exit Sub
         ' get source list
         s = myList(cboItem.SelectedIndex).recipe
         ' The recipe is a comma-separated list of item ids with one entry per unit needed, so
@@ -203,6 +204,7 @@ Public Class frmManufacture
     Private Sub btnOk_Click(sender As System.Object, e As System.EventArgs) Handles btnOk.Click
         ' A zero quantity queues nothing.
         If speQuantity.Value = 0 Then Exit Sub
+        If cboItem.SelectedIndex < 0 Then Exit Sub
         ' An item id of 0 marks an unfilled slot, so nothing is queued.
         If myList(cboItem.SelectedIndex).itemId = 0 Then Exit Sub
 
@@ -218,6 +220,7 @@ Public Class frmManufacture
 
         Dim cmd, uCMD As SQLiteCommand
         cmd = New SQLiteCommand("", sql)
+        Try
 
         Dim allPresent As Boolean
         allPresent = False
@@ -235,7 +238,11 @@ Public Class frmManufacture
         ' zero.
         cmd.CommandText = "DELETE FROM FactoryStock WHERE FactoryStockQuantity = 0"
         cmd.ExecuteNonQuery()
-        sql.Close()
+        Finally
+            If uCMD IsNot Nothing Then uCMD.Dispose()
+            cmd.Dispose()
+            sql.Close()
+        End Try
 
         ' Setting DialogResult closes the modal dialog and returns OK to the caller.
         Me.DialogResult = Windows.Forms.DialogResult.OK
