@@ -296,6 +296,7 @@ Public Class frmNewFactory
                 myFactory.updateRequires()
             Catch ex As Exception
                 XtraMessageBox.Show("An error occured opening this factory!", "Whoops!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
             End Try
             Company_Deduct_Cash(myCost)
             ' The expense is recorded as a negative amount so it reduces the company's finances.
@@ -335,6 +336,7 @@ Public Class frmNewFactory
                     myFactory.updateRequires()
                 Catch ex As Exception
                     XtraMessageBox.Show("An error occured modifying this factory!", "Whoops!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
                 End Try
                 Dim changeMade As Boolean = False
                 If mycommodID1 <> currC1 Then
