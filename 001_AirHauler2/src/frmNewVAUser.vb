@@ -27,13 +27,23 @@ Public Class frmNewVAUser
             Exit Sub
         End If
 
+        ' The ; character separates the fields sent to the server
+        If (txtUsername.Text & txtEmail.Text & txtPassword.Text & txtLocation.Text).Contains(";") Then
+            MessageBox("Your username, email, password and location cannot contain the ; character!", "Invalid Character!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
         Dim p As New Player
         Dim mytext As String = txtUsername.Text & ";" & txtEmail.Text & ";" & txtPassword.Text & ";" & txtLocation.Text & ";" & p.RankText & ";" & p.Rank.ToString & ";"
         Dim retval As String = post_text_to_web(VAURL & "VA/POST/AddUser.aspx", mytext)
         Console.WriteLine(retval)
         If Strings.Left(retval, 5) <> "ERROR" Then
             ' So here we'll create the VA User, and do a login automatically
-            Dim vauserid As Integer = retval
+            Dim vauserid As Integer
+            If Not Integer.TryParse(retval, vauserid) Then
+                XtraMessageBox.Show("Could not add user account - please try again!", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
             Dim p2 As New Player
             p2.VAUserId = vauserid
             p2.VAUserName = txtUsername.Text
