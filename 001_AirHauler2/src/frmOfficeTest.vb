@@ -73,10 +73,11 @@ Public Class frmOfficeTest
             Using zipArchive As ZipFile = ZipFile.Read(myAppPath + "\Office\" & myfilename)
                 zipArchive.ExtractAll(myAppPath + "\Office\")
             End Using
-            Dim myFS As New System.IO.FileStream(myAppPath + "\Office\Layout.xml", IO.FileMode.Open)
-            Dim XmlSer As XmlSerializer = New XmlSerializer(GetType(BoxStruct()))
-            Dim objBoxes As BoxStruct() = DirectCast(XmlSer.Deserialize(myFS), BoxStruct())
-            myFS.Close()
+            Dim objBoxes As BoxStruct() = Nothing
+            Using myFS As New System.IO.FileStream(myAppPath + "\Office\Layout.xml", IO.FileMode.Open)
+                Dim XmlSer As XmlSerializer = New XmlSerializer(GetType(BoxStruct()))
+                objBoxes = DirectCast(XmlSer.Deserialize(myFS), BoxStruct())
+            End Using
 
             ' Read through the file API, which finds the backslash path here as elsewhere.
             Dim myImage As Bitmap = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(myAppPath + "\Office\Office.png")))
@@ -452,6 +453,9 @@ Public Class frmOfficeTest
                     Dim myText As String = ""
                     myText = get_click_zone_type(mybox.type)
                     g.DrawString(myText, myFont, whiteBrush, MyRect, myStringFormat)
+                    myFont.Dispose()
+                    myStringFormat.Dispose()
+                    whiteBrush.Dispose()
 
                 Next
             End Using
@@ -488,12 +492,12 @@ Public Class frmOfficeTest
         End Select
     End Function
 
-    Private Sub frmOfficeTest_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
+    Private Sub frmOfficeTest_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd, PictureEdit1.SizeChanged
         do_resize()
     End Sub
     ''' <summary>
-    ''' Rebuilds the pixel zones from myRefBoxes at the current picture size. Only ResizeEnd calls
-    ''' it.
+    ''' Rebuilds the pixel zones from myRefBoxes at the current picture size. Called on ResizeEnd
+    ''' and whenever PictureEdit1 changes size.
     ''' </summary>
     Sub do_resize()
         myBoxes.Clear()
