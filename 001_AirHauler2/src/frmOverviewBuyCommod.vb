@@ -50,9 +50,10 @@ Public Class frmOverviewBuyCommod
 
     Public Function get_quantity_available() As Double
         Dim quantityAVail As Double = 0
+        Dim myPlayerDB As SQLite.SQLiteConnection = Nothing
         Try
             Dim dt As New DataTable
-            Dim myPlayerDB As New SQLite.SQLiteConnection(myStaticConnectionString)
+            myPlayerDB = New SQLite.SQLiteConnection(myStaticConnectionString)
             myPlayerDB.Open()
             Dim query As String = "SELECT AirportPricesStockCurrent FROM AirportPrices" & _
                             " WHERE AirportPricesICAO = :icao" & _
@@ -68,6 +69,8 @@ Public Class frmOverviewBuyCommod
             myPlayerDB = Nothing
         Catch ex As Exception
 
+        Finally
+            If myPlayerDB IsNot Nothing Then myPlayerDB.Close()
         End Try
 
         Return quantityAVail
@@ -95,35 +98,38 @@ Public Class frmOverviewBuyCommod
         Dim myPlayerDB As New SQLite.SQLiteConnection(myPlayerConnectionString)
         Dim SQL As String
         Dim cmd As SQLite.SQLiteCommand
-        Dim myReader As SQLite.SQLiteDataReader
+        Dim myReader As SQLite.SQLiteDataReader = Nothing
 
         myPlayerDB.Open()
+        Try
 
-        SQL = "SELECT FleetId, FleetDesc, FleetRegistry" & _
-            " FROM Fleet WHERE FleetLocation = :icao AND FleetIsFlying = 0"
+            SQL = "SELECT FleetId, FleetDesc, FleetRegistry" & _
+                " FROM Fleet WHERE FleetLocation = :icao AND FleetIsFlying = 0"
 
-        cmd = New SQLite.SQLiteCommand(SQL, myPlayerDB)
-        cmd.Parameters.Add(New SQLite.SQLiteParameter("icao", myICAO))
-        myReader = cmd.ExecuteReader
+            cmd = New SQLite.SQLiteCommand(SQL, myPlayerDB)
+            cmd.Parameters.Add(New SQLite.SQLiteParameter("icao", myICAO))
+            myReader = cmd.ExecuteReader
 
-        While myReader.Read
-            ' Grows the array by one per parked aircraft. Because i starts at 1, slot 0 keeps its
-            ' marker.
-            ReDim Preserve storageList(i)
-            storageList(i) = myReader("FleetId")
-            Dim str As String = myReader("FleetDesc")
-            If Not IsDBNull(myReader("FleetRegistry")) Then
-                ' The registry is appended in brackets only when it is present and non-empty.
-                If myReader("FleetRegistry") <> "" Then
-                    str = str & "(" & myReader("FleetRegistry") & ")"
+            While myReader.Read
+                ' Grows the array by one per parked aircraft. Because i starts at 1, slot 0 keeps
+                ' its marker.
+                ReDim Preserve storageList(i)
+                storageList(i) = myReader("FleetId")
+                Dim str As String = myReader("FleetDesc")
+                If Not IsDBNull(myReader("FleetRegistry")) Then
+                    ' The registry is appended in brackets only when it is present and non-empty.
+                    If myReader("FleetRegistry") <> "" Then
+                        str = str & "(" & myReader("FleetRegistry") & ")"
+                    End If
                 End If
-            End If
-            cboDeliverTo.Properties.Items.Add(str)
-            i = i + 1
-        End While
+                cboDeliverTo.Properties.Items.Add(str)
+                i = i + 1
+            End While
 
-        myReader.Close()
-        myPlayerDB.Close()
+        Finally
+            If myReader IsNot Nothing Then myReader.Close()
+            myPlayerDB.Close()
+        End Try
 
         'set first item
         cboDeliverTo.SelectedIndex = 0
