@@ -162,6 +162,7 @@ Public Class frmOverviewSellCommod
         Dim fleetVar As Integer = 0
         Dim baseVar As Boolean = False
         Dim quantity As Double = SpinEdit1.Value
+        If cboDeliverTo.SelectedIndex < 0 Then Exit Sub
         ' Stock is read again at sale time and the quantity is clamped to it, so the sale never
         ' exceeds what is held now.
         If storageList(cboDeliverTo.SelectedIndex) = -1 Then
