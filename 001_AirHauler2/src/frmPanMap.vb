@@ -59,15 +59,16 @@ Public Class frmPanMap
             Dim HttpWReq As Net.HttpWebRequest = Net.WebRequest.Create(StrURL)
             ' The request runs on the UI thread, so the window can block for up to five seconds.
             HttpWReq.Timeout = 5000
-            Dim HttpWResp As Net.HttpWebResponse = HttpWReq.GetResponse
-            Dim myreader As IO.StreamReader
-            myreader = New System.IO.StreamReader(HttpWResp.GetResponseStream)
-            myIn = myreader.ReadToEnd
-            myreader.Close()
+            Using HttpWResp As Net.HttpWebResponse = HttpWReq.GetResponse
+                Using myreader As New System.IO.StreamReader(HttpWResp.GetResponseStream)
+                    myIn = myreader.ReadToEnd
+                End Using
+            End Using
 
-        Catch
+        Catch ex As Exception
             ' Both lists were cleared before the fetch, so a failed request leaves the grid empty,
             ' the map undrawn and the world status text unchanged.
+            MsgBox("Could not load airport data: " & ex.Message, MsgBoxStyle.Exclamation)
             Return True
         End Try
 
