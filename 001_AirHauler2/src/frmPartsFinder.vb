@@ -107,9 +107,9 @@ Public Class frmPartsFinder
         myTempP = New SQLiteCommand("SELECT * FROM Part ORDER BY PartICAO ASC", myConnection)
 
         'Was the user called this function after initial load and has selected a specific part type
-        If Not isLoading And cboPart.SelectedText <> "" Then
+        If Not isLoading And cboPart.Text <> "" Then
             myTempP.CommandText = "SELECT * FROM Part WHERE PartAircraftType = @myType ORDER BY PartICAO ASC"
-            myTempP.Parameters.AddWithValue("@myType", cboPart.SelectedText)
+            myTempP.Parameters.AddWithValue("@myType", cboPart.Text)
         End If
 
         ' Reuses the same table and columns each search; only the rows are replaced.
