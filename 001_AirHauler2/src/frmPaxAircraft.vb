@@ -232,6 +232,7 @@ Public Class frmPaxAircraft
             myLastICAO = myReader("SectorToICAO")
         End If
         myReader.Close()
+        myDB.Close()
         myAircraft = New FleetAircraft(myFleetId)
         ' If no sector was found, myLastICAO is still Nothing. In VB a Nothing string equals "",
         ' so this falls back to the aircraft's current location.
@@ -365,7 +366,7 @@ Public Class frmPaxAircraft
             lblDuration.Text = myData("SectorFlightTime") & " mins"
             Dim myDepart As Date = New Date(2014, 12, 1)
             myDepart = myDepart.AddMinutes(myData("SectorDepartMins"))
-            lblDeparture.Text = WeekdayName(myData("SectorDepartDay"), True) & ", " & myDepart.TimeOfDay.ToString & " Z"
+            lblDeparture.Text = WeekdayName(myData("SectorDepartDay"), True, Microsoft.VisualBasic.FirstDayOfWeek.Monday) & ", " & myDepart.TimeOfDay.ToString & " Z"
             myDepart = New Date(2014, 12, 1)
             myDepart = myDepart.AddMinutes(myData("SectorArrivalMins"))
             ' Weekday and WeekdayName are both given Sunday as the first day, so the number and
@@ -526,7 +527,7 @@ Public Class frmPaxAircraft
                 ' its arrival.
                 Dim myCheckArrivalMin As Integer = myData("SectorDepartMins")
                 Dim myCheckDepartMin As Integer = myCheckArrivalMin + myData("SectorFlightTime")
-                If myTimer < myCheckArrivalMin And myTimer + myDuration < myCheckDepartMin Then
+                If myTimer + myDuration < myCheckArrivalMin Then
                     ' Fine
                     myConflict = False
                 ElseIf myCheckArrivalMin < myTimer And myCheckDepartMin > myTimer Then
@@ -534,6 +535,7 @@ Public Class frmPaxAircraft
                 ElseIf myTimer < myCheckArrivalMin And myCheckDepartMin > (myTimer + myDuration) Then
                     myConflict = True
                 End If
+                If myConflict Then Exit While
             End While
         End If
         myDB.Close()
@@ -551,7 +553,7 @@ Public Class frmPaxAircraft
         mySector.FleetId = myFleetId
         mySector.FleetDesc = myAircraft.Desc
         mySector.FlightTime = mySector.ArrivalMins - mySector.DepartMins
-        mySector.DepartDay = Weekday(CDate("01/12/2014 00:00").AddMinutes(myTimer))
+        mySector.DepartDay = Weekday(New Date(2014, 12, 1).AddMinutes(myTimer), Microsoft.VisualBasic.FirstDayOfWeek.Monday)
         mySector.LastProcessed = Now
         mySector.Save()
         Dim myDischarge As New frmRouteDetails(mySector.ID, False, 0, 0)
@@ -567,6 +569,7 @@ Public Class frmPaxAircraft
         Else
             crew_requirements(myFleetId, False)
         End If
+        myDischarge.Dispose()
         populate_sector_list()
         populate_schedule()
 
