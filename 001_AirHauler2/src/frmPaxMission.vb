@@ -99,12 +99,12 @@ Public Class frmPaxMission
         Dim ICAO_From_MTOW As Double = Fleet_Get_MTOW(myFleetId) / 2.2 / 1000
 
         ' The slot fee is 30% of the landing fee. For example, 200.00 landing gives 60.00 slot.
-        mySlotFrom = fleet_get_landing_fees(myFleetId, myICAOto) * 0.3
+        mySlotFrom = fleet_get_landing_fees(myFleetId, myICAOfrom) * 0.3
+        mySlotTo = fleet_get_landing_fees(myFleetId, myICAOto) * 0.3
         lblSlotFees.Text = FormatCurrency(mySlotFrom, 2)
 
         'Cabin service costs
         myCabinCrew = fn_cabin_crew_req(myMission.MissionPax)
-        myCabinCrew = 1
 
         ' Crew is multiplied only past 12 hours. For example, 1500 minutes is 25 hours, 25 / 12
         ' rounds to 2, so crew is multiplied by 3.
@@ -141,7 +141,7 @@ Public Class frmPaxMission
         Me.lblFuelCost.Text = FormatCurrency(myFuelCost, 2)
 
         'DOC
-        Dim myDOC As Double = myFuelCost + myCabinServiceCost + (mySlotFrom + mySlotTo) / 2 + myLandingTotal + mySlotFrom
+        Dim myDOC As Double = myFuelCost + myCabinServiceCost + mySlotFrom + mySlotTo + myLandingTotal
         lblDOC.Text = FormatCurrency(myDOC, 2)
 
         'CASM
