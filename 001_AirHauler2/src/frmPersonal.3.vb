@@ -37,6 +37,7 @@ Partial Public Class frmPersonal
         Dim myTestAmnt As Double = myform.getCharge
         Dim FleetId As Integer = myform.getFleetId
         Dim fleet As New FleetAircraft(FleetId)
+        myform.Dispose()
 
         ' Being in flight, inactive or unavailable each stops the test before any state is
         ' changed.
@@ -57,8 +58,6 @@ Partial Public Class frmPersonal
         ' The chosen type is kept in a shared field instead of being passed along, and it is set
         ' before do_TR_Fly_Now starts the test flight.
         typeRatingTestType = myTestType
-
-        myform.Dispose()
 
         ' Origin and destination are both the aircraft's current location, so the test flight
         ' departs from and returns to the same airport.
