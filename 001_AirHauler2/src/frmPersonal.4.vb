@@ -355,6 +355,8 @@ Partial Public Class frmPersonal
             ' Colours the due date red once the rental due date has passed.
             If mySelAir.MonthlyRentalNextDue < Now Then
                 txtNextDue.ForeColor = Color.Red
+            Else
+                txtNextDue.ForeColor = Color.Empty
             End If
 
         Else
