@@ -207,14 +207,15 @@ Partial Public Class frmPersonal
             Exit Sub
         End If
 
-        Dim myConnection As New SQLiteConnection(myPlayerConnectionString)
-        myConnection.Open()
-        ' This has no WHERE clause, so every PilotLog row is deleted. Nothing is kept once the
-        ' player confirms.
-        Dim myCommand As New SQLiteCommand("DELETE FROM PilotLog", myConnection)
+        Using myConnection As New SQLiteConnection(myPlayerConnectionString)
+            myConnection.Open()
+            ' This has no WHERE clause, so every PilotLog row is deleted. Nothing is kept once the
+            ' player confirms.
+            Dim myCommand As New SQLiteCommand("DELETE FROM PilotLog", myConnection)
 
-        myCommand.ExecuteNonQuery()
-        myConnection.Close()
+            myCommand.ExecuteNonQuery()
+            myConnection.Close()
+        End Using
         populate_log()
 
     End Sub
@@ -261,17 +262,18 @@ Partial Public Class frmPersonal
         myAC.Save()
         Dim myCommand As String
         Dim query As SQLiteCommand
-        Dim myConnection As New SQLiteConnection(myPlayerConnectionString)
-        myConnection.Open()
+        Using myConnection As New SQLiteConnection(myPlayerConnectionString)
+            myConnection.Open()
 
-        ' Sector rows keep their own copy of the fleet description, so they are updated to match
-        ' the new Desc. The registry is not copied.
-        myCommand = "UPDATE Sector SET SectorFleetDesc = @desc WHERE SectorFleetId = @id"
-        query = New SQLiteCommand(myCommand, myConnection)
-        query.Parameters.AddWithValue("@desc", myAC.Desc)
-        query.Parameters.AddWithValue("@id", myAC.ID)
-        query.ExecuteNonQuery()
-        myConnection.Close()
+            ' Sector rows keep their own copy of the fleet description, so they are updated to
+            ' match the new Desc. The registry is not copied.
+            myCommand = "UPDATE Sector SET SectorFleetDesc = @desc WHERE SectorFleetId = @id"
+            query = New SQLiteCommand(myCommand, myConnection)
+            query.Parameters.AddWithValue("@desc", myAC.Desc)
+            query.Parameters.AddWithValue("@id", myAC.ID)
+            query.ExecuteNonQuery()
+            myConnection.Close()
+        End Using
 
         ' The open passenger sector list is reloaded so it shows the new description.
         If isMyPaxSectorListOpen Then
@@ -349,9 +351,9 @@ Partial Public Class frmPersonal
             Exit Sub
         End If
 
-        If GridView4.GetFocusedRowCellValue("ID") > 0 Then
+        If GridView8.GetFocusedRowCellValue("ID") > 0 Then
             If PAX_do_disembark(GridView8.GetFocusedRowCellValue("ID")) Then
-                populate_fleet_pax(GridView1.GetFocusedRowCellDisplayText("FleetId"))
+                populate_fleet_pax(myFleetId)
             End If
         End If
     End Sub
