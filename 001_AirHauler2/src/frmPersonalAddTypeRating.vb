@@ -114,7 +114,7 @@ Public Class frmPersonalAddTypeRating
             sqlite_cmd_static = New Devart.Data.SQLite.SQLiteCommand("SELECT AVG(AircraftMaxWeight) FROM Aircraft WHERE AircraftType = @mytype", sqlite_conn_static)
             sqlite_cmd_static.Parameters.AddWithValue("@mytype", cboTypes.Text)
             ' With no matching Aircraft row the average is NULL, the conversion throws, and the
-            ' empty Catch leaves myCharge at 0.
+            ' Catch leaves myCharge at 0 and shows it.
             Dim rowCount As Double = CType(sqlite_cmd_static.ExecuteScalar(), Double)
             ' Dividing by 2.2 and then 1000 scales the average maximum weight before the rate
             ' applies, e.g. 220000 gives 100 and a fee of 283 × 100 = 28,300.
@@ -124,7 +124,7 @@ Public Class frmPersonalAddTypeRating
             myCharge = myRate * rowCount
             lblCost.Text = FormatCurrency(myCharge, 2)
         Catch ex As Exception
-
+            lblCost.Text = FormatCurrency(myCharge, 2)
         Finally
             sqlite_conn_static.Close()
         End Try
