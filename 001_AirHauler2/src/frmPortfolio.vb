@@ -10,6 +10,7 @@ Public Class frmPortfolio
 
     Private Sub frmPortfolio_Load(sender As Object, e As EventArgs) Handles Me.Load
         isMyPortfolioOpen = True
+        populate_stocks()
         update_portfolio_prices()
     End Sub
 
