@@ -118,10 +118,18 @@ Public Class frmRouteAssignPilots
     End Sub
 
     ''' <summary>
-    ''' Returns the id of every listed pilot in list order, whatever its check state.
+    ''' Returns the id of every checked pilot in list order.
     ''' </summary>
     Public Function get_selected_pilots() As Array
-        Return pilotArray
+        Dim selected(-1) As Integer
+        Dim i As Integer = 0
+        For i = 0 To CheckedListBoxControl1.Items.Count - 1
+            If CheckedListBoxControl1.Items(i).CheckState = CheckState.Checked Then
+                ReDim Preserve selected(selected.Length)
+                selected(selected.Length - 1) = pilotArray(i)
+            End If
+        Next
+        Return selected
     End Function
 
 End Class
