@@ -140,16 +140,16 @@ Public Class frmRouteFinder
 
         ' do it again
         Dim k As Integer = 0
-        ' Implicit conversion from Text. Text that is not a number throws InvalidCastException.
-        Dim pointstep As Double = TextEdit1.Text
-        pointstep = 0.7
+        ' Step is read from Text. Text that is not a number falls back to 0.7.
+        Dim pointstep As Double
+        If Not Double.TryParse(TextEdit1.Text, pointstep) Then pointstep = 0.7
 
         ' Skips the first and last entries, the two airports, so only the 19 arc samples are
         ' searched.
         For k = 1 To myPoints.Count - 2
 
-            ' Box of plus or minus 0.7 degrees. At latitude 60 a degree of longitude is half its
-            ' equator length, so the box covers less ground east-west.
+            ' Box of plus or minus pointstep degrees. At latitude 60 a degree of longitude is half
+            ' its equator length, so the box covers less ground east-west.
             Dim minLat As Object = mypoints.Item(k).Lat - pointstep
             Dim maxLat As Object = mypoints.Item(k).Lat + pointstep
             Dim minLon As Object = mypoints.Item(k).Lng - pointstep
@@ -329,6 +329,7 @@ Public Class frmRouteFinder
             Dim minLon As Double = 0
             Dim maxLon As Double = 0
             Dim maxPoints As Integer = 70
+            Dim emptyQuadrants As Integer = 0
             Dim tmpAirport As airportData
             tmpAirport.icao = ""
 
@@ -434,6 +435,8 @@ Public Class frmRouteFinder
                         allowedDistance = 0.5
                         sdr.Close()
                         navDB_con.Close()
+                        emptyQuadrants = emptyQuadrants + 1
+                        If emptyQuadrants >= 4 Then Exit Do
                         Continue Do
                     End If
                 End If
@@ -459,7 +462,7 @@ Public Class frmRouteFinder
                 End If
             Loop
 
-
+            If tmpAirport.icao = "" Then Exit Do
 
             If tmpAirport.icao <> "" Then
                 ' The destination replaces the pick only when the current point is under 20 from
