@@ -63,6 +63,7 @@ Public Class frmSDChooseBase
     Private Sub btnUseSelected_Click(sender As Object, e As EventArgs) Handles btnUseSelected.Click
         'set the variable
         myICAO = CStr(GridView1.GetFocusedRowCellValue("ICAO"))
+        If myICAO Is Nothing Then Return
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
