@@ -189,6 +189,7 @@ Public Class frmSDFleetChooser2
             ' matches are ignored.
             For i As Integer = 0 To GridView1.RowCount - 1
                 If GridView1.GetRowCellValue(i, "Location") = myStartICAO Then
+                    GridView1.FocusedRowHandle = i
                     GridView1.SelectRow(i)
                     Exit For
                 End If
