@@ -55,11 +55,11 @@ Public Class frmSDSellFuel
         TrackBarControl1.Properties.Minimum = 0
 
         If myFuelType = 1 Then
-            ' The slider only takes whole gallons, so CInt rounds the stored stock to form its
+            ' The slider only takes whole gallons, so the stored stock is rounded down to form its
             ' upper limit.
-            TrackBarControl1.Properties.Maximum = CInt(myJetA1Current)
+            TrackBarControl1.Properties.Maximum = CInt(Math.Floor(myJetA1Current))
         Else
-            TrackBarControl1.Properties.Maximum = CInt(my100LLCurrent)
+            TrackBarControl1.Properties.Maximum = CInt(Math.Floor(my100LLCurrent))
         End If
 
         ' Reset before the new price is read at 277; at zero gallons the total comes out zero
