@@ -54,8 +54,8 @@ Public Class frmSD_CurrentLocations
 
             If playerReader.HasRows = True Then
                 Do While playerReader.Read
-                    ' Only locations for which Base_check_base_owned returns False are kept.
-                    If Base_check_base_owned(playerReader.Item("PilotLocation"), False) = False Then
+                    ' When excludeBases is set, only locations for which Base_check_base_owned returns False are kept.
+                    If excludeBases = False OrElse Base_check_base_owned(playerReader.Item("PilotLocation"), False) = False Then
                         ReDim Preserve myIcao(myIcaoCnt)
                         myIcao(myIcaoCnt) = playerReader.Item("PilotLocation")
                         myIcaoCnt = myIcaoCnt + 1
@@ -136,8 +136,8 @@ Public Class frmSD_CurrentLocations
 
 
                 ' check if this is one of our bases...
-                ' if it is, don't show it...
-                If Base_check_base_owned(Reader.Item("AirportICAO"), True) = True Then
+                ' if it is and bases are excluded, don't show it...
+                If excludeBases = True AndAlso Base_check_base_owned(Reader.Item("AirportICAO"), True) = True Then
 
                 Else
 
