@@ -46,7 +46,7 @@ Public Class frmSD_VAChooseBase
         Next
 
         cboBase.Properties.DataSource = myBaseTable
-        cboBase.EditValue = "ICAO"
+        cboBase.Properties.ValueMember = "ICAO"
         cboBase.Properties.DisplayMember = "ICAO"
     End Sub
 
