@@ -242,72 +242,78 @@ Public Class frmSD_VAChooseFleet
 
         Dim myconnection As New SQLiteConnection(myPlayerConnectionString)
         myconnection.Open()
+        Try
 
-        Dim mycommand As New SQLiteCommand(str, myconnection)
-        For p As Integer = 0 To typeParams.Count - 1
-            mycommand.Parameters.AddWithValue("@simtype" & p, typeParams(p))
-        Next
-        Dim myreader As SQLiteDataReader = mycommand.ExecuteReader
+            Using mycommand As New SQLiteCommand(str, myconnection)
+                For p As Integer = 0 To typeParams.Count - 1
+                    mycommand.Parameters.AddWithValue("@simtype" & p, typeParams(p))
+                Next
+                Using myreader As SQLiteDataReader = mycommand.ExecuteReader
 
-        If (myreader.HasRows) Then
+                    If (myreader.HasRows) Then
 
-            While myreader.Read
+                        While myreader.Read
 
-                ' Runs on the same connection while the reader is still open. Any Sector row for
-                ' the aircraft excludes it.
-                Dim myAssigned As SQLiteCommand = New SQLiteCommand("SELECT Count(SectorId) FROM Sector WHERE SectorFleetId = @fleetid", myconnection)
-                myAssigned.Parameters.AddWithValue("@fleetid", myreader("FleetId"))
-                Dim retAssigneC As Object = myAssigned.ExecuteScalar
+                            ' Runs on the same connection while the reader is still open. Any Sector row for
+                            ' the aircraft excludes it.
+                            Dim retAssigneC As Object
+                            Using myAssigned As SQLiteCommand = New SQLiteCommand("SELECT Count(SectorId) FROM Sector WHERE SectorFleetId = @fleetid", myconnection)
+                                myAssigned.Parameters.AddWithValue("@fleetid", myreader("FleetId"))
+                                retAssigneC = myAssigned.ExecuteScalar
+                            End Using
 
-                If retAssigneC > 0 Then
-                    ' aircraft assigned to a sector. Don't add it
-                Else
+                            If retAssigneC > 0 Then
+                                ' aircraft assigned to a sector. Don't add it
+                            Else
 
-                    Dim newrow As DataRow = myFleetTable.NewRow
+                                Dim newrow As DataRow = myFleetTable.NewRow
 
-                    newrow("ID") = 0 ' personal or company
+                                newrow("ID") = 0 ' personal or company
 
-                    newrow("FleetID") = myreader("FleetId")
-                    newrow("Description") = myreader("FleetDesc")
-                    newrow("Registry") = myreader("FleetRegistry")
-                    newrow("FS Aircraft") = myreader("FleetFlightSimAircraft")
-                    newrow("FS Variation") = myreader("FleetFlightSimAircraft")
-                    newrow("FS Type") = myreader("FleetFlightSimType")
-                    newrow("Current Loc") = myreader("FleetLocation")
+                                newrow("FleetID") = myreader("FleetId")
+                                newrow("Description") = myreader("FleetDesc")
+                                newrow("Registry") = myreader("FleetRegistry")
+                                newrow("FS Aircraft") = myreader("FleetFlightSimAircraft")
+                                newrow("FS Variation") = myreader("FleetFlightSimAircraft")
+                                newrow("FS Type") = myreader("FleetFlightSimType")
+                                newrow("Current Loc") = myreader("FleetLocation")
 
-                    newrow("In Use") = False
-                    newrow("Config") = myreader("FleetConfig")
+                                newrow("In Use") = False
+                                newrow("Config") = myreader("FleetConfig")
 
-                    If myreader("FleetConfig") = 1 Then
-                        newrow("Configuration") = "Cargo"
-                    Else
-                        newrow("Configuration") = "Passenger"
+                                If myreader("FleetConfig") = 1 Then
+                                    newrow("Configuration") = "Cargo"
+                                Else
+                                    newrow("Configuration") = "Passenger"
+                                End If
+
+                                newrow("Aircraft Condition") = myreader("FleetCondition")
+                                newrow("Cruise Speed") = myreader("FleetCruiseSpeed")
+                                newrow("MTOW") = myreader("FleetMTOW")
+                                newrow("Empty Weight") = myreader("FleetEmptyWeight")
+                                newrow("Fuel Capacity LBS") = myreader("FleetFuelCapacityLBS")
+                                newrow("Fuel Current LBS") = myreader("FleetFuelCurrentLBS")
+                                newrow("Range") = myreader("FleetRange")
+
+                                If myreader("FleetPersonal") = 0 Then
+                                    newrow("Owner") = "Company"
+                                Else
+                                    newrow("Owner") = "Personal"
+                                End If
+
+                                myFleetTable.Rows.Add(newrow)
+
+                            End If
+
+
+                        End While
                     End If
+                End Using
+            End Using
 
-                    newrow("Aircraft Condition") = myreader("FleetCondition")
-                    newrow("Cruise Speed") = myreader("FleetCruiseSpeed")
-                    newrow("MTOW") = myreader("FleetMTOW")
-                    newrow("Empty Weight") = myreader("FleetEmptyWeight")
-                    newrow("Fuel Capacity LBS") = myreader("FleetFuelCapacityLBS")
-                    newrow("Fuel Current LBS") = myreader("FleetFuelCurrentLBS")
-                    newrow("Range") = myreader("FleetRange")
-
-                    If myreader("FleetPersonal") = 0 Then
-                        newrow("Owner") = "Company"
-                    Else
-                        newrow("Owner") = "Personal"
-                    End If
-
-                    myFleetTable.Rows.Add(newrow)
-
-                End If
-
-
-            End While
-        End If
-
-
-        myconnection.Close()
+        Finally
+            myconnection.Close()
+        End Try
         myconnection = Nothing
 
         Return True
