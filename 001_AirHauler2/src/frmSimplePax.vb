@@ -26,7 +26,10 @@ Public Class frmSimplePax
         Dim frm4 = New frmSDAirportChooser(False, False, False, 0, 0, "", False)
         frm4.StartPosition = FormStartPosition.CenterParent
         frm4.Text = msgicao
-        If frm4.ShowDialog <> DialogResult.OK Then Exit Sub
+        If frm4.ShowDialog <> DialogResult.OK Then
+            frm4.Dispose()
+            Exit Sub
+        End If
         fromicao = frm4.myICAO
         frm4.Dispose()
 
@@ -35,7 +38,10 @@ Public Class frmSimplePax
         Dim frm5 = New frmSDAirportChooser(False, False, False, 0, 0, "", False)
         frm5.StartPosition = FormStartPosition.CenterParent
         frm5.Text = msgicao
-        If frm5.ShowDialog <> DialogResult.OK Then Exit Sub
+        If frm5.ShowDialog <> DialogResult.OK Then
+            frm5.Dispose()
+            Exit Sub
+        End If
         toicao = frm5.myICAO
         frm5.Dispose()
 
