@@ -37,6 +37,7 @@ Public Class frmStaticAircraftDetails
         Call ForceRefresh()
         Dim myConnStringHelper As New SQLite.SQLiteConnection(myStaticConnectionString)
         myConnStringHelper.Open()
+        Try
         ' The reader is advanced once and its fields are used without checking the result, so the
         ' id must exist in the Aircraft table.
         Dim command As New SQLite.SQLiteCommand("SELECT * FROM Aircraft WHERE AircraftId = " & myAircraftId, myConnStringHelper)
@@ -189,7 +190,9 @@ Public Class frmStaticAircraftDetails
 
         MyReader = Nothing
 
+        Finally
         myConnStringHelper.Close()
+        End Try
 
     End Sub
 
@@ -246,7 +249,7 @@ Public Class frmStaticAircraftDetails
             Exit Sub
         End If
 
-        If Not IsNumeric(txtRange.Text) Or CInt(txtRange.Text) = 0 Then
+        If Not IsNumeric(txtRange.Text) OrElse CInt(txtRange.Text) = 0 Then
             XtraMessageBox.Show("You must enter a number (greater than zero) for Range!", "Numeric Value Required!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
@@ -256,7 +259,7 @@ Public Class frmStaticAircraftDetails
             Exit Sub
         End If
 
-        If Not IsNumeric(txtCruise.Text) Or CInt(txtCruise.Text) = 0 Then
+        If Not IsNumeric(txtCruise.Text) OrElse CInt(txtCruise.Text) = 0 Then
             XtraMessageBox.Show("You must enter a number (greater than zero) for Cruise Speed!", "Numeric Value Required!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
@@ -266,7 +269,7 @@ Public Class frmStaticAircraftDetails
             Exit Sub
         End If
 
-        If Not IsNumeric(txtConsumption.Text) Or CInt(txtConsumption.Text) = 0 Then
+        If Not IsNumeric(txtConsumption.Text) OrElse CInt(txtConsumption.Text) = 0 Then
             XtraMessageBox.Show("You must enter a number (greater than zero) for Fuel Consumption!", "Numeric Value Required!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
@@ -310,6 +313,11 @@ Public Class frmStaticAircraftDetails
 
         If CInt(txtRange.Text) <= 0 Then
             XtraMessageBox.Show("You must enter the range (greater than zero), in nautical miles, of this aircraft!", "Numeric Value Required!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        If Not IsNumeric(txtPax.Text) Then
+            XtraMessageBox.Show("You must enter a number for Max Passengers!", "Numeric Value Required!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
 
@@ -429,10 +437,11 @@ Public Class frmStaticAircraftDetails
 
                 myUpdateString = "UPDATE Aircraft SET AircraftTitle = @title, AircraftType = @myType, AircraftManufacturer = @manu, AircraftMaxPax = @maxPax, AircraftRange = @range, AircraftCruiseSpeed = @cruise, AircraftFuelBurnPerHour = @consumption, AircraftFlapDamageSpeed = @vfe, AircraftGearDamageSpeed = @vle, AircraftNoATC = @noATC, AircraftNetworked = @reqNet, AircraftSBType = @sb"
 
-                myUpdateString &= " WHERE AircraftTitle = @title"
+                myUpdateString &= " WHERE AircraftTitle = @oldTitle"
                 Dim comd7 As New SQLite.SQLiteCommand(myUpdateString, myConnStringHelper17)
 
                 comd7.Parameters.AddWithValue("@title", title)
+                comd7.Parameters.AddWithValue("@oldTitle", lblAircraft.Text)
                 comd7.Parameters.AddWithValue("@myType", type)
                 comd7.Parameters.AddWithValue("@manu", manu)
 
@@ -462,6 +471,7 @@ Public Class frmStaticAircraftDetails
             Dim comd1 As New SQLite.SQLiteCommand("UPDATE Fleet SET FleetTotalPax = @mypax WHERE FleetAircraftId = @myid AND FleetTotalPax = 0", myConnStringHelper1)
             comd1.Parameters.AddWithValue("@mypax", CInt(txtPax.Text))
             comd1.Parameters.AddWithValue("@myid", myAircraftId)
+            comd1.ExecuteNonQuery()
 
             myConnStringHelper1.Close()
 
