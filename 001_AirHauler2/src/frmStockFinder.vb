@@ -135,6 +135,7 @@ Public Class frmStockFinder
             End If
         Loop
         dr.Close()
+        MyConn.Close()
 
         GridControl1.DataSource = myCommodTable
         GridView1.Columns("Id").Visible = False
