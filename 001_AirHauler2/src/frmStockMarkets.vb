@@ -146,8 +146,8 @@ Public Class frmStockMarkets
         GridView1.BestFitColumns()
     End Sub
     ''' <summary>
-    ''' Always returns True. Text with no matching case, such as "Hang Seng" from the designer list,
-    ''' leaves myindexsymbol at its previous value.
+    ''' Returns False when the text has no matching case, such as "Hang Seng" from the designer list;
+    ''' myindexsymbol then keeps its previous value.
     ''' </summary>
     Public Function do_set_myindexsymbol()
         Select Case ComboBoxEdit1.Text
@@ -175,13 +175,18 @@ Public Class frmStockMarkets
                 myindexsymbol = "^GSPTSE"
             Case "S&P 60 Canada"
                 myindexsymbol = "^TX60.TS"
+            Case Else
+                Return False
         End Select
 
         Return True
     End Function
 
     Sub populate_market_data()
-        Me.do_set_myindexsymbol()
+        If Me.do_set_myindexsymbol() = False Then
+            populate_market_graph()
+            Exit Sub
+        End If
 
         Dim myprice As stockEntryTemplate = stock_get_price_for_symbol(myindexsymbol, "")
         lblTickerSymbol.Text = ComboBoxEdit1.Text
