@@ -337,7 +337,8 @@ Public Class frmVABases
             GridView1.BestFitColumns()
         End If
 
-        Dim myPercentage = (100 / mystor) * myTotalQty
+        Dim myPercentage As Double = 0
+        If CDbl(mystor) > 0 Then myPercentage = (100 / mystor) * myTotalQty
         progressStock.EditValue = CInt(myPercentage)
         lblPercentageStock.Text = FormatNumber(myTotalQty, 0) & "/" & FormatNumber(mystor, 0) & " " & FormatNumber(myPercentage, 1) & "%"
 
@@ -367,9 +368,9 @@ Public Class frmVABases
         Dim myresult = myfrm.ShowDialog()
 
         If myresult = Windows.Forms.DialogResult.OK Then
-            Dim myRowHandle As Integer = GridView1.FocusedRowHandle
+            Dim myRowHandle As Integer = GridView2.FocusedRowHandle
             populate_VA_Bases()
-            GridView1.FocusedRowHandle = myRowHandle
+            GridView2.FocusedRowHandle = myRowHandle
             populate_base_detail()
         Else
 
