@@ -250,9 +250,9 @@ Public Class frmVACargoJobs
 
             For i As Integer = 0 To myResultLines.Count - 1
 
-                ' Only the line that is exactly "OK" is skipped. Every other line is parsed, using
-                ' fields 3 and 5.
-                If myResultLines(i) <> "OK" Then
+                ' The line that is exactly "OK" and lines with fewer than six fields are skipped.
+                ' Every other line is parsed, using fields 3 and 5.
+                If myResultLines(i) <> "OK" AndAlso Split(myResultLines(i), ";").Length > 5 Then
 
                     Dim myResultData() As String = Split(myResultLines(i), ";")
 
