@@ -128,7 +128,7 @@ Public Class frmVAContractJobs
         ' Walks the view's rows rather than myjobTable, so grid filtering decides which routes get
         ' drawn.
         For i = 0 To GridView1.RowCount - 1
-            GMap_draw_path(CStr(GridView1.GetRowCellValue(i, "From ICAO")), CStr(GridView1.GetRowCellValue(i, "To ICAO")), CInt(GridView1.GetRowCellValue(i, "ID")), myMap)
+            GMap_draw_path(CStr(GridView1.GetRowCellValue(i, "To ICAO")), CStr(GridView1.GetRowCellValue(i, "From ICAO")), CInt(GridView1.GetRowCellValue(i, "ID")), myMap)
         Next
     End Sub
 
@@ -238,8 +238,8 @@ Public Class frmVAContractJobs
     End Sub
 
     ''' <summary>
-    ''' populate_map passes the job's From ICAO first, so toICAO receives the departure and fromICAO
-    ''' the destination.
+    ''' populate_map passes the job's To ICAO first, so toICAO receives the destination and fromICAO
+    ''' the departure.
     ''' </summary>
     Public Function GMap_draw_path(ByVal toICAO As String, ByVal fromICAO As String, ByVal myJobId As Integer, ByVal myMap As GMap.NET.WindowsForms.GMapControl) As GMap.NET.WindowsForms.GMapRoute
         'flag something is wrong if toICAO = frmICAO'
@@ -319,9 +319,9 @@ Public Class frmVAContractJobs
 
             'VA base-to-base, different line color'
             If Base_check_base_owned(fromICAO) = True And Base_check_base_owned(toICAO) = True Then
-                _route.Stroke.Color = colJobLineColour
-            Else
                 _route.Stroke.Color = colBaseToBaseColour
+            Else
+                _route.Stroke.Color = colJobLineColour
             End If
 
             _route.Stroke.DashStyle = Drawing2D.DashStyle.Dash
