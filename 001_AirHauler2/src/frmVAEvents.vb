@@ -106,6 +106,9 @@ Public Class frmVAEvents
 
         End If
 
+        sRdr.Close()
+        myConn.Close()
+
         gridEvent.DataSource = myEventTable
         GridView3.BestFitColumns()
 
