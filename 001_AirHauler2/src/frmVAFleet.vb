@@ -146,7 +146,7 @@ Public Class frmVAFleet
             With fleetMap
                 If .Overlays.Count > 0 Then
                     For Each mymarker In .Overlays(0).Markers
-                        If mymarker.Tag = "F" & row("ID").ToString Then foundmarker = True
+                        If mymarker.Tag = "!" & row("ID").ToString Then foundmarker = True
                     Next
                 End If
             End With
