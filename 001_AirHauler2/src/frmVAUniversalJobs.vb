@@ -79,7 +79,7 @@ Public Class frmVAUniversalJobs
                 Console.WriteLine("Universal - Start Jobs: " & Now.ToLongTimeString)
                 Console.WriteLine("Universal - Start Position: " & Now.ToLongTimeString)
 
-                Position_First_VA_Base(myMap)
+
             Else
                 ' The VA accept button needs a VA company ID above 0.
                 btnAcceptJob.Visible = False
@@ -90,6 +90,7 @@ Public Class frmVAUniversalJobs
 
         ' Jobs are loaded before airports and routes, which read the job grid and table.
         populate_jobs()
+        If Not isNonVA AndAlso myplayer.VACompanyID > 0 Then Position_First_VA_Base(myMap)
         Console.WriteLine("Universal - Start Map: " & Now.ToLongTimeString)
         populate_airports()
         If chkDrawJobs.Checked Then draw_all()
@@ -162,7 +163,7 @@ Public Class frmVAUniversalJobs
                 Console.WriteLine("Universal - Start Jobs: " & Now.ToLongTimeString)
                 Console.WriteLine("Universal - Start Position: " & Now.ToLongTimeString)
 
-                Position_First_VA_Base(Me.myMap)
+
             Else
                 btnAcceptJob.Visible = False
             End If
@@ -200,6 +201,8 @@ Public Class frmVAUniversalJobs
 
 
         End If
+
+        If Not isNonVA AndAlso myplayer.VACompanyID > 0 Then Position_First_VA_Base(Me.myMap)
 
         Me.myMap.ResumeLayout()
     End Sub
@@ -573,7 +576,7 @@ Public Class frmVAUniversalJobs
 
         Next
     End Sub
-    Function GMap_draw_path(ByVal toICAO As String, ByVal fromICAO As String, ByVal myJobId As Integer, ByVal myMap As GMapControl) As GMapRoute
+    Function GMap_draw_path(ByVal fromICAO As String, ByVal toICAO As String, ByVal myJobId As Integer, ByVal myMap As GMapControl) As GMapRoute
         Gmap_Draw_Airport(fromICAO, myMap, "", "", "", False)
         Gmap_Draw_Airport(toICAO, myMap, "", "", "", False)
 
@@ -665,12 +668,12 @@ Public Class frmVAUniversalJobs
         myNewRoute.Stroke.Width = 3
 
 
-        ' Routes with both ends at owned bases get colJobLineColour. All others get
-        ' colBaseToBaseColour.
+        ' Routes with both ends at owned bases get colBaseToBaseColour. All others get
+        ' colJobLineColour.
         If Base_check_base_owned(fromICAO, False) And Base_check_base_owned(toICAO, False) Then
-            myNewRoute.Stroke.Color = colJobLineColour
-        Else
             myNewRoute.Stroke.Color = colBaseToBaseColour
+        Else
+            myNewRoute.Stroke.Color = colJobLineColour
         End If
 
 
@@ -780,6 +783,7 @@ Public Class frmVAUniversalJobs
     End Sub
 
     Private Sub btnAcceptJob_Click(sender As System.Object, e As System.EventArgs) Handles btnAcceptJob.Click
+        If GridView1.GetFocusedRowCellValue("ID") Is Nothing Then Exit Sub
         Dim dr As DialogResult
         dr = XtraMessageBox.Show("Do you want to accept this job?", "Accept Job for VA", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If dr = Windows.Forms.DialogResult.Yes Then
