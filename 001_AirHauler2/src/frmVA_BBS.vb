@@ -5,8 +5,8 @@ Public Class frmVA_BBS
     Dim myTable As New DataTable            ' holds a list of all companies (from create VA list)
     Dim myApplyTable As New DataTable       ' holds a list of all applications that we have made
     ''' <summary>
-    ''' 0 means no application is selected. Only GridView1_FocusedRowChanged sets this, and a
-    ''' refresh does not reset it.
+    ''' 0 means no application is selected. GridView1_FocusedRowChanged sets this, and a
+    ''' refresh resets it before reloading the list.
     ''' </summary>
     Dim currentApplicationid As Integer = 0
 
@@ -51,6 +51,11 @@ Public Class frmVA_BBS
 
         'CId;Nm;Fo;Info;RepC;RepT;RepO
 
+        For Each oldRow As DataRow In myTable.Rows
+            If TypeOf oldRow("Logo") Is Bitmap Then
+                DirectCast(oldRow("Logo"), Bitmap).Dispose()
+            End If
+        Next
         myTable.Clear()
 
         bbsText = Helper_functions_fn.get_text_from_web(VAURL & "VA/getVAHiring.aspx")
@@ -102,7 +107,9 @@ Public Class frmVA_BBS
                         Dim myPlayer As New Player
                         Dim downloadString As String = VAURL & "VA/POST/GetFile.aspx?Id=" + LineDetail(0)
                         ' Download the Web resource into memory.
-                        bmp = New Bitmap(New IO.MemoryStream(myWebClient.DownloadData(downloadString)))
+                        Dim logo As New Bitmap(New IO.MemoryStream(myWebClient.DownloadData(downloadString)))
+                        bmp.Dispose()
+                        bmp = logo
                         ' The placeholder is loaded first so that any download or decode failure
                         ' in this block leaves it as the logo. Only a successful download gets
                         ' HasLogo 1.
@@ -250,6 +257,8 @@ Public Class frmVA_BBS
 
         ' show the list of current application processes under way!
         myApplyTable.Rows.Clear()
+        currentApplicationid = 0
+        btnJoinVA.Enabled = False
         Dim myHelper As Player = New Player
 
         ' create the post data
@@ -305,6 +314,7 @@ Public Class frmVA_BBS
         GridView1.Columns("CompanyId").Visible = False
         GridView1.Columns("Ignored").Visible = False
         GridView1.BestFitColumns()
+        GridView1_FocusedRowChanged(GridView1, Nothing)
     End Sub
 
     Private Sub gridApplications_Click(sender As Object, e As EventArgs) Handles gridApplications.Click
@@ -419,9 +429,12 @@ Public Class frmVA_BBS
         Dim xx As Integer = 0
 
         ' apply to a VA!
-        xx = CardView1.GetFocusedRowCellValue("AirlineID")
+        If currentApplicationid = 0 Then
+            Exit Sub
+        End If
+        xx = GridView1.GetFocusedRowCellValue("CompanyId")
 
-        ' 0 means no airline card is focused on the bulletin board tab.
+        ' 0 means the selected application has no company.
         If xx = 0 Then
             Exit Sub
         End If
