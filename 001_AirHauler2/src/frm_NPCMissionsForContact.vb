@@ -36,7 +36,9 @@ Public Class frm_NPCMissionsForContact
             ' The adapter has ClearBeforeFill set, so calling this again after an accept replaces
             ' the rows instead of adding duplicates.
             MissionTableAdapter.Fill(PlayerDataSet.Mission)
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message)
+            Return False
         End Try
         Return True
     End Function
@@ -56,14 +58,11 @@ Public Class frm_NPCMissionsForContact
 
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         ' With no focused row the cell value is Nothing, which converts to 0, so the details pane
-        ' is left unchanged.
+        ' is cleared.
         populate_mission_details(GridView1.GetFocusedRowCellValue("MissionId"))
     End Sub
     Sub populate_mission_details(myid As Integer)
-        ' Zero means no mission is selected; leave before a Mission is loaded for it.
-        If myid = 0 Then Exit Sub
-        'load all the end details
-        Dim myMission As New Mission(myid)
+        ' Zero means no mission is selected; blank the details and leave before a Mission is loaded for it.
         If myid = 0 Then
             'blank
             txtMissionDesc.Text = ""
@@ -73,6 +72,8 @@ Public Class frm_NPCMissionsForContact
             btnAcceptMission.Enabled = False
             Exit Sub
         End If
+        'load all the end details
+        Dim myMission As New Mission(myid)
         Dim jobdescription As String = ""
 
         Dim StartICAO As String
@@ -96,7 +97,7 @@ Public Class frm_NPCMissionsForContact
         ExpiryDateMission = myMission.Expiry
         ExpiryIdMission = myid
         update_mission_expiry_value(ExpiryDateMission)
-        ' Types 1 to 5 can be accepted or flown. Type 6 turns off both buttons.
+        ' Types 1 to 5 and 7 can be accepted or flown. Type 6 turns off both buttons.
         Select Case myMission.Type
             Case 1
                 btnFlyMission.Enabled = True
@@ -110,7 +111,7 @@ Public Class frm_NPCMissionsForContact
             Case 4
                 btnFlyMission.Enabled = True
                 btnAcceptMission.Enabled = True
-            Case 5
+            Case 5, 7
                 btnFlyMission.Enabled = True
                 btnAcceptMission.Enabled = True
             Case 6
