@@ -238,6 +238,7 @@ Public Class frmCompanyFinance
                     myPersonalFrm.refresh_cash_and_ledger()
                 End If
             End If
+            myTransferFrm.Dispose()
         ElseIf myResponse = Windows.Forms.DialogResult.No Then
             'Player wants to transfer to company pilot wages cash account
             If Company_get_cash() < 0 Then
@@ -254,6 +255,7 @@ Public Class frmCompanyFinance
                     myPersonalFrm.refresh_cash_and_ledger()
                 End If
             End If
+            myTransferFrm.Dispose()
         ElseIf myResponse = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
