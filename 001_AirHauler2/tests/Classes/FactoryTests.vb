@@ -60,4 +60,19 @@ Public Class FactoryTests
         End Using
         Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM FactoryStock"))
     End Sub
+
+    ' frmFactories' Manufacture with no factory in the list opens the dialog with no products; a
+    ' quantity typed and OK clicked queue nothing.
+    <Fact>
+    Public Sub ManufactureWithNoFactoryQueuesNothing()
+        NewCompany("Test Air", "KAWO")
+        Using dialog As New frmManufacture("KAWO", 0)
+            dialog.Show()
+            Application.DoEvents()
+            dialog.speQuantity.Value = 10
+            dialog.btnOk.PerformClick()
+            Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM FactoryQueue"))
+            dialog.Close()
+        End Using
+    End Sub
 End Class
