@@ -37,9 +37,8 @@ Public Class frmNewVACompany
         Dim result As String = post_text_to_web(VAURL & "VA/POST/AddVA.aspx", postString)
 
         Console.WriteLine(result)
-        ' Any reply that is neither an "ERROR..." text nor "LOCAL ERROR" is taken as the new VA
-        ' company id.
-        If Strings.Left(result, 5) <> "ERROR" And Not result = "LOCAL ERROR" Then
+        ' Only a numeric reply is taken as the new VA company id.
+        If IsNumeric(result) Then
             Dim VACompanyID As Integer = result
             vaPlayer.VACompanyID = VACompanyID
             vaPlayer.Save()
