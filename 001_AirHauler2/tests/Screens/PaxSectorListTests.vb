@@ -44,6 +44,41 @@ Public Class PaxSectorListTests
         Assert.Equal(123.0, sector.PriceEcon)
     End Sub
 
+    ' The schedule's Add Sector, under a day-first date setting: a sector on a Tuesday is stored as
+    ' day 2 (Monday is 1), and one that would still be flying when a sector already there leaves
+    ' is refused.
+    <Fact>
+    Public Sub AScheduledSectorKeepsItsDayAndOneOverlappingAnotherIsRefused()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO", 2, 2)
+        Call New clsSector With {.FromICAO = "KAWO", .ToICAO = "KBLI", .FleetId = fleetId, .FleetDesc = "DHC2",
+            .DepartDay = 1, .DepartMins = 10, .ArrivalMins = 610, .FlightTime = 600}.Save()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Dim f = OpenFromRibbon(Of frmPaxSectorList)(myMainForm.btnPaxRoutes)
+            f.cboFleet.SelectedIndex = 1
+            Answer(Of frmPaxAircraft)(Sub(d)
+                                          AnswerMessageBoxes(DialogResult.OK)
+                                          For day = 1 To 0 Step -1
+                                              ChooseAirport("KORS")
+                                              Answer(Of frmRouteDetails)(Sub(r) r.btnOk.PerformClick())
+                                              Answer(Of frmCrewing)(Sub(c) c.DialogResult = DialogResult.Cancel)
+                                              AddSectorAt(d.SchedulerControl1, day)
+                                          Next
+                                          AnswerMessageBoxes()
+                                          d.Close()
+                                      End Sub)
+            Answer(Of frm48Warn)(Sub(w) w.Close())
+            f.btnAircraftSchedule.PerformClick()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+
+        Assert.Equal(2L, PlayerScalar("SELECT COUNT(*) FROM Sector WHERE SectorFleetId = @p0", fleetId))
+        Assert.Equal(2L, PlayerScalar("SELECT SectorDepartDay FROM Sector WHERE SectorDepartMins = 1440"))
+    End Sub
+
     ' Crewing: a duty block of a long sector and then a short one asks its crew for what the
     ' long sector needs (a Beaver needs one, a sector of 8 hours or more one more).
     <Fact>
