@@ -38,4 +38,26 @@ Public Class PersonalTests
         Assert.Equal(company - charge, Company_get_cash(), 2)
         Assert.Equal(-charge, CDbl(PlayerScalar("SELECT CompanyLedgerAmount FROM CompanyLedger WHERE CompanyLedgerDescription = 'Payment To Personal Account'")), 2)
     End Sub
+
+    ' The Pax tab's Disembark takes off the passenger group focused in its list, which then shows
+    ' the aircraft's other group.
+    <Fact>
+    Public Sub DisembarkTakesOffTheFocusedPassengersAndTheListKeepsTheRest()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO", personal:=True)
+        PlayerExecute("INSERT INTO FleetPax (FleetPaxFleetId, FleetPaxFromICAO, FleetPaxToICAO, FleetPaxTotal, FleetPaxDepartTime, FleetPaxArriveTime) " &
+                      "VALUES (@p0, 'KBLI', 'KAWO', 3, @p1, @p1), (@p0, 'KBLI', 'KORS', 4, @p1, @p1)", fleetId, Now)
+        Dim f = OpenFromRibbon(Of frmPersonal)(myMainForm.BarButtonItem19)
+        Assert.Equal(2, f.GridView8.RowCount)
+        Dim focused = f.GridView8.GetFocusedRowCellValue("ID")
+
+        AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
+        f.XtraTabControl1.SelectedTabPage = f.tabFleet
+        f.XtraTabControl2.SelectedTabPage = f.XtraTabPage4
+        f.SimpleButton9.PerformClick()
+        AnswerMessageBoxes()
+
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM FleetPax WHERE FleetPaxId = @p0", focused))
+        Assert.Equal(1, f.GridView8.RowCount)
+    End Sub
 End Class
