@@ -31,7 +31,7 @@ Public Class frmSellFuelForDepot
         Dim myStock As Double = 0
         If myType = 1 Then myStock = [myBase].Current100LL Else myStock = [myBase].CurrentJetA1
         TrackBarControl1.Properties.Minimum = 0
-        TrackBarControl1.Properties.Maximum = myStock
+        TrackBarControl1.Properties.Maximum = Math.Floor(myStock)
         ' Every fuel switch resets the quantity to zero, so a quantity picked for one fuel never
         ' carries over to the other fuel's stock and price.
         TrackBarControl1.EditValue = 0
