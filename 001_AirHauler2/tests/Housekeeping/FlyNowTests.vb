@@ -115,6 +115,19 @@ Public Class FlyNowTests
         Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM PilotLog WHERE FromICAO = 'KAWO' AND ToICAO = 'KPAE'"))
     End Sub
 
+    ' Fly Now's fleet chooser starts on an aircraft standing at the job's departure airport, so
+    ' OK flies that one, not the first listed.
+    <Fact>
+    Public Sub TheFleetChooserStartsOnAnAircraftAtTheJobsDeparture()
+        NewCompany()
+        AddAircraft("KPAE", rated:=True)
+        Dim here As Integer = AddAircraft("KAWO", rated:=True)
+        Dim chosen As Integer = -1
+        Answer(Of frmSDFleetChooser2)(Sub(c) chosen = c.GetSelectedId(), Function(c) c.GridView1.RowCount > 1)
+        Assert.False(CargoJobFlyNow.do_fly_now(NewJobOffer(here, "KPAE")))
+        Assert.Equal(here, chosen)
+    End Sub
+
     ' With the temp-folder option (the Fly Now screens' temp path), the flight file is written
     ' in the temp folder beside the plan it copies, not in the simulator's folder.
     <Fact>
