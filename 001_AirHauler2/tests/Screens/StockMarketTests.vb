@@ -44,6 +44,8 @@ Public Class StockMarketTests
             Assert.Equal(cash, player_getCash(), 2)
             Assert.Equal(10.0, CDbl(PlayerScalar("SELECT StockPosition FROM Stock WHERE StockSymbol = 'DAL'")))
 
+            ' The portfolio revalues the holdings at the quoted prices as it opens: saved values are stale.
+            PlayerExecute("UPDATE Stock SET StockValue = 0")
             Dim p = OpenFromRibbon(Of frmPortfolio)(myMainForm.BarButtonItem13)
             Dim held = Enumerable.Range(0, p.GridView1.RowCount).ToDictionary(Function(r) CStr(p.GridView1.GetRowCellValue(r, "StockSymbol")), Function(r) CDbl(p.GridView1.GetRowCellValue(r, "StockValue")))
             Assert.Equal({"BA", "DAL"}, held.Keys.OrderBy(Function(x) x).ToArray())
