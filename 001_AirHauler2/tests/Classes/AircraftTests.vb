@@ -56,4 +56,30 @@ Public Class AircraftTests
         Assert.Equal(100.0, imported.MaxFuelGallons)
         Assert.Equal(1400.0, imported.TotalCargoCapacity)
     End Sub
+
+    ' The catalogue's details dialog: passengers given to one aircraft reach its fleet aircraft
+    ' that had none, and in title mode (after an import) a renamed aircraft is saved.
+    <Fact>
+    Public Sub TheDetailsDialogSavesPassengersToTheFleetAndARename()
+        NewCompany()
+        Dim fleetId = AddAircraft("KAWO")
+        PlayerExecute("UPDATE Fleet SET FleetTotalPax = 0 WHERE FleetId = @p0", fleetId)
+        SaveDetails(0, Sub(f) f.txtPax.Text = "2")
+        Assert.Equal(2L, PlayerScalar("SELECT FleetTotalPax FROM Fleet WHERE FleetId = @p0", fleetId))
+
+        myAirImport = {1}
+        SaveDetails(1, Sub(f) f.txtDesc.Text = "Skyhawk Blue")
+        Assert.Equal("Skyhawk Blue", New Aircraft(1).Title)
+    End Sub
+
+    ' Opens aircraft 1's details in the mode given, without the server lookup, changes and saves them.
+    Private Sub SaveDetails(mode As Integer, change As Action(Of frmStaticAircraftDetails))
+        Answer(Of frmStaticAircraftDetails)(Sub(f)
+                                                change(f)
+                                                f.SimpleButton1.PerformClick()
+                                            End Sub)
+        Using d As New frmStaticAircraftDetails(1, mode, True)
+            Assert.Equal(DialogResult.OK, d.ShowDialog())
+        End Using
+    End Sub
 End Class
