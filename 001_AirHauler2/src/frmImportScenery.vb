@@ -205,7 +205,6 @@ Public Class frmImportScenery
 
         Dim airports As DirAirportData = New DirAirportData
         Dim parkingLoadMode As BglFiles.LoadMode = BglFiles.LoadMode.AirportNoNamesOrILS
-        fsDirectory = myFSPath
 
         Dim status As BglFiles.BglFileStatus
         Dim setstatus As BglFiles.BglFileOK
@@ -799,6 +798,7 @@ Public Class frmImportScenery
         End If
 
         Label1.Text = "Status: Step 1 of 5 - Importing Scenery... Please wait"
+        Me.SimpleButton1.Enabled = False
 
         'Main importer start....
 
@@ -863,6 +863,7 @@ Public Class frmImportScenery
 
         ' The read after the last line returns Nothing. In VB, Nothing <> "" is False, so that
         ' pass does nothing and the loop ends.
+        Try
         Do
             line = strm.ReadLine
             If line <> "" Then
@@ -886,8 +887,9 @@ Public Class frmImportScenery
 
 
         Loop Until line Is Nothing
-
-        strm.Close()
+        Finally
+            strm.Close()
+        End Try
 
         Label1.Text = "Status: Parsing BGLs..."
 
@@ -995,6 +997,7 @@ Public Class frmImportScenery
         Dim ctr As Integer
 
         myfile = New System.IO.StreamReader(myAppPath + "BGL\ttdata.txt")
+        Try
 
         myLine = myfile.ReadLine()
         ctr = 0
@@ -1015,9 +1018,10 @@ Public Class frmImportScenery
 
             ' idx records which field this line carried, so the existing-entry branch below sets
             ' the same one.
-            Dim idx As Integer = 0
+            Dim idx As Integer = -1
 
             If Trim(Replace(first(2), Chr(34), "")) = "name" Then
+                idx = 0
                 tempData.name = Trim(Replace(parts(1), Chr(34), ""))
             ElseIf Trim(Replace(first(2), Chr(34), "")) = "state" Then
                 idx = 1
@@ -1089,6 +1093,12 @@ Public Class frmImportScenery
             Application.DoEvents()
 
         Loop
+        Catch ex As Exception
+            connection.Close()
+            Throw
+        Finally
+            myfile.Close()
+        End Try
 
         ProgressBarControl1.Properties.Maximum = airports.Count
         Label1.Text = "Status: Step 4 of 5 - Updating Airports... Please wait"
@@ -1130,7 +1140,8 @@ Public Class frmImportScenery
                                 ' sets all three parts. When something changed, each differing
                                 ' field adds itself to reason and selects which part is rewritten:
                                 ' position and elevation the airport row, runway count the
-                                ' runways, gate count the gates.
+                                ' runways and the airport row, gate count the gates and the
+                                ' airport row.
                                 updateArpt = False
                                 If chkForceUpdate.Checked Then
 
@@ -1160,10 +1171,12 @@ Public Class frmImportScenery
                                 If arpt.Runways <> CInt(alt_arpt.RwyIx.Count / 2) Then
                                     reason = reason + " Run"
                                     updateRunways = True
+                                    updateAirport = True
                                 End If
                                 If arpt.Gates <> alt_arpt.ParkIx.Count Then
                                     reason = reason + " Gate"
                                     updateGates = True
+                                    updateAirport = True
                                 End If
 
                                 updateArpt = True
@@ -1521,10 +1534,10 @@ Public Class frmImportScenery
 
         'set all COUNTRY details in one go.
 
-        rwy_command.CommandText = "UPDATE Airport SET AirportCountry = (SELECT Country FROM AirportCountry2 WHERE ICAO = Airport.AirportICAO), AirportState = (SELECT State FROM AirportCountry2 WHERE ICAO = Airport.AirportICAO)"
-        ' Runs over every Airport row, not just the imported ones, and overwrites the State taken
-        ' from ttdata above. A row with no match in AirportCountry2 gets NULL Country and State,
-        ' because a scalar subquery that finds no row yields NULL.
+        rwy_command.CommandText = "UPDATE Airport SET AirportCountry = (SELECT Country FROM AirportCountry2 WHERE ICAO = Airport.AirportICAO), AirportState = (SELECT State FROM AirportCountry2 WHERE ICAO = Airport.AirportICAO) WHERE EXISTS (SELECT 1 FROM AirportCountry2 WHERE ICAO = Airport.AirportICAO)"
+        ' Runs over every Airport row with a match in AirportCountry2, not just the imported ones,
+        ' and overwrites the State taken from ttdata above. A row with no match in AirportCountry2
+        ' keeps its Country and State.
         rwy_command.ExecuteNonQuery()
 
         Dim step2 As DateTime = Now()
