@@ -193,9 +193,9 @@ Public Class frmPaxAddSectorByAircraft
         Dim myF As New FleetAircraft(myFleetId)
 
         Dim mydist As Integer = AirportDistance(myFrom, myTo)
-        ' Flight time in minutes from distance over cruise speed, for example 300 NM at 300 gives
-        ' 60.
-        Dim myDur As Integer = mydist / (myF.CruiseSpeed) * 60
+        ' Flight time in minutes from distance over half the cruise speed, as the shown duration
+        ' and the sectors added in frmPaxAircraft take it: 300 NM at 300 gives 120.
+        Dim myDur As Integer = mydist / (myF.CruiseSpeed / 2) * 60
         Dim hasProblem As Boolean = False
         Dim myconn As New SQLiteConnection(myPlayerConnectionString)
         myconn.Open()
@@ -209,11 +209,11 @@ Public Class frmPaxAddSectorByAircraft
         If reader1.HasRows Then
             While reader1.Read
                 ' The window runs from myStart to myStart + myDur + 30, so a 60 minute flight at
-                ' 600 checks 600 to 690. Both ends are exclusive, so a sector departing or
-                ' arriving exactly on a boundary is not a clash.
-                If reader1.Item("SectorDepartMins") > myStart And reader1.Item("SectorDepartMins") < myStart + myDur + 30 Then
+                ' 600 checks 600 to 690. A sector departing exactly at the window end or
+                ' arriving exactly at myStart is not a clash.
+                If reader1.Item("SectorDepartMins") >= myStart And reader1.Item("SectorDepartMins") < myStart + myDur + 30 Then
                     hasProblem = True
-                ElseIf reader1.Item("SectorArrivalMins") > myStart And reader1.Item("SectorArrivalMins") < myStart + myDur + 30 Then
+                ElseIf reader1.Item("SectorArrivalMins") > myStart And reader1.Item("SectorDepartMins") < myStart Then
                     hasProblem = True
                 End If
             End While
