@@ -46,7 +46,7 @@ Public Class frmRadar
 
         'Lets fire up a chat for them
         Dim myPlayer As Player = New Player
-        Dim myLocation As String = "http://radar-chat.example/AH2/chatroom/test.php?handle=" & Uri.EscapeUriString(myPlayer.Handle)
+        Dim myLocation As String = "http://radar-chat.example/AH2/chatroom/test.php?handle=" & Uri.EscapeDataString(myPlayer.Handle)
         Console.WriteLine(myLocation)
         WebBrowser1.Navigate(myLocation)
 
@@ -149,7 +149,7 @@ Public Class frmRadar
     Private Sub chkChat_CheckedChanged(sender As Object, e As EventArgs) Handles chkChat.CheckedChanged
         If chkChat.Checked = True Then
             Dim myPlayer As Player = New Player
-            Dim myLocation As String = "http://radar-chat.example/AH2/chatroom/test.php?handle=" & Uri.EscapeUriString(myPlayer.Handle)
+            Dim myLocation As String = "http://radar-chat.example/AH2/chatroom/test.php?handle=" & Uri.EscapeDataString(myPlayer.Handle)
             Console.WriteLine(myLocation)
             WebBrowser1.Navigate(myLocation)
             WebBrowser1.Visible = True
