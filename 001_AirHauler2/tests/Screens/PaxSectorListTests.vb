@@ -118,6 +118,22 @@ Public Class PaxSectorListTests
         Assert.Equal(0L, PlayerScalar("SELECT SectorCrewId_1 FROM Sector WHERE SectorFleetId = @p0 AND SectorCrewId = 2", fleetId))
     End Sub
 
+    ' Plan Sector's check at Monday 00:00 sees a sector of the aircraft leaving then and landing
+    ' after the new one's window as a clash.
+    <Fact>
+    Public Sub PlanSectorSeesASectorLeavingAtTheSlotAsAClash()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO", 2, 2)
+        Dim busy As New clsSector With {.FromICAO = "KAWO", .ToICAO = "KGEG", .FleetId = fleetId, .FleetDesc = "M7",
+            .DepartDay = 1, .DepartMins = 0, .ArrivalMins = 600, .FlightTime = 600}
+        busy.Save()
+        Dim f As New frmPaxAddSectorByAircraft(fleetId, "KAWO", "KBLI", 0)
+        f.Show()
+        AnswerMessageBoxes(DialogResult.OK)
+        f.SimpleButton1.PerformClick()
+        Assert.Equal("Can't do it", BoxTexts.Last())
+    End Sub
+
     ' A right click on the schedule's first slot of a day, then its menu's Add Sector.
     Private Sub AddSectorAt(schedule As DevExpress.XtraScheduler.SchedulerControl, day As Integer)
         Dim menu As ContextMenuStrip = Nothing
