@@ -351,6 +351,7 @@ Partial Public Class frmFlightTracker_XP
                 ' bounce or float during the roll does not count.
                 If s1.simOnGround = 0 And s1.AltAboveGround > 200 Then
                     takeOffTime = s1.ZuluTime
+                    myAdHocJob.ActualtakeOffTime = s1.ZuluTime
                     'start recording pax satisfaction counter
                     PAX_SatLastUpdated = s1.ElapsedTime
                     ' G extremes start at 1, so only airborne readings move them.
@@ -977,6 +978,10 @@ Partial Public Class frmFlightTracker_XP
                     ' sector removes 1.5 hours from each. Results are rounded to 2 decimals and
                     ' never go below 0.
                     mHours = myFlight(Sector).TimeTaken / 60
+                    ' Earlier touch-and-go legs count too.
+                    For i As Integer = 0 To Sector - 1
+                        mHours += DateDiff(DateInterval.Minute, myFlight(i).TOTime, myFlight(i).TDTime) / 60
+                    Next
                     myLandedFleet.TimeTo50HourCheck = Math.Round(myLandedFleet.TimeTo50HourCheck - mHours, 2)
                     myLandedFleet.TimeTo100HourCheck = Math.Round(myLandedFleet.TimeTo100HourCheck - mHours, 2)
                     myLandedFleet.TimeToAnnualCheck = Math.Round(myLandedFleet.TimeToAnnualCheck - mHours, 2)
@@ -1043,8 +1048,11 @@ Partial Public Class frmFlightTracker_XP
                         update_flight_log(Sector)
                         Sector += 1
                         ReDim Preserve myFlight(Sector)
+                        takeOffTime = s1.ZuluTime
                         myFlight(Sector).TOTime = takeOffTime
                         myFlight(Sector).startICAO = tmpTDID
+                        myFlight(Sector).minGForce = 1
+                        myFlight(Sector).maxGForce = 1
 
                     End If
 
