@@ -220,6 +220,8 @@ Partial Public Class frmFlightTracker_XP
                     ' message.
                     If mySearver_result = "" Or mySearver_result = "ERROR" Or mySearver_result = "LOCAL ERROR" Then
                         MessageBox("An Error Occured when disembarking Pax!", "An error occured!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        pax_Reader.Close()
+                        myConn.Close()
                         Exit Sub
                     ElseIf mySearver_result = "OK" Then
                         'good
