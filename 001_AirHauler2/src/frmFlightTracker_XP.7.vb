@@ -197,6 +197,17 @@ Partial Public Class frmFlightTracker_XP
     Function update_aircraft_Shutdown_location(Optional ByVal IgnoreVA As Boolean = False) As String
         ' This local hides the form's myAC array for the rest of the function.
         Dim myAC As New FleetAircraft(myFleetId)
+        'Find out what location we've sat on
+        Dim loc As String = find_location(s1.latitude, s1.longitude, 1, False).ToString()
+
+        ' The location is assigned before Save, so it is stored with the position. An empty
+        ' result leaves the location as loaded.
+        If loc = "" Then
+            'Not sat on an airport - don't touch record (Was causing ***.***, ***.*** issue)
+        Else
+            myAC.Location = loc
+        End If
+
         'Update our aircraft position
         Try
             myAC.Lat = s1.latitude
@@ -204,23 +215,11 @@ Partial Public Class frmFlightTracker_XP
             myAC.Elev = s1.AltAboveGround
             myAC.Heading = CInt(s1.heading)
 
-            ' A failed save is ignored, so the stored position may stay at its old value while the
-            ' VA post below still goes out.
+            ' A failed save skips the VA post below.
             myAC.Save()
         Catch ex As Exception
-
+            IgnoreVA = True
         End Try
-
-        'Find out what location we've sat on
-        Dim loc As String = find_location(s1.latitude, s1.longitude, 1, False).ToString()
-
-        ' An empty result leaves the location as loaded.
-        If loc = "" Then
-            'Not sat on an airport - don't touch record (Was causing ***.***, ***.*** issue)
-        Else
-            myAC.Location = loc
-            myAC.Save()
-        End If
 
         'VA
         If IgnoreVA = False Then
@@ -250,8 +249,8 @@ Partial Public Class frmFlightTracker_XP
         Dim myCmd1 As New SQLiteCommand("", myConn)
 
         ' Damage is subtracted inside SQL with no floor, so condition can drop below zero.
-        ' FleetLocation is written even when FoundLoc is empty.
-        myCmd1.CommandText = "UPDATE Fleet SET FleetLocation = @icao, FleetCondition = (FleetCondition - @landingDamage) WHERE FleetId = @fleetId"
+        ' FleetLocation is kept as it was when FoundLoc is empty.
+        myCmd1.CommandText = "UPDATE Fleet SET FleetLocation = CASE WHEN @icao = '' THEN FleetLocation ELSE @icao END, FleetCondition = (FleetCondition - @landingDamage) WHERE FleetId = @fleetId"
         myCmd1.Parameters.AddWithValue("@icao", FoundLoc)
         myCmd1.Parameters.AddWithValue("@landingDamage", LandingDamage)
         myCmd1.Parameters.AddWithValue("@fleetId", myFleetId)
@@ -649,7 +648,7 @@ Partial Public Class frmFlightTracker_XP
         mc.ShowDialog()
 
         If Is_Connected Then
-            Dim myFuelArray = CargoJobFlyNow.populate_fuel_array(myFleetId)
+            myFuelArray = CargoJobFlyNow.populate_fuel_array(myFleetId)
             Dim myCargoArray As Array = CargoJobFlyNow.populate_Cargo_array(myFleetId)
 
             do_fuel_loading_from_array()
