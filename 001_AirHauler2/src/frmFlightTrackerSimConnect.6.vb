@@ -426,6 +426,7 @@ Partial Public Class frmFlightTrackerSimConnect
                 If s1.simOnGround = 0 And s1.AltAboveGround > 200 Then
                     ' TAKE OFF!
                     takeOffTime = s1.ZuluTime
+                    myAdHocJob.ActualtakeOffTime = s1.ZuluTime
                     PAX_SatLastUpdated = s1.ElapsedTime
                     myFlight(Sector).FuelTO = update_fuel_level(False)
                     ' G extremes start at 1, so the recorded range always includes level flight.
@@ -1104,6 +1105,10 @@ Partial Public Class frmFlightTrackerSimConnect
                     ' 8.42.
                     Dim hours As Double = 0
                     hours = myFlight(Sector).TimeTaken / 60
+                    ' Earlier touch-and-go legs count too.
+                    For i As Integer = 0 To Sector - 1
+                        hours += DateDiff(DateInterval.Minute, myFlight(i).TOTime, myFlight(i).TDTime) / 60
+                    Next
                     myAircraft.TimeTo50HourCheck = Math.Round((myAircraft.TimeTo50HourCheck - hours), 2)
                     myAircraft.TimeTo100HourCheck = Math.Round((myAircraft.TimeTo100HourCheck - hours), 2)
                     myAircraft.TimeToAnnualCheck = Math.Round((myAircraft.TimeToAnnualCheck - hours), 2)
@@ -1178,8 +1183,11 @@ Partial Public Class frmFlightTrackerSimConnect
 
                         Sector = Sector + 1
                         ReDim Preserve myFlight(Sector)
+                        takeOffTime = s1.ZuluTime
                         myFlight(Sector).TOTime = takeOffTime
                         myFlight(Sector).startICAO = icaoHolder
+                        myFlight(Sector).minGForce = 1
+                        myFlight(Sector).maxGForce = 1
 
                         ' start another sector!
 
