@@ -775,6 +775,10 @@ Partial Public Class frmFlightTrackerSimConnect
                         ' For example, 95 minutes gives 1.5833 hours. Each check is reduced by
                         ' that amount, rounded to 2 places and kept at or above 0.
                         hours_flown = myFlight(Sector).TimeTaken / 60
+                        ' Earlier touch-and-go legs count too.
+                        For i As Integer = 0 To Sector - 1
+                            hours_flown += DateDiff(DateInterval.Minute, myFlight(i).TOTime, myFlight(i).TDTime) / 60
+                        Next
 
 
                         'deduct maintenance hours
@@ -858,7 +862,7 @@ Partial Public Class frmFlightTrackerSimConnect
                 Else
                     ' A bounce above 200 ft AGL logs the current sector and opens a new one that
                     ' starts at the landing airport. It goes back to TAKEOFF, with g-force
-                    ' extremes reset to 1 and TOTime kept from the original takeoff.
+                    ' extremes reset to 1 and TOTime taken from this new takeoff.
                     If s1.simOnGround = 0 And s1.AltAboveGround > 200 Then
                         'bounced into the air - can't Land our aircraft like that!
                         flight_phase = Flight_Phases.TAKEOFF
@@ -873,6 +877,7 @@ Partial Public Class frmFlightTrackerSimConnect
                         ' ReDim Preserve keeps the earlier sectors, so Sector always indexes the
                         ' last element of myFlight.
                         ReDim Preserve myFlight(Sector)
+                        takeOffTime = s1.ZuluTime
                         myFlight(Sector).TOTime = takeOffTime
                         myFlight(Sector).startICAO = ICAO2
                         myFlight(Sector).minGForce = 1
