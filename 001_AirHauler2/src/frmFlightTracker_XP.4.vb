@@ -864,6 +864,10 @@ Partial Public Class frmFlightTracker_XP
                             ' For example, 90 minutes deducts 1.5 h from each check counter,
                             ' rounded to 2 places and floored at 0.
                             HoursUsed = myFlight(Sector).TimeTaken / 60
+                            ' Earlier touch-and-go legs count too.
+                            For i As Integer = 0 To Sector - 1
+                                HoursUsed += DateDiff(DateInterval.Minute, myFlight(i).TOTime, myFlight(i).TDTime) / 60
+                            Next
                             Aircraft1.TimeTo50HourCheck = Math.Round(Aircraft1.TimeTo50HourCheck - HoursUsed, 2)
                             Aircraft1.TimeTo100HourCheck = Math.Round(Aircraft1.TimeTo100HourCheck - HoursUsed, 2)
                             Aircraft1.TimeToAnnualCheck = Math.Round(Aircraft1.TimeToAnnualCheck - HoursUsed, 2)
@@ -950,6 +954,7 @@ Partial Public Class frmFlightTracker_XP
                             Sector += 1
                             ReDim Preserve myFlight(Sector)
 
+                            takeOffTime = s1.ZuluTime
                             myFlight(Sector).TOTime = takeOffTime
                             myFlight(Sector).startICAO = Temp_EndICAO
 
