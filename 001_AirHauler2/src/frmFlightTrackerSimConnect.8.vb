@@ -254,9 +254,9 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim myCommand As New SQLiteCommand("", myConnection)
 
         ' Condition is reduced from the stored value rather than set, so each call subtracts
-        ' again. The location is written even when find_location returns an empty string; the
+        ' again. The location is kept as it was when find_location returns an empty string; the
         ' visit and pilot location below are skipped in that case.
-        Dim sql As String = "UPDATE Fleet SET FleetLocation = @icao, FleetCondition = (FleetCondition - @landingDamage) WHERE FleetId = @fleetId"
+        Dim sql As String = "UPDATE Fleet SET FleetLocation = CASE WHEN @icao = '' THEN FleetLocation ELSE @icao END, FleetCondition = (FleetCondition - @landingDamage) WHERE FleetId = @fleetId"
         myCommand.CommandText = sql
         myCommand.Parameters.AddWithValue("@icao", myLocation)
         myCommand.Parameters.AddWithValue("@landingDamage", LandingDamage)
@@ -604,7 +604,7 @@ Partial Public Class frmFlightTrackerSimConnect
         myCargoLoadingForm.ShowDialog()
         ' Fuel is pushed back to the simulator only while connected.
         If Is_Connected = True Then
-            Dim myNewFuel As Object = CargoJobFlyNow.populate_fuel_array(myFleetId)
+            myFuelArray = CargoJobFlyNow.populate_fuel_array(myFleetId)
             Dim myNewCargo As System.Array = CargoJobFlyNow.populate_Cargo_array(myFleetId)
             Try
                 ' Errors while reloading fuel are ignored. The cargo list below is refreshed in
