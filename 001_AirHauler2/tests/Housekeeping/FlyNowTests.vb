@@ -161,6 +161,30 @@ Public Class FlyNowTests
         End Using
     End Sub
 
+    ' Fuel bought from the connected tracker's Buy Fuel dialog is the fuel the simulator is given.
+    <Fact>
+    Public Sub FuelBoughtWhileConnectedIsLoadedIntoTheSimulator()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        aircraftTitle = New FleetAircraft(fleetId).FlightSimAircraft
+        Directory.CreateDirectory(simDir)
+        Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
+        Dim kawo As New Airport("KAWO")
+        Sim(kawo.Lat, kawo.Lon, "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
+        myFlightTracker = New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now)
+        myFlightTracker.Show()
+        PumpUntil(Function() myFlightTracker.lblMon.Text = "Connected!")
+        AnswerMessageBoxes(DialogResult.OK)
+        ' Filled up, so every tank is full, the left main one too.
+        Answer(Of CargoLoading)(Sub(l)
+                                    l.trackFuel.Value = l.trackFuel.Properties.Maximum
+                                    l.SimpleButton4.PerformClick()
+                                End Sub)
+        myFlightTracker.btnBuyFuel.PerformClick()
+        Dim left = CType(CargoJobFlyNow.populate_fuel_array(fleetId), FuelArray()).First(Function(f) f.TankName = "LeftMain")
+        Assert.Contains("FUEL TANK LEFT MAIN QUANTITY = " & left.TankCapacity, File.ReadAllLines(stateFile))
+    End Sub
+
     ' Flies the tracker's aircraft through the simulator: each step waits for the tracker's word
     ' in the simulator, then moves the aircraft on; at the end the cargo is unloaded and the
     ' flight finished from the tracker's own buttons.
