@@ -185,6 +185,47 @@ Public Class FlyNowTests
         Assert.Contains("FUEL TANK LEFT MAIN QUANTITY = " & left.TankCapacity, File.ReadAllLines(stateFile))
     End Sub
 
+    ' A touch-and-go (down, then off again without shutting down) opens a new sector: it is logged
+    ' from its own take-off, and at shutdown both legs count against the 50-hour check. The
+    ' simulator's clock moves 4 minutes at most at a time, or the tracker takes it for a time jump.
+    <Fact>
+    Public Sub ATouchAndGoLogsEachLegFromItsOwnTakeOffAndCountsBothLegsAgainstMaintenance()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        Dim check As Double = New FleetAircraft(fleetId).TimeTo50HourCheck
+        aircraftTitle = New FleetAircraft(fleetId).FlightSimAircraft
+        Directory.CreateDirectory(simDir)
+        Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
+        Dim kawo As New Airport("KAWO")
+        Dim kpae As New Airport("KPAE")
+        Dim Says = Sub(words As String) PumpUntil(Function() If(SimText(), "").Contains(words), 30)
+        Dim Up = Sub(minute As Integer) Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:0" & minute & ":00", "SIM ON GROUND = 0", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 1500", "AIRSPEED INDICATED = 110", "GROUND VELOCITY = 110")
+        Dim Down = Sub(minute As Integer) Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:0" & minute & ":00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "INDICATED ALTITUDE = 600", "AIRSPEED INDICATED = 60", "GROUND VELOCITY = 55", "VERTICAL SPEED = -2")
+        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
+        Dim t As New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now)
+        myFlightTracker = t
+        t.Show()
+        Says("Start up and Taxi")
+        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10")
+        Says("Taxi and Take Off")
+        Up(0)
+        Says("En-Route")
+        ' Off at 12:00, down at 12:04, off again at 12:05, down at 12:08, engines off.
+        Down(4)
+        Says("Landed!")
+        Up(5)
+        PumpUntil(Function() t.barText1.Caption = "En-route")
+        Down(8)
+        Says("Landed!")
+        Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:08:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
+        Says("Alt-Tab back to AirHauler")
+        Answer(Of frmFlight_Result)(Sub(f) f.SimpleButton1.PerformClick())
+        t.btnFinishFlightMonitoring.PerformClick()
+
+        Assert.Equal("4,3", PlayerScalar("SELECT group_concat(Duration) FROM PilotLog"))
+        Assert.Equal(check - 7 / 60, New FleetAircraft(fleetId).TimeTo50HourCheck, 2)
+    End Sub
+
     ' Flies the tracker's aircraft through the simulator: each step waits for the tracker's word
     ' in the simulator, then moves the aircraft on; at the end the cargo is unloaded and the
     ' flight finished from the tracker's own buttons.
