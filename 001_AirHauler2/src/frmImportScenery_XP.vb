@@ -745,13 +745,9 @@ Public Class frmImportScenery_XP
 
     Sub write_data()
 
-        ' Two connections: cSQL carries the transaction, all writes and the airport existence
-        ' lookup, and cSQL_Checker is only opened and closed alongside it.
+        ' cSQL carries the transaction, all writes and the airport existence lookup.
         Dim cSQL As New SQLiteConnection(myStaticConnectionString)
         cSQL.Open()
-
-        Dim cSQL_Checker As New SQLiteConnection(myStaticConnectionString)
-        cSQL_Checker.Open()
 
         Dim sqlTrans As SQLiteTransaction
         sqlTrans = cSQL.BeginTransaction
@@ -1140,7 +1136,6 @@ Public Class frmImportScenery_XP
             sqlTrans.Commit()
         End Using
         cSQL.Close()
-        cSQL_Checker.Close()
         MessageBox("Scenery Importing Complete", "Scenery Import", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
