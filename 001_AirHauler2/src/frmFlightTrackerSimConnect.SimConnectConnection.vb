@@ -41,10 +41,10 @@ Partial Public Class frmFlightTrackerSimConnect
         If fsx_simconnect Is Nothing Then
             Try
 
-                ' SimConnect posts window message 1026 to this form's handle when data is
-                ' waiting. Queued data is only dispatched when that message is handled, so the
-                ' number must match the one the form's message processing watches for.
-                fsx_simconnect = New SimConnect("AH2", Me.Handle, 1026, Nothing, 0)
+                ' SimConnect posts window message WM_USER_SIMCONNECT to this form's handle when
+                ' data is waiting. Queued data is only dispatched when that message is handled, so
+                ' the number must match the one the form's message processing watches for.
+                fsx_simconnect = New SimConnect("AH2", Me.Handle, WM_USER_SIMCONNECT, Nothing, 0)
 
                 ' Listen to connect and quit msgs
                 AddHandler fsx_simconnect.OnRecvOpen, AddressOf simconnect_OnRecvOpen
