@@ -289,10 +289,10 @@ Partial Public Class frmFlightTrackerSimConnect
                 If Msg_EnRouteFlag = False Then
                     If myMissionId > 0 Then
                         Dim i As Integer = 0, alt As Integer = 0
-                        ' Finds the smallest positive MaxAGL among type 2 missions. A result of 0
+                        ' Finds the smallest positive MaxAGL among Smuggling missions. A result of 0
                         ' means no altitude limit is shown.
                         For i = 0 To myMission.Length - 1
-                            If myMission(i).type = 2 Then
+                            If myMission(i).type = MissionType.Smuggling Then
                                 If alt = 0 Then
                                     alt = myMission(i).MaxAGL
                                 Else

@@ -203,7 +203,7 @@ Partial Public Class frmFlightTrackerSimConnect
                 ' Entries with id 0 or below are skipped, but completionFlag is still cleared for
                 ' them.
                 If .id > 0 Then
-                    If (.type = 5) And Not (.flag) Then
+                    If (.type = MissionType.Recon) And Not (.flag) Then
                         ' waypoint
                         If Not (.CurrWP > myWaypoints.Length - 1) Then
                             Dim dist1 As Double = distance(myWaypoints(.CurrWP).M_Lat, myWaypoints(.CurrWP).M_Lon, s1.latitude, s1.longitude, "N")
@@ -244,7 +244,7 @@ Partial Public Class frmFlightTrackerSimConnect
                         End If
                     Else
 
-                        If (.type = 2) Then
+                        If (.type = MissionType.Smuggling) Then
                             ' stealth mission
                             If s1.AltAboveGround > (.MaxAGL * 1.1) Then
                                 If Not (.IsAGLBustedFlag) Then
@@ -331,7 +331,7 @@ Partial Public Class frmFlightTrackerSimConnect
                             End If
                         End If
 
-                        If (.type = 1) Then
+                        If (.type = MissionType.Reposition) Then
                             ' Math.Abs makes the gap positive whichever way the clocks differ, so
                             ' the countdown message repeats only after more than 4 counted
                             ' minutes.
@@ -362,7 +362,7 @@ Partial Public Class frmFlightTrackerSimConnect
 
                             End If
                         Else
-                            If (.type = 7) Then
+                            If (.type = MissionType.Ferry) Then
 
                             End If
                         End If

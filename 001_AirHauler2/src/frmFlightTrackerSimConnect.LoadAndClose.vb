@@ -163,7 +163,7 @@ Partial Public Class frmFlightTrackerSimConnect
             Dim md As MissionData
             md.id = myMissionId
             md.type = ms.Type
-            If md.type = 5 Then
+            If md.type = MissionType.Recon Then
                 'GET WAYPOINTS
                 Dim conn_waypoints As New SQLiteConnection(myPlayerConnectionString)
                 conn_waypoints.Open()
@@ -199,14 +199,14 @@ Partial Public Class frmFlightTrackerSimConnect
                 'Main Mission CLOSE
                 conn_waypoints.Close()
                 conn_waypoints.Dispose()
-            ElseIf md.type = 2 Then 'PERSONAL Taxi
+            ElseIf md.type = MissionType.Smuggling Then 'PERSONAL Taxi
 
                 md.fromICAO = ms.StartICAO
                 md.toICAO = ms.EndICAO
                 md.MaxAGL = ms.MissionMaxAlt
                 md.lightsOff = ms.MissionLightsOff
 
-            ElseIf md.type = 1 Then 'Timed Charter
+            ElseIf md.type = MissionType.Reposition Then 'Timed Charter
                 md.fromICAO = ms.StartICAO
                 md.toICAO = ms.EndICAO
                 md.timeAllowed = ms.TimeLimit
@@ -242,18 +242,18 @@ Partial Public Class frmFlightTrackerSimConnect
                     Dim md As MissionData
                     md.id = ms.ID
                     md.type = ms.Type
-                    ' For type 5 only the id and type are kept here; waypoints are loaded only for
+                    ' For Recon only the id and type are kept here; waypoints are loaded only for
                     ' the current mission.
-                    If md.type = 5 Then
+                    If md.type = MissionType.Recon Then
 
-                    ElseIf md.type = 2 Then 'PERSONAL Taxi
+                    ElseIf md.type = MissionType.Smuggling Then 'PERSONAL Taxi
 
                         md.fromICAO = ms.StartICAO
                         md.toICAO = ms.EndICAO
                         md.MaxAGL = ms.MissionMaxAlt
                         md.lightsOff = ms.MissionLightsOff
 
-                    ElseIf md.type = 1 Then 'Timed Charter
+                    ElseIf md.type = MissionType.Reposition Then 'Timed Charter
                         md.fromICAO = ms.StartICAO
                         md.toICAO = ms.EndICAO
                         md.timeAllowed = ms.TimeLimit

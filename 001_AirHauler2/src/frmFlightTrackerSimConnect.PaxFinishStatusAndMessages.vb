@@ -71,11 +71,11 @@ Partial Public Class frmFlightTrackerSimConnect
                 Dim i As Integer = 0
                 Dim isPaxMission As Boolean = False
 
-                ' A single mission of type 3 or 4 makes the whole flight a passenger mission. That
+                ' A single mission of type Air_Taxi or Charter makes the whole flight a passenger mission. That
                 ' replaces the income line in the report, and it later stops the income and
                 ' reputation from being booked here.
                 For i = 0 To myMission.Count - 1
-                    If myMission(i).type = 3 Or myMission(i).type = 4 Then isPaxMission = True
+                    If myMission(i).type = MissionType.Air_Taxi Or myMission(i).type = MissionType.Charter Then isPaxMission = True
                 Next
 
                 If isPaxMission = True Then report = "Mission Passenger Flight Completed.  Passenger Satisfaction: " & FormatNumber(myrd("FleetPaxSatisfaction"), 1)
