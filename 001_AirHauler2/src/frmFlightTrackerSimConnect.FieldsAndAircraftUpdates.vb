@@ -175,7 +175,7 @@ Partial Public Class frmFlightTrackerSimConnect
             PAX_Quantity = PaxNumber
             PAX_boardingTime = 120
         Else
-            flight_phase = 1
+            flight_phase = Flight_Phases.PREFLIGHT
         End If
         isVA = isVAFlight
         myFuelArray = fuelArray

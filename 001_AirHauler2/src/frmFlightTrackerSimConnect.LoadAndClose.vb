@@ -278,7 +278,7 @@ Partial Public Class frmFlightTrackerSimConnect
             If isPax Then
                 flight_phase = 0
             Else
-                flight_phase = 1
+                flight_phase = Flight_Phases.PREFLIGHT
             End If
         End If
 
