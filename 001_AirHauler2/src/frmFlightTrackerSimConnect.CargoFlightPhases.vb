@@ -742,7 +742,7 @@ Partial Public Class frmFlightTrackerSimConnect
                     FleetOnGround.Lon = s1.longitude
                     FleetOnGround.Elev = s1.altitude
                     FleetOnGround.Heading = s1.heading
-                    FleetOnGround.Location = find_location(s1.latitude, s1.longitude, 1, False).ToString
+                    FleetOnGround.Location = find_location(s1.latitude, s1.longitude, 1, False)
                     FleetOnGround.Save()
                     update_status()
 

@@ -225,7 +225,7 @@ Partial Public Class frmFlightTrackerSimConnect
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        Dim myLocation As String = find_location(s1.latitude, s1.longitude, 1, False).ToString
+        Dim myLocation As String = find_location(s1.latitude, s1.longitude, 1, False)
         ' An empty lookup keeps whatever Location the aircraft record already had.
         If myLocation = "" Then
             'do nothing
@@ -248,7 +248,7 @@ Partial Public Class frmFlightTrackerSimConnect
         'Update Fleet SET
         Dim myLocation As String = ""
         Dim myStarredAirport As Integer = 0
-        myLocation = find_location(s1.latitude, s1.longitude, 1, False).ToString
+        myLocation = find_location(s1.latitude, s1.longitude, 1, False)
         Dim myConnection As New SQLiteConnection(myPlayerConnectionString)
         myConnection.Open()
         Dim myCommand As New SQLiteCommand("", myConnection)

@@ -161,7 +161,7 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim i As Integer = 0 'Counter of records
         Dim BalanceJobs As Integer
         Dim NumPages As Integer
-        BalanceJobs = CInt(num_records Mod 6)
+        BalanceJobs = num_records Mod 6
         ' "/" yields a Double, so Ceiling rounds up. 5 jobs give 1 page, 7 give 2, and 12
         ' give 2. No jobs still give 1 page.
         NumPages = CInt(System.Math.Max(1, System.Math.Ceiling(num_records / 6)))
@@ -283,10 +283,10 @@ Partial Public Class frmFlightTrackerSimConnect
 
         Dim BalanceJobs As Integer
         Dim NumPages As Integer
-        BalanceJobs = CInt((jobRecords.Length - 1) Mod 6)
+        BalanceJobs = (jobRecords.Length - 1) Mod 6
         ' Length - 1 is used as the record count. 6 records give Floor(5 / 6) + 1 = 1 page, and 7
         ' records give 2 pages.
-        NumPages = CInt(System.Math.Floor(CDbl((jobRecords.Length - 1) / 6)) + 1)
+        NumPages = CInt(System.Math.Floor((jobRecords.Length - 1) / 6) + 1)
 
         strMsg.Append("Nearest Jobs - Page " & subpage + 1 & " of " & NumPages)
         strMsg.Append(vbNullChar)
@@ -407,7 +407,7 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim i As Integer = 0 'Counter of records
         Dim BalanceJobs As Integer
         Dim NumPages As Integer
-        BalanceJobs = CInt(num_records Mod 6)
+        BalanceJobs = num_records Mod 6
         NumPages = CInt(System.Math.Max(1, System.Math.Ceiling(num_records / 6)))
 
         strMsg.Append("Available Jobs at " & fleet_getLocation(myFleetId) & " - Page " & subpage + 1 & " of " & NumPages)
@@ -489,7 +489,7 @@ Partial Public Class frmFlightTrackerSimConnect
         Dim i As Integer = 0 'Counter of records
         Dim BalanceJobs As Integer
         Dim NumPages As Integer
-        BalanceJobs = CInt(num_records Mod 6)
+        BalanceJobs = num_records Mod 6
         NumPages = CInt(System.Math.Max(1, System.Math.Ceiling(num_records / 6)))
 
         strMsg.Append("Onboard Cargo Details - Page " & subpage + 1 & " of " & NumPages)

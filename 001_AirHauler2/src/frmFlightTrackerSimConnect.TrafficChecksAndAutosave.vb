@@ -16,7 +16,7 @@ Partial Public Class frmFlightTrackerSimConnect
                 Console.WriteLine("VA Pax Sector Update tick")
                 Dim myPlayer As New Player
                 Dim myPostString As String = myPlayer.VACompanyID.ToString + ";" + myPlayer.VAEmailAddress + ";" + myPlayer.VAUserPassword + ";" + myAdHocJob.VARouteId.ToString + ";" + "Flying" + ";"
-                Dim myret As String = post_text_to_web(VAURL & "VA/POST/VAPAxStat.aspx", myPostString.ToString())
+                Dim myret As String = post_text_to_web(VAURL & "VA/POST/VAPAxStat.aspx", myPostString)
             Catch ex As Exception
             End Try
         End If
@@ -253,7 +253,7 @@ Partial Public Class frmFlightTrackerSimConnect
     Public Function check_correct_location() As Boolean
         Dim myLat As Single = s1.latitude
         Dim myLon As Single = s1.longitude
-        Dim myLatLonICAO As String = find_location(myLat, myLon, 1, False).ToString
+        Dim myLatLonICAO As String = find_location(myLat, myLon, 1, False)
         ' The position passes if the nearest ICAO found is either the flight's start airport or
         ' the fleet aircraft's stored location. genFleet must be set before this is called.
         If myLatLonICAO <> myStartICAO And myLatLonICAO <> genFleet.Location Then
