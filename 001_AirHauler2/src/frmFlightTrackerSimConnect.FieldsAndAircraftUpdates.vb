@@ -380,9 +380,7 @@ Partial Public Class frmFlightTrackerSimConnect
         ' applies only when the touchdown surface matches none of them. Example: grass (1) at an
         ' airport listing only concrete and asphalt gives fn_getRandom(0, 5).
         If isSurfaceCommon = True Then Return 0
-        Dim amtDamt As Integer
-        amtDamt += fn_get_damage_from_surface_id(Surface)
-        Return amtDamt
+        Return fn_get_damage_from_surface_id(Surface)
 
     End Function
 
