@@ -1,5 +1,5 @@
 ''' <summary>
-''' The jobs VA_OwnCompany, VAJobs and VAAircraft carry with Module_VA_Functions.2.vb, as their
+''' The jobs VA_OwnCompany, VAJobs and VAAircraft carry with Module_VA_Functions.Membership.vb, as their
 ''' callers use them, against the online-service stand-in: cash into and out of the player's own
 ''' VA (the dashboard's deposit and withdrawal dialogs), cancelling a VA job, the booking check.
 ''' </summary>

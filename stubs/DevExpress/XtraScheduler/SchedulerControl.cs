@@ -21,7 +21,7 @@ namespace DevExpress.XtraScheduler
 
     /// <summary>
     /// Numbered as Microsoft.VisualBasic.FirstDayOfWeek: a file that imports this namespace passes
-    /// FirstDayOfWeek.Monday to Weekday (frmFlightTracker_XP.12.vb).
+    /// FirstDayOfWeek.Monday to Weekday (frmFlightTracker_XP.ButtonsTimersAndAIAircraft.vb).
     /// </summary>
     public enum FirstDayOfWeek { Monday = 2 }
 
