@@ -257,7 +257,7 @@ Partial Public Class frmFlightTracker_XP
             Dim total_fuel_consumed As Single = 0
             ' Unlike the pilot-log loop above, this sums every entry in myFlight with no check of
             ' start and end ICAO.
-            For i As Integer = 0 To CInt(myFlight.Length - 1)
+            For i As Integer = 0 To myFlight.Length - 1
                 total_flight_duration = total_flight_duration + DateDiff(DateInterval.Minute, myFlight(i).TOTime, myFlight(i).TDTime)
                 total_fuel_consumed = total_fuel_consumed + (myFlight(i).FuelTOGallons - myFlight(i).FuelTDGallons)
             Next
@@ -462,7 +462,7 @@ Partial Public Class frmFlightTracker_XP
                 Dim myVars As String
                 myVars = gd.VACompanyID.ToString & ";" & gd.VAEmailAddress & ";" & gd.VAUserPassword & ";" & myAdHocJob.VARouteId.ToString & ";Flying;"
 
-                Dim myResult As String = post_text_to_web(VAURL & "VA/POST/VAPAxStat.aspx", myVars.ToString)
+                Dim myResult As String = post_text_to_web(VAURL & "VA/POST/VAPAxStat.aspx", myVars)
 
             Catch
 
@@ -667,7 +667,7 @@ Partial Public Class frmFlightTracker_XP
         'check that the static aircraft is the same as the one in the simulator
         'should be called at load, before moving aircraft to Static location
         If s1.XP_Acf = "" Then Return True
-        Dim sSim As String = CStr(genStaticFleet.Filename)
+        Dim sSim As String = genStaticFleet.Filename
         ' Keeps the text after the last backslash, so "C:\X\plane.acf" gives "plane.acf". With no
         ' backslash, InStrRev returns 0 and the whole string is kept.
         Dim sResult As String = Strings.Right(sSim, Len(sSim) - InStrRev(sSim, "\", -1, CompareMethod.Binary))

@@ -52,7 +52,7 @@ Partial Public Class frmFlightTracker_XP
         End If
 
         ' An engine running on any of the four counts as engines on.
-        my_local_engines = CBool(s1.Engine1On) Or CBool(s1.Engine2On) Or CBool(s1.Engine3On) Or CBool(s1.Engine4On)
+        my_local_engines = s1.Engine1On Or s1.Engine2On Or s1.Engine3On Or s1.Engine4On
 
         '--------------------------------PHASE 0------------------------------
         'Not connected to simulator ####
@@ -78,8 +78,8 @@ Partial Public Class frmFlightTracker_XP
         If s1.Paused = 0 Then
             ' Both counters freeze while paused and jump to the full Zulu time since
             ' ZuluLaunchTime once unpaused.
-            secondCounter = DateDiff(DateInterval.Second, ZuluLaunchTime, CDate(s1.ZuluTime))
-            secondCounter2 = DateDiff(DateInterval.Second, ZuluLaunchTime, CDate(s1.ZuluTime))
+            secondCounter = DateDiff(DateInterval.Second, ZuluLaunchTime, s1.ZuluTime)
+            secondCounter2 = DateDiff(DateInterval.Second, ZuluLaunchTime, s1.ZuluTime)
         Else
             ' we are either paused, or a PAX flight have paused
             ' during the mission for a passenger flight
@@ -377,14 +377,14 @@ Partial Public Class frmFlightTracker_XP
                     End If
 
                     'make up for time of pause on timings!
-                    If Abs(DateDiff(DateInterval.Second, LastTime, CDate(s1.ZuluTime))) > 300 Then
+                    If Abs(DateDiff(DateInterval.Second, LastTime, s1.ZuluTime)) > 300 Then
 
                         ' If the sim clock moved more than 300 s between two samples (pause, time
                         ' change), both start times shift by that gap, so TimeTaken, measured from
                         ' takeOffTime, leaves it out. For example, a 900 s gap moves takeOffTime
                         ' 900 s later. Because of Abs, a backward jump shifts them backwards.
-                        takeOffTime = takeOffTime.AddSeconds(DateDiff(DateInterval.Second, LastTime, CDate(s1.ZuluTime)))
-                        taxiStartTime = taxiStartTime.AddSeconds(DateDiff(DateInterval.Second, LastTime, CDate(s1.ZuluTime)))
+                        takeOffTime = takeOffTime.AddSeconds(DateDiff(DateInterval.Second, LastTime, s1.ZuluTime))
+                        taxiStartTime = taxiStartTime.AddSeconds(DateDiff(DateInterval.Second, LastTime, s1.ZuluTime))
 
                     End If
 
@@ -899,7 +899,7 @@ Partial Public Class frmFlightTracker_XP
 
                             'Update last activity
                             If Base_check_base_owned(surface_icao, False) = True Then
-                                Dim Base As New clsBase(surface_icao.ToString)
+                                Dim Base As New clsBase(surface_icao)
                                 ' Stored in UTC.
                                 Base.LastActivity = Now.ToUniversalTime
                                 Base.Save()
@@ -1137,7 +1137,7 @@ Partial Public Class frmFlightTracker_XP
                 TimerFSUIPCProcess.Interval = 2000
             ElseIf s1.AltAboveGround < 1000 And s1.simOnGround = 0 Then
                 TimerFSUIPCProcess.Interval = 200
-            ElseIf s1.simOnGround = -1 And Not (CBool(s1.Engine1On) Or CBool(s1.Engine2On) Or CBool(s1.Engine3On) Or CBool(s1.Engine4On)) Then
+            ElseIf s1.simOnGround = -1 And Not (s1.Engine1On Or s1.Engine2On Or s1.Engine3On Or s1.Engine4On) Then
                 TimerFSUIPCProcess.Interval = 2000
             End If
 

@@ -252,7 +252,7 @@ Partial Public Class frmFlightTracker_XP
         ' Overlays(1) must already exist from the map set-up calls above. The two overlays just
         ' added go on the end of the collection, and do_tick puts pilot markers on Overlays(2), so
         ' this set-up order decides which overlay that is.
-        Dim r As New GMapRoute(points, CStr(0))
+        Dim r As New GMapRoute(points, "0")
         r.Stroke.Width = 1
         r.Stroke.Color = colJobLineColour
         r.Stroke.DashStyle = System.Drawing.Drawing2D.DashStyle.Dot

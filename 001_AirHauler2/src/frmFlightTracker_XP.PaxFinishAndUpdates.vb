@@ -191,7 +191,7 @@ Partial Public Class frmFlightTracker_XP
                     PaxDelJson = PaxDelJson & Get_Pax_Satisfaction() & ";"
 
                     PaxDelJson = PaxDelJson & FormatNumber(totalCost, 0) & ";"
-                    PaxDelJson = PaxDelJson & CInt(mySector.Duration.ToString()) & ";"
+                    PaxDelJson = PaxDelJson & mySector.Duration & ";"
                     PaxDelJson = PaxDelJson & VAR.Day & ";"
 
 
@@ -211,7 +211,7 @@ Partial Public Class frmFlightTracker_XP
                     mySector = Nothing
 
 
-                    Dim mySearver_result As String = post_text_to_web(VAURL & "VA/POST/VAPX.aspx", PaxDelJson.ToString)
+                    Dim mySearver_result As String = post_text_to_web(VAURL & "VA/POST/VAPX.aspx", PaxDelJson)
 
 
                     ' Leaving here skips the deletes below, so these FleetPax rows stay; because

@@ -30,7 +30,7 @@ Partial Public Class frmFlightTracker_XP
         Dim myMessage As String = ""
 
         ' Any one of the four engines running counts as engines on.
-        Dim myEngineOn As Boolean = CBool(s1.Engine1On) Or CBool(s1.Engine2On) Or CBool(s1.Engine3On) Or CBool(s1.Engine4On)
+        Dim myEngineOn As Boolean = s1.Engine1On Or s1.Engine2On Or s1.Engine3On Or s1.Engine4On
 
         ' At phase -1 the setup is skipped, and the Select below matches no case either.
         If (flight_phase > -1) Then
@@ -999,7 +999,7 @@ Partial Public Class frmFlightTracker_XP
 
                         'If the base was owned, add this location to the base
                         If Base_check_base_owned(myNewLocID, False) Then
-                            Dim [myBase] As New clsBase(myNewLocID.ToString)
+                            Dim [myBase] As New clsBase(myNewLocID)
                             [myBase].LastActivity = Now.ToUniversalTime
                             [myBase].Save()
                         End If
@@ -1135,7 +1135,7 @@ Partial Public Class frmFlightTracker_XP
             TimerFSUIPCProcess.Interval = 2000
         ElseIf s1.AltAboveGround < 1000 And s1.simOnGround = 0 Then
             TimerFSUIPCProcess.Interval = 200
-        ElseIf s1.simOnGround = -1 And Not (CBool(s1.Engine1On) Or CBool(s1.Engine2On) Or CBool(s1.Engine3On) Or CBool(s1.Engine4On)) Then
+        ElseIf s1.simOnGround = -1 And Not (s1.Engine1On Or s1.Engine2On Or s1.Engine3On Or s1.Engine4On) Then
             TimerFSUIPCProcess.Interval = 2000
         End If
 
