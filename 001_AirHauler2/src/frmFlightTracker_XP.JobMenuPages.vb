@@ -41,16 +41,14 @@ Partial Public Class frmFlightTracker_XP
         sBuilder.Append("3 - << Back")
         ' This flags item 3 as Back; items 1 and 2 set no flag here.
         MenuItemBackRegister(3) = True
-        Dim myString = sBuilder.ToString
         ' Every menu page is sent with a "///" prefix ahead of its text.
-        XP_send_via_udp("///" & myString)
+        XP_send_via_udp("///" & sBuilder.ToString)
 
     End Sub
 
     Sub show_AH_Menu_page_3(ByVal subpage)
         ' jobs menu
         Dim sBuilder As StringBuilder = New StringBuilder("AirHauler Menu")
-        Dim Mystring As String
         sBuilder.Append(";")
         Dim mycon As New SQLiteConnection(myPlayerConnectionString)
         mycon.Open()
@@ -146,14 +144,12 @@ Partial Public Class frmFlightTracker_XP
 
         End If
 
-        Mystring = sBuilder.ToString
-        XP_send_via_udp("///" & Mystring)
+        XP_send_via_udp("///" & sBuilder.ToString)
     End Sub
 
     Sub show_AH_Menu_page_4(ByVal subpage)
         ' Jobs available
         Dim sBuilder As StringBuilder = New StringBuilder("AirHauler Menu")
-        Dim Mystring As String
         sBuilder.Append(";")
         ' The register is reset to a single slot here, so IDs from the previous page do not
         ' survive on this one.
@@ -273,8 +269,7 @@ Partial Public Class frmFlightTracker_XP
             MenuItemIDArrayLocation = MenuItemIDArrayLocation + 1
         End If
 
-        Mystring = sBuilder.ToString
-        XP_send_via_udp("///" & Mystring)
+        XP_send_via_udp("///" & sBuilder.ToString)
     End Sub
 
     Sub show_AH_Menu_page_6(ByVal Subpage)
@@ -285,7 +280,6 @@ Partial Public Class frmFlightTracker_XP
         MenuItems(0, 6, 2) = "Reputation: "
         MenuItems(0, 6, 3) = "4 - << Back"
         Dim sbuilder As StringBuilder = New StringBuilder("AirHauler Menu")
-        Dim mystring As String = ""
         sbuilder.Append(";")
         sbuilder.Append("Company Status:")
         sbuilder.Append(";")
@@ -298,14 +292,12 @@ Partial Public Class frmFlightTracker_XP
         sbuilder.Append(";")
         ' Back is item 2 here because the cash and reputation lines carry no item numbers.
         MenuItemBackRegister(2) = True
-        mystring = sbuilder.ToString
-        XP_send_via_udp("///" & mystring)
+        XP_send_via_udp("///" & sbuilder.ToString)
     End Sub
 
     Sub show_AH_Menu_page_7(ByVal subpage)
         ' jobs menu
         Dim sBuilder As StringBuilder = New StringBuilder("AirHauler Menu")
-        Dim Mystring As String
         sBuilder.Append(";")
         Dim UsedMenuItems As Integer = 1
 
@@ -398,14 +390,12 @@ Partial Public Class frmFlightTracker_XP
             menuItemIDRegister(MenuItemIDArrayLocation) = 0
         End If
 
-        Mystring = sBuilder.ToString
-        XP_send_via_udp("///" & Mystring)
+        XP_send_via_udp("///" & sBuilder.ToString)
     End Sub
 
     Sub show_AH_Menu_page_9(ByVal subpage)
         ' current cargo
         Dim sBuilder As StringBuilder = New StringBuilder("AirHauler Menu")
-        Dim Mystring As String
         sBuilder.Append(";")
 
         Dim mycon As New SQLiteConnection(myPlayerConnectionString)
@@ -485,8 +475,7 @@ Partial Public Class frmFlightTracker_XP
             MenuItemIDArrayLocation = MenuItemIDArrayLocation + 1
         End If
 
-        Mystring = sBuilder.ToString
-        XP_send_via_udp("///" & Mystring)
+        XP_send_via_udp("///" & sBuilder.ToString)
 
     End Sub
 
@@ -503,7 +492,6 @@ Partial Public Class frmFlightTracker_XP
         Dim sBuilder As StringBuilder = New StringBuilder("AirHauler Menu")
         sBuilder.Append(";")
 
-        Dim Mystring As String
         Dim mycon As New SQLiteConnection(myPlayerConnectionString)
         Dim mycmd As SQLiteCommand
 
@@ -537,8 +525,7 @@ Partial Public Class frmFlightTracker_XP
 
             sBuilder.Append("2 - << Back")
             MenuItemBackRegister(2) = True
-            Mystring = sBuilder.ToString
-            XP_send_via_udp("///" & Mystring)
+            XP_send_via_udp("///" & sBuilder.ToString)
 
         End If
     End Sub

@@ -28,9 +28,8 @@ Partial Public Class frmFlightTracker_XP
         MenuItemBackRegister(4) = True
 
 
-        Dim myfinaloutput As String = Myoutput.ToString
         ' Every menu string sent to the overlay is prefixed with "///".
-        XP_send_via_udp("///" & myfinaloutput)
+        XP_send_via_udp("///" & Myoutput.ToString)
     End Sub
 
     ''' <summary>
@@ -116,8 +115,7 @@ Partial Public Class frmFlightTracker_XP
             MenuItemBackRegister(i) = True
         End If
 
-        Dim myfinaloutput As String = Myoutput.ToString
-        XP_send_via_udp("///" & myfinaloutput)
+        XP_send_via_udp("///" & Myoutput.ToString)
     End Sub
 
     ''' <summary>
@@ -204,8 +202,7 @@ Partial Public Class frmFlightTracker_XP
             MenuItemBackRegister(i) = True
         End If
 
-        Dim myfinaloutput As String = Myoutput.ToString
-        XP_send_via_udp("///" & myfinaloutput)
+        XP_send_via_udp("///" & Myoutput.ToString)
     End Sub
 
 
@@ -274,8 +271,7 @@ Partial Public Class frmFlightTracker_XP
             MenuItemBackRegister(counter2) = True
         End If
 
-        Dim myfinaloutput As String = Myoutput.ToString
-        XP_send_via_udp("///" & myfinaloutput)
+        XP_send_via_udp("///" & Myoutput.ToString)
     End Sub
     Public Sub show_AH_Menu_page_300(ByVal subpage)
 
@@ -339,8 +335,7 @@ Partial Public Class frmFlightTracker_XP
             MenuItemBackRegister(counter2) = True
         End If
 
-        Dim myfinaloutput As String = Myoutput.ToString
-        XP_send_via_udp("///" & myfinaloutput)
+        XP_send_via_udp("///" & Myoutput.ToString)
     End Sub
     ''' <summary>
     ''' Lists every active aircraft, not just the current one, numbered from 1 like the pilot page.
@@ -415,8 +410,7 @@ Partial Public Class frmFlightTracker_XP
             MenuItemBackRegister(counter2) = True
         End If
 
-        Dim myfinaloutput As String = Myoutput.ToString
-        XP_send_via_udp("///" & myfinaloutput)
+        XP_send_via_udp("///" & Myoutput.ToString)
     End Sub
     ''' <summary>
     ''' Message page whose only entry is Back at position 0.
@@ -430,8 +424,7 @@ Partial Public Class frmFlightTracker_XP
 
         Myoutput.Append("<< Back")
         MenuItemBackRegister(0) = True
-        Dim myfinaloutput As String = Myoutput.ToString
-        XP_send_via_udp("///" & myfinaloutput)
+        XP_send_via_udp("///" & Myoutput.ToString)
 
     End Sub
     ''' <summary>
@@ -446,8 +439,7 @@ Partial Public Class frmFlightTracker_XP
 
         Myoutput.Append("1 - << Back (Use Cargo Loading to load the cargo)")
         MenuItemBackRegister(1) = True
-        Dim myfinaloutput As String = Myoutput.ToString
-        XP_send_via_udp("///" & myfinaloutput)
+        XP_send_via_udp("///" & Myoutput.ToString)
 
     End Sub
     ''' <summary>
@@ -518,8 +510,7 @@ Partial Public Class frmFlightTracker_XP
 
         Myoutput.Append("<< Back")
         MenuItemBackRegister(0) = True
-        Dim myfinaloutput As String = Myoutput.ToString
-        XP_send_via_udp("///" & myfinaloutput)
+        XP_send_via_udp("///" & Myoutput.ToString)
 
     End Sub
 End Class
