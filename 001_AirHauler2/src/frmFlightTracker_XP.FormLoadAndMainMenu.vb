@@ -38,14 +38,10 @@ Partial Public Class frmFlightTracker_XP
             ' company.
             myMap.Overlays(2).Markers.Clear()
 
-            Dim res = response_string
-
-
-            Dim inString As String = response_string
             ' One record per "<BR>", fields split by ";": 1 name, 2 company, 3 shown after the
             ' name, 5 and 6 latitude and longitude, 8 aircraft icon suffix, 9 altitude in feet, 10
             ' onboard text.
-            Dim stringArray As Array = Split(inString, "<BR>")
+            Dim stringArray As Array = Split(response_string, "<BR>")
 
             Dim pilotFound As Boolean = False
 
@@ -559,9 +555,8 @@ Partial Public Class frmFlightTracker_XP
 
             Next
 
-            Dim valueToSend As String = menuString.ToString()
             ' Every menu packet is prefixed with "///".
-            XP_send_via_udp("///" + valueToSend)
+            XP_send_via_udp("///" + menuString.ToString())
 
         End If
 
@@ -612,8 +607,7 @@ Partial Public Class frmFlightTracker_XP
 
         MenuItemBackRegister(6) = True
 
-        Dim valueToSend As String = menuString.ToString()
-        XP_send_via_udp("///" + valueToSend)
+        XP_send_via_udp("///" + menuString.ToString())
 
     End Sub
 
@@ -644,8 +638,7 @@ Partial Public Class frmFlightTracker_XP
         menuString.Append("4 - << Back")
         MenuItemBackRegister(4) = True
 
-        Dim valueToSend As String = menuString.ToString()
-        XP_send_via_udp("///" + valueToSend)
+        XP_send_via_udp("///" + menuString.ToString())
 
 
     End Sub

@@ -76,8 +76,7 @@ Partial Public Class frmFlightTracker_XP
         MyConn3 = Nothing
 
         ' Every menu page is sent with a "///" prefix in front of the ";"-separated fields.
-        Dim thisUDP As String = "///" & thisScreen
-        XP_send_via_udp(thisUDP)
+        XP_send_via_udp("///" & thisScreen)
     End Sub
 
 
@@ -95,10 +94,7 @@ Partial Public Class frmFlightTracker_XP
         MenuItemBackRegister(0) = True
 
 
-        Dim thisScreen As String = thisPage.ToString
-
-        Dim thisUDP As String = "///" & thisScreen
-        XP_send_via_udp(thisUDP)
+        XP_send_via_udp("///" & thisPage.ToString)
     End Sub
 
     ''' <summary>
@@ -117,14 +113,11 @@ Partial Public Class frmFlightTracker_XP
     Public Function Calc_expiry(myDate As Date) As String
         Dim myDays, myHours, myMinutes As Object
         Dim myRemaining As Long
-        Dim RetStr As String = ""
         myRemaining = DateDiff(DateInterval.Minute, Now, myDate)
         myDays = Math.Floor(myRemaining / 1440)
         myHours = Math.Floor((myRemaining - (myDays * 1440)) / 60)
         myMinutes = Math.Floor((myRemaining - (myDays * 1440)) - (myHours * 60))
-        RetStr = myDays.ToString & "d " & myHours.ToString & "h " & myMinutes.ToString & "m"
-
-        Return RetStr
+        Return myDays.ToString & "d " & myHours.ToString & "h " & myMinutes.ToString & "m"
     End Function
 
 
@@ -482,7 +475,6 @@ Partial Public Class frmFlightTracker_XP
         Dim thisPage As New StringBuilder("AirHauler Menu")
         thisPage.Append(";")
         Dim myExpiryStr As String
-        Dim retStr As String
 
         Dim myConn3 As SQLiteConnection
         myConn3 = New SQLiteConnection(myPlayerConnectionString)
@@ -517,9 +509,7 @@ Partial Public Class frmFlightTracker_XP
             thisPage.Append("1 - << Back")
             MenuItemBackRegister(1) = True
 
-            retStr = thisPage.ToString
-            Dim thisUDP As String = "///" & retStr
-            XP_send_via_udp(thisUDP)
+            XP_send_via_udp("///" & thisPage.ToString)
 
         End If
     End Sub
