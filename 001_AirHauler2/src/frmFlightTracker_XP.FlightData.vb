@@ -346,7 +346,7 @@ Partial Public Class frmFlightTracker_XP
                             Dim max_alt = 0
                             For i = 0 To (myMission.Length - 1)
 
-                                If myMission(i).type = 2 Then   'change in ALTITUDE
+                                If myMission(i).type = MissionType.Smuggling Then   'change in ALTITUDE
                                     If max_alt = 0 Then
                                         max_alt = CInt(myMission(i).MaxAGL)
                                     ElseIf max_alt > myMission(i).MaxAGL And myMission(i).MaxAGL > 0 Then

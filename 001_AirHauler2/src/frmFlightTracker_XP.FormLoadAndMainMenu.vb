@@ -272,7 +272,7 @@ Partial Public Class frmFlightTracker_XP
             TheMission.id = myMissionId
             TheMission.type = myMis.Type
 
-            If TheMission.type = 5 Then
+            If TheMission.type = MissionType.Recon Then
                 'Getting waypoints
                 Dim myPlayerConnection As New SQLiteConnection(myPlayerConnectionString)
                 myPlayerConnection.Open()
@@ -305,12 +305,12 @@ Partial Public Class frmFlightTracker_XP
                 myPlayerConnection.Close()
                 myPlayerConnection.Dispose()
 
-            ElseIf TheMission.type = 2 Then
+            ElseIf TheMission.type = MissionType.Smuggling Then
                 TheMission.fromICAO = myMis.StartICAO
                 TheMission.toICAO = myMis.EndICAO
                 TheMission.MaxAGL = myMis.MissionMaxAlt
                 TheMission.lightsOff = myMis.MissionLightsOff
-            ElseIf TheMission.type = 1 Then
+            ElseIf TheMission.type = MissionType.Reposition Then
                 TheMission.fromICAO = myMis.StartICAO
                 TheMission.toICAO = myMis.EndICAO
                 TheMission.timeAllowed = myMis.TimeLimit
@@ -345,14 +345,14 @@ Partial Public Class frmFlightTracker_XP
                     Dim TheMission As MissionData
                     TheMission.id = myMis.ID
                     TheMission.type = myMis.Type
-                    If TheMission.type = 5 Then
+                    If TheMission.type = MissionType.Recon Then
 
-                    ElseIf TheMission.type = 2 Then
+                    ElseIf TheMission.type = MissionType.Smuggling Then
                         TheMission.fromICAO = myMis.StartICAO
                         TheMission.toICAO = myMis.EndICAO
                         TheMission.MaxAGL = myMis.MissionMaxAlt
                         TheMission.lightsOff = myMis.MissionLightsOff
-                    ElseIf TheMission.type = 1 Then
+                    ElseIf TheMission.type = MissionType.Reposition Then
                         TheMission.fromICAO = myMis.StartICAO
                         TheMission.toICAO = myMis.EndICAO
                         TheMission.timeAllowed = myMis.TimeLimit

@@ -32,7 +32,7 @@ Partial Public Class frmFlightTracker_XP
                 ' Pass or fail is judged only when the aircraft stands at the mission's end ICAO.
                 If fleet_getLocation(myFleetId) = Mission_get_EndICAO(mission.id) Then
                     ' see if all waypoints are visisted if mission is PA /
-                    If Mission_get_type(mission.id) = 5 Then
+                    If Mission_get_type(mission.id) = MissionType.Recon Then
                         Dim waypointCheck As Boolean = True
                         ' Every waypoint must be passed. Otherwise the mission is left unflagged,
                         ' so it is checked again after a later flight.
@@ -102,7 +102,7 @@ Partial Public Class frmFlightTracker_XP
                         Else
                             ' do not chnage mission status as the aircraft pilot is not yet at the correct waypoints
                         End If
-                    ElseIf mission.type = 2 Then
+                    ElseIf mission.type = MissionType.Smuggling Then
                         ' check if elapsed time is less than maximum
                         mission.completionFlag = True
                         myMission(missionToComplete) = mission
@@ -224,13 +224,13 @@ Partial Public Class frmFlightTracker_XP
                         myCommand.Parameters.AddWithValue("@fleetId", myFleetId)
                         myCommand.ExecuteNonQuery()
                         cn2.Close()
-                    ElseIf mission.type = 4 Or mission.type = 3 Then
+                    ElseIf mission.type = MissionType.Charter Or mission.type = MissionType.Air_Taxi Then
                         ' pax missions, charters or airtaxi
                         ' check first elapsed time
                         mission.completionFlag = True
                         myMission(missionToComplete) = mission
                         Dim missionName As String = "Charter"
-                        If mission.type = 3 Then missionName = "Air-Taxi"
+                        If mission.type = MissionType.Air_Taxi Then missionName = "Air-Taxi"
                         Dim failureReason As String = ""
                         Dim missionSuccess As Boolean = True
                         ' Passenger legs accumulate time the same way as smuggling, before
@@ -311,7 +311,7 @@ Partial Public Class frmFlightTracker_XP
                         End If
 
 
-                    ElseIf mission.type = 1 Then
+                    ElseIf mission.type = MissionType.Reposition Then
                         ' courier
                         mission.completionFlag = True
                         myMission(missionToComplete) = mission
@@ -334,7 +334,7 @@ Partial Public Class frmFlightTracker_XP
                         ' mark mission is complete
                         mission.completionFlag = True
                         myMission(missionToComplete) = mission
-                    ElseIf mission.type = 7 Then
+                    ElseIf mission.type = MissionType.Ferry Then
                         ' ferry flights
                         Dim moneyPaid As Double = 0
                         ' This stays 0 unless the ferry passes. The mission's own award is
@@ -426,7 +426,7 @@ Partial Public Class frmFlightTracker_XP
                 Else
                     ' Landing away from the mission's end ICAO only adds the leg time for courier
                     ' and passenger jobs. No mission result is written on this path.
-                    If mission.type = 1 Then
+                    If mission.type = MissionType.Reposition Then
                         ' courier
                         mission.completionFlag = True
                         myMission(missionToComplete) = mission
@@ -445,7 +445,7 @@ Partial Public Class frmFlightTracker_XP
                         cn.Close()
                         cn = Nothing
 
-                    ElseIf mission.type = 4 Or mission.type = 3 Then
+                    ElseIf mission.type = MissionType.Charter Or mission.type = MissionType.Air_Taxi Then
                         ' pax missions, charters or airtaxi
                         ' check first elapsed time
                         mission.completionFlag = True

@@ -63,7 +63,7 @@ Partial Public Class frmFlightTracker_XP
                 ' Such rows get no income credit and no reputation change below, and the message
                 ' omits income.
                 For myjobCounter = 0 To myMission.Count - 1
-                    If myMission(myjobCounter).type = 3 Or myMission(myjobCounter).type = 4 Then
+                    If myMission(myjobCounter).type = MissionType.Air_Taxi Or myMission(myjobCounter).type = MissionType.Charter Then
                         reputation_flagis = True
                     End If
                 Next

@@ -343,7 +343,7 @@ Partial Public Class frmFlightTracker_XP
 
                 ' Type 5 is the photo-waypoint mission. CurrWP indexes myWaypoints and moves
                 ' forward only after a shot is taken.
-                If mData.type = 5 Then
+                If mData.type = MissionType.Recon Then
                     ' If the mission has not been completed
                     If mData.flag = False Then
                         If mData.CurrWP <= myWaypoints.Length - 1 Then
@@ -394,7 +394,7 @@ Partial Public Class frmFlightTracker_XP
                         myMission(i) = mData
 
                     End If
-                ElseIf mData.type = 2 Then
+                ElseIf mData.type = MissionType.Smuggling Then
 
                     'ALTITUDE AGL MISSION
                     Dim Bust_Total As Integer
@@ -477,7 +477,7 @@ Partial Public Class frmFlightTracker_XP
                         myMission(i).IsLightsBusted = False
                     End If
 
-                ElseIf mData.type = 1 Then
+                ElseIf mData.type = MissionType.Reposition Then
                     ' Abs keeps the reminder working if simulator time jumps backwards. The
                     ' message repeats once more than 4 minutes have passed since the last one.
                     If Math.Abs(DateDiff(DateInterval.Minute, mData.LastMessageTime, s1.ZuluTime)) > 4 Then
@@ -499,7 +499,7 @@ Partial Public Class frmFlightTracker_XP
                         mData.LastMessageTime = s1.ZuluTime
                         myMission(i) = mData
                     End If
-                ElseIf mData.type = 7 Then
+                ElseIf mData.type = MissionType.Ferry Then
 
                 End If
 
