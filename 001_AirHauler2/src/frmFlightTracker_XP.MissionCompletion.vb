@@ -70,7 +70,7 @@ Partial Public Class frmFlightTracker_XP
                                 If repAward = 0 Then repAward = 0.5
 
                                 Company_Add_Cash(missionFee)
-                                finance_add_entry(missionFee, 8, "Recon Mission from " & Mission_get_StartICAO(mission.id) & " to " & Mission_get_EndICAO(mission.id) & " complete!", Now, 0, False, 1)
+                                finance_add_entry(missionFee, FinanceType.Mission, "Recon Mission from " & Mission_get_StartICAO(mission.id) & " to " & Mission_get_EndICAO(mission.id) & " complete!", Now, 0, False, 1)
                                 Company_add_rep(repAward, 3, Now, Mission_get_EndICAO(mission.id), "Recon Mission Completed by " & pilot_Get_name(1), False)
                                 ' time to close
                                 cn.Close()
@@ -201,7 +201,7 @@ Partial Public Class frmFlightTracker_XP
                             If repAward = 0 Then repAward = 0.5
 
                             Company_Add_Cash(missionFee)
-                            finance_add_entry(missionFee, 8, missionName & " Mission from " & Mission_get_StartICAO(mission.id) & " to " & Mission_get_EndICAO(mission.id) & " complete!", Now, 0, False, 1)
+                            finance_add_entry(missionFee, FinanceType.Mission, missionName & " Mission from " & Mission_get_StartICAO(mission.id) & " to " & Mission_get_EndICAO(mission.id) & " complete!", Now, 0, False, 1)
                             Company_add_rep(repAward, 3, Now, Mission_get_EndICAO(mission.id), missionName & " Smuggling Mission Completed by " & pilot_Get_name(1), False)
 
                             ' time to close
@@ -297,7 +297,7 @@ Partial Public Class frmFlightTracker_XP
                             If repAward = 0 Then repAward = 0.5
 
                             Company_Add_Cash(missionFee)
-                            finance_add_entry(missionFee, 8, missionName & " Pax Mission from " & Mission_get_StartICAO(mission.id) & " to " & Mission_get_EndICAO(mission.id) & " complete!  (" & FormatNumber(EndPaxSatisfaction, 1) & "% Sat)", Now, 0, False, 1)
+                            finance_add_entry(missionFee, FinanceType.Mission, missionName & " Pax Mission from " & Mission_get_StartICAO(mission.id) & " to " & Mission_get_EndICAO(mission.id) & " complete!  (" & FormatNumber(EndPaxSatisfaction, 1) & "% Sat)", Now, 0, False, 1)
                             Company_add_rep(repAward, 3, Now, Mission_get_EndICAO(mission.id), missionName & " Pax Mission Completed by " & pilot_Get_name(1), False)
 
                             ' time to close
@@ -389,7 +389,7 @@ Partial Public Class frmFlightTracker_XP
                                 Company_add_rep(myMiss.MissionRepAward, 3, Now, myMiss.EndICAO, "Completed Ferry Mission for " & myAircraft.Desc & " from " & myMiss.StartICAO & " to " & myMiss.EndICAO & "! Condition: " & myAircraft.Condition & "%", False)
 
                                 Company_Add_Cash(moneyPaid)
-                                finance_add_entry(moneyPaid, 8, "Ferry Mission for " & myAircraft.Desc & " from " & myMiss.StartICAO & " to " & myMiss.EndICAO & "! Condition: " & myAircraft.Condition & "%", Now, 0, False, 1)
+                                finance_add_entry(moneyPaid, FinanceType.Mission, "Ferry Mission for " & myAircraft.Desc & " from " & myMiss.StartICAO & " to " & myMiss.EndICAO & "! Condition: " & myAircraft.Condition & "%", Now, 0, False, 1)
                                 ' delete hte ferried aircraft
                                 myAircraft.Delete(True)
 
