@@ -70,7 +70,7 @@ Partial Public Class frmChooseCompany
                 End Using
             Catch
             End Try
-            If System.Text.Encoding.ASCII.GetString(myHeader) <> "SQLite format 3" & Chr(0) Then
+            If System.Text.Encoding.ASCII.GetString(myHeader) <> "SQLite format 3" & ControlChars.NullChar Then
                 Console.WriteLine("Not a plain SQLite company save: " & myFile)
             End If
         Next

@@ -430,7 +430,7 @@ Partial Public Class frmFlightTracker_XP
         Dim i As Integer = 0
         For i = 0 To MyCargo.Length - 1
             ' Columns are tab-separated: destination, quantity, cargo description.
-            ListBoxControl1.Items.Add(MyCargo(i).CargoToICAO & Chr(9) & MyCargo(i).CargoQuantity.ToString & Chr(9) &
+            ListBoxControl1.Items.Add(MyCargo(i).CargoToICAO & ControlChars.Tab & MyCargo(i).CargoQuantity.ToString & ControlChars.Tab &
                                       MyCargo(i).CargoTypeDesc)
         Next
 
