@@ -1,4 +1,0 @@
-Partial Public Class frmMain
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
