@@ -151,11 +151,11 @@ Partial Public Class frmMain
             Me.Size = My.Settings.WindowSize
 
             ' Set window state in two lines due to visual studio bug
-            If My.Settings.WindowState = 0 Then
+            If My.Settings.WindowState = FormWindowState.Normal Then
                 Me.WindowState = FormWindowState.Normal
-            ElseIf My.Settings.WindowState = 1 Then
+            ElseIf My.Settings.WindowState = FormWindowState.Minimized Then
                 Me.WindowState = FormWindowState.Minimized
-            ElseIf My.Settings.WindowState = 2 Then
+            ElseIf My.Settings.WindowState = FormWindowState.Maximized Then
                 Me.WindowState = FormWindowState.Maximized
 
             End If
