@@ -239,7 +239,7 @@ Partial Public Class CargoLoading
             Dim TotalGallons As Double
             ' For display, type 1 fuel uses 6 lb/USG and other fuel uses 6.7, each with its own
             ' kg-per-USG factor. For example, 670 lbs of JetA is 100 USG and 307.5 kg.
-            If myFleet.FuelType = 1 Then
+            If myFleet.FuelType = FuelTypeEnum.AvGas Then
                 GallonsToLoad = FuelToLoadLbs / 6
                 KGsPerGallon = 2.72155
                 TotalGallons = Math.Round(trackFuel.Value / 6)
@@ -395,7 +395,7 @@ Partial Public Class CargoLoading
                 Dim loadNum As Double = 0
                 ' Loads from the depot are converted from lbs to USG at 6 or 6.7, because depot
                 ' stock is kept in USG.
-                If fleetEntry.FuelType = 1 Then
+                If fleetEntry.FuelType = FuelTypeEnum.AvGas Then
                     loadNum = FuelToLoadLbs / 6
                 Else
                     loadNum = FuelToLoadLbs / 6.7
@@ -409,7 +409,7 @@ Partial Public Class CargoLoading
                 Dim dbBase As New SQLite.SQLiteConnection(myPlayerConnectionString)
                 dbBase.Open()
                 Dim cmdText As String = ""
-                If fleetEntry.FuelType = 1 Then
+                If fleetEntry.FuelType = FuelTypeEnum.AvGas Then
                     cmdText = "UPDATE Base SET BaseFuelCurrent_100LL = (BaseFuelCurrent_100LL - @amount) WHERE BaseICAO = @icao"
                 Else
                     cmdText = "UPDATE Base SET BaseFuelCurrent_JetA1 = (BaseFuelCurrent_JetA1 - @amount) WHERE BaseICAO = @icao"
