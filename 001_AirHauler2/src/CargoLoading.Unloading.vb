@@ -492,7 +492,7 @@ Partial Public Class CargoLoading
                     End If
                 End If
 
-                If myMission.Type = 1 Then
+                If myMission.Type = MissionType.Reposition Then
 
                     'Courier style mission
                     '---------------------------------------------------------

@@ -155,7 +155,7 @@ Partial Public Class frmAirportOverview
             routedetails = myMission.Description
 
             'For Routine Flights we include timing information with the description
-            If myMission.Type = 3 Or myMission.Type = 4 Then
+            If myMission.Type = MissionType.Air_Taxi Or myMission.Type = MissionType.Charter Then
                 ' For routine flights CommodityLimit holds the departure time as minutes after
                 ' midnight, and TimeLimit holds the flight length in minutes. The base date is
                 ' only an anchor, since just the time is shown. For example, 390 and 95 give 06:30

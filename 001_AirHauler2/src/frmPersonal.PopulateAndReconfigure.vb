@@ -550,7 +550,7 @@ Partial Public Class frmPersonal
             myMission = New Mission(myFleetAircraft.Mission)
 
             ' A type 7 mission with condition below 20% fails. A condition of exactly 20 passes.
-            If myMission.Type = 7 And myFleetAircraft.Condition < 20 Then
+            If myMission.Type = MissionType.Ferry And myFleetAircraft.Condition < 20 Then
 
                 'Messages
                 myMission.Result = 2 'SET TO LOST!!!
