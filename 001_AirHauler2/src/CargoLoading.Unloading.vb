@@ -536,7 +536,7 @@ Partial Public Class CargoLoading
                             Dim RepAward As Double = myMission.MissionRepAward
                             If RepAward = 0 Then RepAward = 0.5
                             Company_Add_Cash(fee)
-                            finance_add_entry(fee, 8, "Courier Mission from " & myMission.StartICAO & _
+                            finance_add_entry(fee, FinanceType.Mission, "Courier Mission from " & myMission.StartICAO & _
                                              " to " & myMission.EndICAO & " complete!", Now, 0, False, 1)
                             Company_add_rep(RepAward, 3, Now, myMission.EndICAO, "Courier Mission Completed by " & pilot_Get_name(1), False)
 

@@ -448,7 +448,7 @@ Partial Public Class frmPersonal
         ' Cash is deducted only after the affordability check and the player's Yes. The finance
         ' entry records the same amount as a negative value.
         Company_Deduct_Cash(InsurancePremium)
-        finance_add_entry(InsurancePremium * -1, 21, "Insurance Premium for " & myAircraft.Desc, Now, 0, False, 1)
+        finance_add_entry(InsurancePremium * -1, TransactionType.o_Insurance_Premium, "Insurance Premium for " & myAircraft.Desc, Now, 0, False, 1)
 
         ' :insure
         myAircraft.Insured = True
