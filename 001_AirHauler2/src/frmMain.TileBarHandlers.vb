@@ -605,8 +605,7 @@ Partial Public Class frmMain
         Dim MyParameters As String
         MyParameters = "1234;Fruit & Veg;23;Testing @ comments;"
 
-        Dim unencoded As String = MyParameters
-        Dim encoded As String = "&data1=" + WebUtility.UrlEncode(unencoded)
+        Dim encoded As String = "&data1=" + WebUtility.UrlEncode(MyParameters)
 
         Dim byteArray As Byte() = Encoding.UTF8.GetBytes(encoded)
         ' HttpWebRequest needs ContentLength set before GetRequestStream is called, and it must
