@@ -69,7 +69,7 @@ Partial Public Class frmMain
                 + myPlayer.VAEmailAddress + ";" _
                 + myPlayer.VAUserPassword + ";"
 
-            Dim theReply As String = post_text_to_web(VAURL & "VA/getItemNums.aspx", myString.ToString)
+            Dim theReply As String = post_text_to_web(VAURL & "VA/getItemNums.aspx", myString)
             ' Any reply that contains "ERROR" leaves every caption as it was.
             If InStr(theReply, "ERROR") > 0 Then
                 Exit Sub
@@ -620,7 +620,7 @@ Partial Public Class frmMain
         Dim mystring As String = ""
         Using myResponse As WebResponse = myRequest.GetResponse()
             Using sr As StreamReader = New StreamReader(myResponse.GetResponseStream)
-                mystring = sr.ReadToEnd.ToString
+                mystring = sr.ReadToEnd
             End Using
         End Using
 

@@ -34,7 +34,7 @@ Partial Public Class frmVA_Main
                 ' Each is followed by ";".
                 Dim VAS As String = p.VACompanyID & ";" & p.VAEmailAddress & ";" & p.VAUserPassword & ";" & sval & ";" & pval.ToString & ";"
                 Dim retval As String
-                retval = post_text_to_web(VAURL & "VA/POST/VASalSet.aspx", VAS.ToString)
+                retval = post_text_to_web(VAURL & "VA/POST/VASalSet.aspx", VAS)
                 ' Only an exact "OK" reply counts as success. The labels change only then, so they
                 ' keep matching the server.
                 If retval = "OK" Then
