@@ -291,8 +291,6 @@ Partial Public Class frmMain
 
         Dim myCompany As New clsCompany
 
-        AppName = AppName
-
         Me.Text = AppName
         BarStaticItem1.Caption = "Welcome to " & AppName
 
