@@ -603,10 +603,10 @@ Public Class frmAcceptedCargoJobs
         ' 1565 minutes, which becomes "1d 2h 5m". After the expiry time the same span is counted
         ' backwards, prefixed with "- " and coloured red.
         If Now > ExpiryDate Then
-            i = DateDiff(DateInterval.Minute, CType(ExpiryDate, Date), Now)
+            i = DateDiff(DateInterval.Minute, ExpiryDate, Now)
             pastExpiry = True
         Else
-            i = DateDiff(DateInterval.Minute, CType(Now, Date), ExpiryDate)
+            i = DateDiff(DateInterval.Minute, Now, ExpiryDate)
         End If
 
         Dim expirySpan As New TimeSpan(0, CInt(i), 0)
