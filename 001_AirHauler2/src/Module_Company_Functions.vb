@@ -168,11 +168,7 @@ Module Module_Company_Functions
     End Function
 
     Function Company_get_name() As String
-        Dim cocoataco As String = ""
-
-        cocoataco = fn_GetDBVar("p", "Company", "CompanyName", "CompanyId = 1")
-
-        Return cocoataco
+        Return fn_GetDBVar("p", "Company", "CompanyName", "CompanyId = 1")
     End Function
 
     Function Company_add_rep(amount As Double,
