@@ -75,15 +75,11 @@ Module Module_Fleet_Functions
     End Function
 
     Public Function fleet_get_registry(ByVal fleetId As Object) As String
-        Dim myreg As String = ""
-        myreg = fn_GetDBVar("p", "Fleet", "FleetRegistry", "FleetId = " & fleetId.ToString)
-        Return myreg
+        Return fn_GetDBVar("p", "Fleet", "FleetRegistry", "FleetId = " & fleetId.ToString)
     End Function
 
     Public Function fleet_getAircraftDescFromFleetId(ByVal fleetId As Object) As String
-        Dim myacft As String = ""
-        myacft = fn_GetDBVar("p", "Fleet", "FleetDesc", "FleetId = " & fleetId.ToString)
-        Return myacft
+        Return fn_GetDBVar("p", "Fleet", "FleetDesc", "FleetId = " & fleetId.ToString)
     End Function
 
     ''' <summary>
@@ -94,9 +90,7 @@ Module Module_Fleet_Functions
             Return ""
         End If
 
-        Dim myStr As String = ""
-        myStr = fn_GetDBVar("p", "Fleet", "FleetLocation", "FleetId = " & fleetid.ToString)
-        Return myStr
+        Return fn_GetDBVar("p", "Fleet", "FleetLocation", "FleetId = " & fleetid.ToString)
     End Function
 
     Public Function fleet_getCondition(fleetid As Object) As Integer
@@ -625,9 +619,7 @@ Module Module_Fleet_Functions
 
         Dim myFleetId As Integer = myanswer(fn_getRandom(0, myanswer.Length - 1))
 
-        Dim tmpentry As FleetEntry = get_aircraft_structure_for_id(myFleetId)
-
-        Return tmpentry
+        Return get_aircraft_structure_for_id(myFleetId)
 
     End Function
     ''' <summary>
@@ -676,9 +668,7 @@ Module Module_Fleet_Functions
 
         sqlcon.Close()
         sqlcon = Nothing
-        Dim tmpentry As FleetEntry = get_aircraft_structure_for_Static_AircraftId(myAircraftId)
-
-        Return tmpentry
+        Return get_aircraft_structure_for_Static_AircraftId(myAircraftId)
     End Function
 
     ''' <summary>
