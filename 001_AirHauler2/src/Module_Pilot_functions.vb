@@ -4,15 +4,11 @@ Imports DevExpress.XtraEditors
 Module Module_Pilot_functions
 
     Function pilot_Get_name(ByVal pilotID As Integer) As String
-        Dim myName As String = ""
-        myName = fn_GetDBVar("p", "Pilot", "PilotName", "PilotId = " & pilotID.ToString)
-        Return myName
+        Return fn_GetDBVar("p", "Pilot", "PilotName", "PilotId = " & pilotID.ToString)
     End Function
 
     Function pilot_Get_location(ByVal pilotID As Integer) As String
-        Dim myLocation As String = ""
-        myLocation = fn_GetDBVar("p", "Pilot", "PilotLocation", "PilotId = " & pilotID.ToString)
-        Return myLocation
+        Return fn_GetDBVar("p", "Pilot", "PilotLocation", "PilotId = " & pilotID.ToString)
     End Function
 
     ''' <summary>

@@ -19,9 +19,7 @@ Module Module_Player_Functions
     End Function
     Function player_getName() As String
         'get player name
-        Dim myName As String = ""
-        myName = fn_GetDBVar("p", "Player", "PlayerName", "PlayerId = 1")
-        Return myName
+        Return fn_GetDBVar("p", "Player", "PlayerName", "PlayerId = 1")
     End Function
     ''' <summary>
     ''' Returns True when the update succeeded; a failure shows its message in a box and returns False.
@@ -146,9 +144,7 @@ Module Module_Player_Functions
     End Function
     Function Player_getLocation() As String
         'returns the player ICAO
-        Dim myLocation As String = ""
         ' The player's location is kept on the Pilot row with PilotId 1, not on the Player row.
-        myLocation = fn_GetDBVar("p", "Pilot", "PilotLocation", "PilotId = 1")
-        Return myLocation
+        Return fn_GetDBVar("p", "Pilot", "PilotLocation", "PilotId = 1")
     End Function
 End Module
