@@ -105,8 +105,7 @@ Module Helper_functions_fn
                                 Optional ByVal Icon As MessageBoxIcon = MessageBoxIcon.Information) As System.Windows.Forms.DialogResult
         ' Routes through the DevExpress XtraMessageBox, with the application name as the default
         ' caption.
-        Dim myResult As DialogResult = Show(Text, Caption, Buttons, Icon)
-        Return myResult
+        Return Show(Text, Caption, Buttons, Icon)
     End Function
 
     '  Most controls in Windows use an internal double
@@ -247,10 +246,8 @@ Module Helper_functions_fn
         Return myDay
     End Function
     Function fn_GetCargoVerboseForId(myId As Integer) As String
-        Dim myMainCargoDesc As String = ""
         ' Reads the player database. An unknown id gives "".
-        myMainCargoDesc = fn_GetDBVar("p", "CargoType", "CargoTypeVerboseDescription", "CargoTypeId = " & myId.ToString)
-        Return myMainCargoDesc
+        Return fn_GetDBVar("p", "CargoType", "CargoTypeVerboseDescription", "CargoTypeId = " & myId.ToString)
     End Function
     Public Function ImageToBlob(id As String, ByVal image As Image) As SQLiteParameter
         ' Convert Image to byte[]
