@@ -193,9 +193,7 @@ Module Module_Base_functions
 
         ' Not clamped, so this goes negative when stored cargo exceeds capacity, unlike
         ' base_get_fuel_Storage_AVAIL.
-        Dim available As Integer = storage - used
-
-        Return available
+        Return storage - used
 
     End Function
 

@@ -9,8 +9,7 @@ Module Module_PaxOps_Functions
         ' seconds part is always 0. Example: a rate of 20 per minute and 150 seats give 7.5, shown
         ' as "0h 8m 0s".
         Dim ts As New TimeSpan(0, myMins, 0)
-        Dim myString As String = ts.Hours.ToString & "h " & ts.Minutes.ToString & "m " & ts.Seconds.ToString & "s"
-        Return myString
+        Return ts.Hours.ToString & "h " & ts.Minutes.ToString & "m " & ts.Seconds.ToString & "s"
     End Function
 
     Public Function PaxOps_EstBoardingTimeMins(ByVal Seats) As Integer

@@ -406,9 +406,7 @@ Module Module_Stock_Functions
             objStreamReader = New IO.StreamReader(objResponseStream)
             Dim strWebContent As String = objStreamReader.ReadToEnd()
 
-            Dim arrListResponseLine As ArrayList = MultiLineStringToArrayList(strWebContent)
-
-            Return arrListResponseLine
+            Return MultiLineStringToArrayList(strWebContent)
         Catch ex As Net.WebException
             ' After showing the message the function returns Nothing, and the Finally block still
             ' closes the reader and response.
