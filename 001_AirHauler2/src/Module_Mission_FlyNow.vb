@@ -583,7 +583,7 @@ Module Module_Mission_FlyNow
 
                         Dim fueltot As Integer = 0
                         Dim myFuelWt As Double = 0
-                        Dim finerty As Double
+                        Dim finLbs As Double
                         Dim finKg As Double
 
                         For fueltot = 0 To fuelLoader.length - 1
@@ -593,11 +593,11 @@ Module Module_Mission_FlyNow
                         ' Pounds and kilograms per US gallon. FuelType 1 uses 6.02 and 2.72, and
                         ' any other type uses 6.7 and 3.07. For example, 100 USG of type 1 shows
                         ' as 602 lbs and 272 kg.
-                        finerty = 6.02
+                        finLbs = 6.02
                         finKg = 2.72
 
                         If myFleetAc.FuelType <> 1 Then
-                            finerty = 6.7
+                            finLbs = 6.7
                             finKg = 3.07
                         End If
 
@@ -650,7 +650,7 @@ Module Module_Mission_FlyNow
 
                             .txtArr.Text = myArr
 
-                            .txtFuel.Text = FormatNumber(myFuelWt * finerty, 0) & " Lbs " & vbCrLf & vbCrLf & FormatNumber(myFuelWt, 0) & " USG" & vbCrLf & vbCrLf & FormatNumber(myFuelWt * finKg, 0) & " Kgs"
+                            .txtFuel.Text = FormatNumber(myFuelWt * finLbs, 0) & " Lbs " & vbCrLf & vbCrLf & FormatNumber(myFuelWt, 0) & " USG" & vbCrLf & vbCrLf & FormatNumber(myFuelWt * finKg, 0) & " Kgs"
 
                             .txtPayload.Text = FormatNumber(myPlanningWeight, 0) & " Lbs, " & FormatNumber(myPlanningWeight * 0.453592, 0) & " Kgs"
 
