@@ -13,7 +13,7 @@ Module Module_Parts
     Public Sub do_gen(ByVal ICAO As String)
 
         'Remove all existing Expired Parts
-        Dim nicpe As Integer = Parts_Remove_Expired(ICAO)
+        Dim numExpired As Integer = Parts_Remove_Expired(ICAO)
 
         'Check amount of parts at this Airport
         Dim cn As New SQLiteConnection(myPlayerConnectionString)
@@ -32,9 +32,9 @@ Module Module_Parts
 
 
         Dim genNp As Integer = 0
-        ' nicpe counts expired parts at every airport, so any expiry anywhere regenerates stock
+        ' numExpired counts expired parts at every airport, so any expiry anywhere regenerates stock
         ' here, not just an empty airport.
-        If exPs = 0 Or nicpe > 0 Then
+        If exPs = 0 Or numExpired > 0 Then
             'Get size of airport to see how many to generate
             Dim myA As New Airport(ICAO)
             Dim maxP As Integer = myA.getSize * 3
