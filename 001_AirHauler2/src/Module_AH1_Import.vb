@@ -197,24 +197,24 @@ Module Module_AH1_Import
                     Dim mytime As Integer = 0
 
                     tempFleetId = tempAircraft.Add_to_Fleet(tempLocation, ah1rdr.Item("FleetPurchasePrice"), tempPurchaseDate, myhours, mytime, False, False)
-                    Dim siftNnew As New FleetAircraft(tempFleetId)
+                    Dim importedFleet As New FleetAircraft(tempFleetId)
 
                     ' Lease fields are copied only for leased aircraft. Owned aircraft keep
                     ' whatever Add_to_Fleet set.
                     If ah1rdr.Item("FleetLeased") <> 0 Then
-                        siftNnew.Leased = True
-                        siftNnew.LeaseDeposit = ah1rdr.Item("FleetLeasedDeposit")
-                        siftNnew.MonthlyRental = ah1rdr.Item("FleetLeasedMonthlyFee")
-                        siftNnew.MonthlyRentalNextDue = ah1rdr.Item("FleetLeasedMonthlyNextDue")
-                        siftNnew.LeasePaidToDate = ah1rdr.Item("FleetLeasedPaidToDate")
+                        importedFleet.Leased = True
+                        importedFleet.LeaseDeposit = ah1rdr.Item("FleetLeasedDeposit")
+                        importedFleet.MonthlyRental = ah1rdr.Item("FleetLeasedMonthlyFee")
+                        importedFleet.MonthlyRentalNextDue = ah1rdr.Item("FleetLeasedMonthlyNextDue")
+                        importedFleet.LeasePaidToDate = ah1rdr.Item("FleetLeasedPaidToDate")
                     End If
 
-                    siftNnew.Desc = ah1rdr.Item("FleetDesc")
+                    importedFleet.Desc = ah1rdr.Item("FleetDesc")
                     If IsDBNull(ah1rdr.Item("FleetRegistry")) = False Then
-                        siftNnew.Registry = ah1rdr.Item("FleetRegistry")
+                        importedFleet.Registry = ah1rdr.Item("FleetRegistry")
                     End If
 
-                    siftNnew.Save()
+                    importedFleet.Save()
 
                     ImportLog.Add(ah1rdr.Item("FleetDesc") & " added at " & tempLocation)
                 Else
