@@ -1433,27 +1433,27 @@ Module Module_Missions
         ' Only cargo sitting at its own destination counts as delivered, where the current ICAO
         ' equals the target ICAO. With no such rows SUM returns NULL, j stays 0 and the update
         ' adds nothing.
-        Dim myWahtever As New DEVART.Data.SQLite.SQLiteCommand("SELECT SUM(BaseCargoQuantity) AS myQuantity FROM BaseCargo WHERE BaseCargoICAO = BaseCargoToICAO AND BaseCargoMissionid = @missionId", myPlayerConn)
-        myWahtever.Parameters.AddWithValue("@missionId", myMissionId)
-        Dim k As Object = myWahtever.ExecuteScalar
+        Dim myPlayerCmd As New DEVART.Data.SQLite.SQLiteCommand("SELECT SUM(BaseCargoQuantity) AS myQuantity FROM BaseCargo WHERE BaseCargoICAO = BaseCargoToICAO AND BaseCargoMissionid = @missionId", myPlayerConn)
+        myPlayerCmd.Parameters.AddWithValue("@missionId", myMissionId)
+        Dim k As Object = myPlayerCmd.ExecuteScalar
         Dim j As Double = 0
         If IsDBNull(k) = False Then j = k
 
         If j >= 0 Then
-            myWahtever.Parameters.Clear()
-            myWahtever.CommandText = "UPDATE Mission SET MissionAMountDone = (MissionAmountDone + @myAmount) WHERE MissionId = @missionId"
-            myWahtever.Parameters.AddWithValue("@myAmount", j)
-            myWahtever.Parameters.AddWithValue("@missionId", myMissionId)
+            myPlayerCmd.Parameters.Clear()
+            myPlayerCmd.CommandText = "UPDATE Mission SET MissionAMountDone = (MissionAmountDone + @myAmount) WHERE MissionId = @missionId"
+            myPlayerCmd.Parameters.AddWithValue("@myAmount", j)
+            myPlayerCmd.Parameters.AddWithValue("@missionId", myMissionId)
 
-            myWahtever.ExecuteNonQuery()
+            myPlayerCmd.ExecuteNonQuery()
 
-            myWahtever.Parameters.Clear()
+            myPlayerCmd.Parameters.Clear()
 
             ' Delivered rows are deleted right after their quantity is added, so a later call
             ' cannot count the same cargo twice. The update above has to run before this delete.
-            myWahtever.CommandText = "DELETE FROM BaseCargo WHERE BaseCargoICAO = BaseCargoToICAO AND BaseCargoMissionId = @missionId"
-            myWahtever.Parameters.AddWithValue("@missionId", myMissionId)
-            myWahtever.ExecuteNonQuery()
+            myPlayerCmd.CommandText = "DELETE FROM BaseCargo WHERE BaseCargoICAO = BaseCargoToICAO AND BaseCargoMissionId = @missionId"
+            myPlayerCmd.Parameters.AddWithValue("@missionId", myMissionId)
+            myPlayerCmd.ExecuteNonQuery()
         End If
         myPlayerConn.Close()
         myPlayerConn = Nothing
@@ -1707,13 +1707,13 @@ Module Module_Missions
 
         selString &= " ORDER BY Random() LIMIT 1"
         workcomm.CommandText = selString
-        Dim jota As Object = workcomm.ExecuteScalar
+        Dim pickedId As Object = workcomm.ExecuteScalar
 
         ' When no commodity remains, ExecuteScalar gives Nothing or DBNull and the function
         ' returns 0. do_mission_detail treats that as no supply job.
-        If IsDBNull(jota) = False Then
-            If Not IsNothing(jota) Then
-                tempId = jota
+        If IsDBNull(pickedId) = False Then
+            If Not IsNothing(pickedId) Then
+                tempId = pickedId
             End If
         End If
 
