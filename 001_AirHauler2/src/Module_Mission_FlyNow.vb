@@ -29,8 +29,8 @@ Module Module_Mission_FlyNow
 
         Dim myMission As New Mission(MissionId)
 
-        ' Type 7 missions are not flown from here. The call still returns True after the message.
-        If myMission.Type = 7 Then
+        ' Ferry missions are not flown from here. The call still returns True after the message.
+        If myMission.Type = MissionType.Ferry Then
             MessageBox("To fly this mission, please use the Fly (Self) option in the Personal Fleet Screen, until you arrive at the destination!", "Please Fly this aircraft from the Personal Fleet screen!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return True
         End If
@@ -51,9 +51,9 @@ Module Module_Mission_FlyNow
         Dim acType As Integer = 0
         Dim SeatCheck As Integer = 0
 
-        ' Types 3 and 4 take the passenger path. The chooser gets acType 2 and the mission's
-        ' passenger count as its seat figure.
-        If myMission.Type = 4 Or myMission.Type = 3 Then
+        ' Charter and air taxi missions take the passenger path. The chooser gets acType 2 and the
+        ' mission's passenger count as its seat figure.
+        If myMission.Type = MissionType.Charter Or myMission.Type = MissionType.Air_Taxi Then
             acType = 2
             SeatCheck = myMission.MissionPax
         End If
@@ -81,10 +81,10 @@ Module Module_Mission_FlyNow
                     Return False
                 End If
 
-                ' Type 4 missions and time-limited missions need the aircraft at the start
+                ' Charter missions and time-limited missions need the aircraft at the start
                 ' airport. Other missions only warn, and Cancel reopens the chooser.
                 If myLocation <> myDepICAO Then
-                    If myMission.Type = 4 Or myMission.TimeLimit > 0 Then
+                    If myMission.Type = MissionType.Charter Or myMission.TimeLimit > 0 Then
                         myResult = DevExpress.XtraEditors.XtraMessageBox.Show("This aircraft is not at the Mission start location - Position it there first (Fly Self or by AI) before flying this mission!", "Aircraft at other location", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Return False
                     Else
@@ -109,7 +109,7 @@ Module Module_Mission_FlyNow
                     End If
                 End If
 
-                If myMission.Type = 4 Or myMission.Type = 3 Then
+                If myMission.Type = MissionType.Charter Or myMission.Type = MissionType.Air_Taxi Then
 
                     Dim myPaxMissionFrm As New frmPaxMission(MissionId, myId)
                     myPaxMissionFrm.StartPosition = FormStartPosition.CenterParent
@@ -621,7 +621,7 @@ Module Module_Mission_FlyNow
 
                             .txtDep.Text = fleet_getLocation(myId)
 
-                            If myMission.Type <> 3 And myMission.Type <> 4 Then
+                            If myMission.Type <> MissionType.Air_Taxi And myMission.Type <> MissionType.Charter Then
 
                                 If myMission.TimeLimit > 0 Then
 
