@@ -419,7 +419,7 @@ SelectCargo:
             Dim klbsPerGallon As Double = 6.02
             Dim KGsPergal As Double = 2.72
 
-            If MyFleet.FuelType <> 1 Then   '1 = jet A
+            If MyFleet.FuelType <> FuelTypeEnum.AvGas Then
                 klbsPerGallon = 6.7
                 KGsPergal = 3.07
             End If

@@ -297,8 +297,8 @@ Module GenericFlyNow
             For i = 0 To maxEl
                 cargoGals = cargoGals + FuelArray(i).TankFuel
             Next i
-            If thisAircraft.FuelType <> 1 Then
-                'AvGas
+            If thisAircraft.FuelType <> FuelTypeEnum.AvGas Then
+                'Jet A
                 fuelLbs = 6.7
                 fuelKgs = 3.07
             End If

@@ -976,7 +976,7 @@ Module Module_Fleet_Functions
         Dim myFuelPrice As Double = 0
         ' Fuel type 1 is priced as 100LL and any other value as Jet A, both at the departure
         ' airport.
-        If myfleet.FuelType = 1 Then
+        If myfleet.FuelType = FuelTypeEnum.AvGas Then
             myFuelPrice = myAirport.USG_100LL
         Else
             myFuelPrice = myAirport.USG_JetA
@@ -1118,7 +1118,7 @@ Module Module_Fleet_Functions
         basefuelmult = Base_check_base_owned(StartLoc, False)
 
         ' Priced at EndLoc. Fuel type 1 takes the 100LL price and every other value takes Jet A.
-        If myFuelType = 1 Then
+        If myFuelType = FuelTypeEnum.AvGas Then
             'avgas
             myAmount = CSng(resultamount * Airport_Get_100LL_Price_USG(EndLoc))
         Else

@@ -596,7 +596,7 @@ Module Module_Mission_FlyNow
                         finLbs = 6.02
                         finKg = 2.72
 
-                        If myFleetAc.FuelType <> 1 Then
+                        If myFleetAc.FuelType <> FuelTypeEnum.AvGas Then
                             finLbs = 6.7
                             finKg = 3.07
                         End If

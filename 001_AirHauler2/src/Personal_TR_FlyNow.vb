@@ -257,7 +257,7 @@ Module Personal_TR_FlyNow
             Dim myFuelLbsGal As Double = 6.02
             Dim myFuelKgsGal As Double = 2.72
 
-            If myFleetAircraft.FuelType <> 1 Then
+            If myFleetAircraft.FuelType <> FuelTypeEnum.AvGas Then
                 myFuelLbsGal = 6.7
                 myFuelKgsGal = 3.07
             End If

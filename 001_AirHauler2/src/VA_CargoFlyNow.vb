@@ -321,7 +321,7 @@ Module VA_CargoFlyNow
             ' For example, 100 USG of type 1 shows 602 Lbs and 272 Kgs.
             Dim myFuelCalc As Double = 6.02
             Dim myFuelCalcKgs As Double = 2.72
-            If CargoFleetData.FuelType <> 1 Then
+            If CargoFleetData.FuelType <> FuelTypeEnum.AvGas Then
                 myFuelCalc = 6.7
                 myFuelCalcKgs = 3.07
             End If
