@@ -1533,7 +1533,7 @@ Module Module_Missions
                         Company_add_rep(myReader("MissionRepAward"), 3, myDate, myReader("MissionEndICAO"), "Mission Completed: " & myReader("MissionName") & " - " & myReader("MissionDescription"), False)
                         If myReader("MissionFee") > 0 Then
                             Company_Add_Cash(myReader("MissionFee"))
-                            finance_add_entry(myReader("MissionFee"), 8, "Mission Completed: " & myReader("MissionName") & " - " & myReader("MissionDescription"), myDate, 0, False, 1)
+                            finance_add_entry(myReader("MissionFee"), FinanceType.Mission, "Mission Completed: " & myReader("MissionName") & " - " & myReader("MissionDescription"), myDate, 0, False, 1)
                         End If
 
                         If isSilent = False Then DevExpress.XtraEditors.XtraMessageBox.Show("Mission Completed: " & myReader("MissionName") & " - " & myReader("MissionDescription"), "Mission Complete!")
@@ -1600,7 +1600,7 @@ Module Module_Missions
                 Company_add_rep(myReader("MissionRepAward"), 3, myDate, myReader("MissionEndICAO"), "Mission Completed: " & myReader("MissionName") & " - " & myReader("MissionDescription"), False)
                 If myReader("MissionFee") > 0 Then
                     Company_Add_Cash(myReader("MissionFee"))
-                    finance_add_entry(myReader("MissionFee"), 8, "Mission Completed: " & myReader("MissionName") & " - " & myReader("MissionDescription"), myDate, 0, False, 1)
+                    finance_add_entry(myReader("MissionFee"), FinanceType.Mission, "Mission Completed: " & myReader("MissionName") & " - " & myReader("MissionDescription"), myDate, 0, False, 1)
                 End If
                 ' Unlike the type 1 branch, these messages are shown whatever isSilent says.
                 DevExpress.XtraEditors.XtraMessageBox.Show("Mission Completed: " & myReader("MissionName") & " - " & myReader("MissionDescription"), "Mission Complete!")
