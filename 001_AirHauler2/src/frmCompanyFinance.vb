@@ -202,7 +202,7 @@ Public Class frmCompanyFinance
         ' The ledger entry and the due-date move happen only if the cash deduction succeeds, so a
         ' failed payment leaves the loan unchanged.
         If Company_Deduct_Cash(myLoan.MonthlyRepayment) Then
-            finance_add_entry(myLoan.MonthlyRepayment * -1, 7, "Ad-hoc Loan Repayment", Now, 0, False, 1)
+            finance_add_entry(myLoan.MonthlyRepayment * -1, TransactionType.b_LoanRepayment, "Ad-hoc Loan Repayment", Now, 0, False, 1)
             myLoan.AddMonth()
             XtraMessageBox.Show("Payment Completed!  Next due date is now: " & myLoan.NextDate.ToShortDateString, "Payment Made", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else

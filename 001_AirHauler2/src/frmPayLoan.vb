@@ -73,7 +73,7 @@ Public Class frmPayLoan
                 If Loan.Save Then
 
                     ' Repayments are logged as negative entries, e.g. 500 becomes -500.
-                    finance_add_entry(CalcEdit1.Value * -1, 7, "Loan Capital Repayment", Now, 0, False, 1)
+                    finance_add_entry(CalcEdit1.Value * -1, TransactionType.b_LoanRepayment, "Loan Capital Repayment", Now, 0, False, 1)
 
                     ' Show message
                     DevExpress.XtraEditors.XtraMessageBox.Show("Repayment Made Successfully!", "Repayment Made", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -112,7 +112,7 @@ Public Class frmPayLoan
                 End If
 
 
-                finance_add_entry(Total * -1, 7, "Loan Settlement Repayment", Now, 0, False, 1)
+                finance_add_entry(Total * -1, TransactionType.b_LoanRepayment, "Loan Settlement Repayment", Now, 0, False, 1)
 
                 ' Show message
                 DevExpress.XtraEditors.XtraMessageBox.Show("Repayment Made Successfully!  The loan is settled!", "Repayment Made", MessageBoxButtons.OK, MessageBoxIcon.Information)
