@@ -25,7 +25,7 @@ Public Class frmTransferPersonalCash
             Exit Sub
         End If
         Company_Add_Cash(amount)
-        finance_add_entry(amount, 22, "Payment from Personal Account", Now)
+        finance_add_entry(amount, TransactionTypes.DepositFromPersonalAccount, "Payment from Personal Account", Now)
         Personal_finance_add_entry(amount * -1, 22, "Payment to Company Account", Now)
 
         myMainForm.populate_cash()
