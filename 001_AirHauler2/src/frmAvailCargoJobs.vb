@@ -559,10 +559,10 @@ Public Class frmAvailCargoJobs
                     previousRoute.Stroke.Color = Color.Blue
                 End If
                 item.Stroke.Color = Color.Red
-                previousRoute = CType(item, GMapRoute)
+                previousRoute = item
 
                 If zoomOnRouteClick Then
-                    myMap.ZoomAndCenterRoute(CType(item, GMapRoute))
+                    myMap.ZoomAndCenterRoute(item)
                 End If
             End If
 
