@@ -307,7 +307,7 @@ Module Module_FS_File_Functions
                     End If
                     myOutLon = dirOK + ReturnDegreesMinutesSecondsFromDecimalDegrees(Fleet_Get_Lon(myFleetId))
 
-                    x1.WriteLine("position = " & CStr(myOutLat) & ", " & CStr(myOutLon) & ", " & CStr(Fleet_Get_Elev(myFleetId) * fpmeter))
+                    x1.WriteLine("position = " & myOutLat & ", " & myOutLon & ", " & CStr(Fleet_Get_Elev(myFleetId) * fpmeter))
                 End If
             Else
                 x1.WriteLine("position = " & Gate_Get_RawLat(GateId) & ", " & Gate_Get_RawLon(GateId) & ", " & myDep.Alt.ToString)
