@@ -322,15 +322,13 @@ namespace dorronor.Utils
 			if (inLat < 0) cardinalDir = "S"; else cardinalDir = "N";
 
 
-			string retVal;
 			int degree_int = (int) Math.Abs(inLat);
 			// Minutes are rounded to 2 decimals. A fraction close to 1 can round up to 60.00
 			// without carrying over into the degrees: 50.99999 gives N50*60.00'.
 			double degree_min = (Math.Abs(inLat) - degree_int) * 60;
 			degree_min = Math.Round(degree_min, 2);
 			// Degrees have no zero padding here. The DegMinSec variants pad to 3 digits.
-			retVal = cardinalDir + (degree_int).ToString(_latLonFormatProvider) + LatLonDegreeString + degree_min.ToString("00.00", _latLonFormatProvider) + "'";
-			return retVal;
+			return cardinalDir + (degree_int).ToString(_latLonFormatProvider) + LatLonDegreeString + degree_min.ToString("00.00", _latLonFormatProvider) + "'";
 		}
 
 		/// <summary>
@@ -340,12 +338,10 @@ namespace dorronor.Utils
 		{
 			string cardinalDir;
 			if (inLon < 0) cardinalDir = "W"; else cardinalDir = "E";
-			string retVal;
 			int degree_int = (int) Math.Abs(inLon);
 			double degree_min = (Math.Abs(inLon) - degree_int) * 60;
 			degree_min = Math.Round(degree_min, 2);
-			retVal = cardinalDir + (degree_int).ToString(_latLonFormatProvider) + LatLonDegreeString + degree_min.ToString("00.00", _latLonFormatProvider) + "'";
-			return retVal;
+			return cardinalDir + (degree_int).ToString(_latLonFormatProvider) + LatLonDegreeString + degree_min.ToString("00.00", _latLonFormatProvider) + "'";
 		}
 
 
@@ -358,7 +354,6 @@ namespace dorronor.Utils
 			string cardinalDir;
 			if (inLat < 0) cardinalDir = "S"; else cardinalDir = "N";
 			// covert abs decimal degree lat to deg min sec display format
-			string retVal;
 			// convert d.dddd to deg
 			int degree_int = (int) Math.Abs(inLat);
 			// convert decimal minutes to an integer
@@ -370,8 +365,7 @@ namespace dorronor.Utils
 			// then calculate seconds
 			double secs = Math.Round((Math.Abs(temp_double) - temp_mins) * 60, 4);
 			// Example: 50.5792 gives N050* 34' 45.1200".
-			retVal =  cardinalDir + degree_int.ToString("D3", _latLonFormatProvider) + LatLonDegreeString + " " + temp_mins.ToString("D2", _latLonFormatProvider) + "' " + secs.ToString("00.0000", _latLonFormatProvider) + "\"";
-			return retVal;
+			return cardinalDir + degree_int.ToString("D3", _latLonFormatProvider) + LatLonDegreeString + " " + temp_mins.ToString("D2", _latLonFormatProvider) + "' " + secs.ToString("00.0000", _latLonFormatProvider) + "\"";
 		}
 
 		/// <summary>
@@ -383,7 +377,6 @@ namespace dorronor.Utils
 			string cardinalDir;
 			if (inLon < 0) cardinalDir = "W"; else cardinalDir = "E";
 			// covert abs decimal degree lon to deg min sec display format
-			string retVal;
 			// convert d.dddd to deg
 			int degree_int = (int) Math.Abs(inLon);
 			// convert decimal minutes to an integer
@@ -392,8 +385,7 @@ namespace dorronor.Utils
 			int temp_mins = (int) Math.Abs(temp_double);
 			// then calculate seconds
 			double secs = Math.Round((Math.Abs(temp_double) - temp_mins) * 60, 4);
-			retVal =  cardinalDir + degree_int.ToString("D3", _latLonFormatProvider) + LatLonDegreeString + " " + temp_mins.ToString("D2", _latLonFormatProvider) + "' " + secs.ToString("00.0000", _latLonFormatProvider) + "\"";
-			return retVal;
+			return cardinalDir + degree_int.ToString("D3", _latLonFormatProvider) + LatLonDegreeString + " " + temp_mins.ToString("D2", _latLonFormatProvider) + "' " + secs.ToString("00.0000", _latLonFormatProvider) + "\"";
 		}
 
 
