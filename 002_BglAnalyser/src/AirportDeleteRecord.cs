@@ -28,8 +28,7 @@ namespace BglAnalyser
             if (_id != 0x33)
             {
                 string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "Id", "0x" + ((ushort)0x33).ToString("X02"), "0x" + _id.ToString("X02"));
-                FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
-                throw exception;
+                throw new FileLoadException(exceptionStrExpectedFound);
             }
             _size = reader.ReadUInt32();
             _deleteFlags = reader.ReadUInt16();

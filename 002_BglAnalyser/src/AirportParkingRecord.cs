@@ -40,8 +40,7 @@ namespace BglAnalyser
                 num1 = 0x3d;
                 textArray1[5] = num1.ToString("X02");
                 string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "Id", string.Concat(textArray1), "0x" + _id.ToString("X02"));
-                FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
-                throw exception;
+                throw new FileLoadException(exceptionStrExpectedFound);
             }
             _size = _reader.ReadUInt32();
             _nrParkings = _reader.ReadUInt16();

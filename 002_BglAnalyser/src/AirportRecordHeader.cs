@@ -47,8 +47,7 @@ namespace BglAnalyser
                 num1 = 60;
                 textArray1[5] = num1.ToString("X04");
                 string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "Id", string.Concat(textArray1), "0x" + _id.ToString("X04"));
-                FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
-                throw exception;
+                throw new FileLoadException(exceptionStrExpectedFound);
             }
             _size = reader.ReadUInt32();
             _nrRunwaySubrecords = reader.ReadByte();

@@ -39,8 +39,7 @@ namespace BglAnalyser
             if ((_id != 4) && (_id != 0x3e))
             {
                 string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "Id", "0x" + ((ushort)4).ToString("X02"), "0x" + _id.ToString("X02"));
-                FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
-                throw exception;
+                throw new FileLoadException(exceptionStrExpectedFound);
             }
             _size = reader.ReadUInt32();
             _surface = (BglRunwayData.Surface)reader.ReadUInt16();

@@ -175,8 +175,7 @@ namespace BglAnalyser
             if (num != _id)
             {
                 string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + num.ToString("X02"));
-                FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
-                throw exception;
+                throw new FileLoadException(exceptionStrExpectedFound);
             }
             _ICAO = stream.ReadString();
             _name = stream.ReadString();

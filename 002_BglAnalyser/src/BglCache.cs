@@ -58,8 +58,7 @@ namespace BglAnalyser
                 if (num != _id)
                 {
                     string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + num.ToString("X02"));
-                    FileLoadException exception = new FileLoadException(exceptionStrExpectedFound);
-                    throw exception;
+                    throw new FileLoadException(exceptionStrExpectedFound);
                 }
                 int num2 = reader.ReadInt32();
                 for (int i = 0; i < num2; i++)

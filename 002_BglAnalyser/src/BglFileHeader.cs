@@ -35,8 +35,7 @@ namespace BglAnalyser
             {
                 string exceptionStr = BglFile.getExceptionStrExpectedFound(this, "Id", "0x" + bglId_valid.ToString("X04"),
                                                                            "0x" + _bglId.ToString("X04"));
-                FileLoadException e = new FileLoadException(exceptionStr);
-                throw e;
+                throw new FileLoadException(exceptionStr);
             }
             // IndirectionOffset
             _reader.BaseStream.Seek(2, SeekOrigin.Current);
@@ -49,8 +48,7 @@ namespace BglAnalyser
             {
                 string exceptionStr = BglFile.getExceptionStrExpectedFound(this, "header size", "0x" + size_valid_max.ToString("X04"),
                                                                            "0x" + _size.ToString("X04"));
-                FileLoadException e = new FileLoadException(exceptionStr);
-                throw e;
+                throw new FileLoadException(exceptionStr);
             }
 
             // Fixed 12 bytes
