@@ -48,10 +48,8 @@ namespace BglAnalyser
             BinaryReader reader = null;
             try
             {
-                FileStream input = new FileStream(cacheFilename, FileMode.Open, FileAccess.Read);
-                stream = input;
-                BinaryReader reader2 = new BinaryReader(input);
-                reader = reader2;
+                stream = new FileStream(cacheFilename, FileMode.Open, FileAccess.Read);
+                reader = new BinaryReader(stream);
                 // Index layout: id 0x61, an Int32 count, then that many pairs of folder and file
                 // name strings.
                 short num = reader.ReadInt16();
@@ -94,10 +92,8 @@ namespace BglAnalyser
             try
             {
                 // FileMode.Create overwrites the whole index each time it is saved.
-                FileStream output = new FileStream(cacheFilename, FileMode.Create, FileAccess.Write);
-                stream = output;
-                BinaryWriter writer2 = new BinaryWriter(output);
-                writer = writer2;
+                stream = new FileStream(cacheFilename, FileMode.Create, FileAccess.Write);
+                writer = new BinaryWriter(stream);
                 writer.Write(_id);
                 writer.Write(_cache.Count);
                 foreach (KeyValuePair<string, string> pair in _cache)
