@@ -32,11 +32,11 @@ namespace BglAnalyser
             }
             _size = reader.ReadUInt32();
             _deleteFlags = reader.ReadUInt16();
-            byte num = reader.ReadByte();
+            byte nrRunways = reader.ReadByte();
             // Skips three bytes after the runway count so the first runway entry starts at the
             // right offset.
             reader.BaseStream.Seek(3L, SeekOrigin.Current);
-            for (int i = 0; i < num; i++)
+            for (int i = 0; i < nrRunways; i++)
             {
                 AirportDeleteRunway runway = new AirportDeleteRunway(reader);
                 _runwaysToDelete.Add(runway.primaryIdent);

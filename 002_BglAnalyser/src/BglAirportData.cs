@@ -171,10 +171,10 @@ namespace BglAnalyser
         {
             // Reads back exactly what dump wrote; a wrong id throws FileLoadException before any
             // field is set.
-            short num = stream.ReadInt16();
-            if (num != _id)
+            short id = stream.ReadInt16();
+            if (id != _id)
             {
-                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + num.ToString("X02"));
+                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + id.ToString("X02"));
                 throw new FileLoadException(exceptionStrExpectedFound);
             }
             _ICAO = stream.ReadString();

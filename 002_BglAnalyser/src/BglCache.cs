@@ -52,25 +52,25 @@ namespace BglAnalyser
                 reader = new BinaryReader(stream);
                 // Index layout: id 0x61, an Int32 count, then that many pairs of folder and file
                 // name strings.
-                short num = reader.ReadInt16();
-                if (num != _id)
+                short id = reader.ReadInt16();
+                if (id != _id)
                 {
-                    string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + num.ToString("X02"));
+                    string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + id.ToString("X02"));
                     throw new FileLoadException(exceptionStrExpectedFound);
                 }
-                int num2 = reader.ReadInt32();
-                for (int i = 0; i < num2; i++)
+                int count = reader.ReadInt32();
+                for (int i = 0; i < count; i++)
                 {
-                    string key = reader.ReadString();
-                    string str3 = reader.ReadString();
+                    string sceneryDir = reader.ReadString();
+                    string relativePath = reader.ReadString();
                     // A repeated folder key in the file makes Add throw and leaves the load
                     // unfinished.
-                    _cache.Add(key, str3);
+                    _cache.Add(sceneryDir, relativePath);
                 }
             }
-            catch (Exception exception2)
+            catch (Exception exception)
             {
-                throw exception2;
+                throw exception;
             }
             finally
             {

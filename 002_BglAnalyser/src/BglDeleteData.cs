@@ -30,8 +30,8 @@ namespace BglAnalyser
         {
             _deleteAllRunways = stream.ReadBoolean();
             _deleteAllTaxiways = stream.ReadBoolean();
-            int num = stream.ReadInt32();
-            for (int i = 0; i < num; i++)
+            int count = stream.ReadInt32();
+            for (int i = 0; i < count; i++)
             {
                 string item = stream.ReadString();
                 _runwaysToDelete.Add(item);

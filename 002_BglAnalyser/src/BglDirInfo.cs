@@ -28,14 +28,14 @@ namespace BglAnalyser
         public BglDirInfo(BinaryReader stream)
         {
             _files.Clear();
-            short num = stream.ReadInt16();
-            if (num != _id)
+            short id = stream.ReadInt16();
+            if (id != _id)
             {
-                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + num.ToString("X02"));
+                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "ID", "0x" + _id.ToString("X02"), "0x" + id.ToString("X02"));
                 throw new FileLoadException(exceptionStrExpectedFound);
             }
-            int num2 = stream.ReadInt32();
-            for (int i = 0; i < num2; i++)
+            int count = stream.ReadInt32();
+            for (int i = 0; i < count; i++)
             {
                 // Entries loaded from a stream are kept in stored order; they count as sorted only
                 // if they were saved sorted.
@@ -71,10 +71,10 @@ namespace BglAnalyser
             }
             for (int i = 0; i < _files.Count; i++)
             {
-                int num2 = _files[i].CompareTo(info._files[i]);
-                if (num2 != 0)
+                int comparison = _files[i].CompareTo(info._files[i]);
+                if (comparison != 0)
                 {
-                    return num2;
+                    return comparison;
                 }
             }
             return 0;
