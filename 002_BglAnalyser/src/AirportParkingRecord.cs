@@ -29,17 +29,17 @@ namespace BglAnalyser
             // Any id outside the three known variants throws FileLoadException.
             if ((_id != 0x1b) && ((_id != 0xad) && (_id != 0x3d)))
             {
-                string[] textArray1 = new string[6];
-                textArray1[0] = "0x";
-                ushort num1 = 0x1b;
-                textArray1[1] = num1.ToString("X02");
-                textArray1[2] = " or 0x";
-                num1 = 0xad;
-                textArray1[3] = num1.ToString("X02");
-                textArray1[4] = " or 0x";
-                num1 = 0x3d;
-                textArray1[5] = num1.ToString("X02");
-                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "Id", string.Concat(textArray1), "0x" + _id.ToString("X02"));
+                string[] expectedIdParts = new string[6];
+                expectedIdParts[0] = "0x";
+                ushort knownId = 0x1b;
+                expectedIdParts[1] = knownId.ToString("X02");
+                expectedIdParts[2] = " or 0x";
+                knownId = 0xad;
+                expectedIdParts[3] = knownId.ToString("X02");
+                expectedIdParts[4] = " or 0x";
+                knownId = 0x3d;
+                expectedIdParts[5] = knownId.ToString("X02");
+                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "Id", string.Concat(expectedIdParts), "0x" + _id.ToString("X02"));
                 throw new FileLoadException(exceptionStrExpectedFound);
             }
             _size = _reader.ReadUInt32();

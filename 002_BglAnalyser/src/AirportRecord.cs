@@ -29,12 +29,12 @@ namespace BglAnalyser
             BglAirportData data = new BglAirportData(header);
             // The header size counts from the record start, so subrecords end at start + size
             // whatever the header variant length.
-            long num1 = posStartRecord + header.size;
+            long posEndRecord = posStartRecord + header.size;
             long position = _reader.BaseStream.Position;
-            while (position < num1)
+            while (position < posEndRecord)
             {
                 SubrecordType type = (SubrecordType)_reader.ReadUInt16();
-                uint num3 = _reader.ReadUInt32();
+                uint subrecordSize = _reader.ReadUInt32();
                 // Peeks at each subrecord's id and size, then rewinds so the subrecord parser can
                 // check the id again itself.
                 _reader.BaseStream.Seek(position, SeekOrigin.Begin);
@@ -43,22 +43,22 @@ namespace BglAnalyser
                     case SubrecordType.Runway:
                     case SubrecordType.Runway_P3D:
                     {
-                        AirportRunwayHeader header2 = new AirportRunwayHeader(_reader);
-                        header2.extractRunways(data.runwayList);
+                        AirportRunwayHeader runwayHeader = new AirportRunwayHeader(_reader);
+                        runwayHeader.extractRunways(data.runwayList);
                         break;
                     }
                     case SubrecordType.Parking:
                     case SubrecordType.Parking_FSX:
                     case SubrecordType.Parking_P3D:
                     {
-                        AirportParkingRecord record2 = new AirportParkingRecord(_reader);
-                        record2.extractParkings(data.ParkIx);
+                        AirportParkingRecord parkingRecord = new AirportParkingRecord(_reader);
+                        parkingRecord.extractParkings(data.ParkIx);
                         break;
                     }
                     case SubrecordType.DeleteAirport:
                     {
-                        AirportDeleteRecord record3 = new AirportDeleteRecord(_reader);
-                        BglDeleteData item = new BglDeleteData(record3);
+                        AirportDeleteRecord deleteRecord = new AirportDeleteRecord(_reader);
+                        BglDeleteData item = new BglDeleteData(deleteRecord);
                         data.delIx.Add(item);
                         break;
                     }
@@ -66,7 +66,7 @@ namespace BglAnalyser
                 // Always moves on by the declared size, so unknown subrecords are skipped and
                 // parser leftovers are ignored; a size of zero would repeat the same subrecord
                 // endlessly.
-                position += num3;
+                position += subrecordSize;
                 _reader.BaseStream.Seek(position, SeekOrigin.Begin);
             }
             return data;

@@ -36,17 +36,17 @@ namespace BglAnalyser
             _id = reader.ReadUInt16();
             if ((_id != 3) && ((_id != 0xab) && (_id != 60)))
             {
-                string[] textArray1 = new string[6];
-                textArray1[0] = "0x";
-                ushort num1 = 3;
-                textArray1[1] = num1.ToString("X04");
-                textArray1[2] = " or 0x";
-                num1 = 0xab;
-                textArray1[3] = num1.ToString("X04");
-                textArray1[4] = " or 0x";
-                num1 = 60;
-                textArray1[5] = num1.ToString("X04");
-                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "Id", string.Concat(textArray1), "0x" + _id.ToString("X04"));
+                string[] expectedIdParts = new string[6];
+                expectedIdParts[0] = "0x";
+                ushort knownId = 3;
+                expectedIdParts[1] = knownId.ToString("X04");
+                expectedIdParts[2] = " or 0x";
+                knownId = 0xab;
+                expectedIdParts[3] = knownId.ToString("X04");
+                expectedIdParts[4] = " or 0x";
+                knownId = 60;
+                expectedIdParts[5] = knownId.ToString("X04");
+                string exceptionStrExpectedFound = BglFile.getExceptionStrExpectedFound(this, "Id", string.Concat(expectedIdParts), "0x" + _id.ToString("X04"));
                 throw new FileLoadException(exceptionStrExpectedFound);
             }
             _size = reader.ReadUInt32();
