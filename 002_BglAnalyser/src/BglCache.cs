@@ -35,7 +35,7 @@ namespace BglAnalyser
             {
                 // New names follow the count, so the fourth folder gets Bglcache4.bin. Names stay
                 // unique only while entries are never removed.
-                relativePath = "Bglcache" + (_cache.Count + 1) + ".bin";
+                relativePath = Filename + (_cache.Count + 1) + Suffix;
                 _cache.Add(sceneryDir, relativePath);
             }
             // Returns a full path, but a new mapping is lost unless save is called afterwards.
@@ -120,6 +120,6 @@ namespace BglAnalyser
         }
 
         private string cacheFilename =>
-            Path.Combine(_path, "Bglcache.bin");
+            Path.Combine(_path, Filename + Suffix);
     }
 }
