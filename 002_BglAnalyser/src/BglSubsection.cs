@@ -104,12 +104,12 @@ namespace BglAnalyser
             _reader.BaseStream.Seek(header.offset, SeekOrigin.Begin);
             for (int index = 0; index < header.nrRecords; index++)
             {
-                NdbRecord recIls = new NdbRecord(_reader);
-                NavNdbData ilsVal = recIls.extractNdb();
-                if (ilsVal != null)
+                NdbRecord recNdb = new NdbRecord(_reader);
+                NavNdbData ndbVal = recNdb.extractNdb();
+                if (ndbVal != null)
                 {
                     // pNdbData must not be null, unlike the lists in the VOR/ILS method.
-                    pNdbData.Add(ilsVal);
+                    pNdbData.Add(ndbVal);
                 }
             }
 
