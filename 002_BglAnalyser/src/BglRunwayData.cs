@@ -115,8 +115,8 @@ namespace BglAnalyser
             _designator = primary ? runway.primaryRunwayDesignator : runway.secondaryRunwayDesignator;
             // The ILS ident is packed in base 38; an ident of zero decodes to an empty string, so
             // hasILS is false.
-            uint icaoColded = primary ? runway.primaryIcaoCoded : runway.secondaryIcaoCoded;
-            _ilsIcao = BglConverter.icao(icaoColded, 0);
+            uint icaoCoded = primary ? runway.primaryIcaoCoded : runway.secondaryIcaoCoded;
+            _ilsIcao = BglConverter.icao(icaoCoded, 0);
 
             _ident = genIdent(_number, _designator);
 
