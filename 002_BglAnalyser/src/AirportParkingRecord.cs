@@ -71,8 +71,7 @@ namespace BglAnalyser
                         subRec = new AirportParkingSubRecord_FSX(_reader);
                         break;
                 }
-                BglParkingData item = new BglParkingData(subRec);
-                parkingList.Add(item);
+                parkingList.Add(new BglParkingData(subRec));
             }
         }
 

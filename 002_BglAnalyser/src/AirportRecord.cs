@@ -58,8 +58,7 @@ namespace BglAnalyser
                     case SubrecordType.DeleteAirport:
                     {
                         AirportDeleteRecord deleteRecord = new AirportDeleteRecord(_reader);
-                        BglDeleteData item = new BglDeleteData(deleteRecord);
-                        data.delIx.Add(item);
+                        data.delIx.Add(new BglDeleteData(deleteRecord));
                         break;
                     }
                 }

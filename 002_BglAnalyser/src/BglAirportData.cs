@@ -61,9 +61,7 @@ namespace BglAnalyser
                 {
                     try
                     {
-                        string str = ICAO + "_" + pair.Value.ilsICAO;
-                        double frequency = ilsData[str].frequency;
-                        pair.Value.ilsFrequency = frequency;
+                        pair.Value.ilsFrequency = ilsData[ICAO + "_" + pair.Value.ilsICAO].frequency;
                     }
                     catch
                     {

@@ -33,8 +33,7 @@ namespace BglAnalyser
             int count = stream.ReadInt32();
             for (int i = 0; i < count; i++)
             {
-                string item = stream.ReadString();
-                _runwaysToDelete.Add(item);
+                _runwaysToDelete.Add(stream.ReadString());
             }
         }
 

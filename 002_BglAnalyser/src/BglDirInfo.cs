@@ -18,8 +18,7 @@ namespace BglAnalyser
             _files.Clear();
             foreach (FileInfo info in f_in)
             {
-                BglFileInfo item = new BglFileInfo(info);
-                _files.Add(item);
+                _files.Add(new BglFileInfo(info));
             }
             // Sorting puts the same files in the same order however the input array was ordered.
             _files.Sort();
@@ -39,8 +38,7 @@ namespace BglAnalyser
             {
                 // Entries loaded from a stream are kept in stored order; they count as sorted only
                 // if they were saved sorted.
-                BglFileInfo item = new BglFileInfo(stream);
-                _files.Add(item);
+                _files.Add(new BglFileInfo(stream));
             }
         }
 

@@ -207,12 +207,8 @@ namespace BglAnalyser
         static internal string getExceptionStrExpectedFound(object o, string context,
                                                             string expected, string found)
         {
-            string exceptionStr;
-
-            exceptionStr = o.GetType().ToString() + ": invalid BGL file; "
+            return o.GetType().ToString() + ": invalid BGL file; "
                          + "expected " + context + " \"" + expected + "\", found \"" + found + "\"";
-
-            return exceptionStr;
         }
 
         private const string noValidBglFile = "invalid BGL file";
