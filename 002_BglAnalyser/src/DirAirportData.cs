@@ -17,8 +17,7 @@ namespace BglAnalyser
         {
             stream.Write(_id);
 
-            int count = this.Count;
-            stream.Write(count);
+            stream.Write(this.Count);
 
             foreach (var kvp in this)
             {
@@ -41,9 +40,8 @@ namespace BglAnalyser
             for (int index = 0; index < count; index++)
             {
                 string key = stream.ReadString();
-                BglAnalyser.BglAirportData data = new BglAnalyser.BglAirportData(stream);
                 // Goes through the merging Add, so a cache containing a duplicate key still loads.
-                this.Add(key, data);
+                this.Add(key, new BglAnalyser.BglAirportData(stream));
             }
         }
         #endregion
@@ -52,8 +50,7 @@ namespace BglAnalyser
         {
             if (this.ContainsKey(key))
             {
-                BglAirportData val = this[key];
-                mergeData(val, value);
+                mergeData(this[key], value);
             }
             else
             {

@@ -18,8 +18,7 @@ namespace BglAnalyser
             // them in the same order.
             stream.Write(_id);
 
-            int count = this.Count;
-            stream.Write(count);
+            stream.Write(this.Count);
 
             foreach (BglDeleteData obj in this)
             {
@@ -38,8 +37,7 @@ namespace BglAnalyser
             int count = stream.ReadInt32();
             for (int index = 0; index < count; index++)
             {
-                BglAnalyser.BglDeleteData val = new BglAnalyser.BglDeleteData(stream);
-                this.Add(val);
+                this.Add(new BglAnalyser.BglDeleteData(stream));
             }
         }
         #endregion

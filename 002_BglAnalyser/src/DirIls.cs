@@ -17,8 +17,7 @@ namespace BglAnalyser
         {
             stream.Write(_id);
 
-            int count = this.Count;
-            stream.Write(count);
+            stream.Write(this.Count);
 
             foreach (var kvp in this)
             {
@@ -39,8 +38,7 @@ namespace BglAnalyser
             for (int index = 0; index < count; index++)
             {
                 string key = stream.ReadString();
-                BglAnalyser.IlsData data = new BglAnalyser.IlsData(stream);
-                this.Add(key, data);
+                this.Add(key, new BglAnalyser.IlsData(stream));
             }
         }
         #endregion

@@ -16,8 +16,7 @@ namespace BglAnalyser
         {
             stream.Write(_id);
 
-            int count = this.Count;
-            stream.Write(count);
+            stream.Write(this.Count);
 
             foreach (var kvp in this)
             {

@@ -16,8 +16,7 @@ namespace BglAnalyser
         {
             stream.Write(_id);
 
-            int count = this.Count;
-            stream.Write(count);
+            stream.Write(this.Count);
 
             foreach (BglParkingData obj in this)
             {
@@ -37,8 +36,7 @@ namespace BglAnalyser
             int count = stream.ReadInt32();
             for (int index = 0; index < count; index++)
             {
-                BglAnalyser.BglParkingData val = new BglAnalyser.BglParkingData(stream);
-                this.Add(val);
+                this.Add(new BglAnalyser.BglParkingData(stream));
             }
         }
     }

@@ -21,8 +21,7 @@ namespace BglAnalyser
             // Always writes the newer id, so the light fields are always included in dumps.
             stream.Write(_id);
 
-            int count = this.Count;
-            stream.Write(count);
+            stream.Write(this.Count);
 
             foreach (var kvp in this)
             {
@@ -45,8 +44,7 @@ namespace BglAnalyser
             for (int index = 0; index < count; index++)
             {
                 string key = stream.ReadString();
-                BglAnalyser.BglRunwayData data = new BglAnalyser.BglRunwayData(stream, id);
-                this.Add(key, data);
+                this.Add(key, new BglAnalyser.BglRunwayData(stream, id));
             }
         }
         #endregion
