@@ -109,8 +109,7 @@ namespace BglAnalyser
             var offsets = new List<uint>();
             for (ushort nrString = 0; nrString < nrStrings; nrString++)
             {
-                var offset = reader.ReadUInt32();
-                offsets.Add(offset);
+                offsets.Add(reader.ReadUInt32());
             }
 
             // String offsets are relative to the end of the offset array. For example, with 3
