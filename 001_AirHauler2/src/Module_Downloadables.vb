@@ -49,16 +49,16 @@ Module Module_Downloadables
                         dataCommand.Parameters("@icao").Value = Trim(sites(i))
                         Dim dataReader = dataCommand.ExecuteReader()
 
-                        Dim borfGotone As Boolean = False
+                        Dim alreadyListed As Boolean = False
                         If dataReader.HasRows = True Then
                             dataReader.Read()
-                            If IsDBNull(dataReader("ICAO")) = False Then borfGotone = True
+                            If IsDBNull(dataReader("ICAO")) = False Then alreadyListed = True
                         End If
                         dataReader.Close()
 
                         ' Inserting only when no row exists keeps ICAOs unique across repeated
                         ' downloads and duplicate lines.
-                        If borfGotone = False Then
+                        If alreadyListed = False Then
                             dataCommand.CommandText = "INSERT INTO SurfaceIgnore (ICAO) VALUES (@icao)"
                             dataCommand.ExecuteNonQuery()
                         End If
