@@ -364,14 +364,14 @@ Module PaxDevStuff
                     Do While CrewRoster(rosterIndex).CrewRef <> outerLoop + 1
                         rosterIndex = rosterIndex + 1
                     Loop
-                    Dim myAss As New frmCrewing(myFleetId, CrewRoster(rosterIndex).CrewRef, CrewRoster(rosterIndex).CrewReq, crewCount, outerLoop + 1)
-                    myAss.StartPosition = FormStartPosition.CenterParent
+                    Dim crewingDialog As New frmCrewing(myFleetId, CrewRoster(rosterIndex).CrewRef, CrewRoster(rosterIndex).CrewReq, crewCount, outerLoop + 1)
+                    crewingDialog.StartPosition = FormStartPosition.CenterParent
                     ' Any result other than OK stops the remaining dialogs. The consistency check
                     ' and the list refresh below still run before False is returned.
-                    If myAss.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                    If crewingDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then
                         cancelled = True
                     End If
-                    myAss.Dispose()
+                    crewingDialog.Dispose()
                     If cancelled Then Exit For
                 Next
             Else
