@@ -80,13 +80,13 @@ Module Module_Stock_Functions
 
 
 
-            Dim chunky As Object
-            chunky = Split(strCurrentPrice, ",")
+            Dim quoteFields As Object
+            quoteFields = Split(strCurrentPrice, ",")
 
-            stockEntity.Symbol = Replace(chunky(0), """", "")
-            stockEntity.Name = Replace(chunky(1), """", "")
+            stockEntity.Symbol = Replace(quoteFields(0), """", "")
+            stockEntity.Name = Replace(quoteFields(1), """", "")
 
-            url = chunky(2)
+            url = quoteFields(2)
             url = Replace(url, """", "")
             url = Replace(url, "<b>", "")
             url = Replace(url, "</b>", "")
@@ -119,17 +119,17 @@ Module Module_Stock_Functions
             End If
 
 
-            stockEntity.DayRange = Replace(chunky(3), """", "")
+            stockEntity.DayRange = Replace(quoteFields(3), """", "")
 
-            If chunky(4) <> "N/A" Then
-                stockEntity.Open = chunky(4)
+            If quoteFields(4) <> "N/A" Then
+                stockEntity.Open = quoteFields(4)
             End If
 
-            If chunky(5) <> "N/A" Then
-                stockEntity.PreviousClose = chunky(5)
+            If quoteFields(5) <> "N/A" Then
+                stockEntity.PreviousClose = quoteFields(5)
             End If
-            If chunky(6) <> "N/A" Then
-                stockEntity.PercentageChange = Replace(chunky(6), """", "")
+            If quoteFields(6) <> "N/A" Then
+                stockEntity.PercentageChange = Replace(quoteFields(6), """", "")
             End If
 
             ' London quotes arrive in pence and are stored in pounds, e.g. 1234 becomes 12.34.
