@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors
 Module CargoJobFlyNow
     Private myJobId As Integer
     ''' <summary>
-    ''' Module-level; set from the plan form on each run before it is read.
+    ''' Set from the plan form on each run before it is read.
     ''' </summary>
     Private myGate As Integer
     Private myRoute As Array

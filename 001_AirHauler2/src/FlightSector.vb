@@ -4,9 +4,6 @@ Partial Public Module Module_FlightTracker_Variable_Declarations
     ''' to a copy do not reach the original. Members declared with Dim here are Public.
     ''' </summary>
     Public Structure FlightSector
-        ''' <summary>
-        ''' Typed Object, so any value can be stored here and comparisons on it are late-bound.
-        ''' </summary>
         Dim startICAO As Object
         Dim endICAO As Object
         Dim TOTime As DateTime
@@ -19,9 +16,6 @@ Partial Public Module Module_FlightTracker_Variable_Declarations
         Dim MaxAlt As Single
         Dim MaxSpeed As Single
         Dim TDVSI As Single
-        ''' <summary>
-        ''' TDDesc and Surface are Nothing in a new FlightSector until assigned.
-        ''' </summary>
         Dim TDDesc As String
         Dim TDPitch As Single
         Dim TDRoll As Single

@@ -9,15 +9,8 @@ Partial Public Module Module_FlightTracker_Variable_Declarations
     Public MaxBank As Double = 0
     Public MinVSI As Double = 0
     Public MaxVSI As Double = 0
-    ''' <summary>
-    ''' Until assigned, these DateTime fields hold DateTime.MinValue, and the numeric Landed fields
-    ''' below hold 0.
-    ''' </summary>
     Public taxiStartTime As DateTime
     Public takeOffTime As DateTime
-    ''' <summary>
-    ''' Crashed is a String, unlike the Boolean Stalled, and is Nothing until assigned.
-    ''' </summary>
     Public Crashed As String
     Public LandedTime As DateTime
     Public LandedVSI As Double
@@ -27,24 +20,12 @@ Partial Public Module Module_FlightTracker_Variable_Declarations
     Public shutdownTime As DateTime
     Public UseAutoPause As Boolean = False
     Public LocalUseAutoPause As Boolean = False
-    ''' <summary>
-    ''' UseAutoPauseDistance is an Integer, and the current distance is a Single. Comparing the two
-    ''' widens the Integer to Single.
-    ''' </summary>
     Public UseAutoPauseDistance As Integer = 30
     Public UseAutoPauseCurrentDistance As Single
     Public UseAutoPauseReferenceICAO As String
-    ''' <summary>
-    ''' Declared without an As clause, so prevLat and PrevLon are Object and start as Nothing. This
-    ''' needs Option Strict Off, and every use of them is late-bound.
-    ''' </summary>
     Public prevLat = Nothing
     Public PrevLon = Nothing
     Public PrevAlt As Double
-    ''' <summary>
-    ''' The RAW position values are 64-bit integers, held apart from the Double PrevAlt and the
-    ''' Object prevLat and PrevLon.
-    ''' </summary>
     Public PrevRAWLat As Int64
     Public PrevRAWLon As Int64
     Public PrevRAWAlt As Int64
@@ -73,7 +54,7 @@ Partial Public Module Module_FlightTracker_Variable_Declarations
     Public cargoDamagePitch As Boolean = False
     Public hasRetractable As Boolean = False
     ''' <summary>
-    ''' Capacity and quantity fields pair up by tank name, eleven tanks each. All are 0 until set.
+    ''' Capacity and quantity fields pair up by tank name, eleven tanks each.
     ''' </summary>
     Public Fuel_Capacity_Center As Double
     Public Fuel_Capacity_Center2 As Double
@@ -97,10 +78,6 @@ Partial Public Module Module_FlightTracker_Variable_Declarations
     Public Fuel_Quantity_Right_Tip As Double
     Public Fuel_Quantity_External1 As Double
     Public Fuel_Quantity_External2 As Double
-    ''' <summary>
-    ''' These start as empty strings rather than Nothing, so string members can be called on them
-    ''' before assignment.
-    ''' </summary>
     Public myDesc As String = ""
     Public landing_string As String = ""
     Public myLDVSI As Double = 0

@@ -15,9 +15,6 @@ Module Module_Window_Declarations
     Public myOffice As frmOfficeTest
     Public isMyOfficeOpen As Boolean = False
 
-    ''' <summary>
-    ''' Stays Nothing until assigned, like the other forms declared without New.
-    ''' </summary>
     Public myMainForm As frmMain
 
 #Region "Central Offce Modules"
@@ -70,10 +67,6 @@ Module Module_Window_Declarations
     Public myAidMission As frmAidMissionBrowser
     Public ismyAidMissionOpen As Boolean = False
 
-    ''' <summary>
-    ''' Forms declared with New are constructed when the module is first used, not when they are
-    ''' first shown.
-    ''' </summary>
     Public myStockMarket As New frmStockMarkets
     Public isMyStockMarketOpen As Boolean = False
     Public myPortfolio As New frmPortfolio

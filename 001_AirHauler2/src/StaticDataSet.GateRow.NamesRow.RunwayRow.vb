@@ -11,9 +11,7 @@ Partial Public Class StaticDataSet
         Inherits Global.System.Data.DataRow
         
         ''' <summary>
-        ''' Every Is and Set method below takes its DataColumn object from this typed table. Passing
-        ''' a column object skips the name lookup, and it fails with an ArgumentException if the
-        ''' column is not in this row's table.
+        ''' Every Is and Set method below takes its DataColumn object from this typed table.
         ''' </summary>
         Private tableGate As GateDataTable
         

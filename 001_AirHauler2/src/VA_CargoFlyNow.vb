@@ -419,8 +419,7 @@ Module VA_CargoFlyNow
 
 
     ''' <summary>
-    ''' Module-level fields, filled from the plan dialog and read by the file writers and the gate
-    ''' check above.
+    ''' Filled from the plan dialog and read by the file writers and the gate check above.
     ''' </summary>
     Dim myGate As Integer
     Dim myRoute As Array

@@ -9,8 +9,7 @@ Module Module_SimBrief
         Dim TypeString As String
     End Structure
     ''' <summary>
-    ''' Shared by every caller in the program. It stays empty until populate_SB_list runs, so
-    ''' lookups made before that always return "".
+    ''' It stays empty until populate_SB_list runs, so lookups made before that always return "".
     ''' </summary>
     Public mySimBriefList As New List(Of SimBreifType)
     ''' <summary>
