@@ -23,18 +23,10 @@ Partial Public Class CargoLoading
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Until assigned, these fields hold language defaults: 0 for numbers, False for flags, Nothing
-    ''' for strings and arrays.
-    ''' </summary>
     Private myFleetId As Integer
     Private myFleet As FleetAircraft
     Private isVA As Boolean
     Private myICAO As String
-    ''' <summary>
-    ''' This is the only Public field here, so code outside the form can set the destination. All
-    ''' other state stays private to the class.
-    ''' </summary>
     Public myToICAO As String
     Private myNewLoc As String
     Private FuelCapacityLbs As Double
@@ -56,9 +48,6 @@ Partial Public Class CargoLoading
     Private myAvailItems() As CargoItems
     Private myOnBoardItems() As CargoItems
 
-    ''' <summary>
-    ''' An unassigned Date holds 1 January 0001, not Nothing.
-    ''' </summary>
     Private myPaxDepart As Date
     Private myNumPax As Integer
     Private myCargoWeight As Double

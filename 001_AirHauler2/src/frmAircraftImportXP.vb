@@ -3,7 +3,7 @@ Imports Devart.Data.SQLite
 Public Class frmAircraftImportXP
     ''' <summary>
     ''' Index i here is also the ListBox1 index used in SimpleButton2_Click, so items must be added
-    ''' to the list in array order. The array starts with one empty slot so it is never zero-length.
+    ''' to the list in array order.
     ''' </summary>
     Dim myCustomPlanes(0) As ImportListTemplate
     Dim FSPath As String = ""

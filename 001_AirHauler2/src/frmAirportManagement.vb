@@ -3,7 +3,7 @@ Imports Devart.Data.SQLite
 Public Class frmAirportManagement
     ''' <summary>
     ''' Rows of the disabled list keep the hidden ID column, which do_remove_airport uses only as a
-    ''' "row is focused" check. Columns added by name only are String typed.
+    ''' "row is focused" check.
     ''' </summary>
     Dim myTable As New DataTable
     ''' <summary>

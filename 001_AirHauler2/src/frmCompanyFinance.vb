@@ -1,9 +1,6 @@
 Imports DevExpress
 Imports DevExpress.XtraEditors
 Public Class frmCompanyFinance
-    ''' <summary>
-    ''' This holds four slots, 0 to 3.
-    ''' </summary>
     Private ExpValues(3) As Double
 
     Public Sub populate_overheads()

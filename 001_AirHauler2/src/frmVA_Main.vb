@@ -15,11 +15,6 @@ Partial Public Class frmVA_Main
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents OnHoldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' A System.Windows.Forms.Timer raises Tick on the UI thread, so its handler can update
-    ''' myRadarMap and listPilotsFlying directly. The form stays unresponsive for as long as each
-    ''' Tick handler runs.
-    ''' </summary>
     Friend WithEvents RadarTimer As System.Windows.Forms.Timer
     Friend WithEvents myRadarMap As GMap.NET.WindowsForms.GMapControl
     Friend WithEvents chkShowRadar As DevExpress.XtraEditors.CheckEdit
@@ -28,10 +23,6 @@ Partial Public Class frmVA_Main
     Friend WithEvents lblCargoJobs As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents BarButtonItem11 As DevExpress.XtraBars.BarButtonItem
-    ''' <summary>
-    ''' Declared the same way as the other bar items, so it needs its own handler to do anything
-    ''' when clicked.
-    ''' </summary>
     Friend WithEvents E As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarButtonItem13 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarButtonItem14 As DevExpress.XtraBars.BarButtonItem
@@ -62,9 +53,6 @@ Partial Public Class frmVA_Main
     Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarButtonItem23 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarButtonItem24 As DevExpress.XtraBars.BarButtonItem
-    ''' <summary>
-    ''' SpinEdit.Value is a Decimal, so convert it before comparing it with an integer rank.
-    ''' </summary>
     Friend WithEvents spinMinRank As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents XtraTabControl5 As DevExpress.XtraTab.XtraTabControl
@@ -83,22 +71,12 @@ Partial Public Class frmVA_Main
     Friend WithEvents ACARSStrip As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents SendACARSMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
-    ''' <summary>
-    ''' ShowDialog returns a DialogResult; check it before reading FileName.
-    ''' </summary>
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
 
-    ''' <summary>
-    ''' A class-level Dim is Private to this form. This field reads as 0 until it is assigned.
-    ''' </summary>
     Dim myCompanyId As Integer
-    ''' <summary>
-    ''' Every DataTable field starts as Nothing. Touching Rows or Columns before a table is assigned
-    ''' throws NullReferenceException.
-    ''' </summary>
     Dim myBaseTable As DataTable
     Dim myFleetTable As DataTable
     Dim myCargoTable As DataTable
@@ -109,19 +87,8 @@ Partial Public Class frmVA_Main
     Dim myPaxTable As DataTable
     Dim myPaxResult As DataTable
     Dim myCargoLocTable As DataTable
-    ''' <summary>
-    ''' myPlayer is Nothing until it is assigned.
-    ''' </summary>
     Dim myPlayer As Player
-    ''' <summary>
-    ''' This field holds a single application id at a time and reads as 0 until it is set. Anything
-    ''' that acts on it affects only the most recently stored id.
-    ''' </summary>
     Dim CurrentApplicationId As Integer
-    ''' <summary>
-    ''' Both lists are Nothing until a new List is created. Calling Add or For Each on them first
-    ''' throws NullReferenceException.
-    ''' </summary>
     Dim myItems As List(Of Helper_functions_fn.RadarItem)
     Dim baseList As List(Of String)
 End Class
