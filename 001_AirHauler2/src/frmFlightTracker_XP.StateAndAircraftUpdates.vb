@@ -148,9 +148,6 @@ Partial Public Class frmFlightTracker_XP
     Public PrevMenuPage As Integer = 1
     Public PrevMenuSubPage As Integer = 0
 
-    ''' <summary>
-    ''' The bounds are upper indices, so this holds 3 x 9 x 9 entries.
-    ''' </summary>
     Public MenuItems(2, 8, 8) As String
     Public MenuItemBackRegister(8) As Boolean
     Public MenuItemForwardRegister(8) As Boolean

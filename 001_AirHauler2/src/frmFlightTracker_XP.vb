@@ -54,10 +54,6 @@ Partial Public Class frmFlightTracker_XP
     ''' </summary>
     Public receivingUdpClient As UdpClient
     Public RemoteIpEndPoint As IPEndPoint
-    ''' <summary>
-    ''' A worker thread must not touch controls directly. Control updates from it have to go through
-    ''' Invoke or BeginInvoke onto the UI thread.
-    ''' </summary>
     Public ThreadReceive As Thread
     Private SocketNO As Integer
 
@@ -74,10 +70,6 @@ Partial Public Class frmFlightTracker_XP
     Private objWriter As StreamWriter
 
 
-    ''' <summary>
-    ''' Shared fields hold one value for every instance of this form. Opening a second tracker would
-    ''' share and overwrite these settings.
-    ''' </summary>
     Private Shared listenPort As Integer
     Private Shared HostIP As IPAddress
     Private Shared sendPort As Integer

@@ -22,10 +22,6 @@ Partial Public Class frmMain
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Public and Friend fields let other forms enable, hide or click these items directly.
-    ''' Changing the modifier to Private breaks that access.
-    ''' </summary>
     Public WithEvents btnMissionAccepted As BarButtonItem
     Public WithEvents btnAcceptedCargoJobs As BarButtonItem
     Public WithEvents DevCrewTest As BarButtonItem
@@ -100,10 +96,6 @@ Partial Public Class frmMain
     Public WithEvents BarLblVersionNumber As BarStaticItem
     Public WithEvents btnAcceptedJobsList As BarButtonItem
     Public WithEvents BarButtonItem27 As BarButtonItem
-    ''' <summary>
-    ''' Runs on the UI thread like the other form timers. Heavy work here delays input and painting
-    ''' of the whole window.
-    ''' </summary>
     Private WithEvents Pax_Process As Windows.Forms.Timer
     Public WithEvents btnRadar As BarButtonItem
     Private WithEvents RibbonPageGroup28 As Ribbon.RibbonPageGroup
@@ -121,10 +113,6 @@ Partial Public Class frmMain
     Public WithEvents btnEAForum As BarButtonItem
     Private WithEvents RibbonPageGroup30 As Ribbon.RibbonPageGroup
     Public WithEvents BarLblUTC As BarStaticItem
-    ''' <summary>
-    ''' The displayed UTC time is only as fresh as this timer's interval. It stops updating while
-    ''' any other UI-thread handler is busy.
-    ''' </summary>
     Private WithEvents TimerUTC As Windows.Forms.Timer
     Public WithEvents barVersion As BarStaticItem
     Public WithEvents btnAcceptedMissions As BarButtonItem
@@ -148,17 +136,9 @@ Partial Public Class frmMain
     Public WithEvents Timer_VA_Numbers As Windows.Forms.Timer
     Public WithEvents btnAllJobs As BarButtonItem
     Public WithEvents btnVAChat As BarButtonItem
-    ''' <summary>
-    ''' The in-flight update shares the UI thread with every other form timer. Their handlers run
-    ''' one after another, never at the same time.
-    ''' </summary>
     Private WithEvents Timer_AI_InFlight_Update As Windows.Forms.Timer
     Public WithEvents BarButtonItem33 As BarButtonItem
     Public WithEvents BarButtonItem34 As BarButtonItem
-    ''' <summary>
-    ''' Stock updates run on the UI thread, so they cannot race with the other form timers. They do,
-    ''' however, delay them.
-    ''' </summary>
     Private WithEvents StockUpdateTimer As Windows.Forms.Timer
     Public WithEvents BarButtonItem35 As BarButtonItem
     Public WithEvents BarButtonItem36 As BarButtonItem
@@ -203,9 +183,6 @@ Partial Public Class frmMain
     Friend WithEvents btnPandemic As BarButtonItem
     Public WithEvents RibbonPageGroup32 As Ribbon.RibbonPageGroup
     Public WithEvents BarButtonItem41 As BarButtonItem
-    ''' <summary>
-    ''' Public, so code outside this form can start, stop or retune job generation.
-    ''' </summary>
     Public WithEvents Job_Gen_Timer As Windows.Forms.Timer
     Public WithEvents BarButtonItem42 As BarButtonItem
     Public WithEvents BarButtonItem43 As BarButtonItem
@@ -214,8 +191,8 @@ Partial Public Class frmMain
     Friend WithEvents RibbonPageGroup33 As Ribbon.RibbonPageGroup
 
     ''' <summary>
-    ''' Dim at class level declares a private field. It holds Nothing until a SimConnect connection
-    ''' is opened. After a disconnect it must be cleared or replaced before reuse.
+    ''' It holds Nothing until a SimConnect connection is opened. After a disconnect it must be
+    ''' cleared or replaced before reuse.
     ''' </summary>
     Dim fsx_simconnect As Microsoft.FlightSimulator.SimConnect.SimConnect
     ''' <summary>
@@ -227,11 +204,5 @@ Partial Public Class frmMain
     ''' </summary>
     Const WM_USER_SIMCONNECT As Integer = &H402   'SIMCONNECT MESSAGES come in under this Windows message category
 
-    ''' <summary>
-    ''' Unlike the form timers above, a System.Threading.Timer runs its callback on a thread-pool
-    ''' thread. Controls must be reached through Invoke or BeginInvoke from there. If a callback
-    ''' runs longer than the period, the next one can start while it is still running. Holding the
-    ''' timer in a field keeps it from being collected while it should still fire. Dispose stops it.
-    ''' </summary>
     Dim AItimer As Threading.Timer
 End Class

@@ -15,11 +15,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class frmPersonal
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>
-    ''' All parts of a Partial class compile into one type, so the other parts of frmPersonal can
-    ''' use every field declared here directly by name. The components container holds the form's
-    ''' non-visual components.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents colWindDirection As DevExpress.XtraGrid.Columns.GridColumn
@@ -32,11 +27,6 @@ Partial Public Class frmPersonal
     Friend WithEvents colAircraftManufacturer As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
-    ''' <summary>
-    ''' This menu is a plain Windows Forms ContextMenuStrip, not a DevExpress popup. Its entries are
-    ''' ToolStripMenuItem objects that raise Click, unlike the BarButtonItem entries on the bars,
-    ''' which raise ItemClick.
-    ''' </summary>
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents SetEditRegistryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LoadUnloadCargoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -76,10 +66,6 @@ Partial Public Class frmPersonal
     Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
-    ''' <summary>
-    ''' The separator only splits the menu visually. The items on either side of it still belong to
-    ''' ContextMenuStrip1.
-    ''' </summary>
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents TransferToCompanyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
