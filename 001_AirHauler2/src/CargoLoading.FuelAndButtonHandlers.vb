@@ -314,8 +314,8 @@ Partial Public Class CargoLoading
 
     ''' <summary>
     ''' Depot stock is in USG and is turned into lbs here. In depot mode the slider maximum is the
-    ''' smaller of that stock and the tank capacity. Airport mode restores the capacity maximum and
-    ''' sets the minimum to the fuel on board.
+    ''' fuel on board plus that stock, at most the tank capacity. Airport mode restores the capacity
+    ''' maximum and sets the minimum to the fuel on board.
     ''' </summary>
     Private Sub radioDepot_CheckedChanged(sender As Object, e As EventArgs) Handles radioDepot.CheckedChanged
         If radioDepot.Checked = True Then
@@ -331,10 +331,10 @@ Partial Public Class CargoLoading
             ' The value drops to the minimum before the maximum is lowered, so it never sits above
             ' the new maximum.
             trackFuel.Value = trackFuel.Properties.Minimum
-            If fuelLbs > FuelCapacityLbs Then
+            If FuelCurrentLbs + fuelLbs > FuelCapacityLbs Then
                 trackFuel.Properties.Maximum = FuelCapacityLbs
             Else
-                trackFuel.Properties.Maximum = fuelLbs
+                trackFuel.Properties.Maximum = FuelCurrentLbs + fuelLbs
             End If
         Else
             lblAvailFuel.Visible = False

@@ -23,4 +23,27 @@ Public Class CargoFuelTests
         Assert.Equal(fuelBefore + 150, New FleetAircraft(fleetId).FuelCurrentLBS, 3)
         Assert.Equal(cashBefore - 150 * Airport_Get_100LL_Price_LBS("KAWO"), Company_get_cash(), 2)
     End Sub
+
+    ' Depot fuel tops up the fuel already aboard: a depot holding less than the aircraft carries
+    ' (50 USG of 100LL, 300 lbs, for the DC-3's 1,200 lbs) still gives all of its stock.
+    <Fact>
+    Public Sub DepotFuelSmallerThanTheFuelAboardCanAllBeLoaded()
+        Dim fleetId As Integer = CargoCompany()
+        Dim plane As New FleetAircraft(fleetId)
+        plane.setFuelAmount(1200)
+        plane.Save()
+        PlayerExecute("UPDATE Base SET BaseFuelStorage = 1000, BaseFuelCurrent_100LL = 50 WHERE BaseICAO = 'KAWO'")
+        Dim accepted = OpenFromRibbon(Of frmAcceptedCargoJobs)(myMainForm.btnAcceptedJobsList)
+
+        AnswerMessageBoxes(DialogResult.OK)
+        LoadCargo(accepted, Sub(f)
+                                f.radioDepot.Checked = True
+                                f.trackFuel.Value = 1500
+                                f.SimpleButton4.PerformClick()
+                            End Sub)
+        AnswerMessageBoxes()
+
+        Assert.Equal(1500.0, New FleetAircraft(fleetId).FuelCurrentLBS, 3)
+        Assert.Equal(0.0, CDbl(PlayerScalar("SELECT BaseFuelCurrent_100LL FROM Base WHERE BaseICAO = 'KAWO'")), 3)
+    End Sub
 End Class
