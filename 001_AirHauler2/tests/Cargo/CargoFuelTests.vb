@@ -24,6 +24,36 @@ Public Class CargoFuelTests
         Assert.Equal(cashBefore - 150 * Airport_Get_100LL_Price_LBS("KAWO"), Company_get_cash(), 2)
     End Sub
 
+    ' Fuel carried as cargo and unloaded into another aircraft at the airport goes into the
+    ' aircraft chosen, and into no other aircraft standing there.
+    <Fact>
+    Public Sub CargoFuelUnloadedIntoAnAircraftGoesIntoTheChosenOneOnly()
+        Dim fleetId As Integer = CargoCompany()
+        Dim chosenId As Integer = AddAircraft("KAWO", 7)
+        Dim otherId As Integer = AddAircraft("KAWO", 7)
+        PlayerExecute("INSERT INTO FleetCargo (FleetCargoFleetId, FleetCargoFromICAO, FleetCargoToICAO, FleetCargoCommodId, FleetCargoQuantity) VALUES (@p0, 'KAWO', 'KAWO', 100, 300)", fleetId)
+        Dim chosen As New FleetAircraft(chosenId)
+        Dim fuelBefore As Double = chosen.FuelCurrentLBS
+        Dim otherBefore As Double = New FleetAircraft(otherId).FuelCurrentLBS
+        Dim accepted = OpenFromRibbon(Of frmAcceptedCargoJobs)(myMainForm.btnAcceptedJobsList)
+
+        Answer(Of frmFuelOffload)(Sub(d)
+                                      d.ComboBoxEdit1.SelectedIndex = d.ComboBoxEdit1.Properties.Items.IndexOf(chosen.Desc & " - " & chosen.Registry)
+                                      d.btnAircraft.PerformClick()
+                                  End Sub)
+        ChooseFleetAircraft(fleetId, New List(Of Integer))
+        Answer(Of CargoLoading)(Sub(f)
+                                    f.ListBoxControl2.SelectedIndex = 0
+                                    f.SimpleButton2.PerformClick()
+                                    f.DialogResult = DialogResult.Cancel
+                                End Sub)
+        ClickItem(accepted.BarButtonItem1)
+
+        Assert.Equal(fuelBefore + 300, New FleetAircraft(chosenId).FuelCurrentLBS, 3)
+        Assert.Equal(otherBefore, New FleetAircraft(otherId).FuelCurrentLBS, 3)
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM FleetCargo"))
+    End Sub
+
     ' Depot fuel tops up the fuel already aboard: a depot holding less than the aircraft carries
     ' (50 USG of 100LL, 300 lbs, for the DC-3's 1,200 lbs) still gives all of its stock.
     <Fact>
