@@ -1,7 +1,7 @@
 Imports DevExpress
 Imports DevExpress.XtraEditors
 Public Class frmCompanyFinance
-    Private ExpValues(3) As Double
+    Private ExpValues(4) As Double
 
     Public Sub populate_overheads()
         Me.lblCash.Text = FormatCurrency(Company_get_cash(), 2)
@@ -39,7 +39,7 @@ Public Class frmCompanyFinance
         If Not IsDBNull(myDBValue) Then
             Me.lblInsuranceCost.Text = FormatCurrency(myDBValue, 2)
             myTotal += myDBValue
-            ExpValues(1) = myDBValue
+            ExpValues(4) = myDBValue
         End If
         With myCommand
             ' Pilots with PilotId 1 or lower are left out of the salary sum.
@@ -103,6 +103,7 @@ Public Class frmCompanyFinance
         mySeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("Aircraft", ExpValues(1)))
         mySeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("Pilots", ExpValues(2)))
         mySeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("Loans", ExpValues(3)))
+        mySeries.Points.Add(New DevExpress.XtraCharts.SeriesPoint("Insurance", ExpValues(4)))
         ChartControl3.Refresh()
     End Sub
     Private LedgerTable As New DataTable

@@ -18,4 +18,22 @@ Public Class CompanyDataTests
             Assert.Equal(FormatCurrency(-200.25, 2), f.lblLast30out.Text)
         End Using
     End Sub
+
+    ' The overheads pie shows a leased aircraft's rental and an insured aircraft's premium each
+    ' in a slice of its own.
+    <Fact>
+    Public Sub TheOverheadsPieKeepsAircraftRentalBesideInsurance()
+        NewCompany()
+        Dim leased As Integer = AddAircraft("KAWO")
+        Dim insured As Integer = AddAircraft("KAWO")
+        PlayerExecute("UPDATE Fleet SET FleetLeased = 1, FleetMonthlyRental = 1000, FleetInsured = 0 WHERE FleetId = @p0", leased)
+        PlayerExecute("UPDATE Fleet SET FleetLeased = 0, FleetInsured = 1, FleetInsurancePremium = 250 WHERE FleetId = @p0", insured)
+
+        Using f As New frmCompanyFinance
+            f.populate_overheads()
+            Dim slices = f.ChartControl3.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().ToDictionary(Function(p) CStr(p.Argument), Function(p) p.Values(0))
+            Assert.Equal(1000.0, slices("Aircraft"))
+            Assert.Equal(250.0, slices("Insurance"))
+        End Using
+    End Sub
 End Class
