@@ -203,6 +203,10 @@ Public Class frmVABases
         myposttext = mycompanyid.ToString & ";" & myNewPlayer.VAUserName & ";" & myNewPlayer.VAUserPassword & ";" & myairportICAo & ";" & FormatNumber(myDepAirport.OpeningCost, 0) & ";" & FormatNumber(myDepAirport.MonthlyRental, 0) & ";"
         recstr3 = post_text_to_web(VAURL & "VA/POST/VAAddBase.aspx", myposttext)
         Console.WriteLine(recstr3)
+        If recstr3 <> "OK" Then
+            ' no base was opened, so pay the cash withdrawn above back in
+            post_text_to_web(VAURL & "VA/POST/VACashIn.aspx", mycompanyid.ToString & ";" & myNewPlayer.VAUserName & ";" & myNewPlayer.VAUserPassword & ";" & FormatNumber(myDepAirport.OpeningCost, 0) & ";")
+        End If
         If recstr3 = "OK" Then
             DevExpress.XtraEditors.XtraMessageBox.Show("Base Opened!", "Success!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 

@@ -62,4 +62,23 @@ Public Class BasesTests
         Assert.Equal(1234.56, CDbl(PlayerScalar("SELECT BaseMonthlyRental FROM Base WHERE BaseICAO = 'KAWO'")))
         Assert.Equal(50000.5, CDbl(PlayerScalar("SELECT BaseOpeningCost FROM Base WHERE BaseICAO = 'KAWO'")))
     End Sub
+
+    ' A VA base the VA server will not add (here one the VA has already) costs the VA nothing:
+    ' the opening cost taken before the request is paid back.
+    <Fact>
+    Public Sub AVABaseTheServerDoesNotAddCostsTheVANothing()
+        NewCompany()
+        Using New OnlineServiceStandIn(AnnAirSeed())
+            SignIn(1, "ann", 1)
+            Dim cash As String = AnnAirDetail(2)
+            Dim f = OpenFromRibbon(Of frmVABases)(myMainForm.btnVABases)
+            ChooseAirport("KAWO")
+            AnswerMessageBoxes(DialogResult.Yes, DialogResult.OK)
+            ClickItem(f.BarButtonItem2)
+            AnswerMessageBoxes()
+
+            Assert.Contains("You already have a base at this location!", BoxTexts)
+            Assert.Equal(cash, AnnAirDetail(2))
+        End Using
+    End Sub
 End Class
