@@ -128,44 +128,51 @@ Module Module_GMap_Drawing
         ' drawn. Several price rows for one ICAO return it several times, and the duplicate check
         ' in Gmap_Draw_Airport absorbs the repeats.
         Dim oConn As New SQLiteConnection(myStaticConnectionString)
-        oConn.Open()
-        Dim oCmd As New SQLiteCommand(mySQl, oConn)
-        oCmd.Parameters.AddWithValue("@lon1", lon1)
-        oCmd.Parameters.AddWithValue("@lon2", lon2)
-        oCmd.Parameters.AddWithValue("@lat1", lat1)
-        oCmd.Parameters.AddWithValue("@lat2", lat2)
+        Try
+            oConn.Open()
+            Dim oCmd As New SQLiteCommand(mySQl, oConn)
+            oCmd.Parameters.AddWithValue("@lon1", lon1)
+            oCmd.Parameters.AddWithValue("@lon2", lon2)
+            oCmd.Parameters.AddWithValue("@lat1", lat1)
+            oCmd.Parameters.AddWithValue("@lat2", lat2)
 
-        myAirportData = oCmd.ExecuteReader
+            myAirportData = oCmd.ExecuteReader
 
-        Dim showJobs As Boolean = True
-        Dim showfleet As Boolean = True
-        Dim showPilot As Boolean = True
-        Dim myCount As Double = 0
-        Dim shownmessage As Boolean = False
+            Dim showJobs As Boolean = True
+            Dim showfleet As Boolean = True
+            Dim showPilot As Boolean = True
+            Dim myCount As Double = 0
+            Dim shownmessage As Boolean = False
 
-        While myAirportData.Read
-            details = ""
-            Dim MarkerColor As String = "Red"
-            Try
-                ' MarkerColor is passed explicitly, so viewport airports are always red and skip
-                ' the base-ownership colouring. details is empty, so the caption falls back to the
-                ' ICAO. A failure on one airport skips only that airport.
-                Gmap_Draw_Airport(myAirportData("AirportICAO"), myMap, MarkerColor, details)
-            Catch
+            While myAirportData.Read
+                details = ""
+                Dim MarkerColor As String = "Red"
+                Try
+                    ' MarkerColor is passed explicitly, so viewport airports are always red and skip
+                    ' the base-ownership colouring. details is empty, so the caption falls back to the
+                    ' ICAO. A failure on one airport skips only that airport.
+                    Gmap_Draw_Airport(myAirportData("AirportICAO"), myMap, MarkerColor, details)
+                Catch
 
-            End Try
+                End Try
 
-        End While
+            End While
 
-        myAirportData.Close()
+            myAirportData.Close()
 
-        oConn.Close()
+            oConn.Close()
 
-        oConn = Nothing
-        myAirportData = Nothing
+            oConn = Nothing
+            myAirportData = Nothing
 
-        ' Lets the next GMap_draw_airports_in_view call start a worker.
-        isrunning = False
+            ' Lets the next GMap_draw_airports_in_view call start a worker.
+            isrunning = False
+        Catch
+            ' A failed open or query ends this run: the connection is closed and the flag
+            ' cleared, so the next call can start a worker.
+            oConn.Close()
+            isrunning = False
+        End Try
 
     End Function
 

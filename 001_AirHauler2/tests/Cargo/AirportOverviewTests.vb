@@ -44,6 +44,35 @@ Public Class AirportOverviewTests
         Assert.Equal(jobId, CInt(accepted.GridView1.GetRowCellValue(0, "JobId")))
     End Sub
 
+    ' The map's viewport worker (the airports in view that the route list's map and the
+    ' overview's job grid draw in the background): a draw whose query fails, here on a missing
+    ' static database, ends quietly, and the next draw still runs and adds the airports in view.
+    <Fact>
+    Public Sub AViewportDrawWhoseQueryFailsLeavesTheNextDrawToRun()
+        NewCompany()
+        Dim overview = OpenFromRibbon(Of frmAirportOverview)(myMainForm.btnOverview)
+        Dim staticDB As String = myStaticConnectionString
+        myStaticConnectionString = "Data Source=" & Path.Combine(Path.GetDirectoryName(playerDBPath), "missing.db")
+        Try
+            DrawAirportsInView(overview.myMap)
+        Finally
+            myStaticConnectionString = staticDB
+        End Try
+        Assert.DoesNotContain("@KPAE", overview.myMap.Overlays(0).Markers.Select(Function(m) CStr(m.Tag)))
+
+        DrawAirportsInView(overview.myMap)
+        Assert.Contains("@KPAE", overview.myMap.Overlays(0).Markers.Select(Function(m) CStr(m.Tag)))
+    End Sub
+
+    ' The viewport worker's draw, on the map's view, let run to its end with the window's
+    ' messages handled meanwhile.
+    Private Sub DrawAirportsInView(map As GMap.NET.WindowsForms.GMapControl)
+        Dim view = map.ViewArea
+        GMap_draw_airports_in_view(map, view.LocationTopLeft.Lat, view.LocationTopLeft.Lng, view.LocationRightBottom.Lat, view.LocationRightBottom.Lng)
+        Dim worker = CType(GetType(Module_GMap_Drawing).GetField("t", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing), Threading.Thread)
+        PumpUntil(Function() Not worker.IsAlive)
+    End Sub
+
     ' A left click on the map at an airport's marker, as the mouse gives it.
     Private Sub ClickAirportMarker(map As GMap.NET.WindowsForms.GMapControl, icao As String)
         Dim marker = map.Overlays.SelectMany(Function(o) o.Markers).First(Function(m) "" & m.Tag = "@" & icao)
