@@ -150,8 +150,9 @@ Module Module_GMap_Drawing
                 Try
                     ' MarkerColor is passed explicitly, so viewport airports are always red and skip
                     ' the base-ownership colouring. details is empty, so the caption falls back to the
-                    ' ICAO. A failure on one airport skips only that airport.
-                    Gmap_Draw_Airport(myAirportData("AirportICAO"), myMap, MarkerColor, details)
+                    ' ICAO. A failure on one airport skips only that airport. The marker is added on
+                    ' the map's own thread, which also edits its overlays.
+                    myMap.Invoke(Sub() Gmap_Draw_Airport(myAirportData("AirportICAO"), myMap, MarkerColor, details))
                 Catch
 
                 End Try

@@ -64,6 +64,23 @@ Public Class AirportOverviewTests
         Assert.Contains("@KPAE", overview.myMap.Overlays(0).Markers.Select(Function(m) CStr(m.Tag)))
     End Sub
 
+    ' The viewport worker adds its airports to the map on the window's own thread: while that
+    ' thread is busy, the map's markers stay as they were, and once it handles its messages the
+    ' airports in view are there.
+    <Fact>
+    Public Sub TheViewportWorkerAddsItsAirportsOnTheWindowsThread()
+        NewCompany()
+        Dim overview = OpenFromRibbon(Of frmAirportOverview)(myMainForm.btnOverview)
+        Dim before = overview.myMap.Overlays(0).Markers.Select(Function(m) CStr(m.Tag)).ToList()
+        Dim view = overview.myMap.ViewArea
+        GMap_draw_airports_in_view(overview.myMap, view.LocationTopLeft.Lat, view.LocationTopLeft.Lng, view.LocationRightBottom.Lat, view.LocationRightBottom.Lng)
+        Threading.Thread.Sleep(2000)
+        Assert.Equal(before, overview.myMap.Overlays(0).Markers.Select(Function(m) CStr(m.Tag)).ToList())
+
+        DrawAirportsInView(overview.myMap)
+        Assert.Contains("@KPAE", overview.myMap.Overlays(0).Markers.Select(Function(m) CStr(m.Tag)))
+    End Sub
+
     ' The viewport worker's draw, on the map's view, let run to its end with the window's
     ' messages handled meanwhile.
     Private Sub DrawAirportsInView(map As GMap.NET.WindowsForms.GMapControl)
