@@ -929,7 +929,7 @@ Module Module_Missions
         countAirportCommand.Parameters.AddWithValue("@runway", myAC.RwyReq)
 
 
-        Dim selString As String = "SELECT AirportICAO FROM Airport WHERE AirportDisabled = 0 AND AirportICAO <> @icao AND (AirportLat BETWEEN @lat2 AND @lat1) AND (AirportLon BETWEEN @lon2 AND @lon1) "
+        Dim selString As String = "SELECT AirportICAO FROM Airport WHERE AirportDisabled = 0 AND AirportICAO <> @icao AND (AirportLat BETWEEN @lat2 AND @lat1) AND (AirportLon BETWEEN @lon2 AND @lon1) AND AirportLongestRunway >= @runway "
         If MinGates > 0 Then
             selString &= " AND AirportGates > @MinGates"
 

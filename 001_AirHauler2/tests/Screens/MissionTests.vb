@@ -27,4 +27,19 @@ Public Class MissionTests
         Assert.Equal(1, accepted.GridView1.RowCount)
         Assert.Equal(id, accepted.get_mission_id())
     End Sub
+
+    ' A destination chosen for an aircraft has the runway the aircraft needs: a Boeing 737 at
+    ' Arlington can reach every airport, but Friday Harbor's and Orcas Island's are too short.
+    <Fact>
+    Public Sub ADestinationChosenForAnAircraftHasTheRunwayItNeeds()
+        NewCompany()
+        Dim ac As FleetEntry = get_aircraft_structure_for_id(AddAircraft("KAWO", 10))
+        Dim chosen As New HashSet(Of String)
+        For i = 1 To 200
+            chosen.Add(mission_choose_dest("KAWO", ac))
+        Next
+        chosen.RemoveWhere(Function(icao) String.IsNullOrEmpty(icao))
+        Assert.NotEmpty(chosen)
+        Assert.All(chosen, Sub(icao) Assert.True(New Airport(icao).LongestRunway >= ac.RwyReq, icao))
+    End Sub
 End Class
