@@ -333,9 +333,6 @@ Module Module_Stock_Functions
         Dim s As IO.Stream = Webreader.OpenRead(strURL)
         Dim sr As New IO.StreamReader(s)
         Dim strPrice As String = ""
-        ' The first response line is read and discarded; only lines from the second onward become
-        ' rows.
-        strPrice = sr.ReadLine()
 
         Dim Pricetable As New DataTable("Prices")
         Dim Date_col As New DataColumn("Date")

@@ -54,6 +54,18 @@ Public Class StockMarketTests
         End Using
     End Sub
 
+    ' The intraday quote of a symbol, one line without a header, gives one row at the quoted price.
+    <Fact>
+    Public Sub TheIntradayQuoteGivesARowAtTheQuotedPrice()
+        NewCompany()
+        Using service As New OnlineServiceStandIn()
+            Dim quoted As Double = stock_get_price_for_symbol("BA", "").Price
+            Dim intraday As DataTable = stock_get_intraday("BA", "")
+            Assert.Equal(1, intraday.Rows.Count)
+            Assert.Equal(quoted, CDbl(intraday.Rows(0)("Price")), 2)
+        End Using
+    End Sub
+
     ' Focuses the symbol's row of the stock list and returns the price shown for it, checking its graph has prices.
     Private Function ShowSymbol(m As frmStockMarkets, symbol As String) As Double
         Dim row = Enumerable.Range(0, m.GridView1.RowCount).First(Function(r) CStr(m.GridView1.GetRowCellValue(r, "Symbol")) = symbol)
