@@ -370,6 +370,7 @@ Module Module_Stock_Functions
 
             strPrice = sr.ReadLine()
         End While
+        sr.Close()
 
         'need to reverse arrays here
 

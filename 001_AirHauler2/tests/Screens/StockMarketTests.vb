@@ -54,15 +54,18 @@ Public Class StockMarketTests
         End Using
     End Sub
 
-    ' The intraday quote of a symbol, one line without a header, gives one row at the quoted price.
+    ' The intraday quote of a symbol, one line without a header, gives one row at the quoted price,
+    ' each of three times it is asked for in turn.
     <Fact>
     Public Sub TheIntradayQuoteGivesARowAtTheQuotedPrice()
         NewCompany()
         Using service As New OnlineServiceStandIn()
             Dim quoted As Double = stock_get_price_for_symbol("BA", "").Price
-            Dim intraday As DataTable = stock_get_intraday("BA", "")
-            Assert.Equal(1, intraday.Rows.Count)
-            Assert.Equal(quoted, CDbl(intraday.Rows(0)("Price")), 2)
+            For i = 1 To 3
+                Dim intraday As DataTable = stock_get_intraday("BA", "")
+                Assert.Equal(1, intraday.Rows.Count)
+                Assert.Equal(quoted, CDbl(intraday.Rows(0)("Price")), 2)
+            Next
         End Using
     End Sub
 
