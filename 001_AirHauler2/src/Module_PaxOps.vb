@@ -20,10 +20,10 @@ Module Module_PaxOps
         'close connection
         mycon.Close()
 
-        ' Nothing for a Date is DateTime.MinValue, so a route never processed starts from the day
-        ' after that.
+        ' A route never processed is taken as processed up to the day before yesterday, so it
+        ' starts from yesterday, the last whole day.
         If IsDBNull(LP) Then
-            LastProcess = Nothing
+            LastProcess = Now.Date.AddDays(-2)
         Else
             LastProcess = CType(LP, Date)
         End If

@@ -134,6 +134,30 @@ Public Class PaxSectorListTests
         Assert.Equal("Can't do it", BoxTexts.Last())
     End Sub
 
+    ' A route never processed is processed from yesterday, the last whole day: its sector flown
+    ' every day is booked for yesterday, and yesterday is kept as the route's last process.
+    <Fact>
+    Public Sub ARouteNeverProcessedIsBookedFromYesterday()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO", 3, 2)
+        PlayerExecute("INSERT INTO Route (RouteFromICAO, RouteToICAO, RouteAircraft, RouteFleetId, RouteDistance, RouteDuration, RouteSeatsEcon, RoutePriceEcon) VALUES ('KAWO', 'KBLI', 'DHC2', @p0, 40, 30, 6, 50)", fleetId)
+        Dim routeId As Integer = CInt(PlayerScalar("SELECT MAX(RouteId) FROM Route"))
+        For day = 1 To 7
+            PlayerExecute("INSERT INTO RouteSector (RouteSectorRoute, RouteSectorFlightNumber, RouteSectorFromICAO, RouteSectorToICAO, RouteSectorDay, RouteSectorDeparture) VALUES (@p0, 'TA1', 'KAWO', 'KBLI', @p1, '09:00')", routeId, day)
+        Next
+        ' Its count of days to process is shown first; a count of years ends the run there.
+        AnswerMessageBoxes(Function(caption)
+                               If CInt(Mid(BoxTexts.Last(), 7)) > 7 Then Throw New InvalidOperationException(BoxTexts.Last())
+                               Return DialogResult.OK
+                           End Function)
+        process_route(routeId)
+        AnswerMessageBoxes()
+
+        Assert.Equal(1L, PlayerScalar("SELECT COUNT(*) FROM RouteRes WHERE RouteResRoute = @p0", routeId))
+        Assert.Equal(Today.AddDays(-1), CDate(PlayerScalar("SELECT RouteResETD FROM RouteRes WHERE RouteResRoute = @p0", routeId)).Date)
+        Assert.Equal(Today.AddDays(-1), CDate(PlayerScalar("SELECT RouteLastProcess FROM Route WHERE RouteId = @p0", routeId)).Date)
+    End Sub
+
     ' A right click on the schedule's first slot of a day, then its menu's Add Sector.
     Private Sub AddSectorAt(schedule As DevExpress.XtraScheduler.SchedulerControl, day As Integer)
         Dim menu As ContextMenuStrip = Nothing
