@@ -301,7 +301,6 @@ Module Helper_functions_fn
             Dim pData As Byte() = CType(blob, Byte())
             mStream.Write(pData, 0, Convert.ToInt32(pData.Length))
             Dim bm As New Bitmap(mStream, False)
-            mStream.Dispose()
             Return bm
         Catch
             Dim b As New Bitmap(50, 50)
