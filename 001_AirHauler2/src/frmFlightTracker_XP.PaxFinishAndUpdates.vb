@@ -427,6 +427,7 @@ Partial Public Class frmFlightTracker_XP
         Dim myConn As New SQLiteConnection(myPlayerConnectionString)
         myConn.Open()
         Dim mycmd As New SQLiteCommand("SELECT FleetCargoTimeElapsed FROM FleetCargo WHERE FleetCargoMissionId = @id", myConn)
+        mycmd.Parameters.AddWithValue("@id", myMissionId)
         Dim myresult As Object
         ' ExecuteScalar yields only the first row's value. A missing row or a NULL value both give
         ' 0.
