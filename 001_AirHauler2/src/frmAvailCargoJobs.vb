@@ -282,6 +282,9 @@ Public Class frmAvailCargoJobs
 
         txtFromDetails.Text = "Departure Information: " & vbNewLine & myHomeAirport.GetInfo(False, False)
         txtToDetails.Text = "Arrival Information: " & vbNewLine & myDestAirport.GetInfo(False, False)
+
+        con.Close()
+        con = Nothing
     End Sub
 
     Private Sub btnMnuAcceptJob_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMnuAcceptJob.ItemClick
