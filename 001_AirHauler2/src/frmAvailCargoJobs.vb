@@ -259,9 +259,9 @@ Public Class frmAvailCargoJobs
         End If
         mystring = "From: " & mycargojob.FromICAO & ", " & mycity
         mystring = mystring & vbNewLine
-        If IsDBNull(mycargojob.ToICAO) Then
+        If IsDBNull(mycargojob.ToCity) Then
         Else
-            mycity2 = mycargojob.ToICAO
+            mycity2 = mycargojob.ToCity
         End If
         mystring = mystring & "To: " & mycargojob.ToICAO & ", " & mycity2
         mystring = mystring & vbNewLine

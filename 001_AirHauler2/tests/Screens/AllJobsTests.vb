@@ -25,4 +25,16 @@ Public Class AllJobsTests
         Assert.Equal(1, accepted.GridView1.RowCount)
         Assert.Equal(id, CInt(accepted.GridView1.GetRowCellValue(0, "JobId")))
     End Sub
+
+    <Fact>
+    Public Sub TheFocusedJobsDetailsNameTheDestinationCity()
+        NewCompany()
+        AddAircraft("KAWO")
+        Assert.True(NEW_Generate_Jobs())
+        Dim f = OpenFromRibbon(Of frmAllJobs)(myMainForm.btnAllJobs)
+        Dim job As New CargoJob(f.get_job_id())
+        Assert.False(String.IsNullOrEmpty(job.ToCity))
+
+        Assert.Contains("To: " & job.ToICAO & ", " & job.ToCity & vbNewLine, f.txtJobDetails.Text)
+    End Sub
 End Class
