@@ -60,7 +60,6 @@ Partial Public Class frmFlightTrackerSimConnect
 
                     lblMetar.Text = myMetar
 
-                    lastMetar = sw
                     fsx_simconnect.WeatherSetObservation(0, myMetar)
 
                     closestIcao = find_location(CSng(s1.latitude), CSng(s1.longitude), 1, False)
