@@ -474,6 +474,7 @@ Partial Public Class frmFlightTrackerSimConnect
         mycon.Open()
 
         Dim mycmd As New SQLiteCommand("SELECT FleetCargoTimeElapsed FROM FleetCargo WHERE FleetCargoMissionId = @id", mycon)
+        mycmd.Parameters.AddWithValue("@id", myMissionId)
         Dim myElapsed = mycmd.ExecuteScalar
 
         ' ExecuteScalar gives Nothing when no row matches and DBNull for a null column, and both

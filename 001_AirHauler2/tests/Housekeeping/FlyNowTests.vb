@@ -161,6 +161,17 @@ Public Class FlyNowTests
         End Using
     End Sub
 
+    ' The tracker of a mission flight reads how long that mission's cargo has been under way.
+    <Fact>
+    Public Sub TheTrackerReadsTheTimeElapsedOfItsMissionsCargo()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        PlayerExecute("INSERT INTO FleetCargo (FleetCargoFleetId, FleetCargoMissionId, FleetCargoTimeElapsed) VALUES (@p0, 7, 42)", fleetId)
+        Using tracker As New frmFlightTrackerSimConnect(fleetId, "KAWO", New FuelArray() {}, False, Now, MissionId:=7)
+            Assert.Equal(42, tracker.get_mission_Elapsed())
+        End Using
+    End Sub
+
     ' Fuel bought from the connected tracker's Buy Fuel dialog is the fuel the simulator is given.
     <Fact>
     Public Sub FuelBoughtWhileConnectedIsLoadedIntoTheSimulator()
