@@ -538,7 +538,7 @@ Partial Public Class frmFlightTrackerSimConnect
             mystring.AppendLine(listFlightLog.Items.Item(x))
         Next
 
-        Clipboard.SetText(mystring.ToString)
+        If mystring.Length > 0 Then Clipboard.SetText(mystring.ToString)
     End Sub
 
 End Class

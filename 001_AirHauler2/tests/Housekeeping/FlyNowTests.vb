@@ -172,6 +172,18 @@ Public Class FlyNowTests
         End Using
     End Sub
 
+    ' Copy to Clipboard on the tracker's flight log before anything is logged leaves the
+    ' clipboard as it was.
+    <Fact>
+    Public Sub CopyingAnEmptyFlightLogLeavesTheClipboardAsItWas()
+        NewCompany()
+        Clipboard.SetText("before")
+        Using tracker As New frmFlightTrackerSimConnect(AddAircraft("KAWO"), "KAWO", New FuelArray() {}, False, Now)
+            tracker.CopyToClipboardToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal("before", Clipboard.GetText())
+    End Sub
+
     ' Fuel bought from the connected tracker's Buy Fuel dialog is the fuel the simulator is given.
     <Fact>
     Public Sub FuelBoughtWhileConnectedIsLoadedIntoTheSimulator()
