@@ -326,7 +326,6 @@ Partial Public Class frmFlightTrackerSimConnect
             Else
                 failOnTakeOff = False
             End If
-            failOnTakeOff = True
             If Not failOnTakeOff Then 'Fail always occurs after Take-Off and before landing. Check flightplan for overall flight time then set random failure time between 15 and the flight time
                 Dim myFlightDuration As Integer = myFleet.getFlightDuration_Mins(myStartICAO, myEndICAO, 1)
                 failTime = fn_getRandom(15, myFlightDuration)

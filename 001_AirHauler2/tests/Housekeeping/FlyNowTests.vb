@@ -249,6 +249,58 @@ Public Class FlyNowTests
         Assert.Equal(check - 7 / 60, New FleetAircraft(fleetId).TimeTo50HourCheck, 2)
     End Sub
 
+    ' A failure the aircraft draws at the start that may come at any time (a control, type 13)
+    ' and is drawn not to come at take-off comes once its time into the flight has passed, and is
+    ' kept on the aircraft. The flight's planned take-off is its start, as the Fly Now screens set it.
+    <Fact>
+    Public Sub AnAnytimeFailureDrawnForLaterComesDuringTheFlightAndIsKept()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        aircraftTitle = New FleetAircraft(fleetId).FlightSimAircraft
+        Directory.CreateDirectory(simDir)
+        Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
+        Dim kawo As New Airport("KAWO")
+        Dim kpae As New Airport("KPAE")
+        Dim Says = Sub(words As String) PumpUntil(Function() If(SimText(), "").Contains(words), 30)
+        Dim At = Function(minute As Integer) "ZULU DATETIME = 2024-06-01 12:" & minute.ToString("00") & ":00"
+        Dim drawn As Random = rnd
+        rnd = New FailureDraws()
+        Try
+            takeOffTime = #6/1/2024 12:00:00 PM#
+            Sim(kawo.Lat, kawo.Lon, At(0), "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
+            Dim t As New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, takeOffTime, EndICAO:="KPAE")
+            myFlightTracker = t
+            t.Show()
+            Says("Start up and Taxi")
+            Sim(kawo.Lat, kawo.Lon, At(0), "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10")
+            Says("Taxi and Take Off")
+            ' Off at 12:00, then on 2 minutes at a time, as the tracker takes a gap of more than 5
+            ' minutes between the samples it reads for a time jump; the failure's time is 15 minutes at most.
+            For minute As Integer = 0 To 16 Step 2
+                Sim(kpae.Lat, kpae.Lon, At(minute), "SIM ON GROUND = 0", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 1500", "AIRSPEED INDICATED = 110", "GROUND VELOCITY = 110")
+                PumpUntil(Function() s1.ZuluTime = #6/1/2024 12:00:00 PM#.AddMinutes(minute))
+                Pump(2000)
+            Next
+        Finally
+            rnd = drawn
+        End Try
+
+        Assert.NotEqual(0, New FleetAircraft(fleetId).failure(13))
+    End Sub
+
+    ' The draws of the failure check at the start of a flight: a failure (0 of 0 to 99), of type
+    ' 13 (of 0 to 14), not at take-off (99 of 1 to 99); any other draw is the least of its range.
+    Private Class FailureDraws
+        Inherits Random
+
+        Public Overrides Function [Next](minValue As Integer, maxValue As Integer) As Integer
+            If minValue = 0 AndAlso maxValue = 100 Then Return 0
+            If minValue = 0 AndAlso maxValue = 15 Then Return 13
+            If minValue = 1 AndAlso maxValue = 100 Then Return 99
+            Return minValue
+        End Function
+    End Class
+
     ' Flies the tracker's aircraft through the simulator: each step waits for the tracker's word
     ' in the simulator, then moves the aircraft on; at the end the cargo is unloaded and the
     ' flight finished from the tracker's own buttons.
