@@ -249,6 +249,52 @@ Public Class FlyNowTests
         Assert.Equal(check - 7 / 60, New FleetAircraft(fleetId).TimeTo50HourCheck, 2)
     End Sub
 
+    ' With the fuel-burn option on, the fuel burn of a finished flight that the player takes for
+    ' the aircraft's stats is saved on the flown aircraft and on its aircraft type; the fleet
+    ' aircraft whose number is the type's keeps its own.
+    <Fact>
+    Public Sub TheFuelBurnTakenAfterAFlightIsSavedOnTheAircraftAndItsType()
+        NewCompany()
+        Dim other As Integer = AddAircraft("KPAE")
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        Dim typeId As Integer = New FleetAircraft(fleetId).AircraftId
+        Assert.Equal(typeId, other)
+        Dim otherBurn As Double = New FleetAircraft(other).FuelBurnPerHourUSG
+        aircraftTitle = New FleetAircraft(fleetId).FlightSimAircraft
+        Directory.CreateDirectory(simDir)
+        Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
+        Dim kawo As New Airport("KAWO")
+        Dim kpae As New Airport("KPAE")
+        Dim Says = Sub(words As String) PumpUntil(Function() If(SimText(), "").Contains(words), 30)
+        Dim burnOption As Boolean = envFuelBurn
+        envFuelBurn = True
+        Try
+            ' Off at 12:00 with 40 USG, down at 12:04 with 35: 75 USG an hour.
+            Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
+            Dim t As New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now)
+            myFlightTracker = t
+            t.Show()
+            Says("Start up and Taxi")
+            Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10")
+            Says("Taxi and Take Off")
+            Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 0", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 1500", "AIRSPEED INDICATED = 110", "GROUND VELOCITY = 110")
+            Says("En-Route")
+            Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:04:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "INDICATED ALTITUDE = 600", "AIRSPEED INDICATED = 60", "GROUND VELOCITY = 55", "VERTICAL SPEED = -2", "FUEL TOTAL QUANTITY = 35")
+            Says("Landed!")
+            Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:04:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1", "FUEL TOTAL QUANTITY = 35")
+            Says("Alt-Tab back to AirHauler")
+            Answer(Of frmFlight_Result)(Sub(f) f.SimpleButton1.PerformClick())
+            AnswerMessageBoxes(DialogResult.Yes)
+            t.btnFinishFlightMonitoring.PerformClick()
+        Finally
+            envFuelBurn = burnOption
+        End Try
+
+        Assert.Equal(75.0, New FleetAircraft(fleetId).FuelBurnPerHourUSG)
+        Assert.Equal(75.0, New Aircraft(typeId).FuelBurnPerHourUSG)
+        Assert.Equal(otherBurn, New FleetAircraft(other).FuelBurnPerHourUSG)
+    End Sub
+
     ' A failure the aircraft draws at the start that may come at any time (a control, type 13)
     ' and is drawn not to come at take-off comes once its time into the flight has passed, and is
     ' kept on the aircraft. The flight's planned take-off is its start, as the Fly Now screens set it.
