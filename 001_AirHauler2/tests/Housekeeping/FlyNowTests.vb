@@ -295,6 +295,47 @@ Public Class FlyNowTests
         Assert.Equal(otherBurn, New FleetAircraft(other).FuelBurnPerHourUSG)
     End Sub
 
+    ' A type rating flight banked steeply on the way, then flown wings level to a normal landing
+    ' and shutdown, fails on its bank angle.
+    <Fact>
+    Public Sub ATypeRatingFlightBankedSteeplyOnTheWayFailsOnItsBankAngle()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO")
+        aircraftTitle = New FleetAircraft(fleetId).FlightSimAircraft
+        Directory.CreateDirectory(simDir)
+        Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
+        Dim kawo As New Airport("KAWO")
+        Dim Says = Sub(words As String) PumpUntil(Function() If(SimText(), "").Contains(words), 30)
+        Dim Up = Sub(minute As Integer, bank As Integer) Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:0" & minute & ":00", "SIM ON GROUND = 0", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 1500", "AIRSPEED INDICATED = 110", "GROUND VELOCITY = 110", "PLANE BANK DEGREES = " & bank)
+        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
+        Dim t As New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now, 0, True, EndICAO:="KAWO")
+        myFlightTracker = t
+        t.Show()
+        Says("Start up and Taxi")
+        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10")
+        Says("Taxi and Take Off")
+        Up(0, 0)
+        PumpUntil(Function() t.barText1.Caption = "En-route")
+        Up(1, 60)
+        Pump(3000)
+        Up(2, 0)
+        Pump(3000)
+        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:04:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "INDICATED ALTITUDE = 600", "AIRSPEED INDICATED = 60", "GROUND VELOCITY = 55", "VERTICAL SPEED = -2")
+        PumpUntil(Function() t.barText1.Caption.StartsWith("Landed"))
+        Dim bankPassed As Boolean? = Nothing
+        Dim notes As String = Nothing
+        Answer(Of frmTypeRatingResult)(Sub(r)
+                                           bankPassed = r.chkBank.Checked
+                                           notes = r.MemoEdit1.Text
+                                           r.Close()
+                                       End Sub)
+        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:04:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
+        PumpUntil(Function() bankPassed.HasValue, 30)
+
+        Assert.False(bankPassed)
+        Assert.Contains("Bank Angle too high!", notes)
+    End Sub
+
     ' A failure the aircraft draws at the start that may come at any time (a control, type 13)
     ' and is drawn not to come at take-off comes once its time into the flight has passed, and is
     ' kept on the aircraft. The flight's planned take-off is its start, as the Fly Now screens set it.
