@@ -206,12 +206,6 @@ Partial Public Class frmFlightTracker_XP
                     failOnTakeOff = False
                 End If
 
-                'For now, I will allow purchased SD's to fail on take off
-                failOnTakeOff = True
-
-
-                ' failOnTakeOff is forced True just above, so the 30% roll has no effect and gear
-                ' and flap failures always get failTime 9999.
                 If Not failOnTakeOff Then
                     Dim maxTimer As Integer = myFleet.getFlightDuration_Mins(myStartICAO, myEndICAO, 1)
                     failTime = fn_getRandom(15, maxTimer)
