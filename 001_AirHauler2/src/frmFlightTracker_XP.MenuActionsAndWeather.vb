@@ -555,9 +555,7 @@ Partial Public Class frmFlightTracker_XP
 
                 Return True
             Else
-                ' Falls back to the last good report, shown under the nearest airport. Afterwards
-                ' lastMetar is replaced with the empty report, so a second failure in a row
-                ' returns False.
+                ' Falls back to the last good report, shown under the nearest airport.
                 If lastMetar.RawMetar <> "" Then
                     Dim result As String = ""
                     Dim ZTime As Date = s1.ZuluTime
@@ -571,8 +569,6 @@ Partial Public Class frmFlightTracker_XP
                     result = nearestICAO & " " & metarTime & " " & lastMetar.Wind &
                         " " & lastMetar.Vis & " " & lastMetar.Weather & " " & lastMetar.Clouds & " " & lastMetar.Temp & " " & lastMetar.Alt
                     lblMetar.Text = result
-
-                    lastMetar = cWeather
 
                     nearestICAO = find_location(s1.latitude, s1.longitude, 1, False)
 
