@@ -32,6 +32,24 @@ Public Class FlyNowTests
         Return File.ReadAllLines(stateFile).Where(Function(l) l.StartsWith("TEXT = ")).Select(Function(l) l.Substring(7)).FirstOrDefault()
     End Function
 
+    ' Waits, 30 seconds at most, until the tracker shows the words in the simulator.
+    Private Sub Says(words As String)
+        PumpUntil(Function() If(SimText(), "").Contains(words), 30)
+    End Sub
+
+    ' Parks the aircraft at the airport at 12:00 on 1 June 2024, shows the tracker that tracker
+    ' makes, and starts up and taxies out: it returns the tracker once it asks for the take-off.
+    Private Function TaxiOut(at As Airport, tracker As Func(Of frmFlightTrackerSimConnect)) As frmFlightTrackerSimConnect
+        Sim(at.Lat, at.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
+        Dim t = tracker()
+        myFlightTracker = t
+        t.Show()
+        Says("Start up and Taxi")
+        Sim(at.Lat, at.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10")
+        Says("Taxi and Take Off")
+        Return t
+    End Function
+
     <Fact>
     Public Sub ACargoJobIsFlownThroughTheDialogsAndTheTrackerToItsDestinationAndPaid()
         NewCompany()
@@ -221,16 +239,9 @@ Public Class FlyNowTests
         Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
         Dim kawo As New Airport("KAWO")
         Dim kpae As New Airport("KPAE")
-        Dim Says = Sub(words As String) PumpUntil(Function() If(SimText(), "").Contains(words), 30)
         Dim Up = Sub(minute As Integer) Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:0" & minute & ":00", "SIM ON GROUND = 0", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 1500", "AIRSPEED INDICATED = 110", "GROUND VELOCITY = 110")
         Dim Down = Sub(minute As Integer) Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:0" & minute & ":00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "INDICATED ALTITUDE = 600", "AIRSPEED INDICATED = 60", "GROUND VELOCITY = 55", "VERTICAL SPEED = -2")
-        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
-        Dim t As New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now)
-        myFlightTracker = t
-        t.Show()
-        Says("Start up and Taxi")
-        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10")
-        Says("Taxi and Take Off")
+        Dim t = TaxiOut(kawo, Function() New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now))
         Up(0)
         Says("En-Route")
         ' Off at 12:00, down at 12:04, off again at 12:05, down at 12:08, engines off.
@@ -265,18 +276,11 @@ Public Class FlyNowTests
         Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
         Dim kawo As New Airport("KAWO")
         Dim kpae As New Airport("KPAE")
-        Dim Says = Sub(words As String) PumpUntil(Function() If(SimText(), "").Contains(words), 30)
         Dim burnOption As Boolean = envFuelBurn
         envFuelBurn = True
         Try
             ' Off at 12:00 with 40 USG, down at 12:04 with 35: 75 USG an hour.
-            Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
-            Dim t As New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now)
-            myFlightTracker = t
-            t.Show()
-            Says("Start up and Taxi")
-            Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10")
-            Says("Taxi and Take Off")
+            Dim t = TaxiOut(kawo, Function() New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now))
             Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 0", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 1500", "AIRSPEED INDICATED = 110", "GROUND VELOCITY = 110")
             Says("En-Route")
             Sim(kpae.Lat, kpae.Lon, "ZULU DATETIME = 2024-06-01 12:04:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "INDICATED ALTITUDE = 600", "AIRSPEED INDICATED = 60", "GROUND VELOCITY = 55", "VERTICAL SPEED = -2", "FUEL TOTAL QUANTITY = 35")
@@ -305,15 +309,8 @@ Public Class FlyNowTests
         Directory.CreateDirectory(simDir)
         Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
         Dim kawo As New Airport("KAWO")
-        Dim Says = Sub(words As String) PumpUntil(Function() If(SimText(), "").Contains(words), 30)
         Dim Up = Sub(minute As Integer, bank As Integer) Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:0" & minute & ":00", "SIM ON GROUND = 0", "GENERAL ENG COMBUSTION:1 = 1", "PLANE ALT ABOVE GROUND = 1500", "AIRSPEED INDICATED = 110", "GROUND VELOCITY = 110", "PLANE BANK DEGREES = " & bank)
-        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
-        Dim t As New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now, 0, True, EndICAO:="KAWO")
-        myFlightTracker = t
-        t.Show()
-        Says("Start up and Taxi")
-        Sim(kawo.Lat, kawo.Lon, "ZULU DATETIME = 2024-06-01 12:00:00", "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10")
-        Says("Taxi and Take Off")
+        Dim t = TaxiOut(kawo, Function() New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, Now, 0, True, EndICAO:="KAWO"))
         Up(0, 0)
         PumpUntil(Function() t.barText1.Caption = "En-route")
         Up(1, 60)
@@ -348,19 +345,12 @@ Public Class FlyNowTests
         Environment.SetEnvironmentVariable("SIMCONNECT_STATE_FILE", stateFile)
         Dim kawo As New Airport("KAWO")
         Dim kpae As New Airport("KPAE")
-        Dim Says = Sub(words As String) PumpUntil(Function() If(SimText(), "").Contains(words), 30)
         Dim At = Function(minute As Integer) "ZULU DATETIME = 2024-06-01 12:" & minute.ToString("00") & ":00"
         Dim drawn As Random = rnd
         rnd = New FailureDraws()
         Try
             takeOffTime = #6/1/2024 12:00:00 PM#
-            Sim(kawo.Lat, kawo.Lon, At(0), "SIM ON GROUND = 1", "BRAKE PARKING POSITION = 1")
-            Dim t As New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, takeOffTime, EndICAO:="KPAE")
-            myFlightTracker = t
-            t.Show()
-            Says("Start up and Taxi")
-            Sim(kawo.Lat, kawo.Lon, At(0), "SIM ON GROUND = 1", "GENERAL ENG COMBUSTION:1 = 1", "GROUND VELOCITY = 10")
-            Says("Taxi and Take Off")
+            TaxiOut(kawo, Function() New frmFlightTrackerSimConnect(fleetId, "KAWO", CargoJobFlyNow.populate_fuel_array(fleetId), False, takeOffTime, EndICAO:="KPAE"))
             ' Off at 12:00, then on 2 minutes at a time, as the tracker takes a gap of more than 5
             ' minutes between the samples it reads for a time jump; the failure's time is 15 minutes at most.
             For minute As Integer = 0 To 16 Step 2
