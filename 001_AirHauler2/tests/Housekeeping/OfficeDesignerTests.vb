@@ -16,6 +16,11 @@ Public Class OfficeDesignerTests
         Try
             Answer(Of frmOfficeDesigner)(Sub(d)
                                              d.TextEdit1.Text = "Test Office"
+                                             ' Both dialogs open on the templates' folder, which holds no pictures: Mono's
+                                             ' file view makes picture thumbnails on a thread that can deadlock with the
+                                             ' dialog's closing.
+                                             d.OpenFileDialog1.InitialDirectory = Path.GetDirectoryName(template)
+                                             d.SaveFileDialog1.InitialDirectory = Path.GetDirectoryName(template)
                                              AnswerFileDialog(picture)
                                              ClickItem(d.BarButtonItem1)
                                              Answer(Of frmDesignerDialog)(Sub(a)
