@@ -223,8 +223,8 @@ Module Module_Stock_Functions
         Close_col.DataType = System.Type.GetType("System.Single")
         Pricetable.Columns.Add(Close_col)
 
-        ' The download request sends the "B" cookie taken from the history page response.
-        Webreader.Headers.Add(Net.HttpRequestHeader.Cookie, cookieResponse.Cookies("B").Name & "=" & cookieResponse.Cookies("B").Value.ToString)
+        ' The download request sends the "B" cookie taken from the history page response, when it set one.
+        If cookieResponse.Cookies("B") IsNot Nothing Then Webreader.Headers.Add(Net.HttpRequestHeader.Cookie, cookieResponse.Cookies("B").Name & "=" & cookieResponse.Cookies("B").Value.ToString)
         ' Closing it frees its connection (as sr.Close below does the download's): the service
         ' takes only two at a time from this program.
         cookieResponse.Close()

@@ -69,6 +69,24 @@ Public Class StockMarketTests
         End Using
     End Sub
 
+    ' A history page that sets no cookie B: the download is still asked for, and its prices make the graph.
+    <Fact>
+    Public Sub AHistoryPageWithoutTheCookieStillGivesTheGraph()
+        NewCompany()
+        Dim root As String = Path.Combine(Path.GetDirectoryName(playerDBPath), "quotes")
+        Directory.CreateDirectory(Path.Combine(root, "quote", "AAPL"))
+        Directory.CreateDirectory(Path.Combine(root, "v7", "finance", "download"))
+        File.WriteAllText(Path.Combine(root, "quote", "AAPL", "history"), "<html><body>AAPL historical prices</body></html>")
+        File.WriteAllText(Path.Combine(root, "v7", "finance", "download", "BA"), "Date,Open,High,Low,Close" & vbLf & Today.ToString("yyyy-MM-dd") & ",1,3,1,2")
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim server As New WebServer With {.VirtualRoot = root, .Port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port}
+        probe.Stop()
+        server.StartWebServer()
+        StockQuoteURL = "http://127.0.0.1:" & server.Port & "/"
+        Assert.Equal(2.0, CDbl(stock_get_graph_data("BA", "", "week").Rows.Cast(Of DataRow)().Single()("Price")))
+    End Sub
+
     ' Focuses the symbol's row of the stock list and returns the price shown for it, checking its graph has prices.
     Private Function ShowSymbol(m As frmStockMarkets, symbol As String) As Double
         Dim row = Enumerable.Range(0, m.GridView1.RowCount).First(Function(r) CStr(m.GridView1.GetRowCellValue(r, "Symbol")) = symbol)
