@@ -1131,7 +1131,7 @@ Module Module_GMap_Drawing
         With myMap
 
             For Each curRoute As GMapRoute In .Overlays(0).Routes
-                If curRoute.Tag = myId Then
+                If CStr(curRoute.Tag) = myId.ToString Then
                     Dim myIndex As Integer = .Overlays(0).Routes.IndexOf(curRoute)
                     startP = .Overlays(0).Routes.Item(myIndex).Points.Item(0)
                     .Overlays(0).Routes.Item(myIndex).Stroke.Color = colHighlightColour

@@ -81,6 +81,23 @@ Public Class AirportOverviewTests
         Assert.Contains("@KPAE", overview.myMap.Overlays(0).Markers.Select(Function(m) CStr(m.Tag)))
     End Sub
 
+    ' The Accepted Jobs map redrawn with Draw Missions on: highlighting the job there, as
+    ' choosing it does, colours its route, the mission's "m"-tagged route beside it notwithstanding.
+    <Fact>
+    Public Sub AJobIsHighlightedOnTheAcceptedJobsMapBesideADrawnMission()
+        CargoCompany()
+        Dim jobId As Integer = LightestJobFrom("KAWO")
+        AcceptJob(jobId)
+        PlayerExecute("INSERT INTO Mission (MissionStartICAO, MissionEndICAO) VALUES ('KAWO', 'KPAE')")
+        Dim accepted = OpenFromRibbon(Of frmAcceptedCargoJobs)(myMainForm.btnAcceptedJobsList)
+        accepted.chkDrawMissions.Checked = False
+        accepted.chkDrawMissions.Checked = True
+        Assert.Contains("m1", accepted.MyMap.Overlays(0).Routes.Select(Function(r) CStr(r.Tag)))
+
+        GMap_highlight_Path(jobId, accepted.MyMap, True)
+        Assert.Equal(colHighlightColour, accepted.MyMap.Overlays(0).Routes.First(Function(r) jobId.Equals(r.Tag)).Stroke.Color)
+    End Sub
+
     ' The viewport worker's draw, on the map's view, let run to its end with the window's
     ' messages handled meanwhile.
     Private Sub DrawAirportsInView(map As GMap.NET.WindowsForms.GMapControl)
