@@ -549,8 +549,8 @@ Module Module_GMap_Drawing
     End Function
 
     ''' <summary>
-    ''' Construction facilities use the same "!" tag prefix as factories and the same overlay, with
-    ''' a fixed tooltip.
+    ''' Construction facilities go on the same overlay as factories, tagged "#" and the ConFacId so
+    ''' that a factory of the same id is not taken for them, with a fixed tooltip.
     ''' </summary>
     Public Function GMap_Draw_ConFac(ByVal myMap As GMapControl)
         Dim oConn As New SQLiteConnection(myPlayerConnectionString)
@@ -571,7 +571,7 @@ Module Module_GMap_Drawing
                 ' Check if factory is already drawn
                 If .Overlays(0).Markers.Count > 0 Then
                     For Each marker In .Overlays(0).Markers
-                        If marker.Tag = "!" & reader1("ConFacId").ToString Then
+                        If marker.Tag = "#" & reader1("ConFacId").ToString Then
                             ' already drawn message at first opprtunity
 
                             Return False
@@ -581,7 +581,7 @@ Module Module_GMap_Drawing
 
                 Dim facilityMarker As GMapMarker_Custom = New GMapMarker_Custom(New PointLatLng(myAirport.Lat, myAirport.Lon), "Red", myName, 0)
                 facilityMarker.ToolTipText = "Construction Facility"
-                facilityMarker.Tag = "!" & reader1("ConFacId").ToString
+                facilityMarker.Tag = "#" & reader1("ConFacId").ToString
                 .Overlays(0).Markers.Add(facilityMarker)
 
             End With

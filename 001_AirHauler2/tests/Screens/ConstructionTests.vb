@@ -29,4 +29,21 @@ Public Class ConstructionTests
 
         Assert.Empty(fac.TypesCanBuild())
     End Sub
+
+    ' Construction facilities drawn on the factories screen's map beside its factory: every
+    ' facility is drawn, the first though it has the factory's id.
+    <Fact>
+    Public Sub ConstructionFacilitiesAreDrawnBesideAFactoryOfTheSameId()
+        NewCompany()
+        OpenFactory("KAWO", "Works", "Microwave Ovens")
+        Call New clsConFac With {.ICAO = "KAWO", .Name = "Works", .Completed = True, .Status = "Active"}.Save()
+        Call New clsConFac With {.ICAO = "KPAE", .Name = "Yard", .Completed = True, .Status = "Active"}.Save()
+        Using screen As New frmFactories
+            screen.Show()
+            Application.DoEvents()
+            GMap_Draw_ConFac(screen.MyMap)
+            Assert.Equal(3, screen.MyMap.Overlays(0).Markers.Count)
+            screen.Close()
+        End Using
+    End Sub
 End Class
