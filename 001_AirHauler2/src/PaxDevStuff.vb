@@ -810,9 +810,9 @@ Module PaxDevStuff
                         mySector.Save()
                     End If
                 End If
-                ' The first sector is also forced to Pending from any status other than Sequence,
-                ' No Crew or Flown, including Conflict and In Flight.
-                If mySector.Status <> "Sequence" And mySector.Status <> "No Crew" And mySector.Status <> "Flown" Then mySector.Status = "Pending"
+                ' Any other status of the first sector is set to Pending; one In Flight, Conflict
+                ' or Completed keeps its state.
+                If mySector.Status <> "Sequence" And mySector.Status <> "No Crew" And mySector.Status <> "Flown" And mySector.Status <> "In Flight" And mySector.Status <> "Conflict" And mySector.Status <> "Completed" Then mySector.Status = "Pending"
                 mySector.Save()
             End If
             ' This is set on every row, including a Sequence one, so only the first sector after a

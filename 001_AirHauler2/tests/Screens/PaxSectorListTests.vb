@@ -158,6 +158,22 @@ Public Class PaxSectorListTests
         Assert.Equal(Today.AddDays(-1), CDate(PlayerScalar("SELECT RouteLastProcess FROM Route WHERE RouteId = @p0", routeId)).Date)
     End Sub
 
+    ' The schedule's consistency check keeps a crewed first sector that is in the air, marked as
+    ' a conflict or already completed as it is, rather than setting it back to Pending.
+    <Fact>
+    Public Sub TheConsistencyCheckKeepsTheFirstSectorsStatus()
+        NewCompany()
+        For Each status In {"In Flight", "Conflict", "Completed"}
+            Dim fleetId As Integer = AddAircraft("KAWO", 3, 2)
+            Dim sector As New clsSector With {.FromICAO = "KAWO", .ToICAO = "KBLI", .FleetId = fleetId, .FleetDesc = "DHC2",
+                .DepartDay = 1, .DepartMins = 600, .ArrivalMins = 640, .FlightTime = 40, .Status = status}
+            sector.Save()
+            PlayerExecute("UPDATE Sector SET SectorCrewNumReq = 1, SectorCrewId_1 = 1 WHERE SectorId = @p0", sector.ID)
+            pax_check_consistency(fleetId, True)
+            Assert.Equal(status, New clsSector(sector.ID).Status)
+        Next
+    End Sub
+
     ' A right click on the schedule's first slot of a day, then its menu's Add Sector.
     Private Sub AddSectorAt(schedule As DevExpress.XtraScheduler.SchedulerControl, day As Integer)
         Dim menu As ContextMenuStrip = Nothing
