@@ -530,6 +530,7 @@ Public Class frmAvailCargoJobs
     End Sub
 
     Private Sub btnFlyNow_Click(sender As Object, e As EventArgs) Handles btnFlyNow.Click
+        Dim intJobid As Integer = GridView1.GetFocusedRowCellValue("JobId") 'the job accepted, read before the list reloads
         'Accept the current focused Job
         If do_accept_job(True) = True Then
             populate_jobs()
@@ -541,7 +542,7 @@ Public Class frmAvailCargoJobs
         End If
 
         'fly the job now
-        CargoJobFlyNow.do_fly_now(GridView1.GetFocusedRowCellValue("JobId"))
+        CargoJobFlyNow.do_fly_now(intJobid)
     End Sub
 
     ''' <summary>

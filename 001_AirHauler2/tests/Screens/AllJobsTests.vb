@@ -37,4 +37,23 @@ Public Class AllJobsTests
 
         Assert.Contains("To: " & job.ToICAO & ", " & job.ToCity & vbNewLine, f.txtJobDetails.Text)
     End Sub
+
+    ' Fly Now flies the job it accepted, not the one the reloaded list focuses next.
+    <Fact>
+    Public Sub FlyNowFliesTheJobItAccepted()
+        NewCompany()
+        Dim fleetId As Integer = AddAircraft("KAWO", rated:=True)
+        NewJobOffer(fleetId, "KPAE")
+        NewJobOffer(fleetId, "KSEA")
+        Dim f = OpenFromRibbon(Of frmAllJobs)(myMainForm.btnAllJobs)
+        Dim toICAO As String = New CargoJob(f.get_job_id()).ToICAO
+        Dim flown As String = Nothing
+        ChooseFleetAircraft(fleetId, New List(Of Integer))
+        Answer(Of CargoLoading)(Sub(l) flown = l.myToICAO)
+        AnswerMessageBoxes(DialogResult.Yes)
+        f.btnFlyNow.PerformClick()
+        AnswerMessageBoxes()
+
+        Assert.Equal(toICAO, flown)
+    End Sub
 End Class
