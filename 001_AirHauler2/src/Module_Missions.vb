@@ -155,8 +155,8 @@ Module Module_Missions
 
     ''' <summary>
     ''' Builds one offer at myICAO, or at a random airport when myICAO is empty, and inserts it
-    ''' together with any recon waypoints. It returns False when no aircraft, destination or
-    ''' commodity can be found, and True once the row is written.
+    ''' together with any recon waypoints. It returns False when no aircraft, destination,
+    ''' commodity or, for recon, nearby city can be found, and True once the row is written.
     ''' </summary>
     Function do_mission_detail(ByVal myICAO As String, Optional ByVal BaseOnly As Boolean = False, Optional ByVal myMissionType As Integer = 0, Optional ByVal NPCId As Integer = 0) As Boolean 'create a job based at ICAO
 
@@ -549,13 +549,16 @@ Module Module_Missions
 
                 Else
                     'insufficient reporting towns nearby
+                    myBigCon.Close()
+                    myConn.Close()
+                    staticConn.Close()
+                    Return False
                 End If
 
                 myBigCon.Close()
 
                 ' After the loop tempPoint holds the last city read, so this adds the closing leg
-                ' back to the start airport, since dest equals start for recon. With no cities it
-                ' still holds the start position and adds nothing.
+                ' back to the start airport, since dest equals start for recon.
                 totDistance += geo_distance_between_points(tempPoint, get_latLon_for_ICAO(myMission.dest))
 
                 myMission.distance = totDistance

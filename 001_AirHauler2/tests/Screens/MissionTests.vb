@@ -42,4 +42,22 @@ Public Class MissionTests
         Assert.NotEmpty(chosen)
         Assert.All(chosen, Sub(icao) Assert.True(New Airport(icao).LongestRunway >= ac.RwyReq, icao))
     End Sub
+
+    ' A recon job needs cities near its airport to photograph: with none, no job is offered
+    ' (not one with a waypoint at 0,0 and a fee for several locations).
+    <Fact>
+    Public Sub NoReconJobIsOfferedWhereNoCityIsNearby()
+        NewCompany()
+        AddAircraft("KAWO")
+        NPC_Generate_for_ICAO("KAWO")
+        Dim npcId As Integer = CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO' LIMIT 1"))
+        Using con As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
+            con.Open()
+            Call New Devart.Data.SQLite.SQLiteCommand("DELETE FROM Cities", con).ExecuteNonQuery()
+        End Using
+        For i = 1 To 5
+            Assert.False(do_mission_detail("KAWO", False, MissionType.Recon, npcId))
+        Next
+        Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionType = 5"))
+    End Sub
 End Class
