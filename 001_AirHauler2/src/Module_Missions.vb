@@ -841,6 +841,7 @@ Module Module_Missions
 
                 secComm.CommandText = insString
 
+                secComm.Parameters.Clear()
                 secComm.Parameters.Add("@MissionId", DbType.Int32)
                 secComm.Parameters.Add("@Order", DbType.Int32)
                 secComm.Parameters.Add("@Lat", DbType.Double)

@@ -60,4 +60,21 @@ Public Class MissionTests
         Next
         Assert.Equal(0L, PlayerScalar("SELECT COUNT(*) FROM Mission WHERE MissionType = 5"))
     End Sub
+
+    ' Every waypoint of a recon job is stored with its job and position: Arlington has at least
+    ' two cities nearby, so the job has more than one.
+    <Fact>
+    Public Sub EveryWaypointOfAReconJobIsStored()
+        NewCompany()
+        AddAircraft("KAWO")
+        NPC_Generate_for_ICAO("KAWO")
+        Dim npcId As Integer = CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO' LIMIT 1"))
+        For i = 1 To 5
+            If do_mission_detail("KAWO", False, MissionType.Recon, npcId) Then Exit For
+        Next
+        Dim missionId As Long = CLng(PlayerScalar("SELECT MissionId FROM Mission WHERE MissionType = 5"))
+        Dim stored As Long = CLng(PlayerScalar("SELECT COUNT(*) FROM MissionWaypoint"))
+        Assert.True(stored > 1)
+        Assert.Equal(stored, PlayerScalar("SELECT COUNT(*) FROM MissionWaypoint WHERE MissionWaypointMissionId = @p0 AND MissionWaypointLat <> 0", missionId))
+    End Sub
 End Class
