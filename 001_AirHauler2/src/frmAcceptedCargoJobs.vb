@@ -97,10 +97,11 @@ Public Class frmAcceptedCargoJobs
     End Sub
     Private Sub MyMap_OnRouteClick(ByVal item As GMap.NET.WindowsForms.GMapRoute, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyMap.OnRouteClick
 
-        ' Routes tagged with "p" or "f" are not jobs and are ignored. Every other route tag is
+        ' Routes tagged with "p", "f" or "m" are not jobs and are ignored. Every other route tag is
         ' converted to an Integer job id here.
         If Strings.Left(item.Tag, 1) = "p" Then Exit Sub
         If Strings.Left(item.Tag, 1) = "f" Then Exit Sub
+        If Strings.Left(item.Tag, 1) = "m" Then Exit Sub
         Dim routeJobId As Integer = 0
         routeJobId = item.Tag
 

@@ -82,7 +82,8 @@ Public Class AirportOverviewTests
     End Sub
 
     ' The Accepted Jobs map redrawn with Draw Missions on: highlighting the job there, as
-    ' choosing it does, colours its route, the mission's "m"-tagged route beside it notwithstanding.
+    ' choosing it does, colours its route, the mission's "m"-tagged route beside it notwithstanding,
+    ' and a click on that route is not taken for a job's.
     <Fact>
     Public Sub AJobIsHighlightedOnTheAcceptedJobsMapBesideADrawnMission()
         CargoCompany()
@@ -96,6 +97,9 @@ Public Class AirportOverviewTests
 
         GMap_highlight_Path(jobId, accepted.MyMap, True)
         Assert.Equal(colHighlightColour, accepted.MyMap.Overlays(0).Routes.First(Function(r) jobId.Equals(r.Tag)).Stroke.Color)
+
+        Dim mission = accepted.MyMap.Overlays(0).Routes.First(Function(r) CStr(r.Tag) = "m1")
+        ClickMap(accepted.MyMap, mission.Points(mission.Points.Count \ 2))
     End Sub
 
     ' The viewport worker's draw, on the map's view, let run to its end with the window's
@@ -109,8 +113,11 @@ Public Class AirportOverviewTests
 
     ' A left click on the map at an airport's marker, as the mouse gives it.
     Private Sub ClickAirportMarker(map As GMap.NET.WindowsForms.GMapControl, icao As String)
-        Dim marker = map.Overlays.SelectMany(Function(o) o.Markers).First(Function(m) "" & m.Tag = "@" & icao)
-        Dim at = map.FromLatLngToLocal(marker.Position)
+        ClickMap(map, map.Overlays.SelectMany(Function(o) o.Markers).First(Function(m) "" & m.Tag = "@" & icao).Position)
+    End Sub
+
+    Private Sub ClickMap(map As GMap.NET.WindowsForms.GMapControl, position As GMap.NET.PointLatLng)
+        Dim at = map.FromLatLngToLocal(position)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, CInt(at.X), CInt(at.Y), 0)
         For Each name In {"OnMouseDown", "OnMouseUp"}
             GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(map, {e})
