@@ -298,6 +298,20 @@ Public Module TestEnv
         Return id
     End Function
 
+    ''' <summary>A port of this machine that nothing listens on.</summary>
+    Public Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
+
+    ''' <summary>A mission contact generated at icao, as the housekeeping does. Returns its NPCId.</summary>
+    Public Function NewContact(icao As String) As Integer
+        NPC_Generate_for_ICAO(icao)
+        Return CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = @p0", icao))
+    End Function
+
     ''' <summary>Accepts a cargo job as the job screens do once the player says yes: in progress, its goods waiting at its departure airport.</summary>
     Public Sub AcceptJob(jobId As Integer)
         PlayerExecute("UPDATE CargoJobs SET JobInProgress = 1 WHERE JobId = @p0", jobId)
@@ -333,10 +347,7 @@ Public NotInheritable Class OnlineServiceStandIn
         Dim exe As String = Path.GetFullPath(Path.Combine(BinDir, "../../../../../stubs/OnlineService/bin", config, "net48/OnlineService.exe"))
         If Not File.Exists(exe) Then Throw New FileNotFoundException("OnlineService.exe is not built", exe)
 
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
+        Port = FreePort()
 
         Dim args As String = """" & exe & """ " & Port
         If seed IsNot Nothing Then

@@ -10,11 +10,7 @@ Public Class MetarTests
             "METAR EGLL 121850Z AUTO 24015G27KT 210V280 9999 4000SW R27L/P1500 -SHRA BR FEW012 BKN025CB M02/M05 Q1008 TEMPO 3000 RA" & vbLf)
         File.WriteAllText(Path.Combine(root, "metar", "KGEG.txt"), "KGEG 121853Z 02012KT 1 1/2SM OVC025 08/05 A2989 RMK AO2" & vbCrLf)
 
-        Dim port As Integer
-        Dim probe As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
-        probe.Start()
-        port = CType(probe.LocalEndpoint, System.Net.IPEndPoint).Port
-        probe.Stop()
+        Dim port As Integer = FreePort()
         Dim server As New WebServer With {.VirtualRoot = root, .Port = port}
         server.StartWebServer()
         Dim before As String = AH2WebURL

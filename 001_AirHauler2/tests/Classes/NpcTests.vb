@@ -5,8 +5,7 @@ Public Class NpcTests
     <Fact>
     Public Sub ReturningAContactsFerryAircraftCostsItsReputation()
         NewCompany("Test Air", "KAWO")
-        NPC_Generate_for_ICAO("KAWO")
-        Dim npcId As Integer = CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO'"))
+        Dim npcId As Integer = NewContact("KAWO")
         Dim contact As New NPC(npcId)
         Assert.Equal("Liked", contact.GetStandingText())
 

@@ -48,8 +48,7 @@ Public Class HousekeepingTests
     Public Sub ExpiredMissionOffersGoWithTheirWaypointsWhileAcceptedOnesStay()
         NewCompany()
         AddAircraft("KAWO")
-        NPC_Generate_for_ICAO("KAWO")
-        Dim npcId As Integer = CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO'"))
+        Dim npcId As Integer = NewContact("KAWO")
         ' A courier offer is dropped when no destination suits the aircraft: asked for until two stand.
         For i As Integer = 1 To 20
             If CLng(PlayerScalar("SELECT COUNT(*) FROM Mission")) >= 2 Then Exit For

@@ -49,8 +49,7 @@ Public Class MissionTests
     Public Sub NoReconJobIsOfferedWhereNoCityIsNearby()
         NewCompany()
         AddAircraft("KAWO")
-        NPC_Generate_for_ICAO("KAWO")
-        Dim npcId As Integer = CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO' LIMIT 1"))
+        Dim npcId As Integer = NewContact("KAWO")
         Using con As New Devart.Data.SQLite.SQLiteConnection(myStaticConnectionString)
             con.Open()
             Call New Devart.Data.SQLite.SQLiteCommand("DELETE FROM Cities", con).ExecuteNonQuery()
@@ -67,8 +66,7 @@ Public Class MissionTests
     Public Sub EveryWaypointOfAReconJobIsStored()
         NewCompany()
         AddAircraft("KAWO")
-        NPC_Generate_for_ICAO("KAWO")
-        Dim npcId As Integer = CInt(PlayerScalar("SELECT NPCId FROM NPC WHERE NPCDefaultICAO = 'KAWO' LIMIT 1"))
+        Dim npcId As Integer = NewContact("KAWO")
         For i = 1 To 5
             If do_mission_detail("KAWO", False, MissionType.Recon, npcId) Then Exit For
         Next

@@ -78,10 +78,7 @@ Public Class StockMarketTests
         Directory.CreateDirectory(Path.Combine(root, "v7", "finance", "download"))
         File.WriteAllText(Path.Combine(root, "quote", "AAPL", "history"), "<html><body>AAPL historical prices</body></html>")
         File.WriteAllText(Path.Combine(root, "v7", "finance", "download", "BA"), "Date,Open,High,Low,Close" & vbLf & Today.ToString("yyyy-MM-dd") & ",1,3,1,2")
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim server As New WebServer With {.VirtualRoot = root, .Port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port}
-        probe.Stop()
+        Dim server As New WebServer With {.VirtualRoot = root, .Port = FreePort()}
         server.StartWebServer()
         StockQuoteURL = "http://127.0.0.1:" & server.Port & "/"
         Assert.Equal(2.0, CDbl(stock_get_graph_data("BA", "", "week").Rows.Cast(Of DataRow)().Single()("Price")))
